@@ -1,0 +1,84 @@
+Imports DevExpress.XtraRichEdit.Commands.Internal
+Imports DevExpress.XtraRichEdit.Keyboard.ShortCutRichEditCommands
+
+Partial Public Class EditorPublicidad
+    Inherits System.Windows.Forms.Form
+
+    Private Sub SimpleButton_AnadirEtiqueta_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton_AnadirEtiqueta.Click
+
+        Dim snc As New Label 'funciona
+        ' With two controls already on Panel1 this gives NuevaEtiqueta_3.
+        snc.Text = "NuevaEtiqueta_" & (Panel1.Controls.Count + 1).ToString
+        snc.Name = "NuevaEtiqueta_" & (Panel1.Controls.Count + 1).ToString
+        snc.AutoSize = True
+
+
+        AddHandler snc.MouseDoubleClick, AddressOf Me.clickGenerico_MouseDClickLabel
+        AddHandler snc.MouseClick, AddressOf Me.clickGenerico_MouseClick
+        AddHandler snc.MouseDown, AddressOf Me.downGenerico_MouseDown
+        AddHandler snc.MouseMove, AddressOf Me.moveGenerico_MouseMove
+
+        Panel1.Controls.Add(snc)
+
+    End Sub
+
+
+    Private Sub Button_GuardarModelo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_GuardarModelo.Click
+        Try
+
+            Dim cadenaGuardado As String = ""
+            Dim elemento As Label
+            Dim elemntoOtros As Control
+
+            Me.Cursor = Cursors.WaitCursor
+
+            If System.IO.Directory.Exists(Ruta & "Publicidad") = False Then System.IO.Directory.CreateDirectory(Ruta & "Publicidad")
+            ' File.Create returns an open stream; closing it at once frees the file so the
+            ' StreamWriter below can open it.
+            If System.IO.File.Exists(Ruta & "Publicidad\SAVEIMP.Dat") = False Then System.IO.File.Create(Ruta & "Publicidad\SAVEIMP.Dat").Close()
+
+            ' Header is day_month_year_second, unpadded, ending in "-".
+            cadenaGuardado += "SAVEIMP_" & Now.Day.ToString & "_" & Now.Month.ToString & "_" & Now.Year.ToString & "_" & Now.Second.ToString & "-"
+
+            ' Every control here must be a Label; any other type fails the cast and goes to the
+            ' Catch with nothing written.
+            For Each elemento In PanelHerramientas.Controls
+                cadenaGuardado += elemento.Name & "#" & elemento.Parent.Name & "#" & elemento.Text & "#" & elemento.Location.X.ToString & "#" & elemento.Location.Y.ToString & "#" & elemento.Font.Bold.ToString & "#" & elemento.Font.Name.ToString & "#" & elemento.Font.Size.ToString & "#" & elemento.ForeColor.ToString & "#"
+            Next
+
+            For Each elemntoOtros In Panel1.Controls
+                ' Each record holds nine "#"-separated fields: name, parent, text, X, Y, bold,
+                ' font, size, colour. Design-panel records end in "$", tool-panel ones in "#".
+                cadenaGuardado += elemntoOtros.Name & "#" & elemntoOtros.Parent.Name & "#" & elemntoOtros.Text & "#" & elemntoOtros.Location.X.ToString & "#" & elemntoOtros.Location.Y.ToString & "#" & elemntoOtros.Font.Bold.ToString & "#" & elemntoOtros.Font.Name.ToString & "#" & elemntoOtros.Font.Size.ToString & "#" & elemntoOtros.ForeColor.ToString & "$"
+            Next
+
+            ' This StreamWriter overwrites the file, so each save replaces the previous layout.
+            Dim QuieroGuardarElModelo As New System.IO.StreamWriter(Ruta & "Publicidad\SAVEIMP.Dat")
+            QuieroGuardarElModelo.WriteLine(cadenaGuardado)
+            QuieroGuardarElModelo.Close()
+
+            MsgBox("Modelo guardado correctamente")
+            Me.Cursor = Cursors.Arrow
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Me.Cursor = Cursors.Arrow
+        End Try
+    End Sub
+
+
+    Private Sub Button_ImportarInmueble_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_ImportarInmueble.Click
+
+    End Sub
+
+
+    Private Sub Button_CargarModelo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_CargarModelo.Click
+
+    End Sub
+
+
+    Private Sub cargaModeloSeleccionado(ByVal nombreModelo As String)
+
+    End Sub
+
+
+End Class

@@ -1,0 +1,50 @@
+Partial Class Gestion_Herramientas
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents GridColumn11 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn19 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents ProgressBarControl1 As DevExpress.XtraEditors.ProgressBarControl
+    Friend WithEvents XtraTabPage4 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents ListView_TiposContratos As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents SimpleButton2 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ProgressBar_SubeFichero As DevExpress.XtraEditors.ProgressBarControl
+    Friend WithEvents XtraTabPage5 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents ListView_ModelosDocumentosInmobiliaria As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader3 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader4 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents Button_EliminarDocumento As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Button_ModificarNombreDocumento As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Button_AñadirNuevosDocumentos As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Button_AbrirDocumento As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents OpenFileDialog2 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Timer_OpenFile2 As System.Windows.Forms.Timer
+    Friend WithEvents XtraTabPage6 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents GridControl_Lista_Tipos_de_Inmuebles As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView3 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents DelSistema As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents NombredelTipoInmueble As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents Visible As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents ExplicacionTipoInmueble As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents FechaCreacion As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents UsuarioCrea As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents NumTipoInmueble As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents SimpleButton3 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents RepositoryItemComboBox3 As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents Button_BorrarTipoInmueble As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Abreviatura As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents CheckEdit1 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents XtraTabPage7 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents GridControl_GruposClientes As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView5 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents Grupo_Cliente As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents Grupo_Cliente_Visible As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemComboBox5 As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents GridControl_Zonas As DevExpress.XtraGrid.GridControl
+End Class

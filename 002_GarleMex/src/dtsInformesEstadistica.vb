@@ -1,0 +1,6 @@
+Partial Class dtsInformesEstadistica
+    Partial Class tablaImportesOPDataTable
+
+    End Class
+
+End Class

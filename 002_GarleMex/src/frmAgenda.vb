@@ -1,0 +1,21 @@
+Imports System.Windows.Forms.DataVisualization
+Imports DevExpress.XtraScheduler
+
+Public Class frmAgenda
+
+    Private Sub frmAgenda_Load(sender As Object, e As EventArgs) Handles Me.Load
+        ' If the file is missing, the logo from the form resources stays.
+        If System.IO.File.Exists("C:\LorleTorCloud\LOGOTIPO.JPG") Then
+            Dim fs As New System.IO.FileStream("C:\LorleTorCloud\LOGOTIPO.JPG", IO.FileMode.Open, IO.FileAccess.Read)
+            Picture_LogoCliente.Image = System.Drawing.Image.FromStream(fs)
+            fs.Close()
+        End If
+    End Sub
+    Private Sub MonthCalendar1_DateSelected(sender As Object, e As DateRangeEventArgs) Handles MonthCalendar1.DateSelected
+        ' Only the first day of a multi-day selection is used.
+        Scheduler_Agenda.GoToDate(e.Start)
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    End Sub
+End Class
