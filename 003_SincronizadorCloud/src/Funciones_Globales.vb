@@ -1,4 +1,4 @@
-Module Funciones_Globales
+Partial Module Funciones_Globales
     Public Function Limpia(ByVal A As String) As String
         Dim i As Long
         Limpia = ""

@@ -153,7 +153,7 @@ Namespace Servicio_LorleTor
             ' The URL comes from application settings. It is assigned through the shadowed Url
             ' setter, so the credential check there runs while the flag still has its default
             ' False.
-            Me.Url = Global.GarleMex.My.MySettings.Default.GarleMex_Servicio_LorleTor_Service1
+            Me.Url = My.MySettings.Default.GarleMex_Servicio_LorleTor_Service1
             If (Me.IsLocalFileSystemWebService(Me.Url) = true) Then
                 ' A local file-system URL gets default credentials automatically, and the flag is
                 ' reset next so the Url setter may undo the choice later.

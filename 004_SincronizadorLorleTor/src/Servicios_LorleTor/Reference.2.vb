@@ -8,7 +8,7 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
-Namespace Servicios_LorleTor
+Namespace Servicio_LorleTor
     
     ''' <summary>
     ''' Completion arguments for the asynchronous FicheroAgenda_Get call. They carry the call's

@@ -3,7 +3,7 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
-Namespace Servicios_LorleTor
+Namespace Servicio_LorleTor
 
     ''' <summary>
     ''' Holds the outcome of one asynchronous Comprime_Agendas call for its completion handler.
