@@ -28,7 +28,7 @@ Public Class Cambio_Claves
         End If
 
         'PERMITE CAMBIAR EL USUARIO y la CLAVE EN CUALQUIER MOMENTO
-        Dim wsPedidos As New Sincronizador_LorleTor.Servicio_Acceso_WebLorleTor.Service1_Lorletor
+        Dim wsPedidos As New Servicio_Acceso_LorleTor.Service1_Lorletor
         Dim Clave_a_Enviar As String
         ' The key sent to the service is derived from PEDIDO_NUMERO and its Clave_OJO on every
         ' call.
@@ -106,7 +106,7 @@ Public Class Cambio_Claves
         Dim Clave_OJO_Pedido As String
         Dim NuevoUsuario As String
         Dim NuevaClave As String
-        Dim wsPedidos As New Sincronizador_LorleTor.Servicio_Acceso_WebLorleTor.Service1_Lorletor
+        Dim wsPedidos As New Servicio_Acceso_LorleTor.Service1_Lorletor
         Dim Res As String
         Dim UsuarioConectadoAModificar As String
         Dim ClaveConectadoAModificar As String
@@ -491,7 +491,7 @@ LABEL_FIN:
         Dim Res As String
         Dim User As String
         Dim Psw As String
-        Dim wsPedidos As New Sincronizador_LorleTor.Servicio_Acceso_WebLorleTor.Service1_Lorletor
+        Dim wsPedidos As New Servicio_Acceso_LorleTor.Service1_Lorletor
 
         Pedido = PEDIDO_NUMERO
         Clave_OJO_Pedido = Calcula_Nueva_Clave_OJO_Segurity_Online(PEDIDO_NUMERO, Clave_OJO(PEDIDO_NUMERO))

@@ -35,7 +35,7 @@ Public Class Subir_Logotipo
 
         Long_Nombre_Fichero = InStrRev(ficheros(Index), "\")
         Nombre_Fichero_Logotipo = Mid(ficheros(Index), Long_Nombre_Fichero + 1, Len(ficheros(Index)))
-        If IO.File.Exists("C:\LorleTorCloud\DatosLocales\" & Nombre_Fichero_Logotipo) Then IO.File.Delete("C:\LorleTorCloud\DatosLocales\" & Nombre_Fichero_Logotipo)
+        If System.IO.File.Exists("C:\LorleTorCloud\DatosLocales\" & Nombre_Fichero_Logotipo) Then System.IO.File.Delete("C:\LorleTorCloud\DatosLocales\" & Nombre_Fichero_Logotipo)
 
         FileSystem.FileCopy(ficheros(Index), "C:\LorleTorCloud\DatosLocales\" & Nombre_Fichero_Logotipo)
         fichero = Image.FromFile("C:\LorleTorCloud\DatosLocales\" & Nombre_Fichero_Logotipo)
@@ -159,7 +159,7 @@ Public Class Subir_Logotipo
         '**********************************************************************************************************************
         'SUPERVISOR OK  Iniciar por primera vez el programa
 
-        Dim Cliente As New Servicio_Acceso_WebLorleTor.Service1_Lorletor
+        Dim Cliente As New Servicio_Acceso_LorleTor.Service1_Lorletor
 
         pedido = PEDIDO_NUMERO
         PSW_Supervisor = Calcula_Nueva_Clave_OJO_Segurity_Online(PEDIDO_NUMERO, Clave_OJO(PEDIDO_NUMERO))
@@ -238,7 +238,7 @@ Public Class Subir_Logotipo
         If pregunta <> vbYes Then
             Exit Sub
         End If
-        If IO.File.Exists("C:\LorleTorCloud\LOGOTIPO.JPG") Then IO.File.Delete("C:\LorleTorCloud\LOGOTIPO.JPG")
+        If System.IO.File.Exists("C:\LorleTorCloud\LOGOTIPO.JPG") Then System.IO.File.Delete("C:\LorleTorCloud\LOGOTIPO.JPG")
         Eliminar_Logotipo_por_FTP()
         Me.Hide()
 

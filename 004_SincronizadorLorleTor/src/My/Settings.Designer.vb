@@ -58,9 +58,9 @@ Namespace My
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
          Global.System.Configuration.DefaultSettingValueAttribute("http://www.servicios-acceso.example/Servicios_Acceso/Service1.asmx")>  _
-        Public ReadOnly Property Sincronizador_LorleTor_Servicio_Acceso_WebLorleTor_Service1() As String
+        Public ReadOnly Property GarleMex_Servicio_Acceso_LorleTor_Service1_Lorletor() As String
             Get
-                Return CType(Me("Sincronizador_LorleTor_Servicio_Acceso_WebLorleTor_Service1"),String)
+                Return CType(Me("GarleMex_Servicio_Acceso_LorleTor_Service1_Lorletor"),String)
             End Get
         End Property
         
@@ -68,9 +68,19 @@ Namespace My
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
          Global.System.Configuration.DefaultSettingValueAttribute("http://www.servicio-web.example/Servicio_Web/Service1.asmx")>  _
-        Public ReadOnly Property Sincronizador_LorleTor_Servicios_LorleTor_Service1() As String
+        Public ReadOnly Property GarleMex_Servicio_LorleTor_Service1() As String
             Get
-                Return CType(Me("Sincronizador_LorleTor_Servicios_LorleTor_Service1"),String)
+                Return CType(Me("GarleMex_Servicio_LorleTor_Service1"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://localhost/Pro_AlleRex/Pro_AlleRex.asmx")>  _
+        Public ReadOnly Property Sincronizador_LorleTor_com_dralelorokn_Pro_AlleRex() As String
+            Get
+                Return CType(Me("Sincronizador_LorleTor_com_dralelorokn_Pro_AlleRex"),String)
             End Get
         End Property
     End Class

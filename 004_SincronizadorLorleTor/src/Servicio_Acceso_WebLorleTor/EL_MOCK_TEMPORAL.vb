@@ -2,7 +2,7 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.ComponentModel
 
-Namespace Servicio_Acceso_WebLorleTor
+Namespace Servicio_Acceso_LorleTor
 
     ''' <summary>
     ''' Carries the outcome of an asynchronous Confirma_Acceso call to its completion handler. Check

@@ -2,7 +2,7 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
-Namespace Servicio_Acceso_WebLorleTor
+Namespace Servicio_Acceso_LorleTor
     
     ''' <summary>
     ''' The GeneratedCodeAttribute and the Reference.vb path mark this file as produced from the
@@ -108,7 +108,7 @@ Namespace Servicio_Acceso_WebLorleTor
     
 End Namespace
 
-Namespace Servicios_LorleTor
+Namespace Servicio_LorleTor
     
     ''' <summary>
     ''' This second namespace holds the completion handler types for a separate service proxy from

@@ -3,7 +3,7 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
-Namespace Servicio_Acceso_WebLorleTor
+Namespace Servicio_Acceso_LorleTor
     
     ''' <summary>
     ''' Client for the Pro_AlleRexSoap binding. Every operation is sent by name with its arguments
