@@ -5,7 +5,7 @@ Imports System.ComponentModel
 Namespace Global.DevExpress.XtraEditors.Repository
 
     Public Class RepositoryItemProgressBar
-        Implements ISupportInitialize
+        Inherits RepositoryItem
 
         Friend Owner As ProgressBar
         Public Property PercentView As Boolean = True
@@ -28,12 +28,6 @@ Namespace Global.DevExpress.XtraEditors.Repository
                 Owner.Maximum = value
             End Set
         End Property
-
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
-        End Sub
     End Class
 
 End Namespace
