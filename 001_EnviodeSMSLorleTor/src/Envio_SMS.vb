@@ -95,10 +95,10 @@ Public Class Envio_SMS
     FileClose(P)
 
     PEDIDO_NUMERO = Mid(Linea_de_Licencia, 387, 8)
-    CLAVE_PEDIDO = Algorritmo_1(PEDIDO_NUMERO)
+    CLAVE_PEDIDO = Clave_OJO(PEDIDO_NUMERO)
 
     ' I N I C I A L I Z A C I O N   D E S D E  W E B S E R V I C E   C L O U D -------
-    Dim ACCESO As New Service_Acceso_LorleTor.Service1_Lorletor
+    Dim ACCESO As New Servicio_Acceso_LorleTor.Service1_Lorletor
     Dim Resultado As String
 
     Resultado = ACCESO.Dominio_y_Ruta_Servidor_LorleTor(PEDIDO_NUMERO, Calcula_Nueva_Clave_OJO_Segurity_Online(PEDIDO_NUMERO, CLAVE_PEDIDO))
@@ -204,7 +204,7 @@ Public Class Envio_SMS
       FileOpen(F, DIRECTORIO_LOCAL + "\" & "NumeroPedido.dat", OpenMode.Random, OpenAccess.Read, OpenShare.Shared, Len(DEPURACION))
       FileGet(F, DEPURACION, 1)
       PEDIDO_NUMERO = DEPURACION.Numero_Pedido
-      CLAVE_PEDIDO = Algorritmo_1(PEDIDO_NUMERO)
+      CLAVE_PEDIDO = Clave_OJO(PEDIDO_NUMERO)
       FileClose(F)
     Else
       '2ºREVISION
@@ -216,7 +216,7 @@ Public Class Envio_SMS
           FileOpen(F, "C:\WINDOWS\system32\" + Fichero_Mantenimiento, OpenMode.Random, OpenAccess.Read, OpenShare.Shared, Len(V))
           FileGet(F, V, 1)
           PEDIDO_NUMERO = V.Numero_de_Usuario
-          CLAVE_PEDIDO = Algorritmo_1(PEDIDO_NUMERO)
+          CLAVE_PEDIDO = Clave_OJO(PEDIDO_NUMERO)
           FileClose(F)
         End If
       End If
@@ -232,7 +232,7 @@ Public Class Envio_SMS
             FileOpen(F, "c:\windows\" + Fichero_Mantenimiento, OpenMode.Random, OpenAccess.Read, OpenShare.Shared, Len(V))
             FileGet(F, V, 1)
             PEDIDO_NUMERO = V.Numero_de_Usuario
-            CLAVE_PEDIDO = Algorritmo_1(PEDIDO_NUMERO)
+            CLAVE_PEDIDO = Clave_OJO(PEDIDO_NUMERO)
             FileClose(F)
           End If
         End If
@@ -275,6 +275,12 @@ Public Class Envio_SMS
 
     Return Resultado
 
+  End Function
+
+  ' The account service's answer for this customer: "NO EXISTE" when he has no SMS account yet.
+  Public Function Revisa_ALTA_Cliente(ByVal Usuario As String, ByVal Clave As String) As String
+    Dim ACCESO As New Service_Control_SMS.Service_SMS
+    Return ACCESO.Chequea_ALTA_SMS(Usuario, Clave)
   End Function
 
 #End Region
@@ -542,7 +548,7 @@ Public Class Envio_SMS
               N1 = FreeFile()
               FileClose(N1)
               FileOpen(N1, FICHERO1, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(V))
-              V1 = Val(Mid(ListView1.Items(I).SubItems(4).Text, 1, 6))
+              V1 = Val(Mid(ListView1.Items(I).SubItems(3).Text, 1, 6))
               If V1 > 0 And V1 <= LOF(N1) / Len(V) Then
                 FileGet(N1, V, V1)
               Else
@@ -556,7 +562,7 @@ Public Class Envio_SMS
               N1 = FreeFile()
               FileClose(N1)
               FileOpen(N1, FICHERO2, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(CLI))
-              V1 = Val(Mid(ListView1.Items(I).SubItems(4).Text, 7, 6))
+              V1 = Val(Mid(ListView1.Items(I).SubItems(3).Text, 1, 6))
               If V1 > 0 And V1 <= LOF(N1) / Len(CLI) Then
                 FileGet(N1, CLI, V1)
               Else
@@ -803,7 +809,7 @@ Public Class Envio_SMS
   Private Sub Carga_Lista_Seleccionada()
 
     Dim SMS As Lista_SMS_Estructura
-    Dim Z, F, V1, I, SEP, CNTR5, N1 As Int64, Tipos As Integer
+    Dim Z, F, V1, I, SEP, N1 As Int64, CNTR5, Tipos As Integer
     Dim FICHERO_SMS, DATO As String
     Dim CLI As Estructura_Propietario01
     Dim CLIE As Estructura_Clientes01
@@ -963,7 +969,7 @@ Public Class Envio_SMS
               ListView1.Items.Add(Trim(CLI.Nombre_Apellidos))
               ListView1.Items(CNTR5).SubItems.Add(Limpia_Telefono(Trim(CLI.Movil)))
               ListView1.Items(CNTR5).SubItems.Add("")
-              ListView1.Items(CNTR5).SubItems.Add(Z.ToString.Trim)
+              ListView1.Items(CNTR5).SubItems.Add(N1.ToString.Trim)
               CNTR5 = CNTR5 + 1
 
 

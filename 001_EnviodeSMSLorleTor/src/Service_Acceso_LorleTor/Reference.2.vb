@@ -3,7 +3,7 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
-Namespace Service_Acceso_LorleTor
+Namespace Servicio_Acceso_LorleTor
 
     ''' <summary>
     ''' One delegate per web method, generated from the service description. Updating the reference

@@ -8,7 +8,7 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
-Namespace Service_Acceso_LorleTor
+Namespace Servicio_Acceso_LorleTor
     
     ''' <summary>
     ''' Completion data for the asynchronous Confirma_Acceso call, handed to the handler of its
