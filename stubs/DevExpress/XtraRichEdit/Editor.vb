@@ -2,7 +2,8 @@
 ' repository items; not DevExpress code): a WinForms RichTextBox holding the document as RTF.
 ' LoadDocument reads an RTF file (other files as plain text); SaveDocument writes RTF whatever the
 ' format asked (a ".doc" written here is RTF, which word processors open); Print prints the text.
-' Document positions are character offsets in Document.Text.
+' Document positions are character offsets in Document.Text. Mono's RichTextBox drops pictures,
+' so each picture stands in the text as a mark "[Imagen N]" and goes back into the RTF on saving.
 Imports System.Drawing.Imaging
 Imports System.Drawing.Printing
 Imports System.IO
@@ -22,6 +23,8 @@ Namespace Global.DevExpress.XtraRichEdit
 
         Public ReadOnly Property Document As Document
         Public Property MenuManager As Object
+        ' The RTF picture groups of the document; picture i stands in the text as Marca(i).
+        Private ReadOnly Imagenes As New List(Of String)
 
         Public Sub New()
             Document = New Document(Me)
@@ -30,15 +33,61 @@ Namespace Global.DevExpress.XtraRichEdit
 
         Public Sub LoadDocument(fileName As String)
             Dim contenido = File.ReadAllText(fileName, System.Text.Encoding.Default)
-            If contenido.TrimStart().StartsWith("{\rtf") Then Rtf = contenido Else Text = contenido
+            Imagenes.Clear()
+            If contenido.TrimStart().StartsWith("{\rtf") Then Rtf = SacarImagenes(contenido) Else Text = contenido
             Modified = False
         End Sub
+
+        Private Shared Function Marca(indice As Integer) As String
+            Return "[Imagen " & (indice + 1) & "]"
+        End Function
+
+        ''' <summary>Puts a mark in place of each picture group (a Word picture's plain copy goes).</summary>
+        Private Function SacarImagenes(rtf As String) As String
+            Dim i = rtf.IndexOf("{\nonshppict", StringComparison.Ordinal)
+            While i >= 0
+                rtf = rtf.Remove(i, FinDeGrupo(rtf, i) - i)
+                i = rtf.IndexOf("{\nonshppict", StringComparison.Ordinal)
+            End While
+            i = rtf.IndexOf("{\pict", StringComparison.Ordinal)
+            While i >= 0
+                Dim desde = rtf.LastIndexOf("{\*\shppict", i, StringComparison.Ordinal)
+                If desde < 0 OrElse FinDeGrupo(rtf, desde) < i Then desde = i
+                Dim hasta = FinDeGrupo(rtf, desde)
+                Dim fin = FinDeGrupo(rtf, i)
+                Imagenes.Add(rtf.Substring(i, fin - i))
+                rtf = rtf.Substring(0, desde) & Marca(Imagenes.Count - 1) & rtf.Substring(hasta)
+                i = rtf.IndexOf("{\pict", StringComparison.Ordinal)
+            End While
+            Return rtf
+        End Function
+
+        ''' <summary>The offset just after the group that opens at this brace.</summary>
+        Private Shared Function FinDeGrupo(rtf As String, inicio As Integer) As Integer
+            Dim nivel = 0
+            For i = inicio To rtf.Length - 1
+                Select Case rtf(i)
+                    Case "\"c
+                        i += 1
+                    Case "{"c
+                        nivel += 1
+                    Case "}"c
+                        nivel -= 1
+                        If nivel = 0 Then Return i + 1
+                End Select
+            Next
+            Return rtf.Length
+        End Function
 
         Public Sub SaveDocument(fileName As String, documentFormat As DocumentFormat)
             If documentFormat = DocumentFormat.PlainText Then
                 File.WriteAllText(fileName, Text, System.Text.Encoding.Default)
             Else
-                File.WriteAllText(fileName, Rtf, System.Text.Encoding.Default)
+                Dim contenido = Rtf
+                For i = 0 To Imagenes.Count - 1
+                    contenido = contenido.Replace(Marca(i), Imagenes(i))
+                Next
+                File.WriteAllText(fileName, contenido, System.Text.Encoding.Default)
             End If
             Modified = False
         End Sub
@@ -46,6 +95,9 @@ Namespace Global.DevExpress.XtraRichEdit
         ''' <summary>Prints the document's text, wrapped to the page, as many pages as it takes.</summary>
         Public Sub Print()
             Dim resto = Text
+            For i = 0 To Imagenes.Count - 1
+                resto = resto.Replace(Marca(i), "")
+            Next
             Using documento As New PrintDocument, letra As New Font(Font.FontFamily, 10)
                 AddHandler documento.PrintPage,
                     Sub(sender, e)
@@ -59,7 +111,7 @@ Namespace Global.DevExpress.XtraRichEdit
             End Using
         End Sub
 
-        ''' <summary>Puts a picture at this character offset (as an RTF PNG picture).</summary>
+        ''' <summary>Puts a picture (as an RTF PNG picture) at this character offset: its mark goes in the text.</summary>
         Friend Sub PonerImagen(posicion As Integer, imagen As Image)
             Dim datos As Byte()
             Using flujo As New MemoryStream
@@ -68,9 +120,9 @@ Namespace Global.DevExpress.XtraRichEdit
             End Using
             Dim ancho = CInt(imagen.Width * 1440 / Math.Max(imagen.HorizontalResolution, 1))
             Dim alto = CInt(imagen.Height * 1440 / Math.Max(imagen.VerticalResolution, 1))
-            [Select](posicion, 0)
-            SelectedRtf = "{\rtf1{\pict\pngblip\picw" & imagen.Width & "\pich" & imagen.Height & "\picwgoal" & ancho &
-                          "\pichgoal" & alto & " " & BitConverter.ToString(datos).Replace("-", "") & "}}"
+            Imagenes.Add("{\pict\pngblip\picw" & imagen.Width & "\pich" & imagen.Height & "\picwgoal" & ancho &
+                         "\pichgoal" & alto & " " & BitConverter.ToString(datos).Replace("-", "") & "}")
+            PonerTexto(posicion, Marca(Imagenes.Count - 1))
         End Sub
 
         Friend Sub PonerTexto(posicion As Integer, texto As String)
