@@ -149,10 +149,15 @@ Namespace Global.DevExpress.XtraEditors
             End Set
         End Property
 
-        ''' <summary>A date the user picks becomes the value.</summary>
+        ''' <summary>A date the user picks becomes the value (also the one the calendar opened on).</summary>
         Protected Overrides Sub OnValueChanged(e As EventArgs)
             MyBase.OnValueChanged(e)
             If Not Poniendo Then EditValue = Value.Date
+        End Sub
+
+        Protected Overrides Sub OnCloseUp(e As EventArgs)
+            MyBase.OnCloseUp(e)
+            If Valor Is Nothing Then EditValue = Value.Date
         End Sub
     End Class
 
