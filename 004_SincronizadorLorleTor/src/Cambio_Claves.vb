@@ -176,7 +176,7 @@ Public Class Cambio_Claves
                 If Mid(Res, 1, 2) = "OK" Then
                     MsgBox("La modificación se ha realizado con EXITO vuelva a entrar en la aplicacion con el nuevo Usuario y Clave", MsgBoxStyle.Information, "O.K.")
                     Usr_Conectado = Trim(Text_UsrNew.Text)
-                    Psw_Conectado = Trim(Text_UsrNew.Text)
+                    Psw_Conectado = Trim(Text_PswNew.Text)
                     'ACTUALIZA TAMBIEN  EL email DEL USUARIO
                     Res = wsPedidos.Modifica_Correo_Usuario(Pedido, Clave_OJO_Pedido, NuevoUsuario, NuevaClave, Me.TextBox_Email.Text)
 
@@ -537,7 +537,9 @@ LABEL_FIN:
                         Else
                             ComboBox_PedirClave.SelectedIndex = 0
                         End If
-                        ' Hiding the sign-in panel is the only step taken on a matching sign-in.
+                        ' The signed-in user is kept as the one whose key a change replaces.
+                        Usr_Conectado = User
+                        Psw_Conectado = Psw
                         Panel1.Visible = False
                     Else
                         MsgBox("Se esta intentando acceder a un BD de un Cliente distinto al de la Licencia: " & PEDIDO_NUMERO, MsgBoxStyle.Information, Res)

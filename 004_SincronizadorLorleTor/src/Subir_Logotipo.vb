@@ -33,7 +33,7 @@ Public Class Subir_Logotipo
 
         Index = 0
 
-        Long_Nombre_Fichero = InStrRev(ficheros(Index), "\")
+        Long_Nombre_Fichero = InStrRev(ficheros(Index), System.IO.Path.DirectorySeparatorChar)
         Nombre_Fichero_Logotipo = Mid(ficheros(Index), Long_Nombre_Fichero + 1, Len(ficheros(Index)))
         If System.IO.File.Exists("C:\LorleTorCloud\DatosLocales\" & Nombre_Fichero_Logotipo) Then System.IO.File.Delete("C:\LorleTorCloud\DatosLocales\" & Nombre_Fichero_Logotipo)
 
