@@ -15,7 +15,6 @@ Public Class Entrada_LorleTor
         Dim FicheroEscrito As Integer
         Dim Msg_Aux As Estructura_Msg
 
-        FSO = CreateObject("Scripting.FileSystemObject")
         Timer1.Enabled = False
         Esperando_al_Tunel = 0
         Me.Hide()
@@ -106,7 +105,7 @@ Public Class Entrada_LorleTor
         Dim cuenta_programas As Integer
         Dim i2 As Long
         Dim Numero_Cerrado As Integer
-        Aplicación = UCase("GarleMex.exe")
+        Aplicación = "GarleMex"
 
         Aplicaciones = Process.GetProcesses
         cuenta_programas = 0

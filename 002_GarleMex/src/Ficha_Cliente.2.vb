@@ -12,6 +12,8 @@ Partial Public Class Ficha_Cliente
     ''' This is set True by any change to the visit date, hour or notes.
     ''' </summary>
     Dim GUARDAR As Boolean
+    Dim NoAbrirDocumento As Boolean = False
+    Public Asociando_Cliente_a_Visita As Boolean
     ''' <summary>
     ''' This holds the name, with its extension, of the document being renamed until Enter commits
     ''' the change.

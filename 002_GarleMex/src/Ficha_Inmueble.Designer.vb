@@ -852,4 +852,5 @@ Partial Class Ficha_Inmueble
         InitializeComponentPart5()
         InitializeComponentPart6()
     End Sub
+    Friend WithEvents Picture_brilaLia As System.Windows.Forms.PictureBox
 End Class

@@ -48,8 +48,8 @@ Partial Public Class Ficha_Propietario
         If R = vbNo Then Me.TextBox_Rename_Docu.Visible = False : Exit Sub
         ' The local file is renamed only when the source exists and the target name is free.
         ' Otherwise it is left as is and the service call still runs.
-        If IO.File.Exists(RUTA_LOCAL_Documentos & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & Nombre_Fichero_Orig) = True Then
-            If IO.File.Exists(RUTA_LOCAL_Documentos & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & Nombre_Fichero_Renombrado) = False Then
+        If System.IO.File.Exists(RUTA_LOCAL_Documentos & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & Nombre_Fichero_Orig) = True Then
+            If System.IO.File.Exists(RUTA_LOCAL_Documentos & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & Nombre_Fichero_Renombrado) = False Then
                 Rename(RUTA_LOCAL_Documentos & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & Nombre_Fichero_Orig, RUTA_LOCAL_Documentos & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & Nombre_Fichero_Renombrado)
             End If
         End If
@@ -135,22 +135,22 @@ Partial Public Class Ficha_Propietario
         R = Comprime_Documento_Scaneado(A, Ruta_Scan & "\" & A, Ruta_Scan)
         ' From here on, A is the prefixed name used for the zip and the cleanup paths.
         A = Numero_Registro_Documento & Tipo_Registro_Documento & A
-        If IO.File.Exists(Ruta_Scan & "\" & A) = True Then
-            IO.File.Delete(Ruta_Scan & "\" & A)
+        If System.IO.File.Exists(Ruta_Scan & "\" & A) = True Then
+            System.IO.File.Delete(Ruta_Scan & "\" & A)
         End If
-        If IO.File.Exists(RUTA_LOCAL_Documentos & "\" & A) = True Then
-            IO.File.Delete(RUTA_LOCAL_Documentos & "\" & A)
+        If System.IO.File.Exists(RUTA_LOCAL_Documentos & "\" & A) = True Then
+            System.IO.File.Delete(RUTA_LOCAL_Documentos & "\" & A)
         End If
         Dim nn As String
         nn = Sube_Documento_Scaneado(A & ".zip", Ruta_Scan & "\" & A & ".zip")
-        If IO.File.Exists(Ruta_Scan & "\" & A & ".zip") = True Then
-            IO.File.Delete(Ruta_Scan & "\" & A & ".zip")
+        If System.IO.File.Exists(Ruta_Scan & "\" & A & ".zip") = True Then
+            System.IO.File.Delete(Ruta_Scan & "\" & A & ".zip")
         End If
-        If IO.File.Exists(Ruta_Scan & "\" & A & ".zip") = True Then
-            IO.File.Delete(Ruta_Scan & "\" & A & ".zip")
+        If System.IO.File.Exists(Ruta_Scan & "\" & A & ".zip") = True Then
+            System.IO.File.Delete(Ruta_Scan & "\" & A & ".zip")
         End If
-        If IO.File.Exists(RUTA_LOCAL_Documentos & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & A) = True Then
-            IO.File.Delete(RUTA_LOCAL_Documentos & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & A)
+        If System.IO.File.Exists(RUTA_LOCAL_Documentos & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & A) = True Then
+            System.IO.File.Delete(RUTA_LOCAL_Documentos & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & A)
         End If
         Call Lista_Documentos()
     End Sub
@@ -163,8 +163,8 @@ Partial Public Class Ficha_Propietario
             Me.Label_Informacion.Refresh()
             Application.DoEvents()
             ' Removes an older zip of the same name so the archive starts with only this document.
-            If IO.File.Exists(Ruta_Scan & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & NombreFichero & ".zip") = True Then
-                IO.File.Delete(Ruta_Scan & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & NombreFichero & ".zip")
+            If System.IO.File.Exists(Ruta_Scan & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & NombreFichero & ".zip") = True Then
+                System.IO.File.Delete(Ruta_Scan & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & NombreFichero & ".zip")
             End If
             ' The archive is finished when the Using block ends, before the upload reads the zip.
             Using archive As New ZipArchive(Ruta_Scan & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & NombreFichero & ".zip")
@@ -175,7 +175,7 @@ Partial Public Class Ficha_Propietario
                 Application.DoEvents()
                 ' The scanner saves the file without the register prefix. Renaming it first makes
                 ' the file, and so the zip entry, carry the prefixed name.
-                If IO.File.Exists(Ruta_Scan & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & NombreFichero) = False AndAlso IO.File.Exists(Ruta_Scan & "\" & NombreFichero) = True Then Rename(Ruta_Scan & "\" & NombreFichero, Ruta_Scan & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & NombreFichero)
+                If System.IO.File.Exists(Ruta_Scan & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & NombreFichero) = False AndAlso System.IO.File.Exists(Ruta_Scan & "\" & NombreFichero) = True Then Rename(Ruta_Scan & "\" & NombreFichero, Ruta_Scan & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & NombreFichero)
                 Dim Result As ArchiveOperationResult
                 Result = archive.Add(Ruta_Scan & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & NombreFichero)
             End Using

@@ -1,6 +1,8 @@
 Partial Public Class Ficha_Visita
     Inherits System.Windows.Forms.Form
 
+    Dim GUARDAR As Boolean
+
     Friend WithEvents Button_ModificarNombreDocumento As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents Button_AñadirNuevosDocumentos As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents Button_DescargarTodosDocumentos As DevExpress.XtraEditors.SimpleButton

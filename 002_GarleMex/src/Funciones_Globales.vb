@@ -1,4 +1,4 @@
-Module Funciones_Globales
+Partial Module Funciones_Globales
 
 
     'Pasa a uan cadena de carcateres todos los tipos de inmuebles que hay para luego usarlo.

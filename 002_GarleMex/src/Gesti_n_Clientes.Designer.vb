@@ -1,5 +1,21 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Gestión_Clientes
     Inherits System.Windows.Forms.Form
+
+    'Form reemplaza a Dispose para limpiar la lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Requerido por el Diseñador de Windows Forms
+    Private components As System.ComponentModel.IContainer
 
     'NOTE: Las siguientes rutinas son obligatorias para el Diseñador de Windows Forms
     'Se puede modificar usando el Diseñador de Windows Forms.  
@@ -672,4 +688,6 @@ Partial Class Gestión_Clientes
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents Button_SeleccionarcomoInquilion As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Button_SeleccionarcomoComprador As DevExpress.XtraEditors.SimpleButton
 End Class

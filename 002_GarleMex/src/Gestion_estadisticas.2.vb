@@ -19,7 +19,7 @@ Partial Public Class Gestion_estadisticas
         ' The logo is optional. Without this file the picture box keeps whatever image the
         ' designer gave it.
         If System.IO.File.Exists("C:\LorleTorCloud\LOGOTIPO.JPG") Then
-            Dim fs As New System.IO.FileStream("C:\LorleTorCloud\LOGOTIPO.JPG", IO.FileMode.Open, IO.FileAccess.Read)
+            Dim fs As New System.IO.FileStream("C:\LorleTorCloud\LOGOTIPO.JPG", System.IO.FileMode.Open, System.IO.FileAccess.Read)
             Picture_LogoCliente.Image = Image.FromStream(fs)
             fs.Close()
         End If

@@ -582,9 +582,9 @@ Public Class Menu_Principal
     End Sub
     Private Sub Picture_Agenda_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Picture_Agenda.Click
 
-        Dim Formulario_Instanciado As AgendaLorleTor
+        Dim Formulario_Instanciado As frmAgenda
 
-        Formulario_Instanciado = New AgendaLorleTor
+        Formulario_Instanciado = New frmAgenda
         Formulario_Instanciado.StartPosition = FormStartPosition.CenterScreen
         Formulario_Instanciado.Show()
 
@@ -655,12 +655,12 @@ Public Class Menu_Principal
             System.IO.Directory.CreateDirectory("C:\LorleTorCloud\DatosLocales")
         End If
 
-        ' While Avisos_Alarma.dat exists and Abre_los_Avisos_del_Dia is False, every tick opens
-        ' another Avisos_Lista window.
+        ' While Avisos_Alarma.dat exists, the first tick opens the Avisos_Lista window and sets
+        ' Abre_los_Avisos_del_Dia, so later ticks don't open another.
         If System.IO.File.Exists("C:\LorleTorCloud\DatosLocales\Avisos_Alarma.dat") = True Then
             System.Windows.Forms.Application.DoEvents()
             If Abre_los_Avisos_del_Dia = False Then
-                Abre_los_Avisos_del_Dia = False
+                Abre_los_Avisos_del_Dia = True
                 Dim Formulario_Instanciado As Avisos_Lista
                 Formulario_Instanciado = New Avisos_Lista
                 Formulario_Instanciado.Show()

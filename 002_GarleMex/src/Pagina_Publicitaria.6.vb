@@ -5,6 +5,7 @@ Partial Public Class Pagina_Publicitaria
     Inherits System.Windows.Forms.Form
 
     Dim Guarda_Documento As Boolean
+    Public Venta_o_Alquiler As String
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
 

@@ -130,7 +130,7 @@ Public Class frm_Establecer_Clientes_Interesados
         ' after each search.
         Me.GridControl_Lista_Clientes.DataSource = DT_Lista_Expedientes
 
-        Me.GridControl_Lista_Clientes.DataBindings()
+        Dim b = Me.GridControl_Lista_Clientes.DataBindings
         Me.Label1_Numero_Clientes.Text = Me.GridView1.RowCount.ToString
 
         Me.Cursor = Cursors.Default
@@ -499,7 +499,7 @@ Public Class frm_Establecer_Clientes_Interesados
         Dim DT_Lista_Expedientes As DataTable = CreateData_Lista_Clientes_Específicos()
         Me.GridControl_Lista_Clientes.DataSource = DT_Lista_Expedientes
 
-        Me.GridControl_Lista_Clientes.DataBindings()
+        Dim b = Me.GridControl_Lista_Clientes.DataBindings
         Me.Label1_Numero_Clientes.Text = Me.GridView1.RowCount.ToString
 
         Me.Cursor = Cursors.Default

@@ -513,9 +513,9 @@ Namespace My.Resources
         '''<summary>
         '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
         '''</summary>
-        Friend ReadOnly Property Logo_QuaviRaColor() As System.Drawing.Bitmap
+        Friend ReadOnly Property Logo_CiontrolWebColor() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("Logo_QuaviRaColor", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("Logo_CiontrolWebColor", resourceCulture)
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property

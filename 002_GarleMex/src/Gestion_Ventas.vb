@@ -1,0 +1,6 @@
+' Gestion_Ventas, the sales list, opened by the menu: no file held it. Only what the compiler
+' needs is here yet; the form is written from its callers with issue 8.
+Public Class Gestion_Ventas
+    Inherits System.Windows.Forms.Form
+
+End Class
