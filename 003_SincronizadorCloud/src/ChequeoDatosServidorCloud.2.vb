@@ -32,7 +32,7 @@ Partial Public Class ChequeoDatosServidorCloud
     End Sub
 
 
-    Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs)
+    Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs) Handles Timer1.Tick
         ' Stops the timer first, so no other tick starts while the service calls and message boxes
         ' run. No path in this method turns it back on, so the check runs once.
         Timer1.Enabled = False
@@ -148,6 +148,112 @@ Partial Public Class ChequeoDatosServidorCloud
         End If
 
 
+    End Sub
+
+    ''' <summary>
+    ''' Full refresh: the client's Data, Otros and Cartas folders come from the cloud, the proposal
+    ''' indexes are rebuilt, and the check-in date and the server's registry number are kept, from
+    ''' which the next start may take the quick path.
+    ''' </summary>
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim HoraEntrada As Variables_Globales.Estructura_DiaHoraEntrada
+        Dim Archivo_HoraEntrada As Integer
+
+        If Descarga_Carpeta("Data") = False OrElse Descarga_Carpeta("Otros") = False OrElse Descarga_Carpeta("Cartas") = False Then
+            Exit Sub
+        End If
+        Indexado_Propuestas_New()
+
+        HoraEntrada.DiaHora = CStr(Now)
+        HoraEntrada.NumeroPedido = Variables_Globales.PEDIDO_NUMERO
+        Archivo_HoraEntrada = FreeFile()
+        FileClose(Archivo_HoraEntrada)
+        FileOpen(Archivo_HoraEntrada, "C:\RenraNix_Cloud\Licencia\HoraEntrada.lic", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(HoraEntrada))
+        FilePut(Archivo_HoraEntrada, HoraEntrada, 1)
+        FileClose(Archivo_HoraEntrada)
+
+        Guarda_Registro_Actual()
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Quick refresh, when the cloud registry holds few changes since the last load: only the Data
+    ''' folder comes again, and the check-in date stays.
+    ''' </summary>
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        If Descarga_Carpeta("Data") = False Then
+            Exit Sub
+        End If
+        Indexado_Propuestas_New()
+        Guarda_Registro_Actual()
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' The server packs the folder into a zip (Comprime_*), which comes by FTP and is unpacked over
+    ''' the local folder; the server's zip folder is then removed.
+    ''' </summary>
+    Private Function Descarga_Carpeta(ByVal Carpeta As String) As Boolean
+        Dim Servicio As New Servicios_WebCloud.Service1
+        Dim NuevaClaveOJO As String = Funciones_Globales.Calcula_Nueva_Clave_OJO_Segurity_Online(Variables_Globales.PEDIDO_NUMERO, Funciones_Globales.Clave_OJO(Variables_Globales.PEDIDO_NUMERO))
+        Dim Alea As String = CStr(Int(Rnd() * 1000000))
+        Dim Zip_Local As String = DIRECTORIO_LOCAL & "\" & Carpeta & ".zip"
+        Dim Zip_Servidor As String
+        Dim ftp As New Rebex.Net.Ftp
+
+        Servicio.Url = Variables_Globales.URL_Servicios
+        Servicio.Timeout = 600000
+        Label1.Text = "Descargando " & Carpeta & " del Servidor Cloud . . . . "
+        Refresh()
+        Try
+            Select Case Carpeta
+                Case "Data"
+                    Zip_Servidor = Servicio.Comprime_Data(PEDIDO_NUMERO, NuevaClaveOJO, "D", Usr_Conectado, Alea)
+                Case "Otros"
+                    Zip_Servidor = Servicio.Comprime_Otros(PEDIDO_NUMERO, NuevaClaveOJO, "D", Usr_Conectado, Alea)
+                Case Else
+                    Zip_Servidor = Servicio.Comprime_Cartas(PEDIDO_NUMERO, NuevaClaveOJO, "D", Usr_Conectado, Alea)
+            End Select
+
+            ftp.Timeout = 15000
+            ftp.Connect(DOMINIO_FTP)
+            ftp.Login("usuario_ftp", "<FTP_PASSWORD>")
+            ftp.TransferType = Rebex.Net.FtpTransferType.Binary
+            ftp.GetFile(Zip_Servidor, Zip_Local)
+            ftp.Disconnect()
+            Servicio.Borra_DirecorioZip(PEDIDO_NUMERO, NuevaClaveOJO, "D", Usr_Conectado, Alea)
+
+            Using archive As New Rebex.IO.Compression.ZipArchive(Zip_Local)
+                AddHandler archive.ProgressChanged, AddressOf archive_ProgressChanged
+                ProgressBarControl1.Properties.Minimum = 0
+                ProgressBarControl1.Properties.Maximum = 100
+                ProgressBarControl1.Position = 0
+                archive.ExtractAll(DIRECTORIO_LOCAL & "\" & Carpeta, Rebex.IO.Compression.ArchiveActionOnExistingFile.OverwriteAll)
+            End Using
+            System.IO.File.Delete(Zip_Local)
+        Catch ex As Exception
+            ftp.Disconnect()
+            MsgBox("No se han podido descargar los datos del Servidor Cloud (" & ex.Message & ")", MsgBoxStyle.Information, "Sin conexión con el Servidor")
+            Return False
+        End Try
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Keeps the server's registry number, from which the next check counts the changes.
+    ''' </summary>
+    Private Sub Guarda_Registro_Actual()
+        Dim Servicio As New Servicios_WebCloud.Service1
+        Dim RegistroUsuario As Variables_Globales.Estructura_RegistroUsuario
+        Dim Archivo_Registro As Integer
+
+        Servicio.Url = Variables_Globales.URL_Servicios
+        RegistroUsuario.NumeroRegistroActual = Servicio.Devuelve_Numero_Registro(PEDIDO_NUMERO, Funciones_Globales.Calcula_Nueva_Clave_OJO_Segurity_Online(PEDIDO_NUMERO, Funciones_Globales.Clave_OJO(PEDIDO_NUMERO)))
+        Archivo_Registro = FreeFile()
+        FileClose(Archivo_Registro)
+        FileOpen(Archivo_Registro, "C:\RenraNix_Cloud\Registro\RegistroUsuario.reg", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(RegistroUsuario))
+        FilePut(Archivo_Registro, RegistroUsuario, 1)
+        FileClose(Archivo_Registro)
     End Sub
 
 End Class

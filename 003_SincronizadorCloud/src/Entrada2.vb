@@ -70,6 +70,7 @@ Public Class Entrada2
                 Cambio_Claves.Text_PswOld.Text = Me.Text_Psw.Text
                 Cambio_Claves.Text_UsrNew.Text = ""
                 Cambio_Claves.Text_PswNew.Text = ""
+                Me.DialogResult = DialogResult.OK
                 Me.Hide()
             Else
                 MsgBox("No existen mas Licencias de usuario disponibles", MsgBoxStyle.Information, "Sin Licencias de usuario")
@@ -139,6 +140,7 @@ Public Class Entrada2
                         Else
                             Es_Un_Servidor_Cloud = False
                         End If
+                        Es_Supervisor = (Mid(Respuesta, 1, 2) = "SU")
                         Nfl = FreeFile()
                         Try
                             FileClose(Nfl)
@@ -150,6 +152,7 @@ Public Class Entrada2
                         Catch Ex As Exception
                             FileClose(Nfl)
                         End Try
+                        Me.DialogResult = DialogResult.OK
                         Me.Hide()
                         Exit Sub
                     End If

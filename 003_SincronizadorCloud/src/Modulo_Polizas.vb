@@ -83,7 +83,7 @@ Module Modulo_Polizas
         ''' </summary>
         <VBFixedString(6)> Public NOTAS As String 'Elemento obsoleto
         <VBFixedString(5)> Public VACIO_OLD As String
-        <VBFixedString(2)> Public Indica_Nota_Gardaro_en_Satelite As String
+        <VBFixedString(2)> Public Indica_Nota_Creda_en_Satelite As String
         <VBFixedString(25)> Public Provincia As String 'Provincia Para Poder Identificar la zona de la Poliza
         <VBFixedString(5)> Public NUMERO_NOTA As String
         <VBFixedString(2)> Public Año_cartera As String

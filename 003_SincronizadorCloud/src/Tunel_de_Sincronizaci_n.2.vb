@@ -472,7 +472,7 @@ Partial Public Class Tunel_de_Sincronización
     ''' Brings the window back from the tray at the top-left corner of the screen and marks it as
     ''' open in Ventana_Abierta.
     ''' </summary>
-    Private Sub Abrir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Abrir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Abrir.Click
         '*** Abrimos la Ventana
         Me.WindowState = FormWindowState.Normal
         Dim Posi As New Point(0, 0)
@@ -488,7 +488,7 @@ Partial Public Class Tunel_de_Sincronización
     ''' Asks the user to confirm the exit. On Yes, it locks the data folders, logs the user out on
     ''' the service, removes the tray icon and closes the form.
     ''' </summary>
-    Private Sub Cerrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Cerrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cerrar.Click
         '*** Salida Fuerza Tunel Selección
         Dim Reply As Integer
 
@@ -544,6 +544,8 @@ Partial Public Class Tunel_de_Sincronización
 
 
             '*** Cerrar Ventana ***
+            ' With the window opened, FormClosing would only hide it: the agent closes for good.
+            Ventana_Abierta = False
             Me.Close()
 
         End If
@@ -553,16 +555,114 @@ Partial Public Class Tunel_de_Sincronización
     ''' <summary>
     ''' Shows the password-change form and centres it in the primary screen's working area.
     ''' </summary>
-    Private Sub Claves_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Claves_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Claves.Click
         Cambio_Claves.Show()
 
         Dim ScreenSizePX As Rectangle = Screen.PrimaryScreen.WorkingArea
-        ' The offset uses this form's size. For example, a 1920 x 1040 working area and an 800 x
-        ' 600 form give (560, 220).
-        Dim Posi As New Point(ScreenSizePX.Width / 2 - Me.Width / 2, _
-                              Screen.PrimaryScreen.WorkingArea.Height / 2 - Me.Height / 2)
+        ' The offset uses the key form's size. For example, a 1920 x 1040 working area and an 800
+        ' x 600 form give (560, 220).
+        Dim Posi As New Point(ScreenSizePX.Width / 2 - Cambio_Claves.Width / 2, _
+                              Screen.PrimaryScreen.WorkingArea.Height / 2 - Cambio_Claves.Height / 2)
         Cambio_Claves.Location = Posi
 
+    End Sub
+
+    ''' <summary>
+    ''' The tunnel's periodic work. Record 1 of Msg\Msg.Msg carries the heartbeat by which the client
+    ''' program knows the tunnel runs (older than 3 seconds means stopped); record 3 its request:
+    ''' PETICION asks for the sign-in of a client program that has just started, answered with
+    ''' DENTRO by Entrada2. The LED shows green while the tunnel answers, yellow while a request
+    ''' waits, grey when the file cannot be written.
+    ''' </summary>
+    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
+        Dim Nfl As Integer
+        Dim Msg As Estructura_Msg
+
+        Nfl = FreeFile()
+        Try
+            FileClose(Nfl)
+            FileOpen(Nfl, DIRECTORIO_LOCAL & "\Msg\Msg.Msg", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(Msg))
+            Msg.DiaHora = CStr(Now).PadRight(25, " ")
+            Msg.Mensaje = " ".PadRight(100, " ")
+            FilePut(Nfl, Msg, 1)
+            FileGet(Nfl, Msg, 3)
+            FileClose(Nfl)
+        Catch Ex As Exception
+            FileClose(Nfl)
+            Picture_Led.Image = Pict_LedGris.Image
+            Exit Sub
+        End Try
+
+        If Trim(Msg.Mensaje) = "PETICION" Then
+            Picture_Led.Image = Pict_LedAmarillo.Image
+            If Entrada2.Visible = False Then
+                ListBox3.Items.Add(CStr(Now) & "  Petición de acceso")
+                Entrada2.Show()
+            End If
+        Else
+            Picture_Led.Image = Pict_LedVerde.Image
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Supervisor: the window opens on the users' permissions panel, with the cloud's users listed.
+    ''' </summary>
+    Private Sub Permisos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Permisos.Click
+        Dim Servicio_Web_Acceso As New Servicios_Acceso_WebCloud.Service1
+        Dim Clave_OJO_Sgur_OnLine As String = Calcula_Nueva_Clave_OJO_Segurity_Online(PEDIDO_NUMERO, Clave_OJO(PEDIDO_NUMERO))
+
+        Abrir_Click(Abrir, EventArgs.Empty)
+        Panel1.Visible = True
+        ListBox1.Items.Clear()
+        For Each Usuario As String In Split(Servicio_Web_Acceso.Get_Lista_Usuarios(PEDIDO_NUMERO, Clave_OJO_Sgur_OnLine, Usr_Conectado, Psw_Conectado), "$&$")
+            If Trim(Usuario) <> "" Then ListBox1.Items.Add(Trim(Usuario))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Shows the permissions of the user chosen in the list.
+    ''' </summary>
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim Servicio_Web_Acceso As New Servicios_Acceso_WebCloud.Service1
+
+        If ListBox1.Text <> "" Then TextBox1.Text = ListBox1.Text
+        TextBox2.Text = Servicio_Web_Acceso.Get_Permisos_Usuarios_el_Supervisor(PEDIDO_NUMERO, Calcula_Nueva_Clave_OJO_Segurity_Online(PEDIDO_NUMERO, Clave_OJO(PEDIDO_NUMERO)), Usr_Conectado, Psw_Conectado, TextBox1.Text)
+    End Sub
+
+    ''' <summary>
+    ''' Saves the permissions written for the user; the service's answer goes to the list below.
+    ''' </summary>
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Dim Servicio_Web_Acceso As New Servicios_Acceso_WebCloud.Service1
+
+        ListBox2.Items.Add(TextBox1.Text & " : " & Servicio_Web_Acceso.Put_Permisos_Usuarios_el_Supervisor(PEDIDO_NUMERO, Calcula_Nueva_Clave_OJO_Segurity_Online(PEDIDO_NUMERO, Clave_OJO(PEDIDO_NUMERO)), Usr_Conectado, Psw_Conectado, TextBox1.Text, TextBox2.Text))
+    End Sub
+
+    ''' <summary>
+    ''' Moves the user to the sub-agent written beside the permissions.
+    ''' </summary>
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Dim Servicio_Web_Acceso As New Servicios_Acceso_WebCloud.Service1
+
+        ListBox2.Items.Add(TextBox1.Text & " : " & Servicio_Web_Acceso.Cambiar_SubAgente_del_Usuario(PEDIDO_NUMERO, Calcula_Nueva_Clave_OJO_Segurity_Online(PEDIDO_NUMERO, Clave_OJO(PEDIDO_NUMERO)), Usr_Conectado, Psw_Conectado, TextBox1.Text, TextBox3.Text))
+    End Sub
+
+    Private Sub CargaLogotipo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CargaLogotipo.Click
+        Subir_Logotipo.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Supervisor: the space the client's data take on the cloud server, against the space it has.
+    ''' </summary>
+    Private Sub VisorServidorCloud_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VisorServidorCloud.Click
+        Dim Clave_OJO_Sgur_OnLine As String = Calcula_Nueva_Clave_OJO_Segurity_Online(PEDIDO_NUMERO, Clave_OJO(PEDIDO_NUMERO))
+        Dim Servicio_Web_Acceso As New Servicios_Acceso_WebCloud.Service1
+        Dim Servicio_Web As New Servicios_WebCloud.Service1
+
+        Servicio_Web.Url = URL_Servicios
+        MsgBox("Espacio ocupado : " & Servicio_Web.Espacio_Ocupado(PEDIDO_NUMERO, Clave_OJO_Sgur_OnLine) & Chr(13) & _
+               "Espacio en el Servidor Cloud : " & Servicio_Web_Acceso.Espacio_en_Servidor_Cloud(PEDIDO_NUMERO, Clave_OJO_Sgur_OnLine), _
+               MsgBoxStyle.Information, "Visor del Servidor Cloud")
     End Sub
 
 End Class

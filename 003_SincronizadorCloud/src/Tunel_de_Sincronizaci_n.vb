@@ -37,7 +37,7 @@ Partial Public Class Tunel_de_Sincronización
     ''' This runs only when closing was not cancelled, that is, when Ventana_Abierta was already
     ''' false, so it follows the folder locking.
     ''' </summary>
-    Private Sub Tunel_de_Sincronización_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub Tunel_de_Sincronización_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 
         Dim Resultado As String
         Dim Clave_Acceso_OJO_Fill As String
@@ -64,7 +64,7 @@ Partial Public Class Tunel_de_Sincronización
     End Sub
 
 
-    Private Sub Tunel_de_Sincronización_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Tunel_de_Sincronización_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         Dim Directorio As IO.DirectoryInfo
 
@@ -110,7 +110,7 @@ Partial Public Class Tunel_de_Sincronización
     End Sub
 
 
-    Private Sub Tunel_de_Sincronización_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Tunel_de_Sincronización_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim coord As Point
 
         ' A Y of -15000 puts the window far above any screen, so loading it shows nothing on the
@@ -166,7 +166,7 @@ Partial Public Class Tunel_de_Sincronización
         End If
     End Sub
 
-    Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs)
+    Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs) Handles Timer1.Tick
 
         Chequea_Nuevos_Ficheros_SubAgentesNN2()
 

@@ -57,9 +57,9 @@ Namespace My
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("http://accesocloud.example/Servicios_Acceso_Cloud/Service1.asmx"),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl)>  _
-        Public ReadOnly Property Sincronizador_Cloud_Servicios_Acceso_WebCloud_Service1() As String
+        Public ReadOnly Property GarleMex_Servicio_Acceso_LorleTor_Service1_Lorletor() As String
             Get
-                Return CType(Me("Sincronizador_Cloud_Servicios_Acceso_WebCloud_Service1"),String)
+                Return CType(Me("GarleMex_Servicio_Acceso_LorleTor_Service1_Lorletor"),String)
             End Get
         End Property
     End Class
