@@ -14,12 +14,29 @@ Public Module Ayudas
     ' Makes an empty run folder for a test and makes it the working folder: the programs'
     ' C:\LorleTorCloud\... names are files in it.
     Public Function Carpeta_de_Prueba(nombre As String) As String
+        Ajustes_de_las_Partes()
         Dim Carpeta = Path.Combine(Raiz, "run", "tests", nombre)
         If Directory.Exists(Carpeta) Then Directory.Delete(Carpeta, True)
         Directory.CreateDirectory(Carpeta)
         Environment.CurrentDirectory = Carpeta
         Return Carpeta
     End Function
+
+    ' Mono's settings provider does not read Tests.dll.config in xunit's AppDomain: each part's
+    ' My.Settings gets the values of its section there (pointed at the stand-ins), once.
+    Private Ajustados As Boolean
+    Private Sub Ajustes_de_las_Partes()
+        If Ajustados Then Exit Sub
+        Ajustados = True
+        Dim Grupo = Configuration.ConfigurationManager.OpenExeConfiguration(Configuration.ConfigurationUserLevel.None).SectionGroups("applicationSettings")
+        For Each Seccion As Configuration.ClientSettingsSection In Grupo.Sections
+            Dim Tipo = Assembly.GetExecutingAssembly().GetReferencedAssemblies().Select(Function(a) Assembly.Load(a).GetType(Seccion.SectionInformation.Name)).FirstOrDefault(Function(t) t IsNot Nothing)
+            Dim Ajustes = CType(Tipo.GetProperty("Default").GetValue(Nothing), Configuration.ApplicationSettingsBase)
+            For Each Ajuste As Configuration.SettingElement In Seccion.Settings
+                Ajustes(Ajuste.Name) = Ajuste.Value.ValueXml.InnerText
+            Next
+        Next
+    End Sub
 
     ' Pumps the message loop until the condition holds or the time is up.
     Public Function Esperar(condicion As Func(Of Boolean), Optional milisegundos As Integer = 5000) As Boolean
