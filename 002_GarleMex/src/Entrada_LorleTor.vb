@@ -86,10 +86,10 @@ Public Class Entrada_LorleTor
         Dim N_Inf As String
         Dim Proc As Process
 
-        If File.Exists(Path.Combine(My.Application.Info.DirectoryPath, "Sincronizador_LorleTor.exe")) Then
+        If File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Sincronizador_LorleTor.exe")) Then
             Proc = New Process
 
-            N_Inf = Path.Combine(My.Application.Info.DirectoryPath, "Sincronizador_LorleTor.exe")
+            N_Inf = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Sincronizador_LorleTor.exe")
 
             Process.Start(N_Inf)
 
