@@ -116,6 +116,7 @@ Partial Public Class Ficha_Visita
     Respuesta_Servicio1 = objServicio_Visitas.Visitas_DEL(PEDIDO_NUMERO, CLAVE_LARGA_PEDIDO, Nuevo_Numero_de_Visita, "D")
 
     If Respuesta_Servicio1 = "OK" Then
+      Marca_Visita_Borrada()
       MsgBox("La Visita ha sido BORRADA con EXITO", MsgBoxStyle.Information, "VISITA BORRADA")
       ' The form closes only after the service confirms the delete with "OK".
       Me.Close()
@@ -206,6 +207,7 @@ Partial Public Class Ficha_Visita
       .Numero_de_Inmueble_al_Abrir = Numero_de_Inmueble_al_Entrar
       .Numero_de_Propietario_al_Abrir = Numero_del_Primer_Propietario_al_Entrar
       .Numero_de_Visita_al_Abrir = Numero_de_la_Visita_al_Entrar
+      .Titulo_Documento_Visita_a_Inmueble_Cliente = Titulo_Documento_Visita_a_Inmueble_Cliente
       .Impresion_Directa = True
     End With
     Pantalla_Edicion_Documentos.Show()

@@ -47,7 +47,7 @@ Partial Public Class Ficha_Visita
     ''' Closing asks to save only while GUARDAR is True. Answering No lets the form close without
     ''' saving.
     ''' </summary>
-    Private Sub Ficha_Visita_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Ficha_Visita_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         If GUARDAR = True Then
             Dim RESPUESTA As Object
@@ -66,7 +66,7 @@ Partial Public Class Ficha_Visita
     End Sub
 
 #Region "DATAGRID Documentos Asociados a la VISITA"
-    Private Sub Ficha_Visita_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Ficha_Visita_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Tipo_Registro_Documento = "VI"
 
