@@ -132,9 +132,8 @@ Partial Public Class Ficha_Cliente
             Exit Sub
         End If
 
-        ' Ruta is concatenated directly with the file name, so it must already end with a path
-        ' separator.
-        If File.Exists(Ruta & "EscanearDocumentos.exe") = False Then
+        ' The scanner program is looked for beside this one.
+        If File.Exists(Path.Combine(My.Application.Info.DirectoryPath, "EscanearDocumentos.exe")) = False Then
             MsgBox("La aplicación para utilizar el Scaner no está instalada, por favor contacte con el departamento técnico en el 900 00 00 00", MsgBoxStyle.Information, "Falta Aplicación de Scan")
             Exit Sub
         End If
@@ -157,7 +156,7 @@ Partial Public Class Ficha_Cliente
             Directory.CreateDirectory("C:\LorleTorCloud\Documentos\Scan\Documento_Escaneado")
         End If
 
-        Process.Start(Ruta & "EscanearDocumentos.exe")
+        Process.Start(Path.Combine(My.Application.Info.DirectoryPath, "EscanearDocumentos.exe"))
 
         ' The timer polls for the marker file that EscanearDocumentos.exe writes when the scan
         ' finishes.
@@ -347,6 +346,15 @@ Partial Public Class Ficha_Cliente
         Resulta = Servicio.Clientes01_DEL(PEDIDO_NUMERO, CLAVE_LARGA_PEDIDO, Cliente_numero, "D")
 
         If Resulta = "OK" Then
+            ' The local record is marked too, as every list reads the local file. Its one-character
+            ' Borrado keeps the first letter of BORRADO_SI.
+            Dim Cliente As New Estructura_Clientes01
+            Dim Fichero As Integer = FreeFile()
+            FileOpen(Fichero, RUTA_LOCAL & "\Data\Clientes01.dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(Cliente))
+            FileGet(Fichero, Cliente, Numero_de_Cliente_al_Abrir)
+            Cliente.Borrado = BORRADO_SI
+            FilePut(Fichero, Cliente, Numero_de_Cliente_al_Abrir)
+            FileClose(Fichero)
             MsgBox("El Cliente ha sido BORRADO con EXITO", MsgBoxStyle.Information, "CLIENTE BORRADO")
             ' The form closes only when the service answers "OK". Any other reply leaves the
             ' client on screen.

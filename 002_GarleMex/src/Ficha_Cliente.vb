@@ -57,7 +57,7 @@ Partial Public Class Ficha_Cliente
     ''' On closing with unsaved changes, asks whether to save. Answering No lets the form close and
     ''' discards the changes.
     ''' </summary>
-    Private Sub Ficha_Cliente_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Ficha_Cliente_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         If GUARDAR = True Then
             Dim RESPUESTA
@@ -72,7 +72,7 @@ Partial Public Class Ficha_Cliente
             End If
         End If
     End Sub
-    Private Sub Ficha_Cliente_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub Ficha_Cliente_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
 
         Tipo_Registro_Documento = "CL"

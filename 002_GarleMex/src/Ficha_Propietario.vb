@@ -83,7 +83,7 @@ Partial Public Class Ficha_Propietario
             MsgBox("Antes de poder escanear un Documento para este Propietario es necesario que se guarde", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "Ficha de Propietario no Guardada")
             Exit Sub
         End If
-        Dim NombreAPP As String = Ruta & "EscanearDocumentos.exe"
+        Dim NombreAPP As String = Path.Combine(My.Application.Info.DirectoryPath, "EscanearDocumentos.exe")
         If File.Exists(NombreAPP) = False Then MsgBox("La aplicación para utilizar el Scaner no está instalada, por favor contacte con el departamento técnico en el 900 00 00 00", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "Falta Aplicación de Scan") : Exit Sub
         ' Deletes any marker left from an earlier scan, so the timer only reacts to the one the
         ' scanner writes this time.
@@ -99,7 +99,7 @@ Partial Public Class Ficha_Propietario
         Me.Timer_EsperandoDocumentoScaneado.Enabled = True
     End Sub
 
-    Private Sub Timer_EsperandoDocumentoScaneado_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer_EsperandoDocumentoScaneado_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer_EsperandoDocumentoScaneado.Tick
         ' The scanner signals completion by creating this marker file. Its first record holds the
         ' name of the scanned file.
         If File.Exists("C:\LorleTorCloud\Documentos\Scan\Documento_Escaneado\FIN_Documento_ESCANEADO.dat") = True Then
@@ -227,7 +227,7 @@ Partial Public Class Ficha_Propietario
         Return "OK"
     End Function
 
-    Private Sub SimpleButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SimpleButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton3.Click
         If Me.Numero_de_Propietario_al_Abrir = 0 Then
             MsgBox("Este Propietario no se ha guardado todavia, por lo tanto no se puede borrar", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "Propietario no guardado")
             Exit Sub
@@ -242,6 +242,14 @@ Partial Public Class Ficha_Propietario
         IlServicio.Url = URL_Servicios
         CadenaMensaje = IlServicio.Propietarios01_DEL(PEDIDO_NUMERO, CLAVE_LARGA_PEDIDO, NumeroPropietarioX8, "D")
         If CadenaMensaje = "OK" Then
+            ' The local record is marked too, as every list reads the local file.
+            Dim Propietario As New Estructura_Propietario01
+            Dim Fichero As Integer = FreeFile()
+            FileOpen(Fichero, RUTA_LOCAL & "\Data\Propietarios01.dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(Propietario))
+            FileGet(Fichero, Propietario, Numero_de_Propietario_al_Abrir)
+            Propietario.BORRADO = BORRADO_SI
+            FilePut(Fichero, Propietario, Numero_de_Propietario_al_Abrir)
+            FileClose(Fichero)
             MsgBox("El Propietario ha sido BORRADO con EXITO", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "PROPIETARIO BORRADO")
             ' The form closes only when the service answers "OK".
             Me.Close()
@@ -251,7 +259,7 @@ Partial Public Class Ficha_Propietario
     End Sub
 
 #Region "Control de Visitas del Propietario"
-    Private Sub Picture_AVISO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Picture_AVISO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Picture_AVISO.Click
         Dim Punto1 As System.Drawing.Point
         ' Centres the panel on the form. Halves are rounded to even: 400 - 150.5 gives 250. The
         ' position is recalculated on every click, including the one that hides it.
@@ -262,46 +270,46 @@ Partial Public Class Ficha_Propietario
         Panel_AVISO.Visible = True
     End Sub
 
-    Private Sub SimpleButton15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SimpleButton15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton15.Click
         Panel_AVISO.Visible = False
     End Sub
 
-    Private Sub Date_Visita_Fecha_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Date_Visita_Fecha_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Date_Visita_Fecha.GotFocus
         Date_Visita_Fecha.BackColor = Color.Beige
     End Sub
 
-    Private Sub Date_Visita_Fecha_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Date_Visita_Fecha_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Date_Visita_Fecha.LostFocus
         Me.Date_Visita_Fecha.BackColor = Color.White
     End Sub
 
-    Private Sub ComboBox_Visita_Hora_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox_Visita_Hora_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox_Visita_Hora.GotFocus
         Me.ComboBox_Visita_Hora.BackColor = Color.Beige
     End Sub
 
-    Private Sub ComboBox_Visita_Hora_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub ComboBox_Visita_Hora_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ComboBox_Visita_Hora.KeyPress
         e.KeyChar = "" 'Impide que se pueda escribir en el COMBO
     End Sub
 
-    Private Sub ComboBox_Visita_Hora_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox_Visita_Hora_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox_Visita_Hora.LostFocus
         Me.ComboBox_Visita_Hora.BackColor = Color.White
     End Sub
 
-    Private Sub TextBox_Visita_Texto_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox_Visita_Texto_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_Visita_Texto.GotFocus
         TextBox_Visita_Texto.BackColor = Color.Beige
     End Sub
 
-    Private Sub TextBox_Visita_Texto_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox_Visita_Texto_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_Visita_Texto.LostFocus
         TextBox_Visita_Texto.BackColor = Color.White
     End Sub
 
-    Private Sub Date_Visita_Fecha_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Date_Visita_Fecha_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Date_Visita_Fecha.EditValueChanged
         GUARDAR = True
     End Sub
-    Private Sub ComboBox_Visita_Hora_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox_Visita_Hora_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_Visita_Hora.SelectedIndexChanged
         GUARDAR = True
     End Sub
 
-    Private Sub TextBox_Visita_Texto_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBox_Visita_Texto_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_Visita_Texto.TextChanged
         GUARDAR = True
     End Sub
 #End Region

@@ -94,7 +94,7 @@ Partial Public Class Gestión_Clientes
         Me.Close()
     End Sub
 
-    Private Sub Gestión_Clientes_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs)
+    Private Sub Gestión_Clientes_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         ' The flag is cleared on the first paint, so focus is moved to the filter box only once.
         If PrimeraPintada Then
             PrimeraPintada = False
@@ -149,7 +149,7 @@ Partial Public Class Gestión_Clientes
         ' the list.
         e.KeyChar = Chr(0)
     End Sub
-    Private Sub ComboBox_GrupoCliente_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub ComboBox_GrupoCliente_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ComboBox_GrupoCliente.KeyPress
         e.KeyChar = Chr(0)
     End Sub
     Private Sub ComboBox_Zona_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_Zona.GotFocus
@@ -158,14 +158,14 @@ Partial Public Class Gestión_Clientes
     Private Sub ComboBox_Zona_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_Zona.LostFocus
         ComboBox_Zona.BackColor = System.Drawing.Color.White
     End Sub
-    Private Sub ComboBox_GrupoCliente_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox_GrupoCliente_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_GrupoCliente.GotFocus
         ComboBox_GrupoCliente.BackColor = System.Drawing.Color.Beige
     End Sub
-    Private Sub ComboBox_GrupoCliente_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox_GrupoCliente_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_GrupoCliente.LostFocus
         ComboBox_GrupoCliente.BackColor = System.Drawing.Color.White
     End Sub
 #End Region
-    Private Sub Button_SeleccionarcomoInquilion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button_SeleccionarcomoInquilion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_SeleccionarcomoInquilion.Click
         Dim FichInmuebles01 As String
         Dim Dat_Inmueble01 As New Modulo_Inmuebles.Estructura_Inmueble01
         Dim FicheroEntrada As Integer
@@ -207,7 +207,7 @@ Partial Public Class Gestión_Clientes
         Numero_Inquilino_Nuevo = Num_Cliente
         Me.Close()
     End Sub
-    Private Sub Button_SeleccionarcomoComprador_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button_SeleccionarcomoComprador_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_SeleccionarcomoComprador.Click
         Dim FichInmuebles01 As String
         Dim Dat_Inmueble01 As New Modulo_Inmuebles.Estructura_Inmueble01
         Dim FicheroEntrada As Integer

@@ -666,6 +666,7 @@ Public Class Gestión_Propietarios
             If _loquehayqueapuntar > 0 And _loquehayqueapuntar <= LOF(_File01) / Len(ESTRUCTURA_01) Then
                 FileGet(_File01, ESTRUCTURA_01, _loquehayqueapuntar)
                 ESTRUCTURA_01.BORRADO = BORRADO_SI
+                FilePut(_File01, ESTRUCTURA_01, _loquehayqueapuntar)
                 With _E01
                     .BORRADO = BORRADO_SI
                     ' Every field passes through LimpiaCaracteres before going to the service.
@@ -689,6 +690,7 @@ Public Class Gestión_Propietarios
                     .Vacio = LimpiaCaracteres(ESTRUCTURA_01.Vacio)
                 End With
 
+                FileClose(_File01)
                 Dim _NumReg = _NumRegistro.Trim.PadLeft(8, "0")
 
                 Dim Servicio_Web_LorleTor01 As New Servicio_LorleTor.Service1

@@ -61,4 +61,25 @@ Module Modulo_Clientes
         <VBFixedString(100)> Dim Aviso_Texto As String
         <VBFixedString(13)> Dim Vacio As String
     End Structure
+
+    ''' <summary>
+    ''' Fills a zone combo and a client-group combo from Data\Zonas_GruposClientes.dat, where the
+    ''' tools form keeps them (a record holds a zone or a group): the visible ones not deleted, after
+    ''' a blank entry for none.
+    ''' </summary>
+    Public Sub Carga_Zonas_y_Grupos(ByVal Zonas As ComboBox, ByVal Grupos As ComboBox)
+        Dim Registro As New Estructura_Zonas_GruposClientes
+        Zonas.Items.Clear()
+        Zonas.Items.Add("")
+        Grupos.Items.Clear()
+        Grupos.Items.Add("")
+        Dim Fichero As Integer = FreeFile()
+        FileOpen(Fichero, RUTA_LOCAL & "\Data\Zonas_GruposClientes.dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(Registro))
+        For i As Long = 1 To LOF(Fichero) \ Len(Registro)
+            FileGet(Fichero, Registro, i)
+            If Registro.Zonas.Trim <> "" And Registro.Zonas_BORRADO <> BORRADO_SI And Registro.Zonas_Visible = "SI" Then Zonas.Items.Add(Registro.Zonas.Trim)
+            If Registro.Grupos_Clientes.Trim <> "" And Registro.Grupos_Clientes_BORRADO <> BORRADO_SI And Registro.Grupos_Clientes_Visible = "SI" Then Grupos.Items.Add(Registro.Grupos_Clientes.Trim)
+        Next
+        FileClose(Fichero)
+    End Sub
 End Module

@@ -38,15 +38,16 @@ Public Class frmVisorInmueblesRelacionados
 
         Me.ListView_Lista_Inmuebles.Items.Clear()
         For Each Inmueble In lista_inmuebles_en_Memoria
-            cadenaReferencias = Inmueble.REFERENCIA_CLIENTES_INTERESADOS
+            ' The buyers of a sold property, the tenants of a rented one.
+            cadenaReferencias = If(Me.modo = 1, Inmueble.REFERENCIA_CLIENTES_COMPRAR, Inmueble.REFERENCIA_CLIENTES_ALQUILAN)
             contador = 0
-            ' Interested client references are stored back to back in blocks of 8 characters. A
+            ' Client references are stored back to back in blocks of 8 characters. A
             ' 24-character text gives 3 blocks. With 20 characters the bound is 2.5, so only 2
             ' blocks are checked and the rest is ignored. An empty text checks none.
-            For i = 1 To Inmueble.REFERENCIA_CLIENTES_INTERESADOS.Trim.Length / 8
+            For i = 1 To cadenaReferencias.Trim.Length / 8
                 ' The match is exact, so referenciaCliente must be the full 8 characters, padding
                 ' included.
-                If Me.referenciaCliente = Inmueble.REFERENCIA_CLIENTES_INTERESADOS.Trim.Substring(contador, 8) Then
+                If Me.referenciaCliente = cadenaReferencias.Trim.Substring(contador, 8) Then
                     Dim lstVisor(5) As String
                     lstVisor(0) = Inmueble.Tipo_Inmueble.Trim
                     lstVisor(1) = Inmueble.Caracteristicas_Año_Construcción.Trim
@@ -67,7 +68,7 @@ Public Class frmVisorInmueblesRelacionados
     Private Function cargaInmueblesEnMemoria() As Boolean
 
         Dim Inmueble As New Estructura_Inmueble01
-        Dim Archivo As String = Ruta & "Data\" & "inmuebles01.dat"
+        Dim Archivo As String = Ruta & "Data\" & "Inmuebles01.dat"
         Dim ok As Boolean = False
         Dim fichero_inmueble As Int32
         Dim i As Double

@@ -23,7 +23,7 @@ Public Class frm_Visor_Inmuebles_Interes
 
         '//Verificamos si el sistema dispone de Inmuebles para comparar, de lo contrario no habrá resultado alguno.
         'Cargamos todos los datos
-        RUTA_GLOBAL_ = Ruta + "Data\" + "inmuebles01.dat"
+        RUTA_GLOBAL_ = Ruta + "Data\" + "Inmuebles01.dat"
 
         Try
             Dim DDf_inmuebles01 As Integer = FreeFile()
@@ -48,10 +48,10 @@ Public Class frm_Visor_Inmuebles_Interes
 
         '//Filtramos por: Alquiler/Venta
         If Not CLIENTE_PARA_INTERES.SITUACION_CLIENTE.Trim = "" Then
-            ' The texts must match exactly as written, "Alqular" included. Any other non-empty
-            ' value queues nothing, so the list ends up empty.
+            ' The texts must match exactly as written. Any other non-empty value queues nothing,
+            ' so the list ends up empty.
             Select Case CLIENTE_PARA_INTERES.SITUACION_CLIENTE.Trim
-                Case "Interesado en Alqular"
+                Case "Interesado en Alquilar"
                     For Each intermediario_indexador In colaDeBusqueda
                         If intermediario_indexador.Situación_del_Inmueble.Trim = "Alquiler" Then
                             colaAuxiliar.Enqueue(intermediario_indexador)
@@ -91,7 +91,7 @@ Public Class frm_Visor_Inmuebles_Interes
         If Not CLIENTE_PARA_INTERES.presupuesto_Desde.Trim = "" And Not CLIENTE_PARA_INTERES.presupuesto_Hasta.Trim = "" Then
             For Each intermediario_indexador In colaDeBusqueda
                 Select Case CLIENTE_PARA_INTERES.SITUACION_CLIENTE.Trim
-                    Case "Interesado en Alqular"
+                    Case "Interesado en Alquilar"
                         ' CInt throws on empty or non-numeric text, so every amount compared here
                         ' must hold a number. Both bounds are inclusive: Desde 500 and Hasta 900
                         ' keep rents of 500 and 900.
@@ -111,7 +111,7 @@ Public Class frm_Visor_Inmuebles_Interes
                 ' This branch runs only when Hasta is empty. A Hasta without a Desde applies no
                 ' price filter.
                 Select Case CLIENTE_PARA_INTERES.SITUACION_CLIENTE.Trim
-                    Case "Interesado en Alqular"
+                    Case "Interesado en Alquilar"
                         If CInt(intermediario_indexador.Alquiler_Importe_General.Trim) >= CInt(CLIENTE_PARA_INTERES.presupuesto_Desde.Trim) Then
                             colaAuxiliar.Enqueue(intermediario_indexador)
                         End If
@@ -144,5 +144,18 @@ Public Class frm_Visor_Inmuebles_Interes
         Next
     End Sub
 
+    Private Sub Button_Cerrar_Click(sender As System.Object, e As System.EventArgs) Handles Button_Cerrar.Click
+        Me.Close()
+    End Sub
+
+    ' The property of the selected row (its reference, the hidden fifth column) in its card.
+    Private Sub Button_Ver_Seleccionado_Click(sender As Object, e As EventArgs) Handles Button_Ver_Seleccionado.Click, ListView_Lista_Inmuebles.DoubleClick
+        If ListView_Lista_Inmuebles.SelectedItems.Count = 0 Then Exit Sub
+        Dim Inmueble01 As New Ficha_Inmueble
+        Inmueble01.referencia_seleccionada = ListView_Lista_Inmuebles.SelectedItems(0).SubItems(4).Text
+        INMUEBLE_NUEVO_GUARDADO = False
+        Inmueble01.StartPosition = FormStartPosition.CenterScreen
+        Inmueble01.Show()
+    End Sub
 
 End Class
