@@ -297,7 +297,7 @@ Partial Public Class Gestion_Inmuebles
 
     End Sub
 
-    Private Sub Timer_ModificarColumna_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer_ModificarColumna_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer_ModificarColumna.Tick
         ' Disabling the timer first makes the button hide only once per GridView1_MouseDown.
         Timer_ModificarColumna.Enabled = False
         Button_ModificarColumna.Visible = False
@@ -323,12 +323,14 @@ Partial Public Class Gestion_Inmuebles
         comboCamposGenerico.BringToFront()
 
         ' Preselects the entry equal to the current caption. If none matches, nothing is selected.
+        NoModifica = True
         For i = 0 To comboCamposGenerico.Items.Count - 1
             If NombreColumnaModificar = comboCamposGenerico.Items(i) Then
                 comboCamposGenerico.SelectedIndex = i
                 Exit For
             End If
         Next
+        NoModifica = False
 
     End Sub
 
@@ -637,7 +639,7 @@ Partial Public Class Gestion_Inmuebles
 
     Dim PrimeraPintada As Boolean
 
-    Private Sub Gestion_Inmuebles_Paint(sender As Object, e As PaintEventArgs)
+    Private Sub Gestion_Inmuebles_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint
 
         ' Clears the flag so focus moves to TextBox_Criterio on one paint only, not on every
         ' repaint.

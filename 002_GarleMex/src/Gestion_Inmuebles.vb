@@ -79,9 +79,8 @@ Partial Public Class Gestion_Inmuebles
                 If estCliente01(i).REFERENCIA.Trim = Referencia Then
 
 
-                    ' This is a prefix match: the trimmed name must be at least as long as the
-                    ' criterion text. The first match ends the search.
-                    If estCliente01(i).Nombre_Apellidos.Trim.ToUpper.Substring(0, TextBox_Criterio.Text.Length) = TextBox_Criterio.Text.ToUpper Then
+                    ' This is a prefix match; the first match ends the search.
+                    If estCliente01(i).Nombre_Apellidos.Trim.ToUpper.StartsWith(TextBox_Criterio.Text.Trim.ToUpper) Then
                         respuestaEncontrado = True
                         Exit For
                     Else
@@ -206,9 +205,8 @@ Partial Public Class Gestion_Inmuebles
             For i = 0 To Propietarios_01.Length - 1
                 If s = Propietarios_01(i).REFERENCIA Then
 
-                    ' This is a case-insensitive prefix match on the town. The trimmed town must
-                    ' be at least as long as the criterion text for Substring to succeed.
-                    If Propietarios_01(i).Población.Trim.ToUpper.Substring(0, TextBox_Criterio.Text.Length) = TextBox_Criterio.Text.ToUpper Then
+                    ' This is a case-insensitive prefix match on the town.
+                    If Propietarios_01(i).Población.Trim.ToUpper.StartsWith(TextBox_Criterio.Text.Trim.ToUpper) Then
                         Return True
                     Else
                         Return False
@@ -269,7 +267,7 @@ Partial Public Class Gestion_Inmuebles
             For i = 0 To Propietarios_01.Length - 1
                 If s = Propietarios_01(i).REFERENCIA Then
 
-                    If Propietarios_01(i).Nombre_Apellidos.Trim.ToUpper.Substring(0, TextBox_Criterio.Text.Length) = TextBox_Criterio.Text.ToUpper Then
+                    If Propietarios_01(i).Nombre_Apellidos.Trim.ToUpper.StartsWith(TextBox_Criterio.Text.Trim.ToUpper) Then
                         Return True
                     Else
                         Return False
@@ -330,7 +328,7 @@ Partial Public Class Gestion_Inmuebles
             For i = 0 To Propietarios_01.Length - 1
                 If s = Propietarios_01(i).REFERENCIA Then
 
-                    If Propietarios_01(i).Provincia.Trim.ToUpper.Substring(0, TextBox_Criterio.Text.Length) = TextBox_Criterio.Text.ToUpper Then
+                    If Propietarios_01(i).Provincia.Trim.ToUpper.StartsWith(TextBox_Criterio.Text.Trim.ToUpper) Then
                         Return True
                     Else
                         Return False
@@ -348,7 +346,7 @@ Partial Public Class Gestion_Inmuebles
     End Function
 #End Region
 
-    Private Sub Timer_Refrescar_Inmuebles_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer_Refrescar_Inmuebles_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer_Refrescar_Inmuebles.Tick
         ' The timer switches itself off on its first tick, so it fires at most once per start.
         Timer_Refrescar_Inmuebles.Enabled = False
 
