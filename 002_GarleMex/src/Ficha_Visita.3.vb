@@ -1,7 +1,7 @@
 ' Ficha_Visita's members that its code calls and no file held: the loads of the client, the
 ' property, its owners and the visit (Data\Visitas01.dat), the save, the client and property
-' associated by picking them in their lists, the template of the visit report, the documents of
-' the visit (list, add, open, download, delete, scan) and the fields' handlers.
+' associated by picking them in their lists, the documents of the visit (list, add, open,
+' download, delete, scan) and the fields' handlers.
 Imports System.IO
 Imports Rebex.Net
 Imports Rebex.IO.Compression
@@ -269,26 +269,6 @@ Partial Public Class Ficha_Visita
 
     Private Sub SimpleButton10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton10.Click
         SimpleButton11_Click_1(SimpleButton11, System.EventArgs.Empty)
-    End Sub
-
-    ''' <summary>
-    ''' Brings the agency's template (FTP /order/Contratos_Documentos/name) into
-    ''' Contratos_Documentos_Inmobiliaria, where the document editor opens it.
-    ''' </summary>
-    Private Sub Descarga_TipoDocumento_Inmobiliaria(ByVal Nombre_Documento As String)
-        Dim Carpeta As String = Ruta & "Contratos_Documentos_Inmobiliaria"
-        Dim client As New Ftp()
-
-        If Not Directory.Exists(Carpeta) Then Directory.CreateDirectory(Carpeta)
-        Try
-            client.Connect(DOMINIO_FTP)
-            client.Login("FTP_USER", "FTP_PASSWORD")
-            client.TransferType = FtpTransferType.Binary
-            client.GetFile("/" & PEDIDO_NUMERO & "/Contratos_Documentos/" & Nombre_Documento, Carpeta & "\" & Nombre_Documento)
-        Catch ex As FtpException
-            MsgBox("No se ha podido descargar el Documento " & Nombre_Documento & " del Servidor Cloud", MsgBoxStyle.Information, "Documento no Descargado")
-        End Try
-        client.Disconnect()
     End Sub
 
 #Region "Documentos de la Visita"

@@ -12,7 +12,7 @@ Partial Public Class Gestion_Herramientas
     ''' Runs only while Nuevo_Registro is set. It is cleared at the end, so later row-count changes
     ''' do not save the same entry again.
     ''' </summary>
-    Private Sub GridView4_RowCountChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub GridView4_RowCountChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GridView4.RowCountChanged
         If Nuevo_Registro = False Then
             Exit Sub
         End If
@@ -88,7 +88,7 @@ Partial Public Class Gestion_Herramientas
         Nuevo_Registro = False
     End Sub
 
-    Private Sub SimpleButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SimpleButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton5.Click
         Dim Datos_del_Prestamo As New Calculo_Hipoteca
         Datos_del_Prestamo.StartPosition = FormStartPosition.CenterScreen
         Datos_del_Prestamo.Tag = ""
@@ -96,7 +96,7 @@ Partial Public Class Gestion_Herramientas
         Datos_del_Prestamo.Show()
     End Sub
 
-    Private Sub SimpleButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SimpleButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton6.Click
         ' The flag is set before Avisos_Lista is created, so it is already true when that form
         ' starts.
         Abre_los_Avisos_del_Dia = True

@@ -54,4 +54,24 @@ Module Modulo_Herramientas
     End Structure
     Public Reanudar_DESCARGA As Boolean
 
+    ''' <summary>
+    ''' Brings one of the agency's templates (FTP /order/Contratos_Documentos/name) into
+    ''' Contratos_Documentos_Inmobiliaria, where the document editor opens it.
+    ''' </summary>
+    Public Sub Descarga_TipoDocumento_Inmobiliaria(ByVal Nombre_Documento As String)
+        Dim Carpeta As String = Ruta & "Contratos_Documentos_Inmobiliaria"
+        Dim client As New Rebex.Net.Ftp()
+
+        If Not System.IO.Directory.Exists(Carpeta) Then System.IO.Directory.CreateDirectory(Carpeta)
+        Try
+            client.Connect(DOMINIO_FTP)
+            client.Login("FTP_USER", "FTP_PASSWORD")
+            client.TransferType = Rebex.Net.FtpTransferType.Binary
+            client.GetFile("/" & PEDIDO_NUMERO & "/Contratos_Documentos/" & Nombre_Documento, Carpeta & "\" & Nombre_Documento)
+        Catch ex As Rebex.Net.FtpException
+            MsgBox("No se ha podido descargar el Documento " & Nombre_Documento & " del Servidor Cloud", MsgBoxStyle.Information, "Documento no Descargado")
+        End Try
+        client.Disconnect()
+    End Sub
+
 End Module

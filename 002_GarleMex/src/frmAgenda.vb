@@ -10,6 +10,19 @@ Public Class frmAgenda
             Picture_LogoCliente.Image = System.Drawing.Image.FromStream(fs)
             fs.Close()
         End If
+
+        ' The agenda's appointments: the planned visits and the alerts of the cards.
+        For Each Cita In Citas_de_Visitas_y_Avisos()
+            Dim Apunte As Appointment = SchedulerStorage1.CreateAppointment(AppointmentType.Normal)
+            Apunte.Start = Cita.StartTime
+            Apunte.End = Cita.EndTime
+            Apunte.AllDay = Cita.AllDay
+            Apunte.Subject = Cita.Subject.Trim
+            Apunte.Description = Cita.Description.Trim
+            Apunte.Location = Cita.ContactInfo.Trim
+            SchedulerStorage1.Appointments.Add(Apunte)
+        Next
+        Scheduler_Agenda.GoToDate(Today)
     End Sub
     Private Sub MonthCalendar1_DateSelected(sender As Object, e As DateRangeEventArgs) Handles MonthCalendar1.DateSelected
         ' Only the first day of a multi-day selection is used.

@@ -1,7 +1,6 @@
 ' Stand-in for DevExpress.XtraScheduler (SchedulerControl, SchedulerStorage, TimeRuler; not
 ' DevExpress code): the scheduler is a plain control that draws the day it is on (Start) with its
-' hours; GoToDate moves it to another day. The storage holds nothing: the program keeps no
-' appointments in it.
+' hours; GoToDate moves it to another day. The storage's appointments are in Citas.vb.
 Imports System.ComponentModel
 
 Namespace Global.DevExpress.XtraScheduler

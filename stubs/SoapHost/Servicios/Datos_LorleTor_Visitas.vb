@@ -1,6 +1,6 @@
 ' Stand-in for the vendor's GarleMex data service (not the vendor's code): the operations of the
 ' visits, the property types, the zones and client groups, and the vendor's contract models,
-' which the agency takes its templates from (FTP run/ftp/Modelos_Documentos).
+' which the agency takes its templates from (FTP run/ftp/Contratos_Documentos).
 Imports System.IO
 Imports GarleMex.Servicio_LorleTor
 
@@ -37,7 +37,7 @@ Partial Public Class Datos_LorleTor
     ' The names of the vendor's contract models, joined by "|".
     Public Function Devuelve_Lista_Modelos_Documentos(ByVal User As String, ByVal Psw As String, ByVal Tipo As String) As String
         If Rechazo(User, Psw) IsNot Nothing Then Return Rechazo(User, Psw)
-        Dim Carpeta = Path.Combine(Path.GetDirectoryName(Path.GetFullPath(Fichero("."))), "ftp", "Modelos_Documentos")
+        Dim Carpeta = Path.Combine(Path.GetDirectoryName(Path.GetFullPath(Fichero("."))), "ftp", "Contratos_Documentos")
         Directory.CreateDirectory(Carpeta)
         Return String.Join("|", Directory.GetFiles(Carpeta).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(n) n))
     End Function
