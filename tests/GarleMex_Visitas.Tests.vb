@@ -1,0 +1,191 @@
+' Part 002 (GarleMex): the visits (Ficha_Visita and the visits list Gestion_Visitas) as the
+' program opens them, on records written in GarleMex's own layouts, with the data service and
+' FTP stand-ins.
+Imports System.IO
+Imports GarleMex
+Imports GarleMex.Modulo_Clientes
+Imports GarleMex.Modulo_Inmuebles
+Imports GarleMex.Modulo_OtrosDatos
+Imports GarleMex.Modulo_Propietarios
+Imports G2 = GarleMex.Modulo_Variables_Globales
+Imports V = GarleMex.Variables_Globales
+
+Public Module Ayudas_Visitas
+
+    ' The order 00000208 as the start leaves it: its key and the stand-ins' addresses.
+    Public Sub Pedido_Visitas(carpeta As String)
+        Ajustes_002()
+        Carpeta_de_Prueba(carpeta)
+        V.PEDIDO_NUMERO = "00000208"
+        G2.CLAVE_LARGA_PEDIDO = Funciones_Globales.Calcula_Nueva_Clave_OJO_Segurity_Online("00000208", Funciones_Globales.Clave_OJO("00000208"))
+        V.URL_Servicios = "http://localhost/Servicio_Web_LorleTor/service1.asmx"
+        G2.URL_Servicios_Documentos = "http://localhost/Servicio_Web_LorleTor/Service_Documentos.asmx"
+        V.DOMINIO_FTP = "ftp.localhost"
+        G2.Nombre_Usuario = "ana08"
+    End Sub
+
+    Public Sub Registro_Visitas(Of T As Structure)(fichero As String, registro As T, numero As Integer)
+        Dim Valor As ValueType = registro
+        FileOpen(8, "C:\LorleTorCloud\Data\" & fichero, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(registro))
+        FilePut(8, Valor, numero)
+        FileClose(8)
+    End Sub
+
+    Public Function Leer_Visitas(Of T As Structure)(fichero As String, numero As Integer) As T
+        Dim Valor As ValueType = New T
+        FileOpen(8, "C:\LorleTorCloud\Data\" & fichero, OpenMode.Random, OpenAccess.Read, OpenShare.Shared, Len(New T))
+        FileGet(8, Valor, numero)
+        FileClose(8)
+        Return CType(Valor, T)
+    End Function
+
+    ' Client 3 (Ana Ruiz), property 2 (PISO-7, of owner 1, Luis Gil) and, when asked, their visit 1
+    ' planned for 05/03/2026 at 10:30.
+    Public Sub Cliente_e_Inmueble(Optional visita As Boolean = False)
+        Registro_Visitas("Clientes01.dat", New Estructura_Clientes01 With {.REFERENCIA = "00000003", .Nombre_Apellidos = "Ana Ruiz", .Movil = "600111222"}, 3)
+        Registro_Visitas("Propietarios01.dat", New Estructura_Propietario01 With {.REFERENCIA = "00000001", .Nombre_Apellidos = "Luis Gil", .Nif = "12345678Z"}, 1)
+        Registro_Visitas("Inmuebles01.dat", New Estructura_Inmueble01 With {.REFERENCIA = "00000002", .REFERENCIA_INMOBILIARIA = "PISO-7", .REFERENCIA_PROPIETARIO = "00000001", .Situación_del_Inmueble = "Venta"}, 2)
+        If visita Then
+            Registro_Visitas("Visitas01.dat", New Estructura_Visitas01 With {.REFERENCIA = "00000001", .Fecha_Prevista = "05/03/2026", .Hora_Prevista = "10:30",
+                             .NumReg_Cliente = "00000003", .NumReg_Inmueble = "00000002", .Situación_Visita = "Pendiente", .BORRADO = "   "}, 1)
+        End If
+    End Sub
+
+End Module
+
+Public Class GarleMex_Visitas
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Cerrar_Formularios()
+    End Sub
+
+    Private Function Servidor(numero As Integer) As String
+        Return Path.Combine(Datos_Stubs, "LorleTor_00000208_Visitas01_" & numero & ".xml")
+    End Function
+
+    <Fact>
+    Public Sub Una_visita_planificada_se_guarda_se_lista_y_se_borra()
+        Pedido_Visitas("002_visita")
+        Cliente_e_Inmueble()
+        File.Delete(Servidor(1))
+        Dim F As New Ficha_Visita With {.Numero_de_Cliente_al_Entrar = 3, .Numero_de_Inmueble_al_Entrar = 2}
+        F.Show()
+        Assert.Equal("Ana Ruiz", F.TextBox_Cliente_Nombre.Text)
+        Assert.Equal("PISO-7", F.TextBox_Inmueble_ReferenciaInmobiliaria.Text)
+        Assert.Equal("Luis Gil", F.ListView_ListaPropietarios.Items(0).Text)
+        Assert.Equal(1, F.Numero_del_Primer_Propietario_al_Entrar)
+
+        F.Date_FechaPrevista.EditValue = New Date(2026, 3, 5)
+        F.ComboBox_HoraPrevista.EditValue = "10:30"
+        F.CheckedListBox_SituacionVisita.Items(0).CheckState = CheckState.Checked
+        F.CheckedListBox_InteresadoSINO.Items(0).CheckState = CheckState.Checked
+        F.CheckedListBox_InteresadoSINO.Items(1).CheckState = CheckState.Checked
+        Pulsar(F.SimpleButton6)
+        F.Close()
+        Assert.True(F.IsDisposed)
+
+        Dim Visita = Leer_Visitas(Of Estructura_Visitas01)("Visitas01.dat", 1)
+        Assert.Equal("05/03/2026", Visita.Fecha_Prevista)
+        Assert.Equal("10:30", Visita.Hora_Prevista)
+        Assert.Equal("00000003", Visita.NumReg_Cliente)
+        Assert.Equal("00000002", Visita.REFERENCIA_Inmueble)
+        Assert.Equal("NO", Visita.Interesado)
+        Assert.Equal("Pendiente".PadRight(15), Visita.Situación_Visita)
+        Assert.Contains("<Hora_Prevista>10:30</Hora_Prevista>", File.ReadAllText(Servidor(1)))
+
+        Dim L As New Gestion_Visitas
+        L.Show()
+        Assert.Equal(1, L.GridView1.RowCount)
+        Assert.Equal("Ana Ruiz", L.GridView1.GetRowCellDisplayText(0, "Cliente"))
+        Assert.Equal("PISO-7", L.GridView1.GetRowCellDisplayText(0, "Inmueble"))
+
+        Pulsar(L.Button_Editar_Seleccionada)
+        Dim F2 = Application.OpenForms.OfType(Of Ficha_Visita).Single()
+        Assert.Equal("05/03/2026", F2.Date_FechaPrevista.Text)
+        Assert.Equal("10:30", F2.ComboBox_HoraPrevista.Text)
+        Assert.Equal("Ana Ruiz", F2.TextBox_Cliente_Nombre.Text)
+        Using D As New Dialogos(DialogResult.Yes, DialogResult.OK)
+            Pulsar(F2.SimpleButton2)
+            Assert.Equal("La Visita ha sido BORRADA con EXITO", D.Mensajes.Last())
+        End Using
+        Assert.True(F2.IsDisposed)
+        Assert.Contains("<BORRADO>SI </BORRADO>", File.ReadAllText(Servidor(1)))
+        Assert.Equal(0, L.GridView1.RowCount)
+    End Sub
+
+    ' Closing a changed card asks; Yes saves it and keeps it open.
+    <Fact>
+    Public Sub Al_cerrar_una_visita_modificada_se_pregunta_y_se_guarda()
+        Pedido_Visitas("002_visita_cerrar")
+        Cliente_e_Inmueble(True)
+        Dim F As New Ficha_Visita With {.Numero_de_la_Visita_al_Entrar = 1, .Numero_de_Cliente_al_Entrar = 3, .Numero_de_Inmueble_al_Entrar = 2}
+        F.Show()
+        F.ComboBox_HoraPrevista.EditValue = "12:00"
+        Using D As New Dialogos(DialogResult.Yes)
+            F.Close()
+            Assert.Equal({"La ficha de Visita se ha modificado ¿Desea Guardar la Ficha de Visita?"}, D.Mensajes)
+        End Using
+        Assert.False(F.IsDisposed)
+        Assert.Equal("12:00", Leer_Visitas(Of Estructura_Visitas01)("Visitas01.dat", 1).Hora_Prevista)
+        F.Close()
+        Assert.True(F.IsDisposed)
+    End Sub
+
+    ' A visit needs its client and its property to be saved.
+    <Fact>
+    Public Sub Una_visita_sin_cliente_no_se_guarda()
+        Pedido_Visitas("002_visita_sin_cliente")
+        Cliente_e_Inmueble()
+        Dim F As New Ficha_Visita With {.Numero_de_Inmueble_al_Entrar = 2}
+        F.Show()
+        Assert.True(F.Button_AsociarCliente01.Visible)
+        Assert.False(F.Button_AsociarInmueble01.Visible)
+        Using D As New Dialogos()
+            Pulsar(F.SimpleButton6)
+            Assert.Equal({"Para guardar la Visita tiene que asociarle un Cliente y un Inmueble"}, D.Mensajes)
+        End Using
+        Assert.False(File.Exists("C:\LorleTorCloud\Data\Visitas01.dat") AndAlso FileLen("C:\LorleTorCloud\Data\Visitas01.dat") > 0)
+    End Sub
+
+    ' The client list opens to pick; the one picked there comes into the card.
+    <Fact>
+    Public Sub El_cliente_elegido_en_su_lista_se_asocia_a_la_visita()
+        Pedido_Visitas("002_visita_asociar")
+        Cliente_e_Inmueble()
+        Registro_Visitas("Tipos_de_Inmuebles.dat", New Estructura_Tipos_de_Inmuebles With {.Tipo_Inmueble = "Todos", .Visible = "SI", .BORRADO = "   "}, 1)
+        Dim F As New Ficha_Visita With {.Numero_de_Inmueble_al_Entrar = 2}
+        F.Show()
+        Pulsar(F.Button_AsociarCliente01)
+        Dim Lista = Application.OpenForms.OfType(Of Gestión_Clientes).Single()
+        Assert.True(Lista.Button_AsociarClientealaVisita.Visible)
+        G2.NumClienteAsociadoaVisita = 3
+        Assert.True(Esperar(Function() F.TextBox_Cliente_Nombre.Text = "Ana Ruiz"))
+        Assert.Equal(3, F.Numero_de_Cliente_al_Entrar)
+    End Sub
+
+    ' The report of the visit: its template comes from the agency's templates on the server and
+    ' the editor prints it filled, straight to the printer.
+    <Fact>
+    Public Sub El_reporte_de_la_visita_se_imprime_directamente()
+        Pedido_Visitas("002_visita_reporte")
+        Cliente_e_Inmueble(True)
+        Dim Plantillas = Path.Combine(Raiz, "run", "ftp", "00000208", "Contratos_Documentos")
+        Directory.CreateDirectory(Plantillas)
+        File.WriteAllText(Path.Combine(Plantillas, "1_REPORTE_DE_VISITA.doc"), "{\rtf1\ansi Visita de <||Cli_Nombre_Apellidos||>\par}")
+        Dim Pdf = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        Directory.CreateDirectory(Pdf)
+        Dim Antes = Directory.GetFiles(Pdf).Length
+
+        Dim F As New Ficha_Visita With {.Numero_de_la_Visita_al_Entrar = 1, .Numero_de_Cliente_al_Entrar = 3, .Numero_de_Inmueble_al_Entrar = 2}
+        F.Show()
+        Pulsar(F.SimpleButton12)
+        Assert.True(File.Exists("C:\LorleTorCloud\Contratos_Documentos_Inmobiliaria\1_REPORTE_DE_VISITA.doc"))
+        Dim E = Application.OpenForms.OfType(Of EditaDocumento).Single()
+        Assert.Equal(1, E.Numero_de_Visita_al_Abrir)
+        Assert.Equal(1, E.Numero_de_Propietario_al_Abrir)
+        Assert.True(Esperar(Function() E.IsDisposed))
+        Assert.True(Esperar(Function() Directory.GetFiles(Pdf).Length > Antes, 20000))
+    End Sub
+
+End Class
