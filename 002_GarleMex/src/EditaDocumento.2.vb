@@ -27,13 +27,23 @@ Partial Public Class EditaDocumento
     Dim Rellenar_Plantilla01 As Boolean
 
 
-    Public Titulo_Documento_Visita_a_Inmueble_Cliente As String
+    ' The direct-print caller leaves it unset: it stays empty, as the callers that have no title set it.
+    Public Titulo_Documento_Visita_a_Inmueble_Cliente As String = ""
 
     Friend WithEvents RichEditControl1 As DevExpress.XtraRichEdit.RichEditControl
     Friend WithEvents Bar1 As DevExpress.XtraBars.Bar
     Friend WithEvents Titulo_Documento As DevExpress.XtraBars.BarEditItem
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents Datos_BD As DevExpress.XtraBars.BarListItem
+
+    ''' <summary>
+    ''' The caller sets the public fields between New and Show; the timers start once the form is
+    ''' up: Timer1 opens the document, Timer_otros then fills it (and prints it for direct printing).
+    ''' </summary>
+    Private Sub EditaDocumento_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        Timer1.Enabled = True
+        Timer_otros.Enabled = True
+    End Sub
 
     Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs) Handles Timer1.Tick
         ' The timer is stopped first so this setup runs once, after the form has been shown.
@@ -70,8 +80,7 @@ Partial Public Class EditaDocumento
             Titulo_Documento.EditValue = ""
         End If
 
-        ' This title must not be Nothing here. When it is non-blank it overrides the title and
-        ' also becomes Nombre_Documento.
+        ' When this title is non-blank it overrides the title and also becomes Nombre_Documento.
         If Titulo_Documento_Visita_a_Inmueble_Cliente.Trim <> "" Then
 
             Nombre_Documento = Titulo_Documento_Visita_a_Inmueble_Cliente

@@ -158,7 +158,7 @@ Partial Public Class EditaDocumento
             RichEditControl1.Document.ReplaceAll("<||Inm_Inst_de_Electricidad||>", Limpia(Inmueble01.Instalaciones_de_Electricidad).Trim, SearchOptions.WholeWord)
             RichEditControl1.Document.ReplaceAll("<||Inm_Inst_de_Teléfono||>", Limpia(Inmueble01.Instalaciones_de_Teléfono).Trim, SearchOptions.WholeWord)
             RichEditControl1.Document.ReplaceAll("<||Inm_Inst_de_Internet||>", Limpia(Inmueble01.Instalaciones_de_Internet).Trim, SearchOptions.WholeWord)
-            RichEditControl1.Document.ReplaceAll("<||Inm_Disponibilidad_FibraOptica||>", Limpia(Inmueble01.Instalaciones_de_Internet).Trim, SearchOptions.WholeWord)
+            RichEditControl1.Document.ReplaceAll("<||Inm_Disponibilidad_FibraOptica||>", Limpia(Inmueble01.Disponibilidad_FibraOptica).Trim, SearchOptions.WholeWord)
             RichEditControl1.Document.ReplaceAll("<||Inm_Inst_Otras||>", Limpia(Inmueble01.Instalaciones_Otras).Trim, SearchOptions.WholeWord)
             RichEditControl1.Document.ReplaceAll("<||Inm_Vent_Precio_Venta||>", Limpia(Inmueble01.Ventas_Precio_Venta).Trim, SearchOptions.WholeWord)
             RichEditControl1.Document.ReplaceAll("<||Inm_Vent_Fecha_Venta||>", Limpia(Inmueble01.Ventas_Fecha_de_Venta).Trim, SearchOptions.WholeWord)

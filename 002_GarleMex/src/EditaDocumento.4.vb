@@ -192,7 +192,7 @@ Partial Public Class EditaDocumento
             File.Delete(RUTA_LOCAL_Documentos_Scan & "\" & Nombre_Fichero)
         End If
         FileCopy(Ruta_de_la_Plantilla & Nombre_Documento, RUTA_LOCAL_Documentos_Scan & "\" & Nombre_Fichero)
-        Nombre_Fichero = Numero_Registro_Documento & Tipo_Registro_Documento & Nombre_Fichero
+        ' A template is uploaded under its own name, the one the template buttons download.
         Sube_Plantilla_Nueva(Nombre_Fichero, RUTA_LOCAL_Documentos_Scan & "\" & Nombre_Fichero)
         If File.Exists(RUTA_LOCAL_Documentos_Scan & "\" & Nombre_Fichero) Then
             File.Delete(RUTA_LOCAL_Documentos_Scan & "\" & Nombre_Fichero)

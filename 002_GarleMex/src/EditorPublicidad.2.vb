@@ -7,6 +7,11 @@ Partial Public Class EditorPublicidad
 
     Private Sub EditorPublicidad_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.fuenteOriginal = Label_Caracteristicas_Metros_Totales.Font
+        ' The page takes the field labels dragged from the tool panel.
+        Panel1.AllowDrop = True
+        For Each c As Control In PanelHerramientas.Controls
+            AddHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
+        Next
 
 
     End Sub

@@ -178,9 +178,7 @@ Partial Public Class EditorPublicidad
         ' Only the position changes; the control keeps its current width and height.
         ctrl.SetBounds(p.X, p.Y, ctrl.Width, ctrl.Height)
 
-        ' labelGenerico is the field behind the Handles clauses below, and those clauses only
-        ' follow the instance it currently holds. The AddHandler calls that follow are what keep
-        ' earlier captions draggable and clickable after the next drop replaces it.
+        ' Each caption gets its handlers from the AddHandler calls that follow, once.
         labelGenerico = New Label
         ' The "_lb" suffix keeps the caption's name apart from the field's name. The colour button
         ' finds its target by name, so this lets it recolour either one. For example,
@@ -456,12 +454,12 @@ Partial Public Class EditorPublicidad
     ''' <summary>
     ''' Same grab-point capture as the designer labels, but shared by every caption.
     ''' </summary>
-    Private Sub downGenerico_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles labelGenerico.MouseDown
+    Private Sub downGenerico_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         xR = e.X
         yR = e.Y
     End Sub
 
-    Private Sub moveGenerico_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles labelGenerico.MouseMove
+    Private Sub moveGenerico_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         If e.Button = Windows.forms.MouseButtons.Left Then
             ' Uses sender rather than a field, so one handler moves whichever caption is being
             ' dragged.
@@ -474,7 +472,7 @@ Partial Public Class EditorPublicidad
     ''' Double-clicking a placed field shows its value with the text box disabled. The value comes
     ''' from the property record, so it is not edited here.
     ''' </summary>
-    Private Sub clickGenerico_MouseDClickCampo(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles labelGenerico.MouseDoubleClick
+    Private Sub clickGenerico_MouseDClickCampo(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         TextBox_Texto.Text = CType(sender, Label).Text
         TextBox_Texto.Enabled = False
         controlSeleccionado = CType(sender, Label).Name
@@ -484,7 +482,7 @@ Partial Public Class EditorPublicidad
     ''' Double-clicking a caption loads its text with the text box enabled, so the caption is the
     ''' editable part of each placed item.
     ''' </summary>
-    Private Sub clickGenerico_MouseDClickLabel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles labelGenerico.MouseDoubleClick
+    Private Sub clickGenerico_MouseDClickLabel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         TextBox_Texto.Text = CType(sender, Label).Text
         TextBox_Texto.Enabled = True
         ' Remembers the caption by name, which later name-based lookups in Panel1 use.
@@ -496,7 +494,7 @@ Partial Public Class EditorPublicidad
     ''' Handles only the right button. It rebuilds the shared menu and records which control it
     ''' applies to.
     ''' </summary>
-    Private Sub clickGenerico_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles labelGenerico.MouseClick
+    Private Sub clickGenerico_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         If e.Button = Windows.forms.MouseButtons.Right Then
             ' The menu is shared, so it is cleared first. Otherwise each right-click would add
             ' another "Eliminar" item, each with its own handler.
@@ -505,7 +503,6 @@ Partial Public Class EditorPublicidad
             eliminar = New MenuItem()
             eliminar.Text = "Eliminar"
             eliminar.OwnerDraw = False
-            AddHandler eliminar.Click, AddressOf eliminarElemento
             menuCntxt.MenuItems.Add(eliminar)
             ' The same menu is also assigned to the form itself.
             Me.ContextMenu = menuCntxt

@@ -66,8 +66,14 @@ Partial Public Class EditorPublicidad
     End Sub
 
 
+    ' Fields from another property: the one of this reference goes into INMUEBLE_PUBLICIDAD, which
+    ' the fields dropped from now on show.
     Private Sub Button_ImportarInmueble_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_ImportarInmueble.Click
-
+        Dim Referencia As String = InputBox("Referencia del Inmueble", "Importar Inmueble")
+        If Referencia.Trim = "" Then Exit Sub
+        If Gestion_Inmuebles.cargaInmueblePublicidad(Referencia) = False Then
+            MsgBox("No existe ningún Inmueble con esa referencia", MsgBoxStyle.Information, "Importar Inmueble")
+        End If
     End Sub
 
 

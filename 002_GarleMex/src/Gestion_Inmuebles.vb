@@ -466,7 +466,7 @@ Partial Public Class Gestion_Inmuebles
     ''' Loads the property with this reference into INMUEBLE_PUBLICIDAD, comparing trimmed text
     ''' without regard to case.
     ''' </summary>
-    Private Function cargaInmueblePublicidad(ByVal ref As String) As Boolean
+    Friend Shared Function cargaInmueblePublicidad(ByVal ref As String) As Boolean
         Dim EST_INMU01 As New Estructura_Inmueble01
         Dim Contador As Long
         Dim respuesta As Boolean = False

@@ -149,7 +149,7 @@ Partial Public Class Gestion_estadisticas
         ' Debemos proceder a leer el fichero y transladarlo a un array.
         Dim numeroInmuebles As Integer ' Aqui contaremos los registros.
 
-        Dim ficheroInmueble01 As String = Ruta & "Data\inmuebles01.dat"
+        Dim ficheroInmueble01 As String = Ruta & "Data\Inmuebles01.dat"
         Dim fnum As Integer
 
         Try

@@ -87,7 +87,7 @@ Partial Public Class Pagina_Publicitaria
         client.Disconnect()
     End Sub
 
-    Private Sub SimpleButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SimpleButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton4.Click
         ' Any old GraficoPanel.jpg is removed first, and a failure to delete it is ignored.
         If System.IO.File.Exists(Ruta + "GraficoPanel.jpg") = True Then
             On Error Resume Next
@@ -139,7 +139,7 @@ Partial Public Class Pagina_Publicitaria
     ''' <summary>
     ''' The timer turns itself off first, so the check and load run once per start.
     ''' </summary>
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Timer1.Enabled = False
         Me.Cursor = Cursors.WaitCursor
         ' Both data files, Modelos.dat and Modelos2.dat, are checked on the server before the
@@ -155,7 +155,7 @@ Partial Public Class Pagina_Publicitaria
 
     End Sub
 
-    Private Sub SimpleButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SimpleButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton5.Click
         Dim Pos As New System.Drawing.Point
         Pos.X = CInt(Me.Width / 2)
         Pos.Y = CInt(Me.Height / 2)
@@ -200,7 +200,7 @@ Partial Public Class Pagina_Publicitaria
         End If
     End Sub
 
-    Private Sub SimpleButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SimpleButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton6.Click
         Dim Ancho As Integer = Panel2.Width
         Dim Alto As Integer = Panel2.Height
         ' The Guarda_Documento flag is cleared before the dialog opens and only the FileOk handler
@@ -270,7 +270,7 @@ Partial Public Class Pagina_Publicitaria
         End If
     End Sub
 
-    Private Sub SimpleButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SimpleButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton7.Click
         Dim Ancho As Integer = Panel2.Width
         Dim Alto As Integer = Panel2.Height
         ' This follows the PDF save, but the temporary image is copied straight to the chosen path
@@ -327,10 +327,10 @@ Partial Public Class Pagina_Publicitaria
     ''' This only marks that the user confirmed a file name. The save handlers check the flag after
     ''' ShowDialog returns.
     ''' </summary>
-    Private Sub SaveFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub SaveFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog1.FileOk
         Guarda_Documento = True
     End Sub
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         Save_ModeloPublicitario(NumeroModelo_PaginaPublicitaria)
     End Sub
 

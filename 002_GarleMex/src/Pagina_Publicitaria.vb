@@ -339,9 +339,9 @@ Partial Public Class Pagina_Publicitaria
         End If
 
 
-        ' The type and sale price are joined into one label. For example, "Piso" and "150000"
-        ' become "Piso :  150000 €.".
-        Me.Label_TipoInmuebleImporte.Text = Inmueble01.Tipo_Inmueble.Trim + " :  " + Inmueble01.Ventas_Precio_Venta.Trim + " €."
+        ' The type and the price are joined into one label: the sale price, or the rent for a
+        ' property to rent. For example, "Piso" and "150000" become "Piso :  150000 €.".
+        Me.Label_TipoInmuebleImporte.Text = Inmueble01.Tipo_Inmueble.Trim + " :  " + If(Strings.Left(Venta_o_Alquiler, 6) = "Alquil", Inmueble01.Alquiler_Importe_General, Inmueble01.Ventas_Precio_Venta).Trim + " €."
         Me.Label_ReferenciaInmobiliaria.Text = "Referencia Inmobiliaria :  " + Inmueble01.REFERENCIA_INMOBILIARIA.Trim
         Me.Label_Zona_Value.Text = Inmueble01.SituacionInmueble_Zona.Trim
         Me.Label_MetrosConstruidos_Value.Text = Inmueble01.Caracteristicas_Metros_Costruidos.Trim

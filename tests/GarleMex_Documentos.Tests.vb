@@ -1,0 +1,164 @@
+' Part 002 (GarleMex): the document editor (EditaDocumento) opened as its callers open it: a
+' template filled with the records' data, saved and uploaded, printed directly, and the agency's
+' own template edited with the field lists and the logo.
+Imports System.IO
+Imports GarleMex
+Imports GarleMex.Modulo_Clientes
+Imports GarleMex.Modulo_Herramientas
+Imports GarleMex.Modulo_Inmuebles
+Imports GarleMex.Modulo_OtrosDatos
+Imports GarleMex.Modulo_Propietarios
+Imports V = GarleMex.Variables_Globales
+
+Public Module Ayudas_Documentos
+
+    ' Writes a record of a random file at this record number.
+    Public Sub Poner_Registro(Of T As Structure)(fichero As String, registro As T, numero As Integer)
+        Dim Valor As ValueType = registro
+        FileOpen(9, fichero, OpenMode.Random, OpenAccess.Write, OpenShare.Shared, Len(registro))
+        FilePut(9, Valor, numero)
+        FileClose(9)
+    End Sub
+
+    ' A folder of the order on the FTP stand-in (the vendor's server has the order's folders).
+    Public Function Carpeta_FTP(ParamArray partes() As String) As String
+        Dim Carpeta = Path.Combine({Raiz, "run", "ftp"}.Concat(partes).ToArray())
+        Directory.CreateDirectory(Carpeta)
+        Return Carpeta
+    End Function
+
+End Module
+
+Public Class GarleMex_Documentos
+    Implements IDisposable
+
+    Private Const Plantilla As String = "{\rtf1\ansi Cliente: <||Cli_Nombre_Apellidos||>\par Propietario: <||Pro_Nombre_Apellidos||>\par " &
+        "Fibra: <||Inm_Disponibilidad_FibraOptica||>\par Visita: <||Dia_Visita||>/<||Mes_Visita||>/<||A\'f1o_Visita||>\par " &
+        "Agencia: <||Nombre_Empresa||>\par}"
+
+    Public Sub New()
+        Ajustes_002()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Cerrar_Formularios()
+    End Sub
+
+    ' The records of a visit (1) of client 2 to property 1 of owner 1, the agency, and the visit
+    ' report template where the callers download it.
+    Private Sub Datos(carpeta As String)
+        Carpeta_de_Prueba(carpeta)
+        V.PEDIDO_NUMERO = "00000209"
+        V.DOMINIO_FTP = "ftp.localhost"
+        Poner_Registro("C:\LorleTorCloud\Data\Clientes01.dat", New Estructura_Clientes01 With {.Nombre_Apellidos = "Ana Ruiz"}, 2)
+        Poner_Registro("C:\LorleTorCloud\Data\Propietarios01.dat", New Estructura_Propietario01 With {.Nombre_Apellidos = "Luis Gil"}, 1)
+        Poner_Registro("C:\LorleTorCloud\Data\Inmuebles01.dat", New Estructura_Inmueble01 With {.Instalaciones_de_Internet = "NO", .Disponibilidad_FibraOptica = "SI"}, 1)
+        Poner_Registro("C:\LorleTorCloud\Data\Visitas01.dat", New Estructura_Visitas01 With {.Fecha_Visita = "05/03/2026"}, 1)
+        Poner_Registro("C:\LorleTorCloud\Data\DatosInmobiliaria.dat", New Estructura_Inmobiliaria_Datos With {.Nombre = "Casas Sol"}, 1)
+        File.WriteAllText("C:\LorleTorCloud\Contratos_Documentos_Inmobiliaria\1_REPORTE_DE_VISITA.doc", Plantilla)
+    End Sub
+
+    ' The editor as Ficha_Visita opens the visit report.
+    Private Function Abrir_Reporte(directa As Boolean) As EditaDocumento
+        Dim E As New EditaDocumento
+        With E
+            .Nombre_Documento = "1_REPORTE_DE_VISITA.doc"
+            .Ruta_de_la_Plantilla = G2_Ruta() & "Contratos_Documentos_Inmobiliaria\"
+            .Es_Plantilla = False
+            .Numero_de_Cliente_al_Abrir = 2
+            .Numero_de_Inmueble_al_Abrir = 1
+            .Numero_de_Propietario_al_Abrir = 1
+            .Numero_de_Visita_al_Abrir = 1
+            .Numero_Registro_Documento = "00000001"
+            .Tipo_Registro_Documento = "VI"
+            .Impresion_Directa = directa
+        End With
+        If Not directa Then E.Titulo_Documento_Visita_a_Inmueble_Cliente = "Visita Ana Ruiz"
+        E.Show()
+        Return E
+    End Function
+
+    Private Shared Function G2_Ruta() As String
+        Return GarleMex.Modulo_Variables_Globales.Ruta
+    End Function
+
+    <Fact>
+    Public Sub El_reporte_de_visita_se_rellena_se_guarda_y_se_sube_comprimido()
+        Datos("002_documento")
+        Dim Destino = Carpeta_FTP("00000209", "Documentos")
+        File.Delete(Path.Combine(Destino, "00000001VIVisita Ana Ruiz.doc.zip"))
+        Dim E = Abrir_Reporte(False)
+        Assert.True(Esperar(Function() E.RichEditControl1.Text.Contains("Ana Ruiz")))
+
+        Dim Texto = E.RichEditControl1.Text
+        Assert.Contains("Propietario: Luis Gil", Texto)
+        Assert.Contains("Fibra: SI", Texto)
+        Assert.Contains("Visita: 05/03/2026", Texto)
+        Assert.Contains("Agencia: Casas Sol", Texto)
+        Assert.False(E.Bar1.Visible)
+        Assert.Equal("Visita Ana Ruiz", E.Titulo_Documento.EditValue)
+
+        E.FileSaveItem1.PerformClick()
+        Assert.Contains("Luis Gil", File.ReadAllText("C:\LorleTorCloud\Documentos\00000001VIVisita Ana Ruiz.doc"))
+        ' The zip holds the document under its name.
+        Dim Zip = File.ReadAllBytes(Path.Combine(Destino, "00000001VIVisita Ana Ruiz.doc.zip"))
+        Assert.Contains("00000001VIVisita Ana Ruiz.doc", Text.Encoding.ASCII.GetString(Zip))
+    End Sub
+
+    ' Only the groups whose record was chosen are filled; the others stay as tags.
+    <Fact>
+    Public Sub Un_contrato_sin_visita_ni_cliente_deja_sus_etiquetas()
+        Datos("002_contrato")
+        Dim E = Abrir_Reporte(False)
+        E.Numero_de_Cliente_al_Abrir = 0
+        E.Numero_de_Visita_al_Abrir = 0
+        Assert.True(Esperar(Function() E.RichEditControl1.Text.Contains("Luis Gil")))
+        Assert.Contains("Cliente: <||Cli_Nombre_Apellidos||>", E.RichEditControl1.Text)
+        Assert.Contains("Visita: <||Dia_Visita||>", E.RichEditControl1.Text)
+        Assert.Contains("Fibra: SI", E.RichEditControl1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub La_impresion_directa_imprime_el_reporte_relleno_y_cierra()
+        Datos("002_imprimir")
+        Dim Pdf = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        Directory.CreateDirectory(Pdf)
+        Dim Antes = Directory.GetFiles(Pdf).Length
+        Dim E = Abrir_Reporte(True)
+        Assert.True(Esperar(Function() E.IsDisposed))
+        Assert.True(Esperar(Function() Directory.GetFiles(Pdf).Length > Antes, 20000))
+    End Sub
+
+    <Fact>
+    Public Sub La_plantilla_de_la_agencia_se_edita_con_los_campos_y_el_logo_y_se_sube_con_su_nombre()
+        Datos("002_plantilla")
+        Dim Destino = Carpeta_FTP("00000209", "Contratos_Documentos")
+        File.Delete(Path.Combine(Destino, "1_REPORTE_DE_VISITA.doc"))
+        Using Logo As New Bitmap(4, 4)
+            Logo.Save("C:\LorleTorCloud\LOGOTIPO.JPG", Imaging.ImageFormat.Jpeg)
+        End Using
+        Dim E As New EditaDocumento With {.Nombre_Documento = "1_REPORTE_DE_VISITA.doc", .Es_Plantilla = True,
+                                          .Ruta_de_la_Plantilla = G2_Ruta() & "Contratos_Documentos_Inmobiliaria\",
+                                          .Numero_de_Cliente_al_Abrir = 2, .Numero_Registro_Documento = "00000001", .Tipo_Registro_Documento = "VI"}
+        E.Show()
+        Assert.True(Esperar(Function() E.RichEditControl1.Text.Contains("Cliente")))
+        Assert.True(E.Bar1.Visible)
+        Dim Lista = CType(E.BarEditItem_Datos_BD.Edit, DevExpress.XtraEditors.Repository.RepositoryItemComboBox).Items
+        Assert.Equal(144, Lista.Count)
+        E.BarEditItem_BasesdeDatos.EditValue = "Otros Datos"
+        Assert.Equal(12, Lista.Count)
+
+        E.RichEditControl1.Select(0, 0)
+        E.BarEditItem_Datos_BD.EditValue = "<||Fecha_De_Hoy||>"
+        E.BarButtonItem23.PerformClick()
+        E.BarButtonItem28.PerformClick()
+        Esperar(Function() False, 1500)
+        Assert.StartsWith("<||Fecha_De_Hoy||>[Imagen 1]Cliente: <||Cli_Nombre_Apellidos||>", E.RichEditControl1.Text)
+
+        E.FileSaveItem1.PerformClick()
+        Dim Subida = File.ReadAllText(Path.Combine(Destino, "1_REPORTE_DE_VISITA.doc"))
+        Assert.Contains("\pngblip", Subida)
+        Assert.Contains("<||Fecha_De_Hoy||>", Subida)
+    End Sub
+
+End Class
