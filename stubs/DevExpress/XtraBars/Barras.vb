@@ -231,10 +231,13 @@ Namespace Global.DevExpress.XtraBars
             Return v
         End Function
 
+        ''' <summary>A button with the caption (or, without one, the tip's title) and the glyph.</summary>
         Protected Overridable Function CrearVista() As ToolStripItem
-            Dim boton As New ToolStripButton(If(String.IsNullOrEmpty(Caption), Name, Caption), Glyph)
-            boton.DisplayStyle = If(Glyph Is Nothing, ToolStripItemDisplayStyle.Text,
-                                    If(String.IsNullOrEmpty(Caption), ToolStripItemDisplayStyle.Image, ToolStripItemDisplayStyle.ImageAndText))
+            Dim consejo = If(SuperTip Is Nothing, Nothing, SuperTip.Items.Select(Function(i) i.Text).ToArray())
+            Dim titulo = If(Not String.IsNullOrEmpty(Caption), Caption, If(consejo IsNot Nothing AndAlso consejo.Length > 0, consejo(0), Name))
+            Dim boton As New ToolStripButton(titulo, Glyph)
+            boton.DisplayStyle = If(Glyph Is Nothing, ToolStripItemDisplayStyle.Text, ToolStripItemDisplayStyle.ImageAndText)
+            If consejo IsNot Nothing Then boton.ToolTipText = String.Join(vbCrLf, consejo)
             AddHandler boton.Click, Sub() PerformClick()
             Return boton
         End Function
@@ -360,7 +363,7 @@ Namespace Global.DevExpress.XtraBars
             Dim texto = If(Valor Is Nothing, "", Valor.ToString())
             Dim combo = TryCast(Edit, RepositoryItemComboBox)
             If combo Is Nothing Then
-                Dim caja As New ToolStripTextBox With {.Text = texto, .Width = Width}
+                Dim caja As New CajaDeBarra With {.Ancho = Width, .Text = texto}
                 AddHandler caja.TextChanged, AddressOf Escrito
                 Return caja
             End If
@@ -371,6 +374,17 @@ Namespace Global.DevExpress.XtraBars
             AddHandler lista.SelectedIndexChanged, AddressOf Escrito
             Return lista
         End Function
+
+        ''' <summary>A text box that keeps its width on an auto-sized strip.</summary>
+        Private Class CajaDeBarra
+            Inherits ToolStripTextBox
+
+            Public Ancho As Integer
+
+            Public Overrides Function GetPreferredSize(constrainingSize As Size) As Size
+                Return New Size(Ancho, MyBase.GetPreferredSize(constrainingSize).Height)
+            End Function
+        End Class
     End Class
 
 End Namespace
