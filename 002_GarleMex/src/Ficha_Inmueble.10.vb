@@ -153,7 +153,8 @@ Partial Public Class Ficha_Inmueble
             Exit Sub
         End If
 
-        If File.Exists(Ruta & "EscanearDocumentos.exe") = False Then
+        ' The scanner program is looked for beside this one.
+        If File.Exists(Path.Combine(My.Application.Info.DirectoryPath, "EscanearDocumentos.exe")) = False Then
             MsgBox("La aplicación para utilizar el Scaner no está instalada, por favor contacte con el departamento técnico en el 900 00 00 00", 64, "Falta Aplicación de Scan")
             Exit Sub
         End If
@@ -176,7 +177,7 @@ Partial Public Class Ficha_Inmueble
             Directory.CreateDirectory("C:\LorleTorCloud\Documentos\Scan\Documento_Escaneado")
         End If
 
-        Process.Start(Ruta & "EscanearDocumentos.exe")
+        Process.Start(Path.Combine(My.Application.Info.DirectoryPath, "EscanearDocumentos.exe"))
         ' The waiting timer starts only after the scanner has been launched.
         Timer_EsperandoDocumentoScaneado.Enabled = True
     End Sub
@@ -230,6 +231,14 @@ Partial Public Class Ficha_Inmueble
         result = reload.Inmuebles01_DEL(PEDIDO_NUMERO, CLAVE_LARGA_PEDIDO, Referencia, "D")
 
         If result = "OK" Then
+            ' The local record is marked too, as every list reads the local file.
+            Dim Inmueble As New Estructura_Inmueble01
+            Dim Fichero As Integer = FreeFile()
+            FileOpen(Fichero, Ruta & "Data\Inmuebles01.dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(Inmueble))
+            FileGet(Fichero, Inmueble, Numero_de_Inmueble_al_Abrir)
+            Inmueble.BORRADO = BORRADO_SI
+            FilePut(Fichero, Inmueble, Numero_de_Inmueble_al_Abrir)
+            FileClose(Fichero)
             MsgBox("El Inmueble ha sido BORRADO con EXITO", 64, "INMUEBLE BORRADO")
             ' The form closes only when the service answers "OK".
             Me.Close()

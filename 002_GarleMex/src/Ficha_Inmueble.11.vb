@@ -60,8 +60,9 @@ Partial Public Class Ficha_Inmueble
             Next
             If ComboBox_PropietariosAlq.Properties.Items.Count > 0 Then
                 ComboBox_PropietariosAlq.SelectedIndex = 0
-                ' Same rule as for tenants. With no owners, the earlier owner id stays in place.
-                Propietario_Seleccionado_para_Documentacion = Val(ListView_ListaPropietarios.Items(0).SubItems(1).Text.Trim)
+                ' Same rule as for tenants, the owner's number being in column 2. With no owners, the
+                ' earlier owner id stays in place.
+                Propietario_Seleccionado_para_Documentacion = Val(ListView_ListaPropietarios.Items(0).SubItems(2).Text.Trim)
             End If
 
             ' Carga de los modelos de Documentos para Alquilar
@@ -182,7 +183,7 @@ Partial Public Class Ficha_Inmueble
             ' Matches on the trimmed display name. If two owners share a name, the first one in
             ' the list is used.
             If ListView_ListaPropietarios.Items(a).SubItems(0).Text.Trim = ComboBox_PropietariosAlq.Text.Trim Then
-                Propietario_Seleccionado_para_Documentacion = Val(ListView_ListaPropietarios.Items(a).SubItems(1).Text.Trim)
+                Propietario_Seleccionado_para_Documentacion = Val(ListView_ListaPropietarios.Items(a).SubItems(2).Text.Trim)
                 Exit For
             End If
         Next
@@ -206,7 +207,7 @@ Partial Public Class Ficha_Inmueble
         Dim a As Integer
         For a = 0 To ListView_ListaPropietarios.Items.Count - 1
             If ListView_ListaPropietarios.Items(a).SubItems(0).Text.Trim = ComboBox_PropietariosVent.Text.Trim Then
-                Propietario_Seleccionado_para_Documentacion = Val(ListView_ListaPropietarios.Items(a).SubItems(1).Text.Trim)
+                Propietario_Seleccionado_para_Documentacion = Val(ListView_ListaPropietarios.Items(a).SubItems(2).Text.Trim)
                 Exit For
             End If
         Next

@@ -30,6 +30,9 @@ Partial Public Class Ficha_Inmueble
 
         End If
 
+        ' A card kept open after saving keeps its property.
+        If e.Cancel Then Exit Sub
+
         Numero_de_Inmueble_al_Abrir = 0
         Numero_de_REFERENCIA_al_Abrir = ""
         Inmueble_de_un_Propietario = ""
@@ -161,9 +164,9 @@ Partial Public Class Ficha_Inmueble
 
             CUANTOS_ARCHIVO = LOF(NumeroArchivo) / Len(Buffer) + 1
 
-            ' The reference is padded to eight digits. For example, a value of 41 shows
+            ' The next record number, padded to eight digits: with 41 records it shows
             ' "Provisional : 00000042".
-            TextBox_ReferenciaAutomatica.Text = "Provisional : " & (Val(Buffer.REFERENCIA) + 1).ToString.Trim.PadLeft(8, "0")
+            TextBox_ReferenciaAutomatica.Text = "Provisional : " & CUANTOS_ARCHIVO.ToString.Trim.PadLeft(8, "0")
 
             FileClose(NumeroArchivo)
 

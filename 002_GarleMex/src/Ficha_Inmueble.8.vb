@@ -164,8 +164,7 @@ Partial Public Class Ficha_Inmueble
 
         For i = 0 To ss.Length - 1
 
-            Indice = InStrRev(ss(i), "\")
-            Fichero = Mid(ss(i), Indice + 1, Len(ss(i)))
+            Fichero = Path.GetFileName(ss(i))
 
             If File.Exists(RUTA_LOCAL_Documentos_Scan & "\" & Fichero) Then
                 File.Delete(RUTA_LOCAL_Documentos_Scan & "\" & Fichero)
@@ -372,7 +371,7 @@ Partial Public Class Ficha_Inmueble
         Dim Documento_Descomprimido As String
         Dim Documento_Descomprimido_Corto As String
 
-        Documento_Descomprimido_Corto = Mid(Documento01, 30, Len(Documento01) - 33)
+        Documento_Descomprimido_Corto = Mid(Documento01, Len(RUTA_LOCAL_Documentos) + 2, Len(Documento01) - Len(RUTA_LOCAL_Documentos) - 5)
         Documento_Descomprimido = RUTA_LOCAL_Documentos & "\" & Documento_Descomprimido_Corto
 
         Label_Informacion.Text = "Descomprimiendo el Documento " & Nombre_Fichero_Corto & " del Servidor Cloud .... "

@@ -260,10 +260,8 @@ Partial Public Class Ficha_Inmueble
 
         For i = 0 To ficheros.Length - 1
 
-            ' Takes the text after the last backslash. For "C:\v\casa.mp4" the position is 5, so
-            ' the name is "casa.mp4". A Mid length past the end returns the rest of the string.
-            position = InStrRev(ficheros(i), "\")
-            nombre = Mid(ficheros(i), position + 1, Len(ficheros(i)))
+            ' The chosen file's own name, "casa.mp4" for "C:\v\casa.mp4" (or "/v/casa.mp4").
+            nombre = Path.GetFileName(ficheros(i))
 
             ' A file with the same name left in the scan folder is removed first, so the copy
             ' replaces it.
