@@ -1,0 +1,30 @@
+' Stand-in for the vendor's videos service Service_Videos (not the vendor's code): the videos the
+' programs upload by FTP to their order's folder /<order>/Videos/ (run/ftp), listed, renamed and
+' deleted there as the photos are (Fotos_LorleTor.vb).
+<Servicio("/Servicio_Web_LorleTor/Service_Videos.asmx")>
+Public Class Videos_LorleTor
+    Inherits Ficheros_del_Pedido
+
+    Protected Overrides ReadOnly Property Carpeta As String = "Videos"
+
+    Public Function Listado_Videos_C2_SinRegistro_ConFecha(ByVal User As String, ByVal Psw As String, ByVal Tipo As String, ByVal NumRef01 As String, ByVal TipRef01 As String) As String
+        Return Listado(User, NumRef01, TipRef01)
+    End Function
+
+    Public Function Borra_Video_C2(ByVal User As String, ByVal Psw As String, ByVal Tipo As String, ByVal NombDocu As String) As String
+        Return Borra(User, NombDocu)
+    End Function
+
+    Public Function Borra_Video_C2_SinRegistro(ByVal User As String, ByVal Psw As String, ByVal Tipo As String, ByVal NombDocu As String) As String
+        Return Borra(User, NombDocu)
+    End Function
+
+    Public Function Modifica_Nombre_Video_C2(ByVal User As String, ByVal Psw As String, ByVal Tipo As String, ByVal NombFichero01 As String, ByVal NewNombFichero01 As String) As String
+        Return Renombra(User, NombFichero01, NewNombFichero01)
+    End Function
+
+    Public Function Modifica_Nombre_Video_C2_SinRegistro(ByVal User As String, ByVal Psw As String, ByVal Tipo As String, ByVal NombFichero01 As String, ByVal NewNombFichero01 As String) As String
+        Return Renombra(User, NombFichero01, NewNombFichero01)
+    End Function
+
+End Class
