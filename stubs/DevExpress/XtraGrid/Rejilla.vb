@@ -77,8 +77,12 @@ Namespace Global.DevExpress.XtraGrid
                         Dim escribir = Sub(textos As IEnumerable(Of String), tipo As Font)
                                            Dim x = CSng(e.MarginBounds.Left)
                                            For Each par In visibles.Zip(textos, Function(c, t) New With {c.Width, t})
-                                               e.Graphics.DrawString(par.t, tipo, Brushes.Black, New RectangleF(x, y, CSng(par.Width * escala), alto))
-                                               x += CSng(par.Width * escala)
+                                               Dim ancho = CSng(par.Width * escala), texto = par.t
+                                               While texto.Length > 0 AndAlso e.Graphics.MeasureString(texto, tipo).Width > ancho
+                                                   texto = texto.Substring(0, texto.Length - 1)
+                                               End While
+                                               e.Graphics.DrawString(texto, tipo, Brushes.Black, x, y)
+                                               x += ancho
                                            Next
                                            y += alto
                                        End Sub
