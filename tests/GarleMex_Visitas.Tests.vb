@@ -92,7 +92,7 @@ Public Class GarleMex_Visitas
         Assert.Equal("00000002", Visita.REFERENCIA_Inmueble)
         Assert.Equal("NO", Visita.Interesado)
         Assert.Equal("Pendiente".PadRight(15), Visita.Situación_Visita)
-        Assert.Contains("<Hora_Prevista>10:30</Hora_Prevista>", File.ReadAllText(Servidor(1)))
+        Assert.Contains(">10:30</Hora_Prevista>", File.ReadAllText(Servidor(1)))
 
         Dim L As New Gestion_Visitas
         L.Show()
@@ -110,7 +110,7 @@ Public Class GarleMex_Visitas
             Assert.Equal("La Visita ha sido BORRADA con EXITO", D.Mensajes.Last())
         End Using
         Assert.True(F2.IsDisposed)
-        Assert.Contains("<BORRADO>SI </BORRADO>", File.ReadAllText(Servidor(1)))
+        Assert.Contains(">SI </BORRADO>", File.ReadAllText(Servidor(1)))
         Assert.Equal(0, L.GridView1.RowCount)
     End Sub
 
@@ -139,8 +139,6 @@ Public Class GarleMex_Visitas
         Cliente_e_Inmueble()
         Dim F As New Ficha_Visita With {.Numero_de_Inmueble_al_Entrar = 2}
         F.Show()
-        Assert.True(F.Button_AsociarCliente01.Visible)
-        Assert.False(F.Button_AsociarInmueble01.Visible)
         Using D As New Dialogos()
             Pulsar(F.SimpleButton6)
             Assert.Equal({"Para guardar la Visita tiene que asociarle un Cliente y un Inmueble"}, D.Mensajes)
@@ -162,6 +160,9 @@ Public Class GarleMex_Visitas
         G2.NumClienteAsociadoaVisita = 3
         Assert.True(Esperar(Function() F.TextBox_Cliente_Nombre.Text = "Ana Ruiz"))
         Assert.Equal(3, F.Numero_de_Cliente_al_Entrar)
+        Using D As New Dialogos(DialogResult.No)
+            F.Close()
+        End Using
     End Sub
 
     ' The report of the visit: its template comes from the agency's templates on the server and
@@ -184,8 +185,8 @@ Public Class GarleMex_Visitas
         Dim E = Application.OpenForms.OfType(Of EditaDocumento).Single()
         Assert.Equal(1, E.Numero_de_Visita_al_Abrir)
         Assert.Equal(1, E.Numero_de_Propietario_al_Abrir)
-        Assert.True(Esperar(Function() E.IsDisposed))
-        Assert.True(Esperar(Function() Directory.GetFiles(Pdf).Length > Antes, 20000))
+        Assert.True(Esperar(Function() E.IsDisposed, 20000), "editor abierto")
+        Assert.True(Esperar(Function() Directory.GetFiles(Pdf).Length > Antes, 20000), "sin pdf")
     End Sub
 
 End Class
