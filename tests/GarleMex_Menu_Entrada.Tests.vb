@@ -12,11 +12,11 @@ Public Module Ayudas_002
 
     Public Sub Ajustes_002()
         If Ajustados Then Exit Sub
-        Ajustados = True
         Dim Seccion = CType(Configuration.ConfigurationManager.GetSection("applicationSettings/GarleMex.My.MySettings"), Configuration.ClientSettingsSection)
         For Each Ajuste As Configuration.SettingElement In Seccion.Settings
             GarleMex.My.MySettings.Default(Ajuste.Name) = Ajuste.Value.ValueXml.InnerText
         Next
+        Ajustados = True
     End Sub
 
     ' A click on a control, through the handlers joined to its Click event.
@@ -29,8 +29,7 @@ Public Module Ayudas_002
     Public ReadOnly Hijo As String = Environment.GetEnvironmentVariable("GARLEMEX_HIJO")
 
     Public Function En_Otro_Proceso(metodo As String) As Integer
-        Dim Xunit = Path.Combine(Environment.GetEnvironmentVariable("HOME"), ".nuget", "packages", "xunit.runner.console", "2.9.3", "tools", "net48", "xunit.console.exe")
-        Dim Inicio As New ProcessStartInfo("mono", """" & Xunit & """ """ & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Tests.dll") & """ -method " & metodo) With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        Dim Inicio As New ProcessStartInfo("mono", """" & Environment.GetCommandLineArgs()(0) & """ """ & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Tests.dll") & """ -method " & metodo) With {.UseShellExecute = False, .RedirectStandardOutput = True}
         Inicio.EnvironmentVariables("GARLEMEX_HIJO") = Environment.CurrentDirectory
         Using P = Process.Start(Inicio)
             P.StandardOutput.ReadToEnd()

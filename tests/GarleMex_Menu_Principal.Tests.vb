@@ -54,6 +54,10 @@ Public Class GarleMex_Menu_Principal
         FileOpen(1, "C:\LorleTorCloud\Data\DatosInmobiliaria.dat", OpenMode.Random, OpenAccess.Write, OpenShare.Shared, Len(Datos))
         FilePut(1, Datos, 1)
         FileClose(1)
+        Dim Tipo As New Modulo_OtrosDatos.Estructura_Tipos_de_Inmuebles With {.Tipo_Inmueble = "Todos", .Tipo_Inmueble_Abreviatura = "TOD", .Visible = "SI", .BORRADO = "   "}
+        FileOpen(1, "C:\LorleTorCloud\Data\Tipos_de_Inmuebles.dat", OpenMode.Random, OpenAccess.Write, OpenShare.Shared, Len(Tipo))
+        FilePut(1, Tipo, 1)
+        FileClose(1)
         Abrir_Menu(Nothing, "00000201", 1)
 
         Assert.Equal("ftp.localhost", V.DOMINIO_FTP)
