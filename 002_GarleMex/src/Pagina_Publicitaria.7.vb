@@ -87,10 +87,10 @@ Partial Public Class Pagina_Publicitaria
     End Sub
 
     ''' <summary>
-    ''' The inverse of Poner_Elementos for a leaflet record (boxed): the elements' values go into
-    ''' the fields it has.
+    ''' The inverse of Poner_Elementos for a leaflet record (boxed as a ValueType, which is changed
+    ''' in place, where an Object would be copied): the elements' values go into the fields it has.
     ''' </summary>
-    Private Sub Tomar_Elementos(ByVal Registro As Object)
+    Private Sub Tomar_Elementos(ByVal Registro As ValueType)
         For Each Elemento In Elementos()
             Dim Prefijo = Elemento.Key & "_"
             Dim Control = Elemento.Value
@@ -134,12 +134,12 @@ Partial Public Class Pagina_Publicitaria
     ''' stacking log) and Modelos2.dat (the title and explanation), both then uploaded.
     ''' </summary>
     Private Sub SimpleButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton3.Click
-        Dim Folleto As Object = New Estructura_PaginaPublicitaria_INMUEBLE
-        Dim Ampliacion As Object = New Estructura_PaginaPublicitaria_INMUEBLE_Ampliacion
+        Dim Folleto As ValueType = New Estructura_PaginaPublicitaria_INMUEBLE
+        Dim Ampliacion As ValueType = New Estructura_PaginaPublicitaria_INMUEBLE_Ampliacion
         Tomar_Elementos(Folleto)
         Tomar_Elementos(Ampliacion)
-        Dim Registro As Estructura_PaginaPublicitaria_INMUEBLE = Folleto
-        Dim Registro2 As Estructura_PaginaPublicitaria_INMUEBLE_Ampliacion = Ampliacion
+        Dim Registro As Estructura_PaginaPublicitaria_INMUEBLE = CType(Folleto, Estructura_PaginaPublicitaria_INMUEBLE)
+        Dim Registro2 As Estructura_PaginaPublicitaria_INMUEBLE_Ampliacion = CType(Ampliacion, Estructura_PaginaPublicitaria_INMUEBLE_Ampliacion)
         Registro.CuadroVentaAlquiler_Color = Combo_ColorBarraVenta.Text
         Registro.Cadena_Orden_Z = Cadena_Orden_Z
 

@@ -1,0 +1,126 @@
+' Part 002 (GarleMex): the property's leaflet (Pagina_Publicitaria) as Ficha_Inmueble opens it:
+' laid out, saved, read back from the server, its models, its PDF and its print; and the free
+' leaflet designer (EditorPublicidad) behind the menu's hidden button.
+Imports System.IO
+Imports System.Reflection
+Imports GarleMex
+Imports GarleMex.Modulo_Inmuebles
+Imports G2 = GarleMex.Modulo_Variables_Globales
+Imports V = GarleMex.Variables_Globales
+
+Public Class GarleMex_Publicidad
+    Implements IDisposable
+
+    Private Const Foto As String = "C:\LorleTorCloud\Fotos\00000001IN\00000001INsalon.jpg"
+
+    Public Sub New()
+        Ajustes_002()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Cerrar_Formularios()
+    End Sub
+
+    ' Property 1 to rent, with a photo, as Ficha_Inmueble leaves it before opening the leaflet.
+    Private Sub Datos(carpeta As String)
+        Carpeta_de_Prueba(carpeta)
+        V.PEDIDO_NUMERO = "00000209"
+        V.DOMINIO_FTP = "ftp.localhost"
+        G2.Numero_Registro_Foto = "00000001"
+        G2.Tipo_Registro_Foto = "IN"
+        Poner_Registro("C:\LorleTorCloud\Data\Inmuebles01.dat", New Estructura_Inmueble01 With {.Tipo_Inmueble = "Piso", .Ventas_Precio_Venta = "150000", .Alquiler_Importe_General = "650"}, 1)
+        Using Imagen As New Bitmap(8, 6)
+            Imagen.Save(Foto, Imaging.ImageFormat.Jpeg)
+        End Using
+    End Sub
+
+    Private Function Abrir_Folleto() As Pagina_Publicitaria
+        GarleMex.Modulo_PaginasPublicitarias.NumeroModelo_PaginaPublicitaria = 1
+        Dim P As New Pagina_Publicitaria With {.Venta_o_Alquiler = "Alquiler"}
+        P.Show()
+        Application.DoEvents()
+        Return P
+    End Function
+
+    <Fact>
+    Public Sub El_folleto_se_maqueta_se_guarda_y_se_recupera_del_servidor()
+        Datos("002_folleto")
+        Dim Servidor = Path.Combine(Carpeta_FTP("00000209", "ModeloPublicitarios"), "00000001INModelos.dat")
+        File.Delete(Servidor)
+        Dim D As New Dialogos()
+        Dim P = Abrir_Folleto()
+        Assert.Equal("Piso :  650 €.", P.Label_TipoInmuebleImporte.Text)
+        Assert.Equal(Foto, P.Picture_01.Tag)
+
+        Pulsar(P.Label_TipoInmuebleImporte)
+        Assert.Equal(Cursors.Hand, P.Label_TipoInmuebleImporte.Cursor)
+        P.ColorEdit1.EditValue = Color.Red
+        P.Combo_TamañoFuente.SelectedItem = "20"
+        Pulsar(P.SimpleButton2)
+        P.Label_TipoInmuebleImporte.Left = 123
+
+        Pulsar(P.SimpleButton5)
+        Pulsar(P.Picture_Foto01)
+        Pulsar(P.Picture_01)
+        Pulsar(P.Button_CerrarInmueble)
+        Pulsar(P.Picture_VentaAlquiler)
+        P.Combo_ColorBarraVenta.SelectedItem = "Azul"
+        Assert.Same(P.Picture_Barra_AzulAlquiler.Image, P.Picture_VentaAlquiler.Image)
+        Pulsar(P.SimpleButton1)
+        Pulsar(P.SimpleButton3)
+        Assert.True(File.Exists(Servidor))
+        P.Close()
+
+        File.Delete("C:\LorleTorCloud\ModeloPublicitarios\00000001INModelos.dat")
+        P = Abrir_Folleto()
+        Assert.True(Esperar(Function() P.Label_TipoInmuebleImporte.Left = 123))
+        Assert.Equal(Color.Red.ToArgb(), P.Label_TipoInmuebleImporte.ForeColor.ToArgb())
+        Assert.Equal(20, P.Label_TipoInmuebleImporte.Font.Size)
+        Assert.True(P.Picture_Foto01.Visible)
+        Assert.Equal(Foto, P.Picture_Foto01.Tag)
+        Assert.Equal("Azul", P.Combo_ColorBarraVenta.Text)
+        D.Dispose()
+        Assert.Empty(D.Mensajes)
+    End Sub
+
+    ' Load_ModeloPublicitario reads back what Save_ModeloPublicitario wrote.
+    <Fact>
+    Public Sub El_modelo_guardado_se_lee_igual()
+        Datos("002_modelo")
+        Dim P = Abrir_Folleto()
+        P.Label_Zona.SetBounds(77, 88, 99, 22)
+        P.Label_NombreInmobiliaria.Text = "Inmobiliaria Sol"
+        P.Picture_Foto02.Visible = True
+        Pulsar(P.Button1)
+        P.Close()
+
+        P = Abrir_Folleto()
+        Assert.Equal(New Rectangle(77, 88, 99, 22), P.Label_Zona.Bounds)
+        Assert.Equal("Inmobiliaria Sol", P.Label_NombreInmobiliaria.Text)
+        Assert.True(P.Picture_Foto02.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub El_folleto_se_exporta_a_PDF_y_se_imprime()
+        Datos("002_folleto_pdf")
+        Dim Pdf = Path.GetFullPath("Folleto.pdf")
+        Dim P = Abrir_Folleto()
+        Using D As New Dialogos()
+            D.Otro = Function(F)
+                         Dim Campo = Function(Nombre As String) GetType(FileDialog).GetField(Nombre, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(P.SaveFileDialog1)
+                         CType(Campo("fileNameComboBox"), ComboBox).Text = Pdf
+                         CType(Campo("openSaveButton"), Button).PerformClick()
+                         Return True
+                     End Function
+            Pulsar(P.SimpleButton6)
+        End Using
+        Assert.StartsWith("%PDF", File.ReadAllText(Pdf))
+
+        Dim Impresas = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        Directory.CreateDirectory(Impresas)
+        Dim Antes = Directory.GetFiles(Impresas).Length
+        Pulsar(P.SimpleButton4)
+        Assert.True(Esperar(Function() Directory.GetFiles(Impresas).Length > Antes, 20000))
+    End Sub
+
+End Class
