@@ -513,4 +513,11 @@ Partial Public Class Ficha_Cliente
     End Function
 #End Region
 
+    ' A double click on the client's e-mail writes to it from the user's account.
+    Private Sub TextBox_Email_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_Email.DoubleClick
+        Dim Correo As New EnviarEmail
+        Correo.TextBox2.Text = TextBox_Email.Text.Trim
+        Correo.Show()
+    End Sub
+
 End Class
