@@ -123,4 +123,42 @@ Public Class GarleMex_Publicidad
         Assert.True(Esperar(Function() Directory.GetFiles(Impresas).Length > Antes, 20000))
     End Sub
 
+    ' Raises a control's event as the user's mouse would.
+    Private Shared Sub Evento(control As Control, metodo As String, datos As EventArgs)
+        GetType(Control).GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {datos})
+    End Sub
+
+    <Fact>
+    Public Sub En_el_editor_libre_un_campo_se_suelta_con_su_dato_y_se_quita_y_el_logo_se_estira()
+        Carpeta_de_Prueba("002_editor_publicidad")
+        G2.INMUEBLE_PUBLICIDAD = New Estructura_Inmueble01 With {.Ventas_Precio_Venta = "150000"}
+        Dim E As New EditorPublicidad
+        E.Show()
+        Dim Campo = E.Label_Ventas_Precio_Venta
+        Evento(E.Panel1, "OnDragDrop", New DragEventArgs(New DataObject(GetType(Control).FullName, Campo), 0, 300, 300, DragDropEffects.Copy, DragDropEffects.Copy))
+        Assert.Same(E.Panel1, Campo.Parent)
+        Assert.Equal("150000", Campo.Text)
+        Dim Titulo = E.Panel1.Controls("Label_Ventas_Precio_Venta_lb")
+
+        ' Deleting the caption, then the field, which goes back to the tool panel.
+        For Each Etiqueta In {Titulo, Campo}
+            Evento(Etiqueta, "OnMouseClick", New MouseEventArgs(MouseButtons.Right, 1, 1, 1, 0))
+            Etiqueta.ContextMenu.MenuItems(0).PerformClick()
+        Next
+        Assert.True(Titulo.IsDisposed)
+        Assert.Same(E.PanelHerramientas, Campo.Parent)
+        Assert.Equal("Precio_Venta", Campo.Text)
+
+        ' The logo, selected, is stretched by its bottom-right square.
+        Dim Logo = E.PictureBox1
+        Dim Tamaño = Logo.Size
+        Evento(Logo, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 50, 50, 0))
+        Evento(Logo, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, Logo.Width - 2, Logo.Height - 2, 0))
+        Evento(Logo, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, Logo.Width - 12, Logo.Height - 22, 0))
+        Evento(Logo, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, Logo.Width - 12, Logo.Height - 22, 0))
+        Assert.Equal(New Size(Tamaño.Width - 10, Tamaño.Height - 20), Logo.Size)
+        Evento(Logo, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 60, 60, 0))
+        Assert.Equal(New Size(Tamaño.Width - 10, Tamaño.Height - 20), Logo.Size)
+    End Sub
+
 End Class
