@@ -2,6 +2,7 @@
 ' not its code), which Mono ships unimplemented: a plain chart with the members GarleMex calls.
 ' The points of the first series are drawn as a pie (or as bars), with their labels, on the
 ' control and when printed; areas, legends and styles are only kept.
+Imports System.Collections.ObjectModel
 Imports System.ComponentModel
 
 Namespace Global.System.Windows.Forms.DataVisualization.Charting
@@ -47,13 +48,41 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
         Public Property YValue As Double
     End Class
 
+    ''' <summary>The points of a series; a change repaints the chart that shows it.</summary>
     Public Class DataPointCollection
-        Inherits List(Of DataPoint)
+        Inherits Collection(Of DataPoint)
+
+        Friend Grafico As Chart
 
         Public Function AddXY(xValue As Object, yValue As Object) As Integer
             Add(New DataPoint With {.AxisLabel = Convert.ToString(xValue), .YValue = Convert.ToDouble(yValue)})
             Return Count - 1
         End Function
+
+        Protected Overrides Sub InsertItem(index As Integer, item As DataPoint)
+            MyBase.InsertItem(index, item)
+            If Grafico IsNot Nothing Then Grafico.Invalidate()
+        End Sub
+
+        Protected Overrides Sub ClearItems()
+            MyBase.ClearItems()
+            If Grafico IsNot Nothing Then Grafico.Invalidate()
+        End Sub
+    End Class
+
+    Public Class SeriesCollection
+        Inherits Collection(Of Series)
+
+        Private ReadOnly Grafico As Chart
+
+        Friend Sub New(grafico As Chart)
+            Me.Grafico = grafico
+        End Sub
+
+        Protected Overrides Sub InsertItem(index As Integer, item As Series)
+            MyBase.InsertItem(index, item)
+            item.Points.Grafico = Grafico
+        End Sub
     End Class
 
     Public Class Series
@@ -83,7 +112,7 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
 
         Public ReadOnly Property ChartAreas As New List(Of ChartArea)
         Public ReadOnly Property Legends As New List(Of Legend)
-        Public ReadOnly Property Series As New List(Of Series)
+        Public ReadOnly Property Series As SeriesCollection
         Public ReadOnly Property Printing As ChartPrinting
         Public Property BackSecondaryColor As Color
         Public Property BorderlineColor As Color
@@ -91,6 +120,7 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
 
         Public Sub New()
             Printing = New ChartPrinting(Me)
+            Series = New SeriesCollection(Me)
             DoubleBuffered = True
         End Sub
 
