@@ -38,7 +38,8 @@ Public Class GarleMex_Publicidad
         GarleMex.Modulo_PaginasPublicitarias.NumeroModelo_PaginaPublicitaria = 1
         Dim P As New Pagina_Publicitaria With {.Venta_o_Alquiler = "Alquiler"}
         P.Show()
-        Application.DoEvents()
+        ' Its timer has looked for the property's saved leaflet.
+        Esperar(Function() Not P.Timer1.Enabled)
         Return P
     End Function
 
@@ -87,6 +88,8 @@ Public Class GarleMex_Publicidad
     <Fact>
     Public Sub El_modelo_guardado_se_lee_igual()
         Datos("002_modelo")
+        ' A property with no leaflet saved, which would take the model's place.
+        G2.Numero_Registro_Foto = "00000002"
         Dim P = Abrir_Folleto()
         P.Label_Zona.SetBounds(77, 88, 99, 22)
         P.Label_NombreInmobiliaria.Text = "Inmobiliaria Sol"
@@ -129,7 +132,7 @@ Public Class GarleMex_Publicidad
     End Sub
 
     <Fact>
-    Public Sub En_el_editor_libre_un_campo_se_suelta_con_su_dato_y_se_quita_y_el_logo_se_estira()
+    Public Sub En_el_editor_libre_un_campo_se_suelta_con_su_dato_se_quita_y_vuelve_con_el_modelo_y_el_logo_se_estira()
         Carpeta_de_Prueba("002_editor_publicidad")
         G2.INMUEBLE_PUBLICIDAD = New Estructura_Inmueble01 With {.Ventas_Precio_Venta = "150000"}
         Dim E As New EditorPublicidad
@@ -139,6 +142,11 @@ Public Class GarleMex_Publicidad
         Assert.Same(E.Panel1, Campo.Parent)
         Assert.Equal("150000", Campo.Text)
         Dim Titulo = E.Panel1.Controls("Label_Ventas_Precio_Venta_lb")
+        Dim Sitio = Campo.Location
+        Using D As New Dialogos()
+            Pulsar(E.Button_GuardarModelo)
+            Assert.Equal({"Modelo guardado correctamente"}, D.Mensajes)
+        End Using
 
         ' Deleting the caption, then the field, which goes back to the tool panel.
         For Each Etiqueta In {Titulo, Campo}
@@ -148,6 +156,13 @@ Public Class GarleMex_Publicidad
         Assert.True(Titulo.IsDisposed)
         Assert.Same(E.PanelHerramientas, Campo.Parent)
         Assert.Equal("Precio_Venta", Campo.Text)
+
+        ' The saved model puts both back.
+        Pulsar(E.Button_CargarModelo)
+        Assert.Same(E.Panel1, Campo.Parent)
+        Assert.Equal(Sitio, Campo.Location)
+        Assert.Equal("150000", Campo.Text)
+        Assert.Equal("Label_Ventas_Precio_Venta", E.Panel1.Controls("Label_Ventas_Precio_Venta_lb").Text)
 
         ' The logo, selected, is stretched by its bottom-right square.
         Dim Logo = E.PictureBox1

@@ -78,12 +78,45 @@ Partial Public Class EditorPublicidad
 
 
     Private Sub Button_CargarModelo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_CargarModelo.Click
-
+        If System.IO.File.Exists(Ruta & "Publicidad\SAVEIMP.Dat") Then cargaModeloSeleccionado(Ruta & "Publicidad\SAVEIMP.Dat")
     End Sub
 
 
+    ''' <summary>
+    ''' Puts the labels back as Button_GuardarModelo saved them: after the header (up to its "-"),
+    ''' records of nine fields (name, parent, text, X, Y, bold, font, size, colour), each field
+    ''' ended by "#" ("$" ends a design-area record). A label the form lacks (a caption or an added
+    ''' label) is made again with the handlers those get.
+    ''' </summary>
     Private Sub cargaModeloSeleccionado(ByVal nombreModelo As String)
-
+        Dim Linea As String = System.IO.File.ReadAllText(nombreModelo).Trim
+        Dim Campos() As String = Mid(Linea, InStr(Linea, "-") + 1).Replace("$", "#").Split("#"c)
+        For i As Integer = 0 To Campos.Length - 9 Step 9
+            Dim Elemento As Control = If(Panel1.Controls.Item(Campos(i)), PanelHerramientas.Controls.Item(Campos(i)))
+            If Elemento Is Nothing Then
+                Elemento = New Label With {.Name = Campos(i), .AutoSize = True}
+                AddHandler Elemento.MouseDoubleClick, AddressOf Me.clickGenerico_MouseDClickLabel
+                AddHandler Elemento.MouseClick, AddressOf Me.clickGenerico_MouseClick
+                AddHandler Elemento.MouseDown, AddressOf Me.downGenerico_MouseDown
+                AddHandler Elemento.MouseMove, AddressOf Me.moveGenerico_MouseMove
+            ElseIf Elemento.Parent Is PanelHerramientas And Campos(i + 1) = Panel1.Name Then
+                ' A field label goes onto the page as a drop puts it there.
+                AddHandler Elemento.MouseDoubleClick, AddressOf clickGenerico_MouseDClickCampo
+                AddHandler Elemento.MouseClick, AddressOf clickGenerico_MouseClick
+                RemoveHandler Elemento.MouseMove, AddressOf ControlOnMouseDown
+            End If
+            If Campos(i + 1) = Panel1.Name Then Panel1.Controls.Add(Elemento) Else PanelHerramientas.Controls.Add(Elemento)
+            Elemento.Text = Campos(i + 2)
+            Elemento.Location = New Point(CInt(Campos(i + 3)), CInt(Campos(i + 4)))
+            Elemento.Font = New Font(Campos(i + 6), CSng(Campos(i + 7)), If(Campos(i + 5) = "True", FontStyle.Bold, FontStyle.Regular))
+            ' The colour as Color.ToString wrote it: "Color [Red]" or "Color [A=255, R=1, G=2, B=3]".
+            Dim Color_Texto() As String = Campos(i + 8).Replace("Color [", "").Replace("]", "").Split(","c)
+            If Color_Texto.Length = 4 Then
+                Elemento.ForeColor = Color.FromArgb(Val(Mid(Color_Texto(0), 3)), Val(Mid(Color_Texto(1), 4)), Val(Mid(Color_Texto(2), 4)), Val(Mid(Color_Texto(3), 4)))
+            Else
+                Elemento.ForeColor = Color.FromName(Color_Texto(0))
+            End If
+        Next
     End Sub
 
 
