@@ -32,10 +32,6 @@ End Module
 Public Class GarleMex_Documentos
     Implements IDisposable
 
-    Private Const Plantilla As String = "{\rtf1\ansi Cliente: <||Cli_Nombre_Apellidos||>\par Propietario: <||Pro_Nombre_Apellidos||>\par " &
-        "Fibra: <||Inm_Disponibilidad_FibraOptica||>\par Visita: <||Dia_Visita||>/<||Mes_Visita||>/<||A\'f1o_Visita||>\par " &
-        "Agencia: <||Nombre_Empresa||>\par}"
-
     Public Sub New()
         Ajustes_002()
     End Sub
@@ -52,10 +48,13 @@ Public Class GarleMex_Documentos
         V.DOMINIO_FTP = "ftp.localhost"
         Poner_Registro("C:\LorleTorCloud\Data\Clientes01.dat", New Estructura_Clientes01 With {.Nombre_Apellidos = "Ana Ruiz"}, 2)
         Poner_Registro("C:\LorleTorCloud\Data\Propietarios01.dat", New Estructura_Propietario01 With {.Nombre_Apellidos = "Luis Gil"}, 1)
-        Poner_Registro("C:\LorleTorCloud\Data\Inmuebles01.dat", New Estructura_Inmueble01 With {.Instalaciones_de_Internet = "NO", .Disponibilidad_FibraOptica = "SI"}, 1)
+        Poner_Registro("C:\LorleTorCloud\Data\Inmuebles01.dat", New Estructura_Inmueble01 With {.Instalaciones_de_Internet = "NO", .Disponibilidad_FibraOptica = "SI", .Tipo_Inmueble = "Piso",
+                                                                                    .SituacionInmueble_Calle = "Mayor", .SituacionInmueble_Numero = "5", .SituacionInmueble_Localidad = "Madrid", .Alquiler_Importe_General = "650"}, 1)
         Poner_Registro("C:\LorleTorCloud\Data\Visitas01.dat", New Estructura_Visitas01 With {.Fecha_Visita = "05/03/2026"}, 1)
         Poner_Registro("C:\LorleTorCloud\Data\DatosInmobiliaria.dat", New Estructura_Inmobiliaria_Datos With {.Nombre = "Casas Sol"}, 1)
-        File.WriteAllText("C:\LorleTorCloud\Contratos_Documentos_Inmobiliaria\1_REPORTE_DE_VISITA.doc", Plantilla)
+        For Each Plantilla In {"1_REPORTE_DE_VISITA.doc", "CONTRATO_ALQUILER.doc"}
+            File.Copy(Path.Combine(Raiz, "tests", "Datos", Plantilla), "C:\LorleTorCloud\Contratos_Documentos_Inmobiliaria\" & Plantilla)
+        Next
     End Sub
 
     ' The editor as Ficha_Visita opens the visit report.
@@ -105,17 +104,23 @@ Public Class GarleMex_Documentos
         Assert.Contains("00000001VIVisita Ana Ruiz.doc", Text.Encoding.ASCII.GetString(Zip))
     End Sub
 
-    ' Only the groups whose record was chosen are filled; the others stay as tags.
+    ' The rent contract as Ficha_Inmueble opens it, here with no tenant chosen: only the groups
+    ' whose record was chosen are filled, the others stay as tags.
     <Fact>
-    Public Sub Un_contrato_sin_visita_ni_cliente_deja_sus_etiquetas()
+    Public Sub El_contrato_de_alquiler_sin_inquilino_deja_sus_etiquetas()
         Datos("002_contrato")
-        Dim E = Abrir_Reporte(False)
-        E.Numero_de_Cliente_al_Abrir = 0
-        E.Numero_de_Visita_al_Abrir = 0
+        Dim E As New EditaDocumento With {.Nombre_Documento = "CONTRATO_ALQUILER.doc", .Es_Plantilla = False,
+                                          .Ruta_de_la_Plantilla = G2_Ruta() & "Contratos_Documentos_Inmobiliaria\",
+                                          .Numero_de_Inmueble_al_Abrir = 1, .Numero_de_Propietario_al_Abrir = 1,
+                                          .Titulo_Documento_Visita_a_Inmueble_Cliente = "", .Numero_Registro_Documento = "00000001", .Tipo_Registro_Documento = "IN"}
+        E.Show()
         Assert.True(Esperar(Function() E.RichEditControl1.Text.Contains("Luis Gil")))
-        Assert.Contains("Cliente: <||Cli_Nombre_Apellidos||>", E.RichEditControl1.Text)
-        Assert.Contains("Visita: <||Dia_Visita||>", E.RichEditControl1.Text)
-        Assert.Contains("Fibra: SI", E.RichEditControl1.Text)
+        Dim Texto = E.RichEditControl1.Text
+        Assert.Contains("Arrendatario: <||Cli_Nombre_Apellidos||>", Texto)
+        Assert.Contains("Vivienda: Piso Mayor nº 5 - Madrid, referencia", Texto)
+        Assert.Contains("Renta mensual: 650 euros", Texto)
+        Assert.Contains("Gestiona: Casas Sol", Texto)
+        Assert.Equal("", E.Titulo_Documento.EditValue)
     End Sub
 
     <Fact>
