@@ -63,7 +63,7 @@ Public Class Sincronizador_Cloud_Datos
         Dim F As New Sincronizador_Cloud.ChequeoDatosServidorCloud
         Using D As New Dialogos()
             F.Show()
-            Assert.True(Esperar(Function() F.IsDisposed, 30000))
+            Assert.True(Esperar(Function() F.IsDisposed, 30000), String.Join("/", D.Mensajes))
             Assert.Empty(D.Mensajes)
         End Using
     End Sub
