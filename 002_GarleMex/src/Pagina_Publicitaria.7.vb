@@ -11,6 +11,11 @@ Partial Public Class Pagina_Publicitaria
     ''' The logo or the sale/rent bar, the element the "other" tool panel acts on.
     ''' </summary>
     Dim Control_Otro_Seleccionado As PictureBox
+    ''' <summary>
+    ''' The property's photos, and the first of them in the four thumbnails.
+    ''' </summary>
+    Dim Fotos_del_Inmueble As New List(Of String)
+    Dim Primera_Foto As Integer
 
     Private Sub Pagina_Publicitaria_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The leaflet is that of the property whose photos Ficha_Inmueble shows: its reference is
@@ -221,15 +226,29 @@ Partial Public Class Pagina_Publicitaria
     ''' </summary>
     Private Sub Carga_Lista_de_Imagenes_del_Inmueble()
         Dim Carpeta As String = RUTA_LOCAL_Fotos & "\" & Numero_Registro_Foto & Tipo_Registro_Foto
-        Dim Fotos As New List(Of String)
-        If Directory.Exists(Carpeta) Then Fotos.AddRange(Directory.GetFiles(Carpeta))
+        Fotos_del_Inmueble.Clear()
+        Primera_Foto = 0
+        If Directory.Exists(Carpeta) Then Fotos_del_Inmueble.AddRange(Directory.GetFiles(Carpeta))
         ' Under Mono a file written "into" a Windows-named folder is a file of the whole name here.
-        If Path.DirectorySeparatorChar <> "\"c Then Fotos.AddRange(Directory.GetFiles(".", Carpeta & "\*").Select(Function(f) Path.GetFileName(f)))
+        If Path.DirectorySeparatorChar <> "\"c Then Fotos_del_Inmueble.AddRange(Directory.GetFiles(".", Carpeta & "\*").Select(Function(f) Path.GetFileName(f)))
+        Muestra_Miniaturas()
+    End Sub
+
+    Private Sub Muestra_Miniaturas()
         Dim Miniaturas() As PictureBox = {Picture_01, Picture_02, Picture_03, Picture_04}
         For i As Integer = 0 To Miniaturas.Length - 1
-            Miniaturas(i).Image = If(i < Fotos.Count, Image.FromFile(Fotos(i)), Nothing)
-            Miniaturas(i).Tag = If(i < Fotos.Count, Fotos(i), Nothing)
+            Dim n As Integer = Primera_Foto + i
+            Miniaturas(i).Image = If(n < Fotos_del_Inmueble.Count, Image.FromFile(Fotos_del_Inmueble(n)), Nothing)
+            Miniaturas(i).Tag = If(n < Fotos_del_Inmueble.Count, Fotos_del_Inmueble(n), Nothing)
         Next
+    End Sub
+
+    ''' <summary>
+    ''' The arrows above and below the thumbnails move them along the property's photos.
+    ''' </summary>
+    Private Sub PictureBox5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox5.Click, PictureBox1.Click
+        Primera_Foto = Math.Max(0, Math.Min(Primera_Foto + If(sender Is PictureBox5, -1, 1), Fotos_del_Inmueble.Count - 4))
+        Muestra_Miniaturas()
     End Sub
 
     ''' <summary>
