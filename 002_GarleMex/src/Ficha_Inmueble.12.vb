@@ -245,8 +245,8 @@ Partial Public Class Ficha_Inmueble
         FileOpen(Fichero, RUTA_LOCAL & "\Data\Propietarios01.dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(Propietario))
         If Numero > 0 And Numero <= LOF(Fichero) / Len(Propietario) Then
             FileGet(Fichero, Propietario, Numero)
-            Dim LI As ListViewItem = ListView_ListaPropietarios.Items.Add(Propietario.Nombre_Apellidos.Trim)
-            LI.SubItems.Add(Propietario.Nif.Trim)
+            Dim LI As ListViewItem = ListView_ListaPropietarios.Items.Add(Dato(Propietario.Nombre_Apellidos))
+            LI.SubItems.Add(Dato(Propietario.Nif))
             LI.SubItems.Add(Numero.ToString)
             CADENA_Propietarios_REFERENCIAS = Carga_Referencias_Propietarios().Trim
         End If
@@ -268,7 +268,7 @@ Partial Public Class Ficha_Inmueble
             Dim Numero As Integer = Val(Mid(Referencias, Posicion, 8))
             If Numero > 0 And Numero <= LOF(Fichero) / Len(Cliente) Then
                 FileGet(Fichero, Cliente, Numero)
-                Lista.Items.Add(Cliente.Nombre_Apellidos.Trim).SubItems.Add(Numero.ToString)
+                Lista.Items.Add(Dato(Cliente.Nombre_Apellidos)).SubItems.Add(Numero.ToString)
             End If
         Next
         FileClose(Fichero)

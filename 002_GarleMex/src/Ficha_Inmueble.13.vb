@@ -348,7 +348,7 @@ Partial Public Class Ficha_Inmueble
             Dim Nombre As String = ""
             If NumCliente > 0 And NumCliente <= LOF(Clientes) / Len(Cliente) Then
                 FileGet(Clientes, Cliente, NumCliente)
-                Nombre = Cliente.Nombre_Apellidos.Trim
+                Nombre = Dato(Cliente.Nombre_Apellidos)
             End If
             Tabla.Rows.Add(Dato(Visita.Situación_Visita), Dato(Visita.Fecha_Prevista), Dato(Visita.Fecha_Visita), Nombre, Dato(Visita.Interesado), Dato(Visita.Le_Gusto), NumCliente, Numero_de_Inmueble_al_Abrir, Registro)
         Next

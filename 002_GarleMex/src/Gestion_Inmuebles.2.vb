@@ -346,7 +346,7 @@ Partial Public Class Gestion_Inmuebles
     End Sub
 
     ''' <summary>
-    ''' Copies inmuebles01.dat into inmuebles01_2.dat, keeping only records whose
+    ''' Copies Inmuebles01.dat into Inmuebles01_2.dat, keeping only records whose
     ''' Situación_del_Inmueble is not blank. The source file is left as it is.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -361,7 +361,7 @@ Partial Public Class Gestion_Inmuebles
 
 
         'aqui volvemos a guardar los inmuebles.
-        Archivo = Ruta & "Data\inmuebles01.dat"
+        Archivo = Ruta & "Data\Inmuebles01.dat"
 
         'abrimos el archivo para leer los datos
         im2 = FreeFile()
@@ -375,7 +375,7 @@ Partial Public Class Gestion_Inmuebles
 
         ' Ruta is joined with no separator, so it has to end in a backslash, unlike RUTA_LOCAL
         ' above.
-        Archivo2 = Ruta & "Data\inmuebles01_2.dat"
+        Archivo2 = Ruta & "Data\Inmuebles01_2.dat"
 
         ' The old copy is deleted first because random-mode writes only overwrite, and records
         ' past the new end would otherwise remain.

@@ -380,9 +380,10 @@ Public Class frm_Establecer_Clientes_Venta
                 Application.DoEvents()
             End If
 
-            ' Sólo me interesa que sirva para la 1ª Máscara.
+            ' Sólo me interesa que sirva para la 1ª Máscara. A field never written holds NULs (Mono's
+            ' FilePut), which only LimpiaCaracteres takes off.
             If Estructura_Cliente.Borrado <> BORRADO_SI Then
-                If Estructura_Cliente.Alquilo_o_Compro.Trim = "" Then
+                If LimpiaCaracteres(Estructura_Cliente.Alquilo_o_Compro).Trim = "" Then
                     seleccionado = True
                     ' Aquí iré poniendo cada condicion de BÚSQUEDA.
                     If Combo_Tipo_Busqueda.Text.Trim <> "" Then
