@@ -57,7 +57,9 @@ Public Class GarleMex_Visitas
     Implements IDisposable
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Cerrar_Formularios()
+        Using D As New Dialogos(DialogResult.No)
+            Cerrar_Formularios()
+        End Using
     End Sub
 
     Private Function Servidor(numero As Integer) As String
@@ -187,6 +189,94 @@ Public Class GarleMex_Visitas
         Assert.Equal(1, E.Numero_de_Propietario_al_Abrir)
         Assert.True(Esperar(Function() E.IsDisposed, 20000), "editor abierto")
         Assert.True(Esperar(Function() Directory.GetFiles(Pdf).Length > Antes, 20000), "sin pdf")
+    End Sub
+
+    ' A document of a saved visit goes zipped under the visit's number to the server and is listed.
+    <Fact>
+    Public Sub Un_documento_se_anade_a_la_visita()
+        Pedido_Visitas("002_visita_documento")
+        Cliente_e_Inmueble(True)
+        Dim Destino = Path.Combine(Raiz, "run", "ftp", "00000208", "Documentos")
+        Directory.CreateDirectory(Destino)
+        File.Delete(Path.Combine(Destino, "00000001VIplano.txt.zip"))
+        File.WriteAllText("plano.txt", "planta baja")
+        Dim F As New Ficha_Visita With {.Numero_de_la_Visita_al_Entrar = 1, .Numero_de_Cliente_al_Entrar = 3, .Numero_de_Inmueble_al_Entrar = 2}
+        F.Show()
+        F.OpenFileDialog2.FileName = Path.GetFullPath("plano.txt")
+        F.Timer_OpenFile2.Enabled = True
+        Assert.True(Esperar(Function() F.ListView1.Items.Count = 1))
+        Assert.Equal("plano.txt", F.ListView1.Items(0).SubItems(1).Text)
+        Assert.True(File.Exists(Path.Combine(Destino, "00000001VIplano.txt.zip")))
+        Assert.Equal("planta baja", File.ReadAllText("C:\LorleTorCloud\Documentos\00000001VIplano.txt"))
+    End Sub
+
+    ' The planned visits and the cards' alerts are the agenda's appointments; a deleted or
+    ' cancelled visit is not.
+    <Fact>
+    Public Sub La_agenda_tiene_las_visitas_y_los_avisos()
+        Pedido_Visitas("002_agenda")
+        Cliente_e_Inmueble(True)
+        Registro_Visitas("Visitas01.dat", New Estructura_Visitas01 With {.Fecha_Prevista = "06/03/2026", .Situación_Visita = "Anulada"}, 2)
+        Registro_Visitas("Visitas01.dat", New Estructura_Visitas01 With {.Fecha_Prevista = "07/03/2026", .BORRADO = "SI "}, 3)
+        Registro_Visitas("Propietarios01.dat", New Estructura_Propietario01 With {.Nombre_Apellidos = "Luis Gil", .Aviso_SiNo = "SI", .Aviso_Fecha = "05/03/2026", .Aviso_Texto = "Llamar"}, 1)
+        Dim A As New frmAgenda
+        A.Show()
+        Dim Citas = A.SchedulerStorage1.Appointments
+        Assert.Equal(2, Citas.Count)
+        Assert.Equal(New Date(2026, 3, 5), Citas(0).Start)
+        Assert.True(Citas(0).AllDay)
+        Assert.Equal("Llamar", Citas(0).Description)
+        Assert.Equal(New Date(2026, 3, 5, 10, 30, 0), Citas(1).Start)
+        Assert.Equal("Visita de Ana Ruiz al Inmueble PISO-7", Citas(1).Description)
+    End Sub
+
+    ' The alerts due by today and still on: not those of tomorrow, nor those turned off.
+    <Fact>
+    Public Sub Los_avisos_del_dia_son_los_vencidos_y_activos()
+        Pedido_Visitas("002_avisos_lista")
+        Dim Hoy = Today.ToString("dd/MM/yyyy")
+        Registro_Visitas("Clientes01.dat", New Estructura_Clientes01 With {.Nombre_Apellidos = "Ana Ruiz", .Aviso_SiNo = "SI", .Aviso_Fecha = Hoy, .Aviso_Hora = "09:15", .Aviso_Texto = "Enviar contrato"}, 1)
+        Registro_Visitas("Clientes01.dat", New Estructura_Clientes01 With {.Nombre_Apellidos = "Eva Sanz", .Aviso_SiNo = "NO", .Aviso_Fecha = Hoy, .Aviso_Texto = "Ya hecho"}, 2)
+        Registro_Visitas("Propietarios01.dat", New Estructura_Propietario01 With {.Nombre_Apellidos = "Luis Gil", .Aviso_SiNo = "SI", .Aviso_Fecha = Today.AddDays(-1).ToString("dd/MM/yyyy"), .Aviso_Texto = "Llamar"}, 1)
+        Registro_Visitas("Inmuebles01.dat", New Estructura_Inmueble01 With {.REFERENCIA_INMOBILIARIA = "PISO-7", .Aviso_SiNo = "SI", .Aviso_Fecha = Today.AddDays(1).ToString("dd/MM/yyyy"), .Aviso_Texto = "Revisar"}, 1)
+        Dim L As New Avisos_Lista
+        L.Show()
+        Assert.Equal(2, L.GridView1.RowCount)
+        Assert.Equal("Propietario", L.GridView1.GetRowCellDisplayText(0, "De"))
+        Assert.Equal("Llamar", L.GridView1.GetRowCellDisplayText(0, "Texto"))
+        Assert.Equal("Ana Ruiz", L.GridView1.GetRowCellDisplayText(1, "Nombre"))
+        Assert.Equal("09:15", L.GridView1.GetRowCellDisplayText(1, "Hora"))
+    End Sub
+
+    ' Each list has the properties of its own states, with their buyers or tenants.
+    <Fact>
+    Public Sub Las_ventas_y_los_alquileres_segun_la_situacion_de_los_inmuebles()
+        Pedido_Visitas("002_ventas_alquileres")
+        Registro_Visitas("Clientes01.dat", New Estructura_Clientes01 With {.Nombre_Apellidos = "Ana Ruiz"}, 1)
+        Registro_Visitas("Clientes01.dat", New Estructura_Clientes01 With {.Nombre_Apellidos = "Eva Sanz"}, 2)
+        Dim N = 0
+        For Each Estado In {"Venta", "Alquilado", "Venta o Alquiler", "Retirado", "Vendido"}
+            N += 1
+            Registro_Visitas("Inmuebles01.dat", New Estructura_Inmueble01 With {.REFERENCIA = N.ToString("00000000"), .REFERENCIA_INMOBILIARIA = "REF-" & N, .Situación_del_Inmueble = Estado,
+                             .REFERENCIA_CLIENTES_COMPRAR = "00000001", .REFERENCIA_CLIENTES_ALQUILAN = "0000000100000002", .Ventas_Precio_Venta = "150000", .Alquiler_TotalRecibo = "700",
+                             .BORRADO = If(Estado = "Vendido", "SI ", "   ")}, N)
+        Next
+        Dim V As New Gestion_Ventas
+        V.Show()
+        Assert.Equal(2, V.GridView1.RowCount)
+        Assert.Equal("REF-1", V.GridView1.GetRowCellDisplayText(0, "Referencia"))
+        Assert.Equal("Ana Ruiz", V.GridView1.GetRowCellDisplayText(0, "Clientes"))
+        Assert.Equal("150000", V.GridView1.GetRowCellDisplayText(1, "Precio"))
+        V.ComboBox_Situacion.SelectedItem = "Venta o Alquiler"
+        Assert.Equal(1, V.GridView1.RowCount)
+
+        Dim A As New Gestion_Alquiler
+        A.Show()
+        Assert.Equal(2, A.GridView1.RowCount)
+        Assert.Equal("REF-2", A.GridView1.GetRowCellDisplayText(0, "Referencia"))
+        Assert.Equal("Ana Ruiz, Eva Sanz", A.GridView1.GetRowCellDisplayText(0, "Clientes"))
+        Assert.Equal("700", A.GridView1.GetRowCellDisplayText(1, "Precio"))
+        Assert.Equal("Inquilinos", A.Clientes_Columna.Caption)
     End Sub
 
 End Class

@@ -228,8 +228,10 @@ Partial Public Class Gestion_Herramientas
     End Sub
 
     Private Function Seleccionado(ByVal Lista As ListView) As String
-        If Lista.SelectedItems.Count = 0 Then Return ""
-        Return Lista.SelectedItems(0).SubItems(1).Text.Trim
+        For Each Elemento As ListViewItem In Lista.Items
+            If Elemento.Selected Then Return Elemento.SubItems(1).Text.Trim
+        Next
+        Return ""
     End Function
 
     ' An FTP session with the server of the order's files; Nothing when it can't be had.
@@ -251,12 +253,12 @@ Partial Public Class Gestion_Herramientas
         Application.DoEvents()
     End Sub
 
-    ' A file of this computer to the agency's documents of the server.
-    Private Sub Sube_Documento_Inmobiliaria(ByVal Cliente As Ftp, ByVal Local As String)
+    ' A file of this computer to the agency's documents of the server, under this name.
+    Private Sub Sube_Documento_Inmobiliaria(ByVal Cliente As Ftp, ByVal Local As String, ByVal Nombre As String)
         ProgressBar_SubeFichero.Visible = True
         Tamaño_Fichero = FileLen(Local)
         AddHandler Cliente.TransferProgress, AddressOf Subida_Progreso
-        Cliente.PutFile(Local, "/" & PEDIDO_NUMERO & "/Contratos_Documentos/" & Path.GetFileName(Local))
+        Cliente.PutFile(Local, "/" & PEDIDO_NUMERO & "/Contratos_Documentos/" & Nombre)
         RemoveHandler Cliente.TransferProgress, AddressOf Subida_Progreso
         ProgressBar_SubeFichero.Visible = False
     End Sub
@@ -272,7 +274,7 @@ Partial Public Class Gestion_Herramientas
         If Cliente Is Nothing Then Exit Sub
         Try
             Cliente.GetFile("/Contratos_Documentos/" & Modelo, Local)
-            Sube_Documento_Inmobiliaria(Cliente, Local)
+            Sube_Documento_Inmobiliaria(Cliente, Local, Modelo)
         Catch ex As FtpException
             MsgBox("No se ha podido añadir el Documento " & Modelo, MsgBoxStyle.Information, "NO AÑADIDO")
         End Try
@@ -290,7 +292,7 @@ Partial Public Class Gestion_Herramientas
         If Cliente Is Nothing Then Exit Sub
         Try
             For Each Elegido In OpenFileDialog2.FileNames
-                Sube_Documento_Inmobiliaria(Cliente, Elegido)
+                Sube_Documento_Inmobiliaria(Cliente, Elegido, Path.GetFileName(Elegido))
             Next
         Catch ex As FtpException
             MsgBox("No se ha podido subir el Documento. Error de tranferencia por FTP, posible causa, fallo en la conexión con el servidor, caida de la linea", MsgBoxStyle.Information, "NO SUBIDO")
