@@ -119,6 +119,9 @@ Namespace Global.DevExpress.XtraEditors
         Public Sub New()
             Format = DateTimePickerFormat.Custom
             EditValue = Nothing
+            ' Mono's calendar raises no CloseUp (nor calls OnDropDown): the date it opens on is
+            ' taken when it drops down.
+            AddHandler DropDown, Sub() If Valor Is Nothing Then EditValue = Value.Date
         End Sub
 
         Public Property EditValue As Object

@@ -60,11 +60,13 @@ Namespace Global.Rebex.Net
                      End Sub)
         End Sub
 
+        ' The local FTP server has no folder for an order until a file goes into it (the vendor's
+        ' server has each order's folders), so the upload makes it.
         Public Function PutFile(localPath As String, remotePath As String) As Long
             Dim Bytes As Long
             Ejecutar(Sub()
                          Cliente.Config.UploadDataType = If(TransferType = FtpTransferType.Binary, FtpDataType.Binary, FtpDataType.ASCII)
-                         Dim Estado = Cliente.UploadFile(localPath, remotePath, FtpRemoteExists.Overwrite, False, FtpVerify.None,
+                         Dim Estado = Cliente.UploadFile(localPath, remotePath, FtpRemoteExists.Overwrite, True, FtpVerify.None,
                                                          Sub(p As FtpProgress)
                                                              Bytes = p.TransferredBytes
                                                              RaiseEvent TransferProgress(Me, New FtpTransferProgressEventArgs(Bytes))
