@@ -508,7 +508,8 @@ Partial Public Class Ficha_Visita
             MsgBox("Antes de poder escanear un Documento para esta Visita es necesario que se guarde", MsgBoxStyle.Information, "Ficha de Visita no Guardada")
             Exit Sub
         End If
-        If File.Exists(Ruta & "EscanearDocumentos.exe") = False Then
+        ' The scanner program is looked for beside this one.
+        If File.Exists(Path.Combine(My.Application.Info.DirectoryPath, "EscanearDocumentos.exe")) = False Then
             MsgBox("La aplicación para utilizar el Scaner no está instalada, por favor contacte con el departamento técnico en el 900 00 00 00", MsgBoxStyle.Information, "Falta Aplicación de Scan")
             Exit Sub
         End If
@@ -517,7 +518,7 @@ Partial Public Class Ficha_Visita
         End If
         Directory.CreateDirectory("C:\LorleTorCloud\Documentos\Scan\Documento_Escaneado")
 
-        Process.Start(Ruta & "EscanearDocumentos.exe")
+        Process.Start(Path.Combine(My.Application.Info.DirectoryPath, "EscanearDocumentos.exe"))
         Timer_EsperandoDocumentoScaneado.Enabled = True
     End Sub
 
