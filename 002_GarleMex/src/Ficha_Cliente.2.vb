@@ -133,7 +133,7 @@ Partial Public Class Ficha_Cliente
         End If
 
         ' The scanner program is looked for beside this one.
-        If File.Exists(Path.Combine(My.Application.Info.DirectoryPath, "EscanearDocumentos.exe")) = False Then
+        If File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "EscanearDocumentos.exe")) = False Then
             MsgBox("La aplicación para utilizar el Scaner no está instalada, por favor contacte con el departamento técnico en el 900 00 00 00", MsgBoxStyle.Information, "Falta Aplicación de Scan")
             Exit Sub
         End If
@@ -156,7 +156,7 @@ Partial Public Class Ficha_Cliente
             Directory.CreateDirectory("C:\LorleTorCloud\Documentos\Scan\Documento_Escaneado")
         End If
 
-        Process.Start(Path.Combine(My.Application.Info.DirectoryPath, "EscanearDocumentos.exe"))
+        Process.Start(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "EscanearDocumentos.exe"))
 
         ' The timer polls for the marker file that EscanearDocumentos.exe writes when the scan
         ' finishes.

@@ -61,15 +61,15 @@ Partial Public Class Ficha_Cliente
             TextBox_Entre.Text = LimpiaCaracteres(.presupuesto_Desde).Trim
             TextBox_Hasta.Text = LimpiaCaracteres(.presupuesto_Hasta).Trim
             CheckBox_Avisar.Checked = (.avisar = "S")
-            Date_Fecha1Visita.EditValue = LimpiaCaracteres(.Visita_Fecha_Primera_Visita).Trim
-            Date_UltimaVisita.EditValue = LimpiaCaracteres(.Visita_Fecha_Ultima_Visita).Trim
+            Date_Fecha1Visita.EditValue = Fecha_Guardada(.Visita_Fecha_Primera_Visita)
+            Date_UltimaVisita.EditValue = Fecha_Guardada(.Visita_Fecha_Ultima_Visita)
             ComboBox_Zona.Text = LimpiaCaracteres(.Preferencia_Zona).Trim
             ComboBox_GrupoClientes.Text = LimpiaCaracteres(.Grupo_Cliente).Trim
             Dim Tipos() As String = Split(LimpiaCaracteres(.TipoInmueble_Interesado).Trim, "|")
             For i As Integer = 0 To CheckedListBox_Tipos_de_Inmuebles.Items.Count - 1
                 CheckedListBox_Tipos_de_Inmuebles.Items(i).CheckState = If(Tipos.Contains(CheckedListBox_Tipos_de_Inmuebles.Items(i).Value.ToString), CheckState.Checked, CheckState.Unchecked)
             Next
-            Date_Visita_Fecha.EditValue = LimpiaCaracteres(.Aviso_Fecha).Trim
+            Date_Visita_Fecha.EditValue = Fecha_Guardada(.Aviso_Fecha)
             ComboBox_Visita_Hora.EditValue = LimpiaCaracteres(.Aviso_Hora).Trim
             TextBox_Visita_Texto.Text = LimpiaCaracteres(.Aviso_Texto).Trim
             ' A client who bought or rented shows it.
@@ -134,6 +134,7 @@ Partial Public Class Ficha_Cliente
             .Aviso_Hora = ComboBox_Visita_Hora.Text
             .Aviso_Texto = TextBox_Visita_Texto.Text.Trim
         End With
+        Cliente = Sin_Campos_Vacios(Cliente)
         FilePut(Fichero, Cliente, Numero_de_Cliente_al_Abrir)
         FileClose(Fichero)
 
@@ -341,46 +342,45 @@ Partial Public Class Ficha_Cliente
         Next
         If Fichero_Seleccionado = "" Then Exit Sub
         DescargandoTodo = False
-        NoAbrirDocumento = False
-
-        If File.Exists(RUTA_LOCAL_Documentos & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & Fichero_Seleccionado) Then
-            If Microsoft.VisualBasic.Right(Fichero_Seleccionado, 3).ToUpper = "DOC" Or Microsoft.VisualBasic.Right(Fichero_Seleccionado, 3).ToUpper = "RTF" Or Microsoft.VisualBasic.Right(Fichero_Seleccionado, 4).ToUpper = "DOCX" Then
-                Dim Edita_Documento As New EditaDocumento
-                Edita_Documento.StartPosition = FormStartPosition.CenterScreen
-                With Edita_Documento
-                    .Nombre_Documento = Numero_Registro_Documento & Tipo_Registro_Documento & Fichero_Seleccionado
-                    .Ruta_de_la_Plantilla = RUTA_LOCAL_Documentos & "\"
-                    .Es_Plantilla = False
-                    .Numero_de_Cliente_al_Abrir = CInt(Numero_de_Cliente_al_Abrir)
-                    .Numero_de_Inmueble_al_Abrir = 0
-                    .Numero_de_Propietario_al_Abrir = 0
-                    .Numero_de_Visita_al_Abrir = 0
-                    .Titulo_Documento_Visita_a_Inmueble_Cliente = Fichero_Seleccionado
-                    .Numero_Registro_Documento = Numero_Registro_Documento
-                    .Tipo_Registro_Documento = Tipo_Registro_Documento
-                    .Impresion_Directa = False
-                End With
-                Edita_Documento.Show()
-                Exit Sub
-            End If
-            Try
-                Process.Start(RUTA_LOCAL_Documentos & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & Fichero_Seleccionado)
-            Catch ex As Exception
-                MsgBox("No se ha podido abrir el fichero", MsgBoxStyle.Information, "Sin Acceso al Fichero")
-            End Try
-            Exit Sub
+        If Not File.Exists(RUTA_LOCAL_Documentos & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & Fichero_Seleccionado) Then
+            Nombre_Fichero_Corto = Fichero_Seleccionado
+            Nombre_Fichero = Numero_Registro_Documento & Tipo_Registro_Documento & Fichero_Seleccionado & ".zip"
+            Label_Informacion.Text = "Bajando el Documento " & Nombre_Fichero_Corto & " del Servidor Cloud .... "
+            Label_Informacion.Refresh()
+            Decarga_el_Documento(Nombre_Fichero)
+            If Not File.Exists(RUTA_LOCAL_Documentos & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & Fichero_Seleccionado) Then Exit Sub
+            Lista_Documentos()
         End If
 
-        Nombre_Fichero_Corto = Fichero_Seleccionado
-        Nombre_Fichero = Numero_Registro_Documento & Tipo_Registro_Documento & Fichero_Seleccionado & ".zip"
-        Label_Informacion.Text = "Bajando el Documento " & Nombre_Fichero_Corto & " del Servidor Cloud .... "
-        Label_Informacion.Refresh()
-        Decarga_el_Documento(Nombre_Fichero)
+        If Microsoft.VisualBasic.Right(Fichero_Seleccionado, 3).ToUpper = "DOC" Or Microsoft.VisualBasic.Right(Fichero_Seleccionado, 3).ToUpper = "RTF" Or Microsoft.VisualBasic.Right(Fichero_Seleccionado, 4).ToUpper = "DOCX" Then
+            Dim Edita_Documento As New EditaDocumento
+            Edita_Documento.StartPosition = FormStartPosition.CenterScreen
+            With Edita_Documento
+                .Nombre_Documento = Numero_Registro_Documento & Tipo_Registro_Documento & Fichero_Seleccionado
+                .Ruta_de_la_Plantilla = RUTA_LOCAL_Documentos & "\"
+                .Es_Plantilla = False
+                .Numero_de_Cliente_al_Abrir = CInt(Numero_de_Cliente_al_Abrir)
+                .Numero_de_Inmueble_al_Abrir = 0
+                .Numero_de_Propietario_al_Abrir = 0
+                .Numero_de_Visita_al_Abrir = 0
+                .Titulo_Documento_Visita_a_Inmueble_Cliente = Fichero_Seleccionado
+                .Numero_Registro_Documento = Numero_Registro_Documento
+                .Tipo_Registro_Documento = Tipo_Registro_Documento
+                .Impresion_Directa = False
+            End With
+            Edita_Documento.Show()
+            Exit Sub
+        End If
+        Try
+            Process.Start(RUTA_LOCAL_Documentos & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & Fichero_Seleccionado)
+        Catch ex As Exception
+            MsgBox("No se ha podido abrir el fichero", MsgBoxStyle.Information, "Sin Acceso al Fichero")
+        End Try
     End Sub
 
     ''' <summary>
     ''' Fetches the zipped document from the cloud's FTP folder /order/Documentos/ and unzips it into
-    ''' the local documents; then, unless it is a download of all, opens it.
+    ''' the local documents.
     ''' </summary>
     Private Sub Decarga_el_Documento(ByVal Fichero01 As String)
         Dim Local As String = RUTA_LOCAL_Documentos & "\" & Fichero01
@@ -419,10 +419,6 @@ Partial Public Class Ficha_Cliente
         If File.Exists(Local) Then File.Delete(Local)
         Label_Informacion.Text = " "
         ProgressBarControl1.Position = 0
-        If NoAbrirDocumento = False Then
-            Lista_Documentos()
-            Button_AbrirDocumento_Click(Button_AbrirDocumento, System.EventArgs.Empty)
-        End If
     End Sub
 
     Public Sub client_TransferProgress_Documento(ByVal sender As Object, ByVal e As Rebex.Net.FtpTransferProgressEventArgs)

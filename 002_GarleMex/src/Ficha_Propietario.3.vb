@@ -8,8 +8,6 @@ Imports Rebex.IO.Compression
 
 Partial Public Class Ficha_Propietario
 
-    Dim NoAbrirDocumento As Boolean = False
-
     Private Sub Ficha_Propietario_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If File.Exists("C:\LorleTorCloud\LOGOTIPO.JPG") Then
             Dim IMAGEN As New FileStream("C:\LorleTorCloud\LOGOTIPO.JPG", FileMode.Open, FileAccess.Read)
@@ -50,7 +48,7 @@ Partial Public Class Ficha_Propietario
                 TextBox_Propietario_CC_Sucursal.Text = LimpiaCaracteres(.Cuenta_Corriente_Sucursal).Trim
                 TextBox_Propietario_CC_DC.Text = LimpiaCaracteres(.Cuenta_Corriente_DC).Trim
                 TextBox_Propietario_CC_Cuenta.Text = LimpiaCaracteres(.Cuenta_Corriente_Cuenta).Trim
-                Date_Visita_Fecha.EditValue = LimpiaCaracteres(.Aviso_Fecha).Trim
+                Date_Visita_Fecha.EditValue = Fecha_Guardada(.Aviso_Fecha)
                 ComboBox_Visita_Hora.EditValue = LimpiaCaracteres(.Aviso_Hora).Trim
                 TextBox_Visita_Texto.Text = LimpiaCaracteres(.Aviso_Texto).Trim
             End With
@@ -122,6 +120,7 @@ Partial Public Class Ficha_Propietario
             .Aviso_Hora = ComboBox_Visita_Hora.Text
             .Aviso_Texto = TextBox_Visita_Texto.Text.Trim
         End With
+        Propietario = Sin_Campos_Vacios(Propietario)
         FilePut(Fichero, Propietario, Numero_de_Propietario_al_Abrir)
         FileClose(Fichero)
 
@@ -236,46 +235,45 @@ Partial Public Class Ficha_Propietario
         Next
         If Fichero_Seleccionado = "" Then Exit Sub
         DescargandoTodo = False
-        NoAbrirDocumento = False
-
-        If File.Exists(RUTA_LOCAL_Documentos & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & Fichero_Seleccionado) Then
-            If Microsoft.VisualBasic.Right(Fichero_Seleccionado, 3).ToUpper = "DOC" Or Microsoft.VisualBasic.Right(Fichero_Seleccionado, 3).ToUpper = "RTF" Or Microsoft.VisualBasic.Right(Fichero_Seleccionado, 4).ToUpper = "DOCX" Then
-                Dim Edita_Documento As New EditaDocumento
-                Edita_Documento.StartPosition = FormStartPosition.CenterScreen
-                With Edita_Documento
-                    .Nombre_Documento = Numero_Registro_Documento & Tipo_Registro_Documento & Fichero_Seleccionado
-                    .Ruta_de_la_Plantilla = RUTA_LOCAL_Documentos & "\"
-                    .Es_Plantilla = False
-                    .Numero_de_Cliente_al_Abrir = 0
-                    .Numero_de_Inmueble_al_Abrir = 0
-                    .Numero_de_Propietario_al_Abrir = Numero_de_Propietario_al_Abrir
-                    .Numero_de_Visita_al_Abrir = 0
-                    .Titulo_Documento_Visita_a_Inmueble_Cliente = Fichero_Seleccionado
-                    .Numero_Registro_Documento = Numero_Registro_Documento
-                    .Tipo_Registro_Documento = Tipo_Registro_Documento
-                    .Impresion_Directa = False
-                End With
-                Edita_Documento.Show()
-                Exit Sub
-            End If
-            Try
-                Process.Start(RUTA_LOCAL_Documentos & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & Fichero_Seleccionado)
-            Catch ex As Exception
-                MsgBox("No se ha podido abrir el fichero", MsgBoxStyle.Information, "Sin Acceso al Fichero")
-            End Try
-            Exit Sub
+        If Not File.Exists(RUTA_LOCAL_Documentos & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & Fichero_Seleccionado) Then
+            Nombre_Fichero_Corto = Fichero_Seleccionado
+            Nombre_Fichero = Numero_Registro_Documento & Tipo_Registro_Documento & Fichero_Seleccionado & ".zip"
+            Label_Informacion.Text = "Bajando el Documento " & Nombre_Fichero_Corto & " del Servidor Cloud .... "
+            Label_Informacion.Refresh()
+            Decarga_el_Documento(Nombre_Fichero)
+            If Not File.Exists(RUTA_LOCAL_Documentos & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & Fichero_Seleccionado) Then Exit Sub
+            Lista_Documentos()
         End If
 
-        Nombre_Fichero_Corto = Fichero_Seleccionado
-        Nombre_Fichero = Numero_Registro_Documento & Tipo_Registro_Documento & Fichero_Seleccionado & ".zip"
-        Label_Informacion.Text = "Bajando el Documento " & Nombre_Fichero_Corto & " del Servidor Cloud .... "
-        Label_Informacion.Refresh()
-        Decarga_el_Documento(Nombre_Fichero)
+        If Microsoft.VisualBasic.Right(Fichero_Seleccionado, 3).ToUpper = "DOC" Or Microsoft.VisualBasic.Right(Fichero_Seleccionado, 3).ToUpper = "RTF" Or Microsoft.VisualBasic.Right(Fichero_Seleccionado, 4).ToUpper = "DOCX" Then
+            Dim Edita_Documento As New EditaDocumento
+            Edita_Documento.StartPosition = FormStartPosition.CenterScreen
+            With Edita_Documento
+                .Nombre_Documento = Numero_Registro_Documento & Tipo_Registro_Documento & Fichero_Seleccionado
+                .Ruta_de_la_Plantilla = RUTA_LOCAL_Documentos & "\"
+                .Es_Plantilla = False
+                .Numero_de_Cliente_al_Abrir = 0
+                .Numero_de_Inmueble_al_Abrir = 0
+                .Numero_de_Propietario_al_Abrir = Numero_de_Propietario_al_Abrir
+                .Numero_de_Visita_al_Abrir = 0
+                .Titulo_Documento_Visita_a_Inmueble_Cliente = Fichero_Seleccionado
+                .Numero_Registro_Documento = Numero_Registro_Documento
+                .Tipo_Registro_Documento = Tipo_Registro_Documento
+                .Impresion_Directa = False
+            End With
+            Edita_Documento.Show()
+            Exit Sub
+        End If
+        Try
+            Process.Start(RUTA_LOCAL_Documentos & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & Fichero_Seleccionado)
+        Catch ex As Exception
+            MsgBox("No se ha podido abrir el fichero", MsgBoxStyle.Information, "Sin Acceso al Fichero")
+        End Try
     End Sub
 
     ''' <summary>
     ''' Fetches the zipped document from the cloud's FTP folder /order/Documentos/ and unzips it into
-    ''' the local documents; then, unless it is a download of all, opens it.
+    ''' the local documents.
     ''' </summary>
     Private Sub Decarga_el_Documento(ByVal Fichero01 As String)
         Dim Local As String = RUTA_LOCAL_Documentos & "\" & Fichero01
@@ -314,10 +312,6 @@ Partial Public Class Ficha_Propietario
         If File.Exists(Local) Then File.Delete(Local)
         Label_Informacion.Text = " "
         ProgressBarControl1.Position = 0
-        If NoAbrirDocumento = False Then
-            Lista_Documentos()
-            Button_AbrirDocumento_Click(Button_AbrirDocumento, System.EventArgs.Empty)
-        End If
     End Sub
 
     Public Sub client_TransferProgress_Documento(ByVal sender As Object, ByVal e As Rebex.Net.FtpTransferProgressEventArgs)
@@ -344,7 +338,6 @@ Partial Public Class Ficha_Propietario
 
     Private Sub Timer5_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer5.Tick
         Timer5.Enabled = False
-        NoAbrirDocumento = True
         For i As Integer = 0 To ListView1.Items.Count - 1
             Dim Nombre_a_Poner As String = Trim(Limpia(ListView1.Items(i).SubItems(1).Text))
             If File.Exists(RUTA_LOCAL_Documentos & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & Nombre_a_Poner) = False Then
@@ -356,7 +349,6 @@ Partial Public Class Ficha_Propietario
                 Decarga_el_Documento(Nombre_Fichero)
             End If
         Next
-        NoAbrirDocumento = False
         Lista_Documentos()
     End Sub
 

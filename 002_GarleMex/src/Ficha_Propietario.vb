@@ -83,7 +83,7 @@ Partial Public Class Ficha_Propietario
             MsgBox("Antes de poder escanear un Documento para este Propietario es necesario que se guarde", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "Ficha de Propietario no Guardada")
             Exit Sub
         End If
-        Dim NombreAPP As String = Path.Combine(My.Application.Info.DirectoryPath, "EscanearDocumentos.exe")
+        Dim NombreAPP As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "EscanearDocumentos.exe")
         If File.Exists(NombreAPP) = False Then MsgBox("La aplicación para utilizar el Scaner no está instalada, por favor contacte con el departamento técnico en el 900 00 00 00", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "Falta Aplicación de Scan") : Exit Sub
         ' Deletes any marker left from an earlier scan, so the timer only reacts to the one the
         ' scanner writes this time.

@@ -240,7 +240,7 @@ Partial Public Class Gestión_Clientes
             FilePut(Fichero, SMS, Fila + 1)
         Next
         FileClose(Fichero)
-        Process.Start(Path.Combine(My.Application.Info.DirectoryPath, "EnviodeSMSLorleTor.exe"))
+        Process.Start(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "EnviodeSMSLorleTor.exe"))
     End Sub
 
 #Region "Modificar el campo de una columna"

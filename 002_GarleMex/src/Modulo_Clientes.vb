@@ -63,6 +63,28 @@ Module Modulo_Clientes
     End Structure
 
     ''' <summary>
+    ''' The record with its empty fields made one space: FilePut writes an empty fixed-length field
+    ''' as NUL characters, which the readers' Trim does not take for blank; a space is padded with
+    ''' spaces.
+    ''' </summary>
+    Public Function Sin_Campos_Vacios(Of T As Structure)(ByVal Registro As T) As T
+        Dim Caja As ValueType = Registro
+        For Each Campo In GetType(T).GetFields()
+            If Campo.FieldType Is GetType(String) AndAlso String.IsNullOrEmpty(CStr(Campo.GetValue(Caja))) Then Campo.SetValue(Caja, " ")
+        Next
+        Return CType(Caja, T)
+    End Function
+
+    ''' <summary>
+    ''' The date a record keeps as dd/MM/yyyy, for a date editor: Nothing when it keeps none.
+    ''' </summary>
+    Public Function Fecha_Guardada(ByVal Texto As String) As Object
+        Dim Fecha As Date
+        If Date.TryParseExact(LimpiaCaracteres(Texto).Trim, "dd/MM/yyyy", Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, Fecha) Then Return Fecha
+        Return Nothing
+    End Function
+
+    ''' <summary>
     ''' Fills a zone combo and a client-group combo from Data\Zonas_GruposClientes.dat, where the
     ''' tools form keeps them (a record holds a zone or a group): the visible ones not deleted, after
     ''' a blank entry for none.
