@@ -389,6 +389,9 @@ Public Class GarleMex_Inmuebles
         Assert.Equal(2, FileLen("C:\LorleTorCloud\Data\Inmuebles01.dat") \ Len(Guardado))
         Assert.Equal("Avila", Leer(Of Estructura_Inmueble01)("Inmuebles01", 2).SituacionInmueble_Localidad.Trim)
         Assert.Equal("00000002", Leer(Of Estructura_Inmueble01)("Inmuebles01", 2).REFERENCIA_INMOBILIARIA.Trim)
+        ' The card kept open is still that property's.
+        Pulsar(F.Button_GuardarInmueble)
+        Assert.Equal(2, FileLen("C:\LorleTorCloud\Data\Inmuebles01.dat") \ Len(Guardado))
         F.Close()
         Assert.True(F.IsDisposed)
     End Sub
