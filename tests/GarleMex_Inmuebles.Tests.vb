@@ -739,6 +739,18 @@ Public Class GarleMex_Inmuebles
         End Using
         Assert.Empty(Directory.GetFiles(Path.Combine(Ftp, "Fotos")))
         Assert.Null(F.PictureBox1.Tag)
+
+        ' The card opened again shows the property's photo.
+        F.OpenFileDialog1.FileName = Fotos(0)
+        Tic(F.Timer_OpenFile)
+        Using D As New Dialogos()
+            F.Close()
+        End Using
+        Dim Otra_Vez As New Ficha_Inmueble With {.referencia_seleccionada = "1"}
+        Otra_Vez.Show()
+        Tic(Otra_Vez.Timer_ListaFotos)
+        Assert.Equal("00000001INfoto01.jpg", Otra_Vez.PictureBox1.Tag)
+        Assert.NotNull(Otra_Vez.PictureBox1.Image)
     End Sub
 
     ' A document goes up; one of the same name takes another; downloaded, renamed, deleted.
