@@ -26,14 +26,14 @@ Public Module Ayudas_Visitas
 
     Public Sub Registro_Visitas(Of T As Structure)(fichero As String, registro As T, numero As Integer)
         Dim Valor As ValueType = registro
-        FileOpen(8, "C:\LorleTorCloud\Data\" & fichero, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(registro))
+        FileOpen(8, If(fichero.Contains("\"), fichero, "C:\LorleTorCloud\Data\" & fichero), OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(registro))
         FilePut(8, Valor, numero)
         FileClose(8)
     End Sub
 
     Public Function Leer_Visitas(Of T As Structure)(fichero As String, numero As Integer) As T
         Dim Valor As ValueType = New T
-        FileOpen(8, "C:\LorleTorCloud\Data\" & fichero, OpenMode.Random, OpenAccess.Read, OpenShare.Shared, Len(New T))
+        FileOpen(8, If(fichero.Contains("\"), fichero, "C:\LorleTorCloud\Data\" & fichero), OpenMode.Random, OpenAccess.Read, OpenShare.Shared, Len(New T))
         FileGet(8, Valor, numero)
         FileClose(8)
         Return CType(Valor, T)
@@ -277,6 +277,57 @@ Public Class GarleMex_Visitas
         Assert.Equal("Ana Ruiz, Eva Sanz", A.GridView1.GetRowCellDisplayText(0, "Clientes"))
         Assert.Equal("700", A.GridView1.GetRowCellDisplayText(1, "Precio"))
         Assert.Equal("Inquilinos", A.Clientes_Columna.Caption)
+    End Sub
+
+    ' The scanner (stand-in) leaves its page; the card uploads it among the visit's documents.
+    <Fact>
+    Public Sub Escanear_un_documento_de_la_visita()
+        Pedido_Visitas("002_visita_escanear")
+        Cliente_e_Inmueble(True)
+        Dim Destino = Path.Combine(Raiz, "run", "ftp", "00000208", "Documentos")
+        Directory.CreateDirectory(Destino)
+        For Each Viejo In Directory.GetFiles(Destino, "00000001VI*")
+            File.Delete(Viejo)
+        Next
+        Dim F As New Ficha_Visita With {.Numero_de_la_Visita_al_Entrar = 1, .Numero_de_Cliente_al_Entrar = 3, .Numero_de_Inmueble_al_Entrar = 2}
+        F.Show()
+        Pulsar(F.SimpleButton1)
+        Assert.True(Esperar(Function() F.ListView1.Items.Count = 1, 20000))
+        Assert.StartsWith("Documento_Escaneado_", F.ListView1.Items(0).SubItems(1).Text)
+        Assert.Single(Directory.GetFiles(Destino, "00000001VIDocumento_Escaneado_*.jpg.zip"))
+    End Sub
+
+    ' The visit's client, property and chosen owner open in their cards.
+    <Fact>
+    Public Sub Desde_la_visita_se_editan_su_cliente_su_inmueble_y_su_propietario()
+        Pedido_Visitas("002_visita_editar")
+        Cliente_e_Inmueble(True)
+        Registro_Visitas("Tipos_de_Inmuebles.dat", New Estructura_Tipos_de_Inmuebles With {.Tipo_Inmueble = "Todos", .Visible = "SI", .BORRADO = "   "}, 1)
+        Dim F As New Ficha_Visita With {.Numero_de_la_Visita_al_Entrar = 1, .Numero_de_Cliente_al_Entrar = 3, .Numero_de_Inmueble_al_Entrar = 2}
+        F.Show()
+        Pulsar(F.Button_EditarCliente)
+        Assert.Equal(3, Application.OpenForms.OfType(Of Ficha_Cliente).Single().Numero_de_Cliente_al_Abrir)
+        Pulsar(F.Button_EditarInmueble)
+        Assert.Equal("2", Application.OpenForms.OfType(Of Ficha_Inmueble).Single().referencia_seleccionada)
+        F.ListView_ListaPropietarios.Items(0).Selected = True
+        Pulsar(F.SimpleButton9)
+        Assert.Equal(1, Application.OpenForms.OfType(Of Ficha_Propietario).Single().Numero_de_Propietario_al_Abrir)
+    End Sub
+
+    ' The menu's update notice: a new version left by the upgrade program is told once.
+    <Fact>
+    Public Sub El_aviso_de_actualizacion_se_da_una_vez()
+        Pedido_Visitas("002_actualizacion")
+        Registro_Visitas("C:\LorleTorCloud\Ultimo_Upgrade_LorleTor.dat", New G2.Estructura_Ultima_Modificacion With {.Ultima_Modificacion = "NUEVO 1.029"}, 2)
+        Dim A As New Actualizacion
+        A.Show()
+        Assert.Contains("1.029", A.Label_Version.Text)
+        Pulsar(A.Button_Aceptar)
+        Assert.True(A.IsDisposed)
+        Assert.Equal("VISTO 1.029", Leer_Visitas(Of G2.Estructura_Ultima_Modificacion)("C:\LorleTorCloud\Ultimo_Upgrade_LorleTor.dat", 2).Ultima_Modificacion.Trim)
+        Dim B As New Actualizacion
+        B.Show()
+        Assert.True(Esperar(Function() B.IsDisposed))
     End Sub
 
 End Class
