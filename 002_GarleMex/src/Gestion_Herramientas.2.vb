@@ -111,8 +111,9 @@ Partial Public Class Gestion_Herramientas
 #End Region
 
 #Region "Tipos de Inmuebles"
-    ' A property type in its record of Data\Tipos_de_Inmuebles.dat and on the data service.
-    Private Sub Guarda_Tipo_de_Inmueble(ByVal Tipo As Estructura_Tipos_de_Inmuebles, ByVal Registro As Integer)
+    ' A property type in its record of Data\Tipos_de_Inmuebles.dat and on the data service; the
+    ' service's answer.
+    Private Function Guarda_Tipo_de_Inmueble(ByVal Tipo As Estructura_Tipos_de_Inmuebles, ByVal Registro As Integer) As String
         Dim Fichero As Integer = FreeFile()
         FileOpen(Fichero, RUTA_LOCAL & "\Data\Tipos_de_Inmuebles.dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(Tipo))
         FilePut(Fichero, Tipo, Registro)
@@ -124,14 +125,16 @@ Partial Public Class Gestion_Herramientas
             .Tipo_Inmueble_Abreviatura = Tipo.Tipo_Inmueble_Abreviatura, .Vacio = Tipo.Vacio}
         Dim Servicio As New Servicio_LorleTor.Service1
         Servicio.Url = URL_Servicios
-        If Servicio.Tipo_de_Inmueble_Put(PEDIDO_NUMERO, CLAVE_LARGA_PEDIDO, Registro.ToString.PadLeft(8, "0"c), Servidor, "D") <> "OK" Then
-            MsgBox("El Tipo de Inmueble se ha guardado en este equipo pero no en el Servidor Cloud", MsgBoxStyle.Information, "Tipo de Inmueble no enviado")
-        End If
+        Return Servicio.Tipo_de_Inmueble_Put(PEDIDO_NUMERO, CLAVE_LARGA_PEDIDO, Registro.ToString.PadLeft(8, "0"c), Servidor, "D")
+    End Function
+
+    Private Sub Aviso_No_Enviado(ByVal Respuesta As String)
+        If Respuesta <> "OK" Then MsgBox("El Tipo de Inmueble se ha guardado en este equipo pero no en el Servidor Cloud", MsgBoxStyle.Information, "Tipo de Inmueble no enviado")
     End Sub
 
     ' A new type of this name, after the last; its abbreviation, which the clients' interests
     ' keep, is its record number.
-    Private Sub Nuevo_Tipo_de_Inmueble(ByVal Nombre As String, ByVal Del_Sistema As Boolean, ByVal Visible_SiNo As Boolean)
+    Private Function Nuevo_Tipo_de_Inmueble(ByVal Nombre As String, ByVal Del_Sistema As Boolean, ByVal Visible_SiNo As Boolean) As String
         Dim Tipo As Estructura_Tipos_de_Inmuebles
         Dim Registro As Integer = 1
         If File.Exists(RUTA_LOCAL & "\Data\Tipos_de_Inmuebles.dat") Then Registro = CInt(FileLen(RUTA_LOCAL & "\Data\Tipos_de_Inmuebles.dat") / Len(Tipo)) + 1
@@ -145,10 +148,11 @@ Partial Public Class Gestion_Herramientas
         Tipo.BORRADO = "   "
         Tipo.Tipo_Inmueble_Abreviatura = Registro.ToString.PadLeft(3, "0"c)
         Tipo.Vacio = ""
-        Guarda_Tipo_de_Inmueble(Tipo, Registro)
-    End Sub
+        Return Guarda_Tipo_de_Inmueble(Tipo, Registro)
+    End Function
 
-    ' The types of the program (Tipos_de_Inmuebles, "Todos" the first) start an empty file.
+    ' The types of the program (Tipos_de_Inmuebles, "Todos" the first) start an empty file; the
+    ' server is told of each, and a refusal of its copy leaves the types on this computer.
     Private Sub Crea_Tipos_de_Inmuebles_del_Sistema()
         If File.Exists(RUTA_LOCAL & "\Data\Tipos_de_Inmuebles.dat") AndAlso FileLen(RUTA_LOCAL & "\Data\Tipos_de_Inmuebles.dat") > 0 Then Exit Sub
         For Each Nombre In Split(Tipos_de_Inmuebles(), "|")
@@ -179,7 +183,7 @@ Partial Public Class Gestion_Herramientas
     Private Sub SimpleButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton3.Click
         Dim Nombre As String = Trim(InputBox("Nombre del nuevo Tipo de Inmueble :", "Nuevo Tipo de Inmueble"))
         If Nombre = "" Then Exit Sub
-        Nuevo_Tipo_de_Inmueble(Nombre, False, CheckEdit1.Checked)
+        Aviso_No_Enviado(Nuevo_Tipo_de_Inmueble(Nombre, False, CheckEdit1.Checked))
         Carga_Tipos_de_Inmuebles()
     End Sub
 
@@ -201,7 +205,7 @@ Partial Public Class Gestion_Herramientas
         FileGet(Fichero, Tipo, Registro)
         FileClose(Fichero)
         Tipo.BORRADO = BORRADO_SI
-        Guarda_Tipo_de_Inmueble(Tipo, Registro)
+        Aviso_No_Enviado(Guarda_Tipo_de_Inmueble(Tipo, Registro))
         Carga_Tipos_de_Inmuebles()
     End Sub
 #End Region
