@@ -198,7 +198,9 @@ Public Class GarleMex_Visitas
         Cliente_e_Inmueble(True)
         Dim Destino = Path.Combine(Raiz, "run", "ftp", "00000208", "Documentos")
         Directory.CreateDirectory(Destino)
-        File.Delete(Path.Combine(Destino, "00000001VIplano.txt.zip"))
+        For Each Viejo In Directory.GetFiles(Destino, "00000001VI*")
+            File.Delete(Viejo)
+        Next
         File.WriteAllText("plano.txt", "planta baja")
         Dim F As New Ficha_Visita With {.Numero_de_la_Visita_al_Entrar = 1, .Numero_de_Cliente_al_Entrar = 3, .Numero_de_Inmueble_al_Entrar = 2}
         F.Show()
@@ -279,14 +281,15 @@ Public Class GarleMex_Visitas
         Assert.Equal("Inquilinos", A.Clientes_Columna.Caption)
     End Sub
 
-    ' The scanner (stand-in) leaves its page; the card uploads it among the visit's documents.
+    ' The scanner (stand-in) leaves the signed page; the card uploads it among the visit's documents
+    ' and, as its marks say, the client's, the property's and the owners'.
     <Fact>
     Public Sub Escanear_un_documento_de_la_visita()
         Pedido_Visitas("002_visita_escanear")
         Cliente_e_Inmueble(True)
         Dim Destino = Path.Combine(Raiz, "run", "ftp", "00000208", "Documentos")
         Directory.CreateDirectory(Destino)
-        For Each Viejo In Directory.GetFiles(Destino, "00000001VI*")
+        For Each Viejo In Directory.GetFiles(Destino, "*Documento_Escaneado_*").Concat(Directory.GetFiles(Destino, "00000001VI*"))
             File.Delete(Viejo)
         Next
         Dim F As New Ficha_Visita With {.Numero_de_la_Visita_al_Entrar = 1, .Numero_de_Cliente_al_Entrar = 3, .Numero_de_Inmueble_al_Entrar = 2}
@@ -295,6 +298,9 @@ Public Class GarleMex_Visitas
         Assert.True(Esperar(Function() F.ListView1.Items.Count = 1, 20000))
         Assert.StartsWith("Documento_Escaneado_", F.ListView1.Items(0).SubItems(1).Text)
         Assert.Single(Directory.GetFiles(Destino, "00000001VIDocumento_Escaneado_*.jpg.zip"))
+        For Each Ficha In {"00000003CL", "00000002IN", "00000001PR"}
+            Assert.Single(Directory.GetFiles(Destino, Ficha & "Documento_Escaneado_*.jpg.zip"))
+        Next
     End Sub
 
     ' The visit's client, property and chosen owner open in their cards.

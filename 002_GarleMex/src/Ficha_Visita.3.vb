@@ -9,6 +9,17 @@ Imports Rebex.IO.Compression
 Partial Public Class Ficha_Visita
 
     Dim NoAbrirDocumento As Boolean
+    ' The scan is of the visit's document signed by the client (operations tab), which also goes
+    ' to the cards its marks say.
+    Dim Escaneo_Firmado As Boolean
+
+    ' The documents' record (number and type, globals that every card sets) is the visit's again
+    ' when its card is back in front.
+    Private Sub Ficha_Visita_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+        If Numero_de_la_Visita_al_Entrar = 0 Then Exit Sub
+        Numero_Registro_Documento = Numero_de_la_Visita_al_Entrar.ToString.PadLeft(8, "0"c)
+        Tipo_Registro_Documento = "VI"
+    End Sub
 
     ' A "dd/MM/yyyy" date of the records as a date, Nothing when blank.
     Private Function Fecha_de_Texto(ByVal Texto As String) As Object
@@ -518,6 +529,7 @@ Partial Public Class Ficha_Visita
         End If
         Directory.CreateDirectory("C:\LorleTorCloud\Documentos\Scan\Documento_Escaneado")
 
+        Escaneo_Firmado = (sender Is SimpleButton1)
         Process.Start(Path.Combine(My.Application.Info.DirectoryPath, "EscanearDocumentos.exe"))
         Timer_EsperandoDocumentoScaneado.Enabled = True
     End Sub
@@ -538,10 +550,29 @@ Partial Public Class Ficha_Visita
         Documento = Limpia(Marca.A100).Trim
         If Documento = "" Then Exit Sub
 
+        Dim Escaneado As String = Documento
         Rename(Carpeta & "\" & Documento, Carpeta & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & Documento)
         Documento = Numero_Registro_Documento & Tipo_Registro_Documento & Documento
         If Comprime_y_Sube_Documento(Documento, Carpeta) = "OK" Then
             File.Copy(Carpeta & "\" & Documento, RUTA_LOCAL_Documentos & "\" & Documento, True)
+        End If
+
+        ' The signed document also goes among the documents of the client, the property and its
+        ' owners, as marked.
+        If Escaneo_Firmado Then
+            Dim Fichas As New List(Of String)
+            If CheckEdit1.Checked And Numero_de_Cliente_al_Entrar > 0 Then Fichas.Add(Numero_de_Cliente_al_Entrar.ToString.PadLeft(8, "0"c) & "CL")
+            If CheckEdit2.Checked And Numero_de_Inmueble_al_Entrar > 0 Then Fichas.Add(Numero_de_Inmueble_al_Entrar.ToString.PadLeft(8, "0"c) & "IN")
+            If CheckEdit3.Checked Then
+                For Each Propietario As ListViewItem In ListView_ListaPropietarios.Items
+                    Fichas.Add(Propietario.SubItems(2).Text.PadLeft(8, "0"c) & "PR")
+                Next
+            End If
+            For Each Ficha In Fichas
+                File.Copy(Carpeta & "\" & Documento, Carpeta & "\" & Ficha & Escaneado, True)
+                Comprime_y_Sube_Documento(Ficha & Escaneado, Carpeta)
+                File.Delete(Carpeta & "\" & Ficha & Escaneado)
+            Next
         End If
         File.Delete(Carpeta & "\" & Documento)
         Lista_Documentos()
