@@ -153,7 +153,7 @@ Partial Public Class Gestion_Herramientas
 
     ' The types of the program (Tipos_de_Inmuebles, "Todos" the first) start an empty file; the
     ' server is told of each, and a refusal of its copy leaves the types on this computer.
-    Private Sub Crea_Tipos_de_Inmuebles_del_Sistema()
+    Friend Sub Crea_Tipos_de_Inmuebles_del_Sistema()
         If File.Exists(RUTA_LOCAL & "\Data\Tipos_de_Inmuebles.dat") AndAlso FileLen(RUTA_LOCAL & "\Data\Tipos_de_Inmuebles.dat") > 0 Then Exit Sub
         For Each Nombre In Split(Tipos_de_Inmuebles(), "|")
             Nuevo_Tipo_de_Inmueble(Nombre.Trim, True, True)

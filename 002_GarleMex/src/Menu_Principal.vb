@@ -85,6 +85,8 @@ Public Class Menu_Principal
         Carga_los_Permisos_Ext9()
         '***********************************************************************
         Carga_Datos_Inmobiliaria()
+        ' The program's property types, which the clients' and properties' forms list.
+        Gestion_Herramientas.Crea_Tipos_de_Inmuebles_del_Sistema()
         '***********************************************************************
 
         If System.IO.File.Exists("C:\LorleTorCloud\DatosLocales\Avisos_Alarma_DESPLEGAR.dat") Then
