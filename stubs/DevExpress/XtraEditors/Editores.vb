@@ -18,6 +18,24 @@ Namespace Global.DevExpress.XtraEditors
         Public Property ButtonStyle As BorderStyles
         Public Property ToolTip As String
         Public Property SuperTip As SuperToolTip
+
+        ' Its text colour is its Appearance's, as the designers and the code set either.
+        Public Shadows Property ForeColor As Color
+            Get
+                Return MyBase.ForeColor
+            End Get
+            Set(value As Color)
+                Appearance.ForeColor = value
+                MyBase.ForeColor = value
+            End Set
+        End Property
+
+        ' Painted in the colours its Appearance asks for.
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            If Not Appearance.BackColor.IsEmpty Then BackColor = Appearance.BackColor
+            If Not Appearance.ForeColor.IsEmpty Then MyBase.ForeColor = Appearance.ForeColor
+            MyBase.OnPaint(e)
+        End Sub
     End Class
 
     Public Class LabelControl
