@@ -15,9 +15,7 @@ Public Class Envio_SMS_Pruebas
     Private ReadOnly Enviados As String = Path.Combine(Datos_Stubs, "MundoSMS_Enviados.txt")
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each F In Application.OpenForms.Cast(Of Form)().ToList()
-            F.Close()
-        Next
+        Cerrar_Formularios(GetType(Envio_SMS))
     End Sub
 
     ' A fresh run folder, the customer's SMS account in the stand-in (Nothing: none) and no
@@ -31,26 +29,9 @@ Public Class Envio_SMS_Pruebas
         If cuenta IsNot Nothing Then File.WriteAllText(Fichero, cuenta.Replace(";", vbLf))
         If tipo Is Nothing Then Exit Sub
 
-        Dim Clientes() = {Cli("GARCIA LOPEZ, ANA", "600 111 222"), Cli("PEREZ RUIZ, JUAN", ""), Cli("ALONSO DIAZ, EVA", "611-222-333")}
-        FileOpen(1, "C:\LorleTorCloud\Data\Clientes01.dat", OpenMode.Random, OpenAccess.Write, OpenShare.Shared, Len(Clientes(0)))
-        For i = 0 To 2
-            FilePut(1, Clientes(i), i + 1)
-        Next
-        FileClose(1)
-        Dim Propietarios() = {Pro("ZAPATA GIL, LUIS", "622333444", "C/ Sol 2"), Pro("BENITEZ MORA, ROSA", "633444555", "C/ Mayor 1")}
-        FileOpen(1, "C:\LorleTorCloud\Data\Propietarios01.dat", OpenMode.Random, OpenAccess.Write, OpenShare.Shared, Len(Propietarios(0)))
-        For i = 0 To 1
-            FilePut(1, Propietarios(i), i + 1)
-        Next
-        FileClose(1)
-        Dim SMS As New Lista_SMS_Estructura
-        FileOpen(1, "C:\LorleTorCloud\Envio_SMS\Lista_SMS.Dat", OpenMode.Random, OpenAccess.Write, OpenShare.Shared, Len(SMS))
-        For i = 0 To numeros.Length - 1
-            SMS.Numero = numeros(i)
-            SMS.Typo = tipo
-            FilePut(1, SMS, i + 1)
-        Next
-        FileClose(1)
+        Escribir_Registros("Clientes01.dat", 1, Cli("GARCIA LOPEZ, ANA", "600 111 222"), Cli("PEREZ RUIZ, JUAN", ""), Cli("ALONSO DIAZ, EVA", "611-222-333"))
+        Escribir_Registros("Propietarios01.dat", 1, Pro("ZAPATA GIL, LUIS", "622333444", "C/ Sol 2"), Pro("BENITEZ MORA, ROSA", "633444555", "C/ Mayor 1"))
+        Escribir_Registros("C:\LorleTorCloud\Envio_SMS\Lista_SMS.Dat", 1, numeros.Select(Function(n) New Lista_SMS_Estructura With {.Numero = n, .Typo = tipo}).ToArray())
     End Sub
 
     Private Function Cli(nombre As String, movil As String) As Estructura_Clientes01
@@ -72,10 +53,6 @@ Public Class Envio_SMS_Pruebas
         F.Revisa_Los_SMS_Disponibles()
         Return F
     End Function
-
-    Private Sub Llamar(F As Object, manejador As String, Optional e As EventArgs = Nothing)
-        F.GetType().GetMethod(manejador, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(F, {F, If(e, EventArgs.Empty)})
-    End Sub
 
     Private Function Nuevos(antes As Integer) As String()
         Return If(File.Exists(Enviados), File.ReadAllLines(Enviados).Skip(antes).Select(Function(L) L.Substring(L.IndexOf(vbTab) + 1)).ToArray(), {})

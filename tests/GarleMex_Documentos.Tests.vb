@@ -1,6 +1,6 @@
 ' Part 002 (GarleMex): the document editor (EditaDocumento) opened as its callers open it: a
-' template filled with the records' data, saved and uploaded, printed directly, and the agency's
-' own template edited with the field lists and the logo.
+' template filled with the records' data, saved and uploaded (its direct print: GarleMex_Visitas),
+' and the agency's own template edited with the field lists and the logo.
 Imports System.IO
 Imports GarleMex
 Imports GarleMex.Modulo_Clientes
@@ -8,57 +8,31 @@ Imports GarleMex.Modulo_Herramientas
 Imports GarleMex.Modulo_Inmuebles
 Imports GarleMex.Modulo_OtrosDatos
 Imports GarleMex.Modulo_Propietarios
-Imports V = GarleMex.Variables_Globales
-
-Public Module Ayudas_Documentos
-
-    ' Writes a record of a random file at this record number.
-    Public Sub Poner_Registro(Of T As Structure)(fichero As String, registro As T, numero As Integer)
-        Dim Valor As ValueType = registro
-        FileOpen(9, fichero, OpenMode.Random, OpenAccess.Write, OpenShare.Shared, Len(registro))
-        FilePut(9, Valor, numero)
-        FileClose(9)
-    End Sub
-
-    ' A folder of the order on the FTP stand-in (the vendor's server has the order's folders).
-    Public Function Carpeta_FTP(ParamArray partes() As String) As String
-        Dim Carpeta = Path.Combine({Raiz, "run", "ftp"}.Concat(partes).ToArray())
-        Directory.CreateDirectory(Carpeta)
-        Return Carpeta
-    End Function
-
-End Module
 
 Public Class GarleMex_Documentos
     Implements IDisposable
 
-    Public Sub New()
-        Ajustes_002()
-    End Sub
-
     Public Sub Dispose() Implements IDisposable.Dispose
-        Cerrar_Formularios()
+        Cerrar_Formularios(GetType(Menu_Principal))
     End Sub
 
     ' The records of a visit (1) of client 2 to property 1 of owner 1, the agency, and the visit
     ' report template where the callers download it.
     Private Sub Datos(carpeta As String)
-        Carpeta_de_Prueba(carpeta)
-        V.PEDIDO_NUMERO = "00000209"
-        V.DOMINIO_FTP = "ftp.localhost"
-        Poner_Registro("C:\LorleTorCloud\Data\Clientes01.dat", New Estructura_Clientes01 With {.Nombre_Apellidos = "Ana Ruiz"}, 2)
-        Poner_Registro("C:\LorleTorCloud\Data\Propietarios01.dat", New Estructura_Propietario01 With {.Nombre_Apellidos = "Luis Gil"}, 1)
-        Poner_Registro("C:\LorleTorCloud\Data\Inmuebles01.dat", New Estructura_Inmueble01 With {.Instalaciones_de_Internet = "NO", .Disponibilidad_FibraOptica = "SI", .Tipo_Inmueble = "Piso",
-                                                                                    .SituacionInmueble_Calle = "Mayor", .SituacionInmueble_Numero = "5", .SituacionInmueble_Localidad = "Madrid", .Alquiler_Importe_General = "650"}, 1)
-        Poner_Registro("C:\LorleTorCloud\Data\Visitas01.dat", New Estructura_Visitas01 With {.Fecha_Visita = "05/03/2026"}, 1)
-        Poner_Registro("C:\LorleTorCloud\Data\DatosInmobiliaria.dat", New Estructura_Inmobiliaria_Datos With {.Nombre = "Casas Sol"}, 1)
+        Pedido_GarleMex(carpeta, "00000209")
+        Escribir_Registros("Clientes01.dat", 2, New Estructura_Clientes01 With {.Nombre_Apellidos = "Ana Ruiz"})
+        Escribir_Registros("Propietarios01.dat", 1, New Estructura_Propietario01 With {.Nombre_Apellidos = "Luis Gil"})
+        Escribir_Registros("Inmuebles01.dat", 1, New Estructura_Inmueble01 With {.Instalaciones_de_Internet = "NO", .Disponibilidad_FibraOptica = "SI", .Tipo_Inmueble = "Piso",
+                                                                               .SituacionInmueble_Calle = "Mayor", .SituacionInmueble_Numero = "5", .SituacionInmueble_Localidad = "Madrid", .Alquiler_Importe_General = "650"})
+        Escribir_Registros("Visitas01.dat", 1, New Estructura_Visitas01 With {.Fecha_Visita = "05/03/2026"})
+        Escribir_Registros("DatosInmobiliaria.dat", 1, New Estructura_Inmobiliaria_Datos With {.Nombre = "Casas Sol"})
         For Each Plantilla In {"1_REPORTE_DE_VISITA.doc", "CONTRATO_ALQUILER.doc"}
             File.Copy(Path.Combine(Raiz, "tests", "Datos", Plantilla), "C:\LorleTorCloud\Contratos_Documentos_Inmobiliaria\" & Plantilla)
         Next
     End Sub
 
     ' The editor as Ficha_Visita opens the visit report.
-    Private Function Abrir_Reporte(directa As Boolean) As EditaDocumento
+    Private Function Abrir_Reporte() As EditaDocumento
         Dim E As New EditaDocumento
         With E
             .Nombre_Documento = "1_REPORTE_DE_VISITA.doc"
@@ -70,9 +44,8 @@ Public Class GarleMex_Documentos
             .Numero_de_Visita_al_Abrir = 1
             .Numero_Registro_Documento = "00000001"
             .Tipo_Registro_Documento = "VI"
-            .Impresion_Directa = directa
+            .Titulo_Documento_Visita_a_Inmueble_Cliente = "Visita Ana Ruiz"
         End With
-        If Not directa Then E.Titulo_Documento_Visita_a_Inmueble_Cliente = "Visita Ana Ruiz"
         E.Show()
         Return E
     End Function
@@ -86,7 +59,7 @@ Public Class GarleMex_Documentos
         Datos("002_documento")
         Dim Destino = Carpeta_FTP("00000209", "Documentos")
         File.Delete(Path.Combine(Destino, "00000001VIVisita Ana Ruiz.doc.zip"))
-        Dim E = Abrir_Reporte(False)
+        Dim E = Abrir_Reporte()
         Assert.True(Esperar(Function() E.RichEditControl1.Text.Contains("Ana Ruiz")))
 
         Dim Texto = E.RichEditControl1.Text
@@ -124,17 +97,6 @@ Public Class GarleMex_Documentos
     End Sub
 
     <Fact>
-    Public Sub La_impresion_directa_imprime_el_reporte_relleno_y_cierra()
-        Datos("002_imprimir")
-        Dim Pdf = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
-        Directory.CreateDirectory(Pdf)
-        Dim Antes = Directory.GetFiles(Pdf).Length
-        Dim E = Abrir_Reporte(True)
-        Assert.True(Esperar(Function() E.IsDisposed))
-        Assert.True(Esperar(Function() Directory.GetFiles(Pdf).Length > Antes, 20000))
-    End Sub
-
-    <Fact>
     Public Sub La_plantilla_de_la_agencia_se_edita_con_los_campos_y_el_logo_y_se_sube_con_su_nombre()
         Datos("002_plantilla")
         Dim Destino = Carpeta_FTP("00000209", "Contratos_Documentos")
@@ -157,7 +119,7 @@ Public Class GarleMex_Documentos
         E.BarEditItem_Datos_BD.EditValue = "<||Fecha_De_Hoy||>"
         E.BarButtonItem23.PerformClick()
         E.BarButtonItem28.PerformClick()
-        Esperar(Function() False, 1500)
+        Esperar(Function() E.RichEditControl1.Text.Contains("[Imagen 1]"))
         Assert.StartsWith("<||Fecha_De_Hoy||>[Imagen 1]Cliente: <||Cli_Nombre_Apellidos||>", E.RichEditControl1.Text)
 
         E.FileSaveItem1.PerformClick()

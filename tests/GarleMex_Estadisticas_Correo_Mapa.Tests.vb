@@ -9,12 +9,8 @@ Imports G2 = GarleMex.Modulo_Variables_Globales
 Public Class GarleMex_Estadisticas_Correo_Mapa
     Implements IDisposable
 
-    Public Sub New()
-        Ajustes_002()
-    End Sub
-
     Public Sub Dispose() Implements IDisposable.Dispose
-        Cerrar_Formularios()
+        Cerrar_Formularios(GetType(Menu_Principal))
     End Sub
 
     ' This year's sales and rentals, one of last year, a property on sale and a deleted one.
@@ -27,9 +23,7 @@ Public Class GarleMex_Estadisticas_Correo_Mapa
                          New Estructura_Inmueble01 With {.Situación_del_Inmueble = "Alquilado", .Tipo_Inmueble = "Piso", .Alquiler_Fecha_Contrado_Desde = "01/05/" & (Now.Year - 1), .Alquiler_Importe_General = "700"},
                          New Estructura_Inmueble01 With {.Situación_del_Inmueble = "Venta", .Tipo_Inmueble = "Piso", .Ventas_Fecha_de_Venta = "01/02/" & Año},
                          New Estructura_Inmueble01 With {.Situación_del_Inmueble = "Vendido", .Tipo_Inmueble = "Piso", .Ventas_Fecha_de_Venta = "01/02/" & Año, .BORRADO = G2.BORRADO_SI}}
-        For i = 0 To Inmuebles.Length - 1
-            Poner_Registro("C:\LorleTorCloud\Data\Inmuebles01.dat", Inmuebles(i), i + 1)
-        Next
+        Escribir_Registros("Inmuebles01.dat", 1, Inmuebles)
         Dim E As New Gestion_estadisticas
         E.Show()
         Return E
@@ -52,11 +46,9 @@ Public Class GarleMex_Estadisticas_Correo_Mapa
         Dim Visor = Application.OpenForms.OfType(Of frmVisorInformes)().Single()
         Assert.Equal(2, CType(Visor.CrystalReportViewer_VisorInformes.ReportSource, DataTable).Rows.Count)
 
-        Dim Impresas = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
-        Directory.CreateDirectory(Impresas)
-        Dim Antes = Directory.GetFiles(Impresas).Length
+        Dim Antes = Impresas()
         Pulsar(E.Button_ImpGrafico)
-        Assert.True(Esperar(Function() Directory.GetFiles(Impresas).Length > Antes, 20000))
+        Assert.True(Esperar(Function() Impresas() > Antes, 20000))
     End Sub
 
     ' By property type the amounts of the sales only are summed; by date the months are counted.
@@ -78,7 +70,7 @@ Public Class GarleMex_Estadisticas_Correo_Mapa
     Public Sub El_email_sale_de_la_cuenta_del_usuario_hacia_el_servidor()
         Carpeta_de_Prueba("002_email")
         G2.Nombre_Usuario = "ana02"
-        Poner_Registro("C:\LorleTorCloud\Data\ConfiguracionEmailsana02.dat", New Estructura_ConfiguracionEMail With {.Dominio = "localhost", .Cuenta = "agencia@casas-sol.example", .Usr = "agencia", .Psw = "clave"}, 1)
+        Escribir_Registros("ConfiguracionEmailsana02.dat", 1, New Estructura_ConfiguracionEMail With {.Dominio = "localhost", .Cuenta = "agencia@casas-sol.example", .Usr = "agencia", .Psw = "clave"})
         Dim Buzon = Path.Combine(Raiz, "run", "correo", "new")
         Dim Asunto = "Visita " & Guid.NewGuid().ToString()
         Dim Correo As New EnviarEmail

@@ -13,23 +13,15 @@ Public Class GarleMex_Herramientas
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Using D As New Dialogos(DialogResult.No)
-            Cerrar_Formularios()
+            Cerrar_Formularios(GetType(Menu_Principal))
         End Using
     End Sub
 
     Private Function Abrir(carpeta As String) As Gestion_Herramientas
-        Pedido_Visitas(carpeta)
+        Pedido_GarleMex(carpeta, "00000208")
         Dim H As New Gestion_Herramientas
         H.Show()
         Return H
-    End Function
-
-    Private Shared Sub Elegir_Fila(vista As DevExpress.XtraGrid.Views.Grid.GridView, fila As Integer)
-        vista.GridControl.CurrentCell = vista.GridControl.Rows(fila).Cells(0)
-    End Sub
-
-    Private Shared Function Servidor(tabla As String, numero As Integer) As String
-        Return File.ReadAllText(Path.Combine(Datos_Stubs, "LorleTor_00000208_" & tabla & "_" & numero & ".xml"))
     End Function
 
     ' The program's types start the file; one of the agency's is added, listed by the client
@@ -44,28 +36,28 @@ Public Class GarleMex_Herramientas
             D.Textos.Enqueue("Loft")
             Pulsar(H.SimpleButton3)
         End Using
-        Dim Tipo = Leer_Visitas(Of Estructura_Tipos_de_Inmuebles)("Tipos_de_Inmuebles.dat", 21)
+        Dim Tipo = Leer_Registro(Of Estructura_Tipos_de_Inmuebles)("Tipos_de_Inmuebles.dat", 21)
         Assert.Equal("Loft", Tipo.Tipo_Inmueble.Trim)
         Assert.Equal("021", Tipo.Tipo_Inmueble_Abreviatura)
         Assert.Equal("NO", Tipo.DE_SISTEMA)
         Assert.Equal("SI", Tipo.Visible)
-        Assert.Contains(">Loft</Tipo_Inmueble>", Servidor("Tipos_de_Inmuebles", 21))
+        Assert.Contains(">Loft</Tipo_Inmueble>", En_el_Servicio("00000208", "Tipos_de_Inmuebles", 21))
         Dim C As New Gestión_Clientes
         C.Show()
         Assert.Contains("Loft", C.CheckedListBox_Tipos_de_Inmuebles.Items.Cast(Of Object).Select(Function(i) i.ToString()))
 
-        Elegir_Fila(H.GridView3, 0)
+        Elegir(H.GridView3.GridControl, 0)
         Using D As New Dialogos()
             Pulsar(H.Button_BorrarTipoInmueble)
             Assert.Equal({"Los Tipos de Inmuebles del Sistema no se pueden borrar"}, D.Mensajes)
         End Using
-        Elegir_Fila(H.GridView3, 20)
+        Elegir(H.GridView3.GridControl, 20)
         Using D As New Dialogos(DialogResult.Yes)
             Pulsar(H.Button_BorrarTipoInmueble)
         End Using
-        Assert.Equal("SI ", Leer_Visitas(Of Estructura_Tipos_de_Inmuebles)("Tipos_de_Inmuebles.dat", 21).BORRADO)
+        Assert.Equal("SI ", Leer_Registro(Of Estructura_Tipos_de_Inmuebles)("Tipos_de_Inmuebles.dat", 21).BORRADO)
         Assert.Equal(20, H.GridView3.RowCount)
-        Assert.Equal("   ", Leer_Visitas(Of Estructura_Tipos_de_Inmuebles)("Tipos_de_Inmuebles.dat", 1).BORRADO)
+        Assert.Equal("   ", Leer_Registro(Of Estructura_Tipos_de_Inmuebles)("Tipos_de_Inmuebles.dat", 1).BORRADO)
     End Sub
 
     <Fact>
@@ -77,10 +69,10 @@ Public Class GarleMex_Herramientas
             Pulsar(H.Button_NuevaZona)
             Pulsar(H.Button_NuevoGrupo)
         End Using
-        Assert.Equal("Centro", Leer_Visitas(Of Estructura_Zonas_GruposClientes)("Zonas_GruposClientes.dat", 1).Zonas.Trim)
-        Assert.Equal("SI", Leer_Visitas(Of Estructura_Zonas_GruposClientes)("Zonas_GruposClientes.dat", 1).Zonas_Visible)
-        Assert.Equal("Inversores", Leer_Visitas(Of Estructura_Zonas_GruposClientes)("Zonas_GruposClientes.dat", 2).Grupos_Clientes.Trim)
-        Assert.Contains(">Inversores", Servidor("Zonas_GruposClientes", 2))
+        Assert.Equal("Centro", Leer_Registro(Of Estructura_Zonas_GruposClientes)("Zonas_GruposClientes.dat", 1).Zonas.Trim)
+        Assert.Equal("SI", Leer_Registro(Of Estructura_Zonas_GruposClientes)("Zonas_GruposClientes.dat", 1).Zonas_Visible)
+        Assert.Equal("Inversores", Leer_Registro(Of Estructura_Zonas_GruposClientes)("Zonas_GruposClientes.dat", 2).Grupos_Clientes.Trim)
+        Assert.Contains(">Inversores", En_el_Servicio("00000208", "Zonas_GruposClientes", 2))
         Assert.Equal(1, H.GridView4.RowCount)
 
         Dim C As New Gestión_Clientes
@@ -93,10 +85,8 @@ Public Class GarleMex_Herramientas
     ' to edit, deleted, and uploaded from a file of the computer.
     <Fact>
     Public Sub Los_documentos_de_la_inmobiliaria_desde_los_tipos_de_contratos()
-        Dim Modelos = Path.Combine(Raiz, "run", "ftp", "Contratos_Documentos")
-        Dim Agencia = Path.Combine(Raiz, "run", "ftp", "00000208", "Contratos_Documentos")
-        Directory.CreateDirectory(Modelos)
-        Directory.CreateDirectory(Agencia)
+        Dim Modelos = Carpeta_FTP("Contratos_Documentos")
+        Dim Agencia = Carpeta_FTP("00000208", "Contratos_Documentos")
         File.WriteAllText(Path.Combine(Modelos, "CONTRATO_ARRAS.doc"), "{\rtf1\ansi Arras\par}")
         For Each Nombre In {"CONTRATO_ARRAS.doc", "CONTRATO_SENAL.doc", "Anexo.txt"}
             File.Delete(Path.Combine(Agencia, Nombre))
@@ -116,7 +106,7 @@ Public Class GarleMex_Herramientas
             Pulsar(H.Button_ModificarNombreDocumento)
             Assert.Equal("CONTRATO_ARRAS", H.TextBox1.Text)
             H.TextBox1.Text = "CONTRATO_SENAL"
-            GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(H.TextBox1, {New KeyPressEventArgs(ChrW(13))})
+            Evento(H.TextBox1, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
             Assert.True(File.Exists(Path.Combine(Agencia, "CONTRATO_SENAL.doc")))
             Assert.False(File.Exists(Path.Combine(Agencia, "CONTRATO_ARRAS.doc")))
 
@@ -150,7 +140,7 @@ Public Class GarleMex_Herramientas
         F.CheckBox_ReferenciaAutomatica.Checked = True
         Pulsar(F.Button_Guardar)
         Assert.True(F.IsDisposed)
-        Dim Datos = Leer_Visitas(Of Estructura_Inmobiliaria_Datos)("DatosInmobiliaria.dat", 1)
+        Dim Datos = Leer_Registro(Of Estructura_Inmobiliaria_Datos)("DatosInmobiliaria.dat", 1)
         Assert.Equal("Casas Sol", Datos.Nombre.Trim)
         Assert.Equal("B12345678", Datos.CIF.Trim)
         Assert.Equal("SI", Datos.Referencia_Inmobiliaria_Automática)
@@ -175,7 +165,7 @@ Public Class GarleMex_Herramientas
         Using D As New Dialogos()
             Pulsar(H.Button_GuardarEMail)
         End Using
-        Dim Cuenta = Leer_Visitas(Of Estructura_ConfiguracionEMail)("ConfiguracionEmailsana08.dat", 1)
+        Dim Cuenta = Leer_Registro(Of Estructura_ConfiguracionEMail)("ConfiguracionEmailsana08.dat", 1)
         Assert.Equal("localhost", Cuenta.Dominio.Trim)
         Assert.Equal("ana@casassol.es", Cuenta.Cuenta.Trim)
         Assert.Equal("NO", Cuenta.PorDefecto)
@@ -216,7 +206,7 @@ Public Class GarleMex_Herramientas
     Public Sub Los_avisos_del_dia_desde_las_herramientas()
         Dim H = Abrir("002_herr_avisos")
         G2.Abre_los_Avisos_del_Dia = False
-        Registro_Visitas("Clientes01.dat", New Estructura_Clientes01 With {.Nombre_Apellidos = "Ana Ruiz", .Aviso_SiNo = "SI", .Aviso_Fecha = Today.ToString("dd/MM/yyyy"), .Aviso_Texto = "Enviar contrato"}, 1)
+        Escribir_Registros("Clientes01.dat", 1, New Estructura_Clientes01 With {.Nombre_Apellidos = "Ana Ruiz", .Aviso_SiNo = "SI", .Aviso_Fecha = Today.ToString("dd/MM/yyyy"), .Aviso_Texto = "Enviar contrato"})
         Pulsar(H.SimpleButton6)
         Assert.True(G2.Abre_los_Avisos_del_Dia)
         Dim L = Application.OpenForms.OfType(Of Avisos_Lista).Single()

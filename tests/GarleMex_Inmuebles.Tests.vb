@@ -16,72 +16,26 @@ Public Class GarleMex_Inmuebles
     Private Const PEDIDO As String = "00000207"
     Private ReadOnly Ftp As String = Path.Combine(Raiz, "run", "ftp", PEDIDO)
 
-    Public Sub New()
-        Ajustes_002()
-    End Sub
-
     Public Sub Dispose() Implements IDisposable.Dispose
         Using D As New Dialogos()
-            Cerrar_Formularios()
+            Cerrar_Formularios(GetType(Menu_Principal))
         End Using
     End Sub
 
     ' A fresh run folder, the order's globals as the start sets them, no records or files of the
     ' order in the stand-ins, the property types (the first, "all") and the zones.
     Private Sub Preparar(carpeta As String)
-        Carpeta_de_Prueba(carpeta)
-        V.PEDIDO_NUMERO = PEDIDO
-        G2.CLAVE_LARGA_PEDIDO = GarleMex.Funciones_Globales.Calcula_Nueva_Clave_OJO_Segurity_Online(PEDIDO, GarleMex.Funciones_Globales.Clave_OJO(PEDIDO))
-        V.URL_Servicios = "http://localhost/Servicio_Web_LorleTor/service1.asmx"
-        G2.URL_Servicios_Documentos = "http://localhost/Servicio_Web_LorleTor/Service_Documentos.asmx"
-        G2.URL_Servicios_Fotos = "http://localhost/Servicio_Web_LorleTor/Service_Fotos.asmx"
-        G2.URL_Servicios_Videos = "http://localhost/Servicio_Web_LorleTor/Service_Videos.asmx"
-        V.DOMINIO_FTP = "ftp.localhost"
+        Pedido_GarleMex(carpeta, PEDIDO)
         G2.Utiliza_REFERENCIA_INMOBILIARIA_Automatica = False
         For Each F In Directory.GetFiles(Datos_Stubs, "LorleTor_" & PEDIDO & "_*")
             File.Delete(F)
         Next
         If Directory.Exists(Ftp) Then Directory.Delete(Ftp, True)
-        Escribir("Tipos_de_Inmuebles", {New Estructura_Tipos_de_Inmuebles With {.Tipo_Inmueble = "Todos", .Visible = "SI"},
-                                        New Estructura_Tipos_de_Inmuebles With {.Tipo_Inmueble = "Piso", .Visible = "SI"},
-                                        New Estructura_Tipos_de_Inmuebles With {.Tipo_Inmueble = "Local", .Visible = "SI"}})
-        Escribir("Zonas_GruposClientes", {New Estructura_Zonas_GruposClientes With {.Zonas = "Centro", .Zonas_Visible = "SI"},
-                                          New Estructura_Zonas_GruposClientes With {.Zonas = "Playa", .Zonas_Visible = "SI"}})
-    End Sub
-
-    Private Sub Escribir(Of T As Structure)(tabla As String, registros() As T)
-        FileOpen(1, "C:\LorleTorCloud\Data\" & tabla & ".dat", OpenMode.Random, OpenAccess.Write, OpenShare.Shared, Len(registros(0)))
-        For i = 0 To registros.Length - 1
-            FilePut(1, CType(registros(i), ValueType), i + 1)
-        Next
-        FileClose(1)
-    End Sub
-
-    Private Function Leer(Of T As Structure)(tabla As String, numero As Integer) As T
-        Dim Registro As ValueType = New T
-        FileOpen(1, "C:\LorleTorCloud\Data\" & tabla & ".dat", OpenMode.Random, OpenAccess.Read, OpenShare.Shared, Len(New T))
-        FileGet(1, Registro, numero)
-        FileClose(1)
-        Return CType(Registro, T)
-    End Function
-
-    ' What the data stand-in keeps of a record.
-    Private Function En_el_Servicio(tabla As String, numero As Integer) As String
-        Dim F = Path.Combine(Datos_Stubs, "LorleTor_" & PEDIDO & "_" & tabla & "_" & numero & ".xml")
-        Return If(File.Exists(F), File.ReadAllText(F), "")
-    End Function
-
-    ' The registry position the synchroniser would keep: every change known, none in use.
-    Private Sub Registro_al_Dia()
-        Dim F = Path.Combine(Datos_Stubs, "LorleTor_" & PEDIDO & "_Registro.txt")
-        Dim Posicion As New V.Estructura_RegistroUsuario With {.NumeroRegistroActual = CStr(If(File.Exists(F), File.ReadAllLines(F).Length, 0))}
-        FileOpen(1, "C:\LorleTorCloud\Registro\RegistroUsuario.reg", OpenMode.Random, OpenAccess.Write, OpenShare.Shared, Len(Posicion))
-        FilePut(1, Posicion, 1)
-        FileClose(1)
-    End Sub
-
-    Private Sub Elegir(rejilla As DevExpress.XtraGrid.GridControl, fila As Integer)
-        rejilla.CurrentCell = rejilla.Rows(fila).Cells(rejilla.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Visible).Index)
+        Escribir_Registros("Tipos_de_Inmuebles.dat", 1, {New Estructura_Tipos_de_Inmuebles With {.Tipo_Inmueble = "Todos", .Visible = "SI"},
+                                                           New Estructura_Tipos_de_Inmuebles With {.Tipo_Inmueble = "Piso", .Visible = "SI"},
+                                                           New Estructura_Tipos_de_Inmuebles With {.Tipo_Inmueble = "Local", .Visible = "SI"}})
+        Escribir_Registros("Zonas_GruposClientes.dat", 1, {New Estructura_Zonas_GruposClientes With {.Zonas = "Centro", .Zonas_Visible = "SI"},
+                                                             New Estructura_Zonas_GruposClientes With {.Zonas = "Playa", .Zonas_Visible = "SI"}})
     End Sub
 
     ' The row of a grid whose "Num" is the record number.
@@ -89,27 +43,9 @@ Public Class GarleMex_Inmuebles
         Return Array.FindIndex(Textos(rejilla, "Num"), Function(n) Val(n) = numero)
     End Function
 
-    Private Function Textos(rejilla As DevExpress.XtraGrid.GridControl, campo As String) As String()
-        Dim Vista = CType(rejilla.MainView, DevExpress.XtraGrid.Views.Base.ColumnView)
-        Return Enumerable.Range(0, Vista.RowCount).Select(Function(i) Vista.GetRowCellDisplayText(i, campo)).ToArray()
-    End Function
-
     Private Function Nombres(lista As ListView, Optional columna As Integer = 0) As String()
         Return lista.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(columna).Text).ToArray()
     End Function
-
-    Private Function Abierto(Of T As Form)() As T
-        Return Application.OpenForms.OfType(Of T)().LastOrDefault()
-    End Function
-
-    ' A timer's tick, a focus lost or a key pressed, through the handlers joined to them.
-    Private Sub Tic(reloj As Timer)
-        GetType(Timer).GetMethod("OnTick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(reloj, {EventArgs.Empty})
-    End Sub
-
-    Private Sub Evento(control As Control, metodo As String, argumentos As EventArgs)
-        GetType(Control).GetMethod(metodo, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {argumentos})
-    End Sub
 
     Private Function Propietario(nombre As String, nif As String, Optional numero As Integer = 1) As Estructura_Propietario01
         Return New Estructura_Propietario01 With {.REFERENCIA = numero.ToString.PadLeft(8, "0"c), .Nombre_Apellidos = nombre, .Nif = nif, .Población = "Madrid", .Provincia = "Madrid", .Teléfono = "911111111", .BORRADO = "NO "}
@@ -127,7 +63,7 @@ Public Class GarleMex_Inmuebles
     ' A saved property of the card, with its first owner.
     Private Function Ficha_Guardada(carpeta As String, situacion As String) As Ficha_Inmueble
         Preparar(carpeta)
-        Escribir("Propietarios01", {Propietario("GARCIA LOPEZ, ANA", "111A")})
+        Escribir_Registros("Propietarios01.dat", 1, {Propietario("GARCIA LOPEZ, ANA", "111A")})
         Dim F As New Ficha_Inmueble With {.Inmueble_de_un_Propietario = "00000001"}
         F.Show()
         F.ComboBox_situacion_Inmueble.Text = situacion
@@ -153,7 +89,7 @@ Public Class GarleMex_Inmuebles
     <Fact>
     Public Sub Buscar_inmuebles_por_criterio_y_filtros()
         Preparar("002_inmuebles_buscar")
-        Escribir("Propietarios01", {Propietario("GARCIA LOPEZ, ANA", "111A"), Propietario("PEREZ RUIZ, JUAN", "222B", 2)})
+        Escribir_Registros("Propietarios01.dat", 1, {Propietario("GARCIA LOPEZ, ANA", "111A"), Propietario("PEREZ RUIZ, JUAN", "222B", 2)})
         Dim Uno = Inmueble(1, "Venta", "00000001")
         Uno.SituacionInmueble_Planta = "2"
         Dim Dos = Inmueble(2, "Alquiler", "00000002")
@@ -162,7 +98,7 @@ Public Class GarleMex_Inmuebles
         Tres.SituacionInmueble_Planta = "9"
         Tres.Tipo_Inmueble = "Local"
         Tres.SituacionInmueble_Calle = "Sol"
-        Escribir("Inmuebles01", {Uno, Dos, Tres})
+        Escribir_Registros("Inmuebles01.dat", 1, {Uno, Dos, Tres})
         Dim G As New Gestion_Inmuebles
         G.Show()
 
@@ -201,10 +137,10 @@ Public Class GarleMex_Inmuebles
     <Fact>
     Public Sub Listar_todos_los_inmuebles_menos_los_borrados()
         Preparar("002_inmuebles_todos")
-        Escribir("Propietarios01", {Propietario("GARCIA LOPEZ, ANA", "111A")})
+        Escribir_Registros("Propietarios01.dat", 1, {Propietario("GARCIA LOPEZ, ANA", "111A")})
         Dim Borrado = Inmueble(2, "Venta")
         Borrado.BORRADO = "SI "
-        Escribir("Inmuebles01", {Inmueble(1, "Venta", "00000001"), Borrado, Inmueble(3, "Alquiler")})
+        Escribir_Registros("Inmuebles01.dat", 1, {Inmueble(1, "Venta", "00000001"), Borrado, Inmueble(3, "Alquiler")})
         Dim G As New Gestion_Inmuebles
         G.Show()
         Pulsar(G.Button_VerTodo)
@@ -216,7 +152,7 @@ Public Class GarleMex_Inmuebles
     <Fact>
     Public Sub Nuevo_inmueble_abre_la_ficha_en_blanco()
         Preparar("002_inmuebles_nuevo")
-        Escribir("Inmuebles01", {Inmueble(1, "Venta")})
+        Escribir_Registros("Inmuebles01.dat", 1, {Inmueble(1, "Venta")})
         G2.Numero_Registro_Documento = "00000099"
         Dim G As New Gestion_Inmuebles
         G.Show()
@@ -239,7 +175,7 @@ Public Class GarleMex_Inmuebles
         Pulsar(G.Button_Editar_Seleccionado)
         Assert.InRange(Reloj.ElapsedMilliseconds, 5500, 9000)
         Assert.Equal(1, Abierto(Of Ficha_Inmueble).Numero_de_Inmueble_al_Abrir)
-        Registro_al_Dia()
+        Registro_al_Dia(PEDIDO)
         Reloj.Restart()
         Evento(G.GridControl_Lista_Inmuebles, "OnDoubleClick", EventArgs.Empty)
         Assert.InRange(Reloj.ElapsedMilliseconds, 0, 3000)
@@ -249,14 +185,13 @@ Public Class GarleMex_Inmuebles
     <Fact>
     Public Sub Imprimir_la_lista_de_inmuebles()
         Preparar("002_inmuebles_imprimir")
-        Escribir("Inmuebles01", {Inmueble(1, "Venta")})
-        Dim Salida = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
-        Dim Antes = If(Directory.Exists(Salida), Directory.GetFiles(Salida).Length, 0)
+        Escribir_Registros("Inmuebles01.dat", 1, {Inmueble(1, "Venta")})
+        Dim Antes = Impresas()
         Dim G As New Gestion_Inmuebles
         G.Show()
         Pulsar(G.Button_VerTodo)
         Pulsar(G.Picture_Impresora)
-        Assert.True(Esperar(Function() Directory.Exists(Salida) AndAlso Directory.GetFiles(Salida).Length > Antes, 20000))
+        Assert.True(Esperar(Function() Impresas() > Antes, 20000))
     End Sub
 
     ' The caption clicked offers the fields; the one chosen fills the column; the button goes.
@@ -265,7 +200,7 @@ Public Class GarleMex_Inmuebles
         Preparar("002_inmuebles_columna")
         Dim Uno = Inmueble(1, "Venta")
         Uno.SituacionInmueble_Zona = "Centro"
-        Escribir("Inmuebles01", {Uno})
+        Escribir_Registros("Inmuebles01.dat", 1, {Uno})
         Dim G As New Gestion_Inmuebles
         G.Show()
         Pulsar(G.Button_VerTodo)
@@ -288,8 +223,8 @@ Public Class GarleMex_Inmuebles
     <Fact>
     Public Sub Asociar_el_inmueble_elegido_a_una_visita()
         Preparar("002_inmuebles_visita")
-        Escribir("Inmuebles01", {Inmueble(1, "Venta"), Inmueble(2, "Alquiler")})
-        Registro_al_Dia()
+        Escribir_Registros("Inmuebles01.dat", 1, {Inmueble(1, "Venta"), Inmueble(2, "Alquiler")})
+        Registro_al_Dia(PEDIDO)
         Dim G As New Gestion_Inmuebles
         G.Show()
         G.Button_AsociarInmueblealaVisita.Visible = True
@@ -304,18 +239,18 @@ Public Class GarleMex_Inmuebles
     <Fact>
     Public Sub Compactar_inmuebles_y_propietarios()
         Preparar("002_inmuebles_compactar")
-        Escribir("Inmuebles01", {Inmueble(1, "Venta"), Inmueble(2, ""), Inmueble(3, "Alquiler")})
+        Escribir_Registros("Inmuebles01.dat", 1, {Inmueble(1, "Venta"), Inmueble(2, ""), Inmueble(3, "Alquiler")})
         Dim Sin_Numero = Propietario("PEREZ RUIZ, JUAN", "222B", 0)
         Dim Con_Numero = Propietario("GARCIA LOPEZ, ANA", "111A", 2)
-        Escribir("Propietarios01", {Sin_Numero, Con_Numero})
+        Escribir_Registros("Propietarios01.dat", 1, {Sin_Numero, Con_Numero})
         Dim G As New Gestion_Inmuebles
         G.Show()
         Pulsar(G.Button1)
         Pulsar(G.Button2)
         Assert.Equal(2, FileLen("C:\LorleTorCloud\Data\Inmuebles01_2.dat") \ Len(New Estructura_Inmueble01))
-        Assert.Equal("00000003", Leer(Of Estructura_Inmueble01)("Inmuebles01_2", 2).REFERENCIA)
+        Assert.Equal("00000003", Leer_Registro(Of Estructura_Inmueble01)("Inmuebles01_2.dat", 2).REFERENCIA)
         Assert.Equal(1, FileLen("C:\LorleTorCloud\Data\Propietarios01_2.dat") \ Len(New Estructura_Propietario01))
-        Assert.Equal("GARCIA LOPEZ, ANA", Leer(Of Estructura_Propietario01)("Propietarios01_2", 1).Nombre_Apellidos.Trim)
+        Assert.Equal("GARCIA LOPEZ, ANA", Leer_Registro(Of Estructura_Propietario01)("Propietarios01_2.dat", 1).Nombre_Apellidos.Trim)
     End Sub
 #End Region
 
@@ -323,14 +258,14 @@ Public Class GarleMex_Inmuebles
     <Fact>
     Public Sub La_ficha_carga_el_inmueble_sus_propietarios_clientes_y_estado()
         Preparar("002_ficha_carga")
-        Escribir("Propietarios01", {Propietario("GARCIA LOPEZ, ANA", "111A")})
-        Escribir("Clientes01", {Cliente("PEREZ RUIZ, JUAN", "Venta", "Compra Inmueble"), Cliente("DIAZ SANZ, EVA", "Alquiler", "Interesado en Alquilar")})
+        Escribir_Registros("Propietarios01.dat", 1, {Propietario("GARCIA LOPEZ, ANA", "111A")})
+        Escribir_Registros("Clientes01.dat", 1, {Cliente("PEREZ RUIZ, JUAN", "Venta", "Compra Inmueble"), Cliente("DIAZ SANZ, EVA", "Alquiler", "Interesado en Alquilar")})
         Dim Uno = Inmueble(1, "Vendido", "00000001", "00000001", "00000002")
         Uno.Caracteristicas_Calificacion_Energetica = "C"
         Uno.Instalaciones_de_Gas = "SI"
         Uno.Ventas_Fecha_de_Venta = "15/03/2024"
         Uno.Aviso_Texto = "Llamar"
-        Escribir("Inmuebles01", {Uno})
+        Escribir_Registros("Inmuebles01.dat", 1, {Uno})
         Dim F As New Ficha_Inmueble With {.referencia_seleccionada = "1"}
         F.Show()
         Assert.Equal("Mayor", F.TextBox_Situacion_Calle.Text)
@@ -355,8 +290,8 @@ Public Class GarleMex_Inmuebles
     <Fact>
     Public Sub Guardar_un_inmueble_nuevo_y_cambiarlo()
         Preparar("002_ficha_guardar")
-        Escribir("Propietarios01", {Propietario("GARCIA LOPEZ, ANA", "111A")})
-        Escribir("Inmuebles01", {Inmueble(1, "Venta")})
+        Escribir_Registros("Propietarios01.dat", 1, {Propietario("GARCIA LOPEZ, ANA", "111A")})
+        Escribir_Registros("Inmuebles01.dat", 1, {Inmueble(1, "Venta")})
         Dim F As New Ficha_Inmueble With {.Inmueble_de_un_Propietario = "00000001"}
         F.Show()
         Assert.Equal("Provisional : 00000002", F.TextBox_ReferenciaAutomatica.Text)
@@ -368,13 +303,13 @@ Public Class GarleMex_Inmuebles
         F.CheckBox_Caracteristicas_PisoNuevo.Checked = True
         Assert.True(F.GUARDAR)
         Pulsar(F.Button_GuardarInmueble)
-        Dim Guardado = Leer(Of Estructura_Inmueble01)("Inmuebles01", 2)
+        Dim Guardado = Leer_Registro(Of Estructura_Inmueble01)("Inmuebles01.dat", 2)
         Assert.Equal("00000002", Guardado.REFERENCIA)
         Assert.Equal("AG-7", Guardado.REFERENCIA_INMOBILIARIA.Trim)
         Assert.Equal("00000001", Guardado.REFERENCIA_PROPIETARIO.Trim)
         Assert.Equal("Toledo", Guardado.SituacionInmueble_Localidad.Trim)
         Assert.Equal("SI", Guardado.Caracteristicas_Piso_Nuevo)
-        Assert.Contains(">Toledo</SituacionInmueble_Localidad>", En_el_Servicio("Inmuebles01", 2))
+        Assert.Contains(">Toledo</SituacionInmueble_Localidad>", En_el_Servicio(PEDIDO, "Inmuebles01", 2))
         Assert.Equal("00000002", F.TextBox_ReferenciaAutomatica.Text)
         Assert.False(F.GUARDAR)
 
@@ -387,8 +322,8 @@ Public Class GarleMex_Inmuebles
         End Using
         Assert.False(F.IsDisposed)
         Assert.Equal(2, FileLen("C:\LorleTorCloud\Data\Inmuebles01.dat") \ Len(Guardado))
-        Assert.Equal("Avila", Leer(Of Estructura_Inmueble01)("Inmuebles01", 2).SituacionInmueble_Localidad.Trim)
-        Assert.Equal("00000002", Leer(Of Estructura_Inmueble01)("Inmuebles01", 2).REFERENCIA_INMOBILIARIA.Trim)
+        Assert.Equal("Avila", Leer_Registro(Of Estructura_Inmueble01)("Inmuebles01.dat", 2).SituacionInmueble_Localidad.Trim)
+        Assert.Equal("00000002", Leer_Registro(Of Estructura_Inmueble01)("Inmuebles01.dat", 2).REFERENCIA_INMOBILIARIA.Trim)
         ' The card kept open is still that property's.
         Pulsar(F.Button_GuardarInmueble)
         Assert.Equal(2, FileLen("C:\LorleTorCloud\Data\Inmuebles01.dat") \ Len(Guardado))
@@ -445,7 +380,7 @@ Public Class GarleMex_Inmuebles
     <Fact>
     Public Sub Vender_y_deshacer_la_venta()
         Dim F = Ficha_Guardada("002_ficha_venta", "Venta")
-        Escribir("Clientes01", {Cliente("PEREZ RUIZ, JUAN", "Venta", "Interesado en Comprar"), Cliente("DIAZ SANZ, EVA", "Venta", "Interesado en Comprar")})
+        Escribir_Registros("Clientes01.dat", 1, {Cliente("PEREZ RUIZ, JUAN", "Venta", "Interesado en Comprar"), Cliente("DIAZ SANZ, EVA", "Venta", "Interesado en Comprar")})
         Using D As New Dialogos()
             Pulsar(F.ButtonRealizarVenta)
             Assert.Equal({"Para poder poner el Inmueble como Vendido, es preciso asignarle al menos un Comprador"}, D.Mensajes)
@@ -462,23 +397,23 @@ Public Class GarleMex_Inmuebles
         F.Date_Venta_FechaVenta.EditValue = New Date(2024, 3, 15)
         F.TextBox_Venta_ImporteVenta.Text = "90000"
         Pulsar(F.ButtonRealizarVenta)
-        Assert.Equal("Vendido", Leer(Of Estructura_Inmueble01)("Inmuebles01", 1).Situación_del_Inmueble.Trim)
-        Assert.Equal("Compra Inmueble", Leer(Of Estructura_Clientes01)("Clientes01", 1).SITUACION_CLIENTE.Trim)
+        Assert.Equal("Vendido", Leer_Registro(Of Estructura_Inmueble01)("Inmuebles01.dat", 1).Situación_del_Inmueble.Trim)
+        Assert.Equal("Compra Inmueble", Leer_Registro(Of Estructura_Clientes01)("Clientes01.dat", 1).SITUACION_CLIENTE.Trim)
         Assert.True(F.Button_DeshacerVenta.Enabled)
         Assert.False(F.Button_Alquiler.Enabled)
         Using D As New Dialogos(DialogResult.OK)
             Pulsar(F.Button_DeshacerVenta)
         End Using
-        Assert.Equal("Venta", Leer(Of Estructura_Inmueble01)("Inmuebles01", 1).Situación_del_Inmueble.Trim)
-        Assert.Equal("Interesado en Comprar", Leer(Of Estructura_Clientes01)("Clientes01", 1).SITUACION_CLIENTE.Trim)
+        Assert.Equal("Venta", Leer_Registro(Of Estructura_Inmueble01)("Inmuebles01.dat", 1).Situación_del_Inmueble.Trim)
+        Assert.Equal("Interesado en Comprar", Leer_Registro(Of Estructura_Clientes01)("Clientes01.dat", 1).SITUACION_CLIENTE.Trim)
         Assert.False(F.PictureBox_Estado.Visible)
 
         F.TextBox_Venta_Reserva.Text = "3000"
         Pulsar(F.Button_Reservar_Venta)
-        Assert.Equal("Venta Reservado", Leer(Of Estructura_Inmueble01)("Inmuebles01", 1).Situación_del_Inmueble.Trim)
+        Assert.Equal("Venta Reservado", Leer_Registro(Of Estructura_Inmueble01)("Inmuebles01.dat", 1).Situación_del_Inmueble.Trim)
         Assert.Equal("Quitar Reserva", F.Button_Reservar_Venta.Text)
         Pulsar(F.Button_Reservar_Venta)
-        Assert.Equal("Venta", Leer(Of Estructura_Inmueble01)("Inmuebles01", 1).Situación_del_Inmueble.Trim)
+        Assert.Equal("Venta", Leer_Registro(Of Estructura_Inmueble01)("Inmuebles01.dat", 1).Situación_del_Inmueble.Trim)
 
         Pulsar(F.Button_NuevoComprador)
         Dim Clientes = Abierto(Of Gestión_Clientes)()
@@ -491,7 +426,7 @@ Public Class GarleMex_Inmuebles
         F.TabControl1.SelectedIndex = 1
         F.ListView_Lista_Compradores.Items(0).Selected = True
         Pulsar(F.SimpleButton5)
-        Assert.Equal("00000002", Leer(Of Estructura_Inmueble01)("Inmuebles01", 1).REFERENCIA_CLIENTES_COMPRAR.Trim)
+        Assert.Equal("00000002", Leer_Registro(Of Estructura_Inmueble01)("Inmuebles01.dat", 1).REFERENCIA_CLIENTES_COMPRAR.Trim)
     End Sub
 
     ' The tenants picked in Gestión_Clientes, the rent checked, made (tenant's state) and undone,
@@ -499,7 +434,7 @@ Public Class GarleMex_Inmuebles
     <Fact>
     Public Sub Alquilar_y_deshacer_el_alquiler()
         Dim F = Ficha_Guardada("002_ficha_alquiler", "Alquiler")
-        Escribir("Clientes01", {Cliente("PEREZ RUIZ, JUAN", "Alquiler", "Interesado en Alquilar")})
+        Escribir_Registros("Clientes01.dat", 1, {Cliente("PEREZ RUIZ, JUAN", "Alquiler", "Interesado en Alquilar")})
         Pulsar(F.Button_NuevoInquilino)
         Dim Clientes = Abierto(Of Gestión_Clientes)()
         Pulsar(Clientes.Button_BuscarTodos)
@@ -517,25 +452,25 @@ Public Class GarleMex_Inmuebles
         F.Date_Alquiler_FechaAL.EditValue = New Date(2025, 1, 1)
         F.TextBox_Alquiler_ImporteNeto.Text = "600"
         Pulsar(F.Button_Realizar_Alquiler)
-        Assert.Equal("Alquilado", Leer(Of Estructura_Inmueble01)("Inmuebles01", 1).Situación_del_Inmueble.Trim)
-        Assert.Equal("Alquila Inmueble", Leer(Of Estructura_Clientes01)("Clientes01", 1).SITUACION_CLIENTE.Trim)
+        Assert.Equal("Alquilado", Leer_Registro(Of Estructura_Inmueble01)("Inmuebles01.dat", 1).Situación_del_Inmueble.Trim)
+        Assert.Equal("Alquila Inmueble", Leer_Registro(Of Estructura_Clientes01)("Clientes01.dat", 1).SITUACION_CLIENTE.Trim)
         Assert.False(F.Button_Venta.Enabled)
         Using D As New Dialogos(DialogResult.OK)
             Pulsar(F.Button_Deshacer_Alquiler)
         End Using
-        Assert.Equal("Alquiler", Leer(Of Estructura_Inmueble01)("Inmuebles01", 1).Situación_del_Inmueble.Trim)
-        Assert.Equal("Interesado en Alquilar", Leer(Of Estructura_Clientes01)("Clientes01", 1).SITUACION_CLIENTE.Trim)
+        Assert.Equal("Alquiler", Leer_Registro(Of Estructura_Inmueble01)("Inmuebles01.dat", 1).Situación_del_Inmueble.Trim)
+        Assert.Equal("Interesado en Alquilar", Leer_Registro(Of Estructura_Clientes01)("Clientes01.dat", 1).SITUACION_CLIENTE.Trim)
 
         F.TextBox_ReservaAlquiler.Text = "600"
         Pulsar(F.Button_Reservar_Alquiler)
-        Assert.Equal("Alquiler Reservado", Leer(Of Estructura_Inmueble01)("Inmuebles01", 1).Situación_del_Inmueble.Trim)
+        Assert.Equal("Alquiler Reservado", Leer_Registro(Of Estructura_Inmueble01)("Inmuebles01.dat", 1).Situación_del_Inmueble.Trim)
         Assert.True(F.PictureBox_Estado.Visible)
 
         Pulsar(F.Button_Alquiler)
         F.TabAlquiler.SelectedIndex = 1
         F.ListView_Lista_Arrendatarios.Items(0).Selected = True
         Pulsar(F.SimpleButton3)
-        Assert.Equal("", Leer(Of Estructura_Inmueble01)("Inmuebles01", 1).REFERENCIA_CLIENTES_ALQUILAN.Trim)
+        Assert.Equal("", Leer_Registro(Of Estructura_Inmueble01)("Inmuebles01.dat", 1).REFERENCIA_CLIENTES_ALQUILAN.Trim)
     End Sub
 
     ' The payments give the sum, red and with "=" while not the sale amount; VAT, total and
@@ -583,7 +518,7 @@ Public Class GarleMex_Inmuebles
     <Fact>
     Public Sub Anadir_editar_y_quitar_propietarios()
         Preparar("002_ficha_propietarios")
-        Escribir("Propietarios01", {Propietario("GARCIA LOPEZ, ANA", "111A"), Propietario("PEREZ RUIZ, JUAN", "222B", 2)})
+        Escribir_Registros("Propietarios01.dat", 1, {Propietario("GARCIA LOPEZ, ANA", "111A"), Propietario("PEREZ RUIZ, JUAN", "222B", 2)})
         Dim F As New Ficha_Inmueble
         F.Show()
         Pulsar(F.Button_Propietarios)
@@ -607,8 +542,8 @@ Public Class GarleMex_Inmuebles
     <Fact>
     Public Sub Las_visitas_del_inmueble_se_listan_abren_y_crean()
         Dim F = Ficha_Guardada("002_ficha_visitas", "Venta")
-        Escribir("Clientes01", {Cliente("PEREZ RUIZ, JUAN", "Venta", "Interesado en Comprar")})
-        Escribir("Visitas01", {New Estructura_Visitas01 With {.REFERENCIA = "00000001", .REFERENCIA_Inmueble = "00000001", .REFERENCIA_Cliente = "00000001", .Fecha_Prevista = "20/03/2024", .Interesado = "SI", .BORRADO = "NO "},
+        Escribir_Registros("Clientes01.dat", 1, {Cliente("PEREZ RUIZ, JUAN", "Venta", "Interesado en Comprar")})
+        Escribir_Registros("Visitas01.dat", 1, {New Estructura_Visitas01 With {.REFERENCIA = "00000001", .REFERENCIA_Inmueble = "00000001", .REFERENCIA_Cliente = "00000001", .Fecha_Prevista = "20/03/2024", .Interesado = "SI", .BORRADO = "NO "},
                                New Estructura_Visitas01 With {.REFERENCIA = "00000002", .REFERENCIA_Inmueble = "00000005", .REFERENCIA_Cliente = "00000001", .BORRADO = "NO "}})
         Pulsar(F.Button_Interesados)
         Assert.Equal({"PEREZ RUIZ, JUAN"}, Textos(F.GridControl_Lista_Visitas, "NombreCliente"))
@@ -629,7 +564,7 @@ Public Class GarleMex_Inmuebles
     <Fact>
     Public Sub Las_plantillas_de_alquiler_y_venta_se_abren_en_el_editor()
         Dim F = Ficha_Guardada("002_ficha_plantillas", "Venta o Alquiler")
-        Escribir("Clientes01", {Cliente("PEREZ RUIZ, JUAN", "Alquiler", "Interesado en Alquilar")})
+        Escribir_Registros("Clientes01.dat", 1, {Cliente("PEREZ RUIZ, JUAN", "Alquiler", "Interesado en Alquilar")})
         Directory.CreateDirectory(Path.Combine(Ftp, "Contratos_Documentos"))
         File.WriteAllText(Path.Combine(Ftp, "Contratos_Documentos", "CONTRATO.rtf"), "{\rtf1 Contrato}")
         F.ListView_Lista_Arrendatarios.Items.Add("PEREZ RUIZ, JUAN").SubItems.Add("1")
@@ -680,8 +615,8 @@ Public Class GarleMex_Inmuebles
             Assert.Equal({"¿Desea Realmente borrar este Inmueble?", "El Inmueble ha sido BORRADO con EXITO"}, D.Mensajes)
         End Using
         Assert.True(F.IsDisposed)
-        Assert.Equal("SI ", Leer(Of Estructura_Inmueble01)("Inmuebles01", 1).BORRADO)
-        Assert.Contains(">SI </BORRADO>", En_el_Servicio("Inmuebles01", 1))
+        Assert.Equal("SI ", Leer_Registro(Of Estructura_Inmueble01)("Inmuebles01.dat", 1).BORRADO)
+        Assert.Contains(">SI </BORRADO>", En_el_Servicio(PEDIDO, "Inmuebles01", 1))
         Dim G As New Gestion_Inmuebles
         G.Show()
         Pulsar(G.Button_VerTodo)

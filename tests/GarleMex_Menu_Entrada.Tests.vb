@@ -2,60 +2,54 @@
 ' for its sign-in through Msg\Msg.Msg, and the helpers that the 002 tests share.
 Imports System.IO
 Imports GarleMex
+Imports G2 = GarleMex.Modulo_Variables_Globales
 Imports V = GarleMex.Variables_Globales
 
 Public Module Ayudas_002
 
-    ' Mono's settings provider doesn't read the test domain's config file: 002's settings are
-    ' taken from tests/App.config here.
-    Private Ajustados As Boolean
-
-    Public Sub Ajustes_002()
-        If Ajustados Then Exit Sub
-        Dim Seccion = CType(Configuration.ConfigurationManager.GetSection("applicationSettings/GarleMex.My.MySettings"), Configuration.ClientSettingsSection)
-        For Each Ajuste As Configuration.SettingElement In Seccion.Settings
-            GarleMex.My.MySettings.Default(Ajuste.Name) = Ajuste.Value.ValueXml.InnerText
-        Next
-        Ajustados = True
+    ' A fresh run folder and an order's globals as the start leaves them: its key, the stand-ins'
+    ' addresses and the user (ana and the order's last two digits).
+    Public Sub Pedido_GarleMex(carpeta As String, pedido As String)
+        Carpeta_de_Prueba(carpeta)
+        V.PEDIDO_NUMERO = pedido
+        G2.CLAVE_LARGA_PEDIDO = Funciones_Globales.Calcula_Nueva_Clave_OJO_Segurity_Online(pedido, Funciones_Globales.Clave_OJO(pedido))
+        V.URL_Servicios = "http://localhost/Servicio_Web_LorleTor/service1.asmx"
+        G2.URL_Servicios_Documentos = "http://localhost/Servicio_Web_LorleTor/Service_Documentos.asmx"
+        G2.URL_Servicios_Fotos = "http://localhost/Servicio_Web_LorleTor/Service_Fotos.asmx"
+        G2.URL_Servicios_Videos = "http://localhost/Servicio_Web_LorleTor/Service_Videos.asmx"
+        V.DOMINIO_FTP = "ftp.localhost"
+        G2.Nombre_Usuario = "ana" & Right(pedido, 2)
     End Sub
 
-    ' A click on a control, through the handlers joined to its Click event.
-    Public Sub Pulsar(control As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
-    End Sub
-
-    ' The jobs that end the program (End) run in a child test process: this test method again,
-    ' in the same folder, with Hijo set there. Returns the child's exit code.
-    Public ReadOnly Hijo As String = Environment.GetEnvironmentVariable("GARLEMEX_HIJO")
-
-    Public Function En_Otro_Proceso(metodo As String) As Integer
-        Dim Inicio As New ProcessStartInfo("mono", """" & Environment.GetCommandLineArgs()(0) & """ """ & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Tests.dll") & """ -method " & metodo) With {.UseShellExecute = False, .RedirectStandardOutput = True}
-        Inicio.EnvironmentVariables("GARLEMEX_HIJO") = Environment.CurrentDirectory
-        Using P = Process.Start(Inicio)
-            P.StandardOutput.ReadToEnd()
-            P.WaitForExit()
-            Return P.ExitCode
-        End Using
+    ' What the data stand-in keeps of a record of the order.
+    Public Function En_el_Servicio(pedido As String, tabla As String, numero As Integer) As String
+        Dim F = Path.Combine(Datos_Stubs, "LorleTor_" & pedido & "_" & tabla & "_" & numero & ".xml")
+        Return If(File.Exists(F), File.ReadAllText(F), "")
     End Function
 
-    ' Closes the forms a test opened, without closing the menu: its FormClosed ends the program.
-    Public Sub Cerrar_Formularios()
-        For Each F In Application.OpenForms.Cast(Of Form)().ToList()
-            If TypeOf F Is Menu_Principal Then F.Hide() : F.Dispose() Else F.Close()
-        Next
+    ' The registry position the synchroniser would keep: every change of the order known, none in use.
+    Public Sub Registro_al_Dia(pedido As String)
+        Dim F = Path.Combine(Datos_Stubs, "LorleTor_" & pedido & "_Registro.txt")
+        Escribir_Registros("C:\LorleTorCloud\Registro\RegistroUsuario.reg", 1, New V.Estructura_RegistroUsuario With {.NumeroRegistroActual = CStr(If(File.Exists(F), File.ReadAllLines(F).Length, 0))})
     End Sub
+
+    ' A row of a grid chosen (its first visible cell), and the texts of a field in its rows.
+    Public Sub Elegir(rejilla As DevExpress.XtraGrid.GridControl, fila As Integer)
+        rejilla.CurrentCell = rejilla.Rows(fila).Cells(rejilla.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Visible).Index)
+    End Sub
+
+    Public Function Textos(rejilla As DevExpress.XtraGrid.GridControl, campo As String) As String()
+        Dim Vista = CType(rejilla.MainView, DevExpress.XtraGrid.Views.Base.ColumnView)
+        Return Enumerable.Range(0, Vista.RowCount).Select(Function(i) Vista.GetRowCellDisplayText(i, campo)).ToArray()
+    End Function
 
 End Module
 
 Public Class GarleMex_Menu_Entrada
     Implements IDisposable
 
-    Public Sub New()
-        Ajustes_002()
-    End Sub
-
     Public Sub Dispose() Implements IDisposable.Dispose
-        Cerrar_Formularios()
+        Cerrar_Formularios(GetType(Menu_Principal))
     End Sub
 
     <Fact>
@@ -68,14 +62,14 @@ Public Class GarleMex_Menu_Entrada
         Dim Sincronizadores = Function() Process.GetProcesses().Where(Function(P) P.Id <> Process.GetCurrentProcess().Id AndAlso Entorno(P).Contains("GARLEMEX_PRUEBA=" & Carpeta)).ToList()
         Try
             Assert.True(Directory.Exists("C:\LorleTorCloud\Data\Referencias"))
-            Assert.Equal("PETICION", Trim(Lee_Msg(3).Mensaje))
+            Assert.Equal("PETICION", Trim(Msg_Msg("C:\LorleTorCloud", 3).Mensaje))
             ' The synchroniser, started from GarleMex's folder in this folder, keeps the heartbeat.
-            Assert.True(Esperar(Function() Math.Abs(DateDiff("s", CDate(Trim(Lee_Msg(1).DiaHora)), Now)) <= 3, 20000))
+            Assert.True(Esperar(Function() Math.Abs(DateDiff("s", CDate(Trim(Msg_Msg("C:\LorleTorCloud", 1).DiaHora)), Now)) <= 3, 20000))
             Assert.Equal(1, Sincronizadores().Count)
             Assert.False(Application.OpenForms.OfType(Of Menu_Principal).Any())
 
             ' Its sign-in answers "DENTRO": the order number is read and the menu opens.
-            Escribe_Msg_GarleMex(3, "", "DENTRO")
+            Msg_Msg("C:\LorleTorCloud", 3, "DENTRO")
             Assert.True(Esperar(Function() Application.OpenForms.OfType(Of Menu_Principal).Any(Function(M) M.Visible)))
             Assert.False(F.Visible)
             Assert.Equal("", V.PEDIDO_NUMERO)
@@ -85,6 +79,7 @@ Public Class GarleMex_Menu_Entrada
                 P.Kill()
                 P.WaitForExit()
             Next
+            Environment.SetEnvironmentVariable("GARLEMEX_PRUEBA", Nothing)
         End Try
     End Sub
 

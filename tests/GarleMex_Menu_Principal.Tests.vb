@@ -16,22 +16,15 @@ Public Class GarleMex_Menu_Principal
 
     Private M As Menu_Principal
 
-    Public Sub New()
-        Ajustes_002()
-    End Sub
-
     Public Sub Dispose() Implements IDisposable.Dispose
-        Cerrar_Formularios()
+        Cerrar_Formularios(GetType(Menu_Principal))
     End Sub
 
-    ' A new run folder (or the current one; Hijo's in a child process), the user and the
+    ' A new run folder (or the current one; the parent's in a child process), the user and the
     ' permissions granted (numbers of Registro\Ghhj.kjn), and the menu opened for an order.
     Private Sub Abrir_Menu(carpeta As String, pedido As String, ParamArray permisos() As Integer)
-        If carpeta IsNot Nothing Then Carpeta_de_Prueba(carpeta) Else If Hijo IsNot Nothing Then Environment.CurrentDirectory = Hijo
-        Dim Usuario As New G2.Estructura_A20 With {.A20 = "ana02"}
-        FileOpen(1, "C:\LorleTorCloud\Registro\UserActual.usr", OpenMode.Random, OpenAccess.Write, OpenShare.Shared, Len(Usuario))
-        FilePut(1, Usuario, 1)
-        FileClose(1)
+        If carpeta IsNot Nothing Then Carpeta_de_Prueba(carpeta) Else En_el_Hijo()
+        Escribir_Registros("C:\LorleTorCloud\Registro\UserActual.usr", 1, New G2.Estructura_A20 With {.A20 = "ana02"})
         Dim Permiso As New Estructura_A With {.A = "S"}
         FileOpen(1, "C:\LorleTorCloud\Registro\Ghhj.kjn", OpenMode.Random, OpenAccess.Write, OpenShare.Shared, Len(Permiso))
         For Each N In permisos
@@ -50,14 +43,8 @@ Public Class GarleMex_Menu_Principal
     <Fact>
     Public Sub Carga_dominio_usuario_permisos_y_datos_y_cada_icono_abre_su_formulario()
         Carpeta_de_Prueba("002_menu")
-        Dim Datos As New Estructura_Inmobiliaria_Datos With {.Referencia_Inmobiliaria_Automática = "SI"}
-        FileOpen(1, "C:\LorleTorCloud\Data\DatosInmobiliaria.dat", OpenMode.Random, OpenAccess.Write, OpenShare.Shared, Len(Datos))
-        FilePut(1, Datos, 1)
-        FileClose(1)
-        Dim Tipo As New Modulo_OtrosDatos.Estructura_Tipos_de_Inmuebles With {.Tipo_Inmueble = "Todos", .Tipo_Inmueble_Abreviatura = "TOD", .Visible = "SI", .BORRADO = "   "}
-        FileOpen(1, "C:\LorleTorCloud\Data\Tipos_de_Inmuebles.dat", OpenMode.Random, OpenAccess.Write, OpenShare.Shared, Len(Tipo))
-        FilePut(1, Tipo, 1)
-        FileClose(1)
+        Escribir_Registros("DatosInmobiliaria.dat", 1, New Estructura_Inmobiliaria_Datos With {.Referencia_Inmobiliaria_Automática = "SI"})
+        Escribir_Registros("Tipos_de_Inmuebles.dat", 1, New Modulo_OtrosDatos.Estructura_Tipos_de_Inmuebles With {.Tipo_Inmueble = "Todos", .Tipo_Inmueble_Abreviatura = "TOD", .Visible = "SI", .BORRADO = "   "})
         Abrir_Menu(Nothing, "00000201", 1)
 
         Assert.Equal("ftp.localhost", V.DOMINIO_FTP)
@@ -96,7 +83,7 @@ Public Class GarleMex_Menu_Principal
     <Fact>
     Public Sub Contratar_la_demo_deja_la_marca_y_termina()
         G2.DEMO_LorleTor = True
-        If Hijo IsNot Nothing Then
+        If En_el_Hijo() Then
             Abrir_Menu(Nothing, "11000201")
             M.Button_CONTRATAR_DEMO.PerformClick()
             Exit Sub
@@ -104,28 +91,24 @@ Public Class GarleMex_Menu_Principal
         Abrir_Menu("002_demo", "11000201")
         Assert.True(M.Button_CONTRATAR_DEMO.Visible)
         Assert.True(M.Label_DEMO.Visible)
-        Cerrar_Formularios()
+        Cerrar_Formularios(GetType(Menu_Principal))
         Abrir_Menu("002_demo", "00000201")
         Assert.False(M.Button_CONTRATAR_DEMO.Visible)
         G2.DEMO_LorleTor = False
 
-        Assert.Equal(0, En_Otro_Proceso("Pruebas.GarleMex_Menu_Principal.Contratar_la_demo_deja_la_marca_y_termina"))
-        Dim Marca As New G2.Estructura_A20
-        FileOpen(1, "C:\LorleTorCloud\Contratar_Demo.dat", OpenMode.Random, OpenAccess.Read, OpenShare.Shared, Len(Marca))
-        FileGet(1, Marca, 1)
-        FileClose(1)
-        Assert.Equal("CONTRATAR DEMO".PadRight(20), Marca.A20)
+        En_Otro_Proceso("Pruebas.GarleMex_Menu_Principal.Contratar_la_demo_deja_la_marca_y_termina")
+        Assert.Equal("CONTRATAR DEMO".PadRight(20), Leer_Registro(Of G2.Estructura_A20)("C:\LorleTorCloud\Contratar_Demo.dat", 1).A20)
     End Sub
 
     <Fact>
     Public Sub Cerrar_el_menu_termina_el_programa()
-        If Hijo IsNot Nothing Then
+        If En_el_Hijo() Then
             Abrir_Menu(Nothing, "00000201")
             M.Close()
             Assert.True(False, "the program goes on after the menu is closed")
         End If
         Carpeta_de_Prueba("002_cerrar")
-        Assert.Equal(0, En_Otro_Proceso("Pruebas.GarleMex_Menu_Principal.Cerrar_el_menu_termina_el_programa"))
+        En_Otro_Proceso("Pruebas.GarleMex_Menu_Principal.Cerrar_el_menu_termina_el_programa")
     End Sub
 
     <Fact>
@@ -141,27 +124,18 @@ Public Class GarleMex_Menu_Principal
         M.Button2.Visible = True
         M.Button2.PerformClick()
 
-        FileOpen(1, "C:\LorleTorCloud\Data\Inmuebles01_2.dat", OpenMode.Random, OpenAccess.Read, OpenShare.Shared, Len(Inmueble))
-        Assert.Equal(2, LOF(1) \ Len(Inmueble))
-        FileGet(1, Inmueble, 2)
-        FileClose(1)
-        Assert.Equal("00000003", Inmueble.REFERENCIA)
+        Assert.Equal(2, FileLen("C:\LorleTorCloud\Data\Inmuebles01_2.dat") \ Len(Inmueble))
+        Assert.Equal("00000003", Leer_Registro(Of Estructura_Inmueble01)("Inmuebles01_2.dat", 2).REFERENCIA)
     End Sub
 
     <Fact>
     Public Sub Convertir_los_modelos_publicitarios_al_formato_nuevo()
         Abrir_Menu("002_modelos", "00000201")
-        Dim Viejo As New Estructura_PaginaPublicitaria_OLD With {.Logo_X = 25, .Logo_W = 130}
-        FileOpen(1, "C:\LorleTorCloud\ModeloPublicitarios\Modelos.dat", OpenMode.Random, OpenAccess.Write, OpenShare.Shared, Len(Viejo))
-        FilePut(1, Viejo, 1)
-        FileClose(1)
+        Escribir_Registros("C:\LorleTorCloud\ModeloPublicitarios\Modelos.dat", 1, New Estructura_PaginaPublicitaria_OLD With {.Logo_X = 25, .Logo_W = 130})
         M.Button5.Visible = True
         M.Button5.PerformClick()
 
-        Dim Nuevo As Estructura_PaginaPublicitaria_TRANSITO
-        FileOpen(1, "C:\LorleTorCloud\ModeloPublicitarios\Modelos_New.dat", OpenMode.Random, OpenAccess.Read, OpenShare.Shared, Len(Nuevo))
-        FileGet(1, Nuevo, 1)
-        FileClose(1)
+        Dim Nuevo = Leer_Registro(Of Estructura_PaginaPublicitaria_TRANSITO)("C:\LorleTorCloud\ModeloPublicitarios\Modelos_New.dat", 1)
         Assert.Equal(25, Nuevo.OLD01.Logo_X)
         Assert.Equal(130, Nuevo.OLD01.Logo_W)
         Assert.Equal(50, Nuevo.Publicidad_Titulo_Folleto_H)

@@ -16,27 +16,16 @@ Public Class GarleMex_Propietarios_Clientes
     Private Const PEDIDO As String = "00000206"
     Private ReadOnly Ftp_Documentos As String = Path.Combine(Raiz, "run", "ftp", PEDIDO, "Documentos")
 
-    Public Sub New()
-        Ajustes_002()
-    End Sub
-
     Public Sub Dispose() Implements IDisposable.Dispose
         Using D As New Dialogos(Enumerable.Repeat(DialogResult.No, 20).ToArray())
-            Cerrar_Formularios()
+            Cerrar_Formularios(GetType(Menu_Principal))
         End Using
     End Sub
 
     ' A fresh run folder, the order's globals as the start sets them, no records of the order in
     ' the stand-ins, and the property types (the first, "all").
     Private Sub Preparar(carpeta As String)
-        Carpeta_de_Prueba(carpeta)
-        V.PEDIDO_NUMERO = PEDIDO
-        G2.CLAVE_LARGA_PEDIDO = GarleMex.Funciones_Globales.Calcula_Nueva_Clave_OJO_Segurity_Online(PEDIDO, GarleMex.Funciones_Globales.Clave_OJO(PEDIDO))
-        V.URL_Servicios = "http://localhost/Servicio_Web_LorleTor/service1.asmx"
-        G2.URL_Servicios_Documentos = "http://localhost/Servicio_Web_LorleTor/Service_Documentos.asmx"
-        G2.URL_Servicios_Fotos = "http://localhost/Servicio_Web_LorleTor/Service_Fotos.asmx"
-        G2.URL_Servicios_Videos = "http://localhost/Servicio_Web_LorleTor/Service_Videos.asmx"
-        V.DOMINIO_FTP = "ftp.localhost"
+        Pedido_GarleMex(carpeta, PEDIDO)
         For Each F In Directory.GetFiles(Datos_Stubs, "LorleTor_" & PEDIDO & "_*")
             File.Delete(F)
         Next
@@ -44,64 +33,17 @@ Public Class GarleMex_Propietarios_Clientes
         Dim Tipos() = {New Estructura_Tipos_de_Inmuebles With {.Tipo_Inmueble = "Todos", .Tipo_Inmueble_Abreviatura = "TO", .Visible = "SI"},
                        New Estructura_Tipos_de_Inmuebles With {.Tipo_Inmueble = "Piso", .Tipo_Inmueble_Abreviatura = "Pi", .Visible = "SI"},
                        New Estructura_Tipos_de_Inmuebles With {.Tipo_Inmueble = "Local", .Tipo_Inmueble_Abreviatura = "Lo", .Visible = "SI"}}
-        Escribir("Tipos_de_Inmuebles", Tipos)
+        Escribir_Registros("Tipos_de_Inmuebles.dat", 1, Tipos)
         Dim Zonas() = {New Estructura_Zonas_GruposClientes With {.Zonas = "Centro", .Zonas_Visible = "SI"},
                        New Estructura_Zonas_GruposClientes With {.Grupos_Clientes = "Inversores", .Grupos_Clientes_Visible = "SI"}}
-        Escribir("Zonas_GruposClientes", Zonas)
+        Escribir_Registros("Zonas_GruposClientes.dat", 1, Zonas)
     End Sub
-
-    Private Sub Escribir(Of T As Structure)(tabla As String, registros() As T)
-        Dim Fichero = FreeFile()
-        FileOpen(Fichero, "C:\LorleTorCloud\Data\" & tabla & ".dat", OpenMode.Random, OpenAccess.Write, OpenShare.Shared, Len(registros(0)))
-        For i = 0 To registros.Length - 1
-            Dim Registro As ValueType = registros(i)
-            FilePut(Fichero, Registro, i + 1)
-        Next
-        FileClose(Fichero)
-    End Sub
-
-    Private Function Leer(Of T As Structure)(tabla As String, numero As Integer) As T
-        Dim Registro As ValueType = New T
-        Dim Fichero = FreeFile()
-        FileOpen(Fichero, "C:\LorleTorCloud\Data\" & tabla & ".dat", OpenMode.Random, OpenAccess.Read, OpenShare.Shared, Len(Registro))
-        FileGet(Fichero, Registro, numero)
-        FileClose(Fichero)
-        Return CType(Registro, T)
-    End Function
-
-    ' What the data stand-in keeps of a record.
-    Private Function En_el_Servicio(tabla As String, numero As Integer) As String
-        Dim F = Path.Combine(Datos_Stubs, "LorleTor_" & PEDIDO & "_" & tabla & "_" & numero & ".xml")
-        Return If(File.Exists(F), File.ReadAllText(F), "")
-    End Function
-
-    Private Sub Elegir(rejilla As DevExpress.XtraGrid.GridControl, fila As Integer)
-        rejilla.CurrentCell = rejilla.Rows(fila).Cells(rejilla.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Visible).Index)
-    End Sub
-
-    Private Function Textos(rejilla As DevExpress.XtraGrid.GridControl, campo As String) As String()
-        Dim Vista = CType(rejilla.MainView, DevExpress.XtraGrid.Views.Base.ColumnView)
-        Return Enumerable.Range(0, Vista.RowCount).Select(Function(i) Vista.GetRowCellDisplayText(i, campo)).ToArray()
-    End Function
 
     ' Closed with any question answered no.
     Private Sub Cerrar(F As Form)
         Using D As New Dialogos()
             F.Close()
         End Using
-    End Sub
-
-    Private Function Abierto(Of T As Form)() As T
-        Return Application.OpenForms.OfType(Of T)().LastOrDefault()
-    End Function
-
-    ' The registry position the synchroniser would keep: every change known, none in use.
-    Private Sub Registro_al_Dia()
-        Dim F = Path.Combine(Datos_Stubs, "LorleTor_" & PEDIDO & "_Registro.txt")
-        Dim Posicion As New V.Estructura_RegistroUsuario With {.NumeroRegistroActual = CStr(If(File.Exists(F), File.ReadAllLines(F).Length, 0))}
-        FileOpen(1, "C:\LorleTorCloud\Registro\RegistroUsuario.reg", OpenMode.Random, OpenAccess.Write, OpenShare.Shared, Len(Posicion))
-        FilePut(1, Posicion, 1)
-        FileClose(1)
     End Sub
 
     Private Function Propietario(nombre As String, nif As String) As Estructura_Propietario01
@@ -131,12 +73,12 @@ Public Class GarleMex_Propietarios_Clientes
         F.TextBox_Visita_Texto.Text = "Llamar"
         Pulsar(F.Button_GuardarPropietario)
 
-        Dim Guardado = Leer(Of Estructura_Propietario01)("Propietarios01", 1)
+        Dim Guardado = Leer_Registro(Of Estructura_Propietario01)("Propietarios01.dat", 1)
         Assert.Equal("00000001", Guardado.REFERENCIA)
         Assert.Equal("GARCIA LOPEZ, ANA", Guardado.Nombre_Apellidos.Trim)
         Assert.Equal("2100", Guardado.Cuenta_Corriente_Entidad)
         Assert.Equal({"SI", "20/05/2027", "10:30", "Llamar"}, {Guardado.Aviso_SiNo, Guardado.Aviso_Fecha, Guardado.Aviso_Hora, Guardado.Aviso_Texto.Trim})
-        Assert.Contains(">GARCIA LOPEZ, ANA</Nombre_Apellidos>", En_el_Servicio("Propietarios01", 1))
+        Assert.Contains(">GARCIA LOPEZ, ANA</Nombre_Apellidos>", En_el_Servicio(PEDIDO, "Propietarios01", 1))
         Assert.Equal("00000001", F.Label_NumPropietario.Text)
         Cerrar(F)
 
@@ -147,7 +89,7 @@ Public Class GarleMex_Propietarios_Clientes
         Assert.Equal("Llamar", E.TextBox_Visita_Texto.Text)
         E.TextBox_Propietario_Telefono.Text = "600111222"
         Pulsar(E.Button_GuardarPropietario)
-        Assert.Equal("600111222", Leer(Of Estructura_Propietario01)("Propietarios01", 1).Teléfono.Trim)
+        Assert.Equal("600111222", Leer_Registro(Of Estructura_Propietario01)("Propietarios01.dat", 1).Teléfono.Trim)
         Assert.Equal(Len(Guardado), FileLen("C:\LorleTorCloud\Data\Propietarios01.dat"))
     End Sub
 
@@ -165,8 +107,8 @@ Public Class GarleMex_Propietarios_Clientes
     <Fact>
     Public Sub La_lista_de_propietarios_los_lista_busca_y_muestra_sus_inmuebles()
         Preparar("002_propietarios_lista")
-        Escribir("Propietarios01", {Propietario("GARCIA LOPEZ, ANA", "111A"), Propietario("PEREZ RUIZ, JUAN", "222B")})
-        Escribir("Inmuebles01", {Inmueble("Venta", "00000002"), Inmueble("Alquiler", "0000000100000002")})
+        Escribir_Registros("Propietarios01.dat", 1, {Propietario("GARCIA LOPEZ, ANA", "111A"), Propietario("PEREZ RUIZ, JUAN", "222B")})
+        Escribir_Registros("Inmuebles01.dat", 1, {Inmueble("Venta", "00000002"), Inmueble("Alquiler", "0000000100000002")})
         Dim G As New Gestión_Propietarios
         G.Show()
         Pulsar(G.Button_BuscarTodos)
@@ -185,8 +127,8 @@ Public Class GarleMex_Propietarios_Clientes
     <Fact>
     Public Sub Borrar_un_propietario_se_niega_con_inmuebles_y_sin_ellos_lo_marca_en_el_fichero_y_el_servicio()
         Preparar("002_propietarios_borrar")
-        Escribir("Propietarios01", {Propietario("GARCIA LOPEZ, ANA", "111A"), Propietario("PEREZ RUIZ, JUAN", "222B")})
-        Escribir("Inmuebles01", {Inmueble("Venta", "00000002")})
+        Escribir_Registros("Propietarios01.dat", 1, {Propietario("GARCIA LOPEZ, ANA", "111A"), Propietario("PEREZ RUIZ, JUAN", "222B")})
+        Escribir_Registros("Inmuebles01.dat", 1, {Inmueble("Venta", "00000002")})
         Dim G As New Gestión_Propietarios
         G.Show()
         Pulsar(G.Button_BuscarTodos)
@@ -194,24 +136,24 @@ Public Class GarleMex_Propietarios_Clientes
             Pulsar(G.SimpleButton_BorraPropietario)
             Assert.Equal({"Para Poder Borrar un Propietario es necesario que no tenga ningún Inmueble"}, D.Mensajes)
         End Using
-        Assert.Equal("NO ", Leer(Of Estructura_Propietario01)("Propietarios01", 2).BORRADO)
+        Assert.Equal("NO ", Leer_Registro(Of Estructura_Propietario01)("Propietarios01.dat", 2).BORRADO)
 
-        Registro_al_Dia()
+        Registro_al_Dia(PEDIDO)
         Elegir(G.GridControl_Lista_Propietarios, 1)
         Using D As New Dialogos(DialogResult.Yes)
             Pulsar(G.SimpleButton_BorraPropietario)
             Assert.Equal("El Propietario se ha borrado con exito", D.Mensajes.Last)
         End Using
-        Assert.Equal(G2.BORRADO_SI, Leer(Of Estructura_Propietario01)("Propietarios01", 1).BORRADO)
-        Assert.Contains(">SI </BORRADO>", En_el_Servicio("Propietarios01", 1))
+        Assert.Equal(G2.BORRADO_SI, Leer_Registro(Of Estructura_Propietario01)("Propietarios01.dat", 1).BORRADO)
+        Assert.Contains(">SI </BORRADO>", En_el_Servicio(PEDIDO, "Propietarios01", 1))
         Assert.Equal({"PEREZ RUIZ, JUAN"}, Textos(G.GridControl_Lista_Propietarios, "Nombre_Apellidos"))
     End Sub
 
     <Fact>
     Public Sub Editar_y_nuevo_propietario_abren_su_ficha_y_elegir_uno_lo_devuelve_al_inmueble()
         Preparar("002_propietarios_fichas")
-        Escribir("Propietarios01", {Propietario("GARCIA LOPEZ, ANA", "111A")})
-        Registro_al_Dia()
+        Escribir_Registros("Propietarios01.dat", 1, {Propietario("GARCIA LOPEZ, ANA", "111A")})
+        Registro_al_Dia(PEDIDO)
         Dim G As New Gestión_Propietarios
         G.Show()
         Pulsar(G.Button_BuscarTodos)
@@ -232,9 +174,9 @@ Public Class GarleMex_Propietarios_Clientes
     <Fact>
     Public Sub Los_inmuebles_del_propietario_se_abren_desde_la_lista_y_su_ficha()
         Preparar("002_propietarios_inmuebles")
-        Escribir("Propietarios01", {Propietario("GARCIA LOPEZ, ANA", "111A")})
-        Escribir("Inmuebles01", {Inmueble("Venta", "00000001")})
-        Registro_al_Dia()
+        Escribir_Registros("Propietarios01.dat", 1, {Propietario("GARCIA LOPEZ, ANA", "111A")})
+        Escribir_Registros("Inmuebles01.dat", 1, {Inmueble("Venta", "00000001")})
+        Registro_al_Dia(PEDIDO)
         Dim G As New Gestión_Propietarios
         G.Show()
         Pulsar(G.Button_BuscarTodos)
@@ -268,8 +210,8 @@ Public Class GarleMex_Propietarios_Clientes
             Assert.Equal("El Propietario ha sido BORRADO con EXITO", D.Mensajes.Last)
         End Using
         Assert.True(F.IsDisposed)
-        Assert.Equal(G2.BORRADO_SI, Leer(Of Estructura_Propietario01)("Propietarios01", 1).BORRADO)
-        Assert.Contains(">SI </BORRADO>", En_el_Servicio("Propietarios01", 1))
+        Assert.Equal(G2.BORRADO_SI, Leer_Registro(Of Estructura_Propietario01)("Propietarios01.dat", 1).BORRADO)
+        Assert.Contains(">SI </BORRADO>", En_el_Servicio(PEDIDO, "Propietarios01", 1))
     End Sub
 
     ' The panel shows and hides; the fields take the focus colour.
@@ -294,13 +236,13 @@ Public Class GarleMex_Propietarios_Clientes
     <Fact>
     Public Sub Los_documentos_del_propietario()
         Preparar("002_propietario_documentos")
-        Escribir("Propietarios01", {Propietario("GARCIA LOPEZ, ANA", "111A")})
+        Escribir_Registros("Propietarios01.dat", 1, {Propietario("GARCIA LOPEZ, ANA", "111A")})
         Dim Original = Path.Combine(Environment.CurrentDirectory, "contrato.rtf")
         File.WriteAllText(Original, "{\rtf1 Contrato}")
         Dim F As New Ficha_Propietario With {.Numero_de_Propietario_al_Abrir = 1}
         F.Show()
         F.OpenFileDialog2.FileName = Original
-        F.GetType().GetMethod("Timer_OpenFile2_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(F, {Nothing, EventArgs.Empty})
+        Tic(F.Timer_OpenFile2)
         Assert.True(File.Exists(Path.Combine(Ftp_Documentos, "00000001PRcontrato.rtf.zip")))
         Assert.Equal({"contrato.rtf"}, F.ListView1.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(1).Text))
 
@@ -309,7 +251,7 @@ Public Class GarleMex_Propietarios_Clientes
         Assert.Equal("contrato", F.TextBox_Rename_Docu.Text)
         F.TextBox_Rename_Docu.Text = "arras"
         Using D As New Dialogos(DialogResult.Yes)
-            F.TextBox_Rename_Docu.GetType().GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(F.TextBox_Rename_Docu, {New KeyPressEventArgs(ChrW(13))})
+            Evento(F.TextBox_Rename_Docu, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
         End Using
         Assert.Equal({"arras.rtf"}, F.ListView1.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(1).Text))
 
@@ -335,13 +277,13 @@ Public Class GarleMex_Propietarios_Clientes
     <Fact>
     Public Sub Los_documentos_del_cliente()
         Preparar("002_cliente_documentos")
-        Escribir("Clientes01", {Cliente("GARCIA LOPEZ, ANA", "Venta", "Interesado en Comprar")})
+        Escribir_Registros("Clientes01.dat", 1, {Cliente("GARCIA LOPEZ, ANA", "Venta", "Interesado en Comprar")})
         Dim Original = Path.Combine(Environment.CurrentDirectory, "dni.rtf")
         File.WriteAllText(Original, "{\rtf1 DNI}")
         Dim F As New Ficha_Cliente With {.Numero_de_Cliente_al_Abrir = 1}
         F.Show()
         F.OpenFileDialog2.FileName = Original
-        F.GetType().GetMethod("Timer_OpenFile2_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(F, {Nothing, EventArgs.Empty})
+        Tic(F.Timer_OpenFile2)
         Assert.True(File.Exists(Path.Combine(Ftp_Documentos, "00000001CLdni.rtf.zip")))
         F.ListView1.Items(0).Selected = True
         Pulsar(F.Button_AbrirDocumento)
@@ -363,7 +305,7 @@ Public Class GarleMex_Propietarios_Clientes
     <Fact>
     Public Sub Escanear_un_documento_del_propietario()
         Preparar("002_propietario_escanear")
-        Escribir("Propietarios01", {Propietario("GARCIA LOPEZ, ANA", "111A")})
+        Escribir_Registros("Propietarios01.dat", 1, {Propietario("GARCIA LOPEZ, ANA", "111A")})
         Dim F As New Ficha_Propietario With {.Numero_de_Propietario_al_Abrir = 1}
         F.Show()
         Using D As New Dialogos()
@@ -380,7 +322,7 @@ Public Class GarleMex_Propietarios_Clientes
     <Fact>
     Public Sub La_ficha_del_cliente_guarda_uno_nuevo_y_lo_carga_con_sus_visitas()
         Preparar("002_cliente_ficha")
-        Escribir("Visitas01", {New Estructura_Visitas01 With {.NumReg_Cliente = "00000001", .NumReg_Inmueble = "00000007", .Situación_Visita = "Realizada", .Fecha_Prevista = "01/02/2027", .BORRADO = "NO "},
+        Escribir_Registros("Visitas01.dat", 1, {New Estructura_Visitas01 With {.NumReg_Cliente = "00000001", .NumReg_Inmueble = "00000007", .Situación_Visita = "Realizada", .Fecha_Prevista = "01/02/2027", .BORRADO = "NO "},
                                New Estructura_Visitas01 With {.NumReg_Cliente = "00000002", .Situación_Visita = "Prevista", .BORRADO = "NO "}})
         Dim F As New Ficha_Cliente
         F.Show()
@@ -397,13 +339,13 @@ Public Class GarleMex_Propietarios_Clientes
         F.Date_Visita_Fecha.EditValue = New Date(2027, 3, 3)
         Pulsar(F.Button_Grabar_Cliente)
 
-        Dim Guardado = Leer(Of Estructura_Clientes01)("Clientes01", 1)
+        Dim Guardado = Leer_Registro(Of Estructura_Clientes01)("Clientes01.dat", 1)
         Assert.Equal("00000001", Guardado.REFERENCIA)
         Assert.Equal("Interesado en Alquilar", Guardado.SITUACION_CLIENTE.Trim)
         Assert.Equal("ES12" & Space(10) & "0123456789", Guardado.Cuenta_Corriente.Trim)
         Assert.Equal("Pi", Guardado.TipoInmueble_Interesado.Trim)
         Assert.Equal({"Centro", "SI", "03/03/2027"}, {Guardado.Preferencia_Zona.Trim, Guardado.Aviso_SiNo, Guardado.Aviso_Fecha})
-        Assert.Contains(">GARCIA LOPEZ, ANA</Nombre_Apellidos>", En_el_Servicio("Clientes01", 1))
+        Assert.Contains(">GARCIA LOPEZ, ANA</Nombre_Apellidos>", En_el_Servicio(PEDIDO, "Clientes01", 1))
         Assert.True(G2.CLIENTE_NUEVO_GUARDADO)
         Cerrar(F)
 
@@ -427,7 +369,7 @@ Public Class GarleMex_Propietarios_Clientes
             Assert.Equal({"La ficha del Cliente se ha modificado ¿Desea Guardar el Cliente?"}, D.Mensajes)
         End Using
         Assert.False(F.IsDisposed)
-        Assert.Equal("611222333", Leer(Of Estructura_Clientes01)("Clientes01", 1).Movil.Trim)
+        Assert.Equal("611222333", Leer_Registro(Of Estructura_Clientes01)("Clientes01.dat", 1).Movil.Trim)
         Pulsar(F.Button_CerrarBusqueda)
         Assert.True(F.IsDisposed)
     End Sub
@@ -435,7 +377,7 @@ Public Class GarleMex_Propietarios_Clientes
     <Fact>
     Public Sub Borrar_desde_la_ficha_del_cliente()
         Preparar("002_cliente_borrar")
-        Escribir("Clientes01", {Cliente("GARCIA LOPEZ, ANA", "Venta", "Interesado en Comprar")})
+        Escribir_Registros("Clientes01.dat", 1, {Cliente("GARCIA LOPEZ, ANA", "Venta", "Interesado en Comprar")})
         ' A client the service never had is not deleted.
         Dim F As New Ficha_Cliente With {.Numero_de_Cliente_al_Abrir = 1}
         F.Show()
@@ -451,8 +393,8 @@ Public Class GarleMex_Propietarios_Clientes
             Assert.Equal("El Cliente ha sido BORRADO con EXITO", D.Mensajes.Last)
         End Using
         Assert.True(F.IsDisposed)
-        Assert.Equal("S", Leer(Of Estructura_Clientes01)("Clientes01", 1).Borrado)
-        Assert.Contains(">S</Borrado>", En_el_Servicio("Clientes01", 1))
+        Assert.Equal("S", Leer_Registro(Of Estructura_Clientes01)("Clientes01.dat", 1).Borrado)
+        Assert.Contains(">S</Borrado>", En_el_Servicio(PEDIDO, "Clientes01", 1))
         Dim G As New Gestión_Clientes
         G.Show()
         Pulsar(G.Button_BuscarTodos)
@@ -467,7 +409,7 @@ Public Class GarleMex_Propietarios_Clientes
         Clientes(0).TipoInmueble_Interesado = "Lo" : Clientes(0).presupuesto_Desde = "100000" : Clientes(0).presupuesto_Hasta = "200000"
         Clientes(2).TipoInmueble_Interesado = "Pi|Lo" : Clientes(2).Preferencia_Zona = "Centro" : Clientes(2).presupuesto_Desde = "500" : Clientes(2).presupuesto_Hasta = "800"
         Clientes(3).Borrado = "S"
-        Escribir("Clientes01", Clientes)
+        Escribir_Registros("Clientes01.dat", 1, Clientes)
         Dim G As New Gestión_Clientes
         G.Show()
         Pulsar(G.Button_BuscarTodos)
@@ -505,12 +447,12 @@ Public Class GarleMex_Propietarios_Clientes
         Preparar("002_clientes_columna")
         Dim C = Cliente("GARCIA LOPEZ, ANA", "Venta", "Interesado en Comprar")
         C.Nif = "111A"
-        Escribir("Clientes01", {C})
+        Escribir_Registros("Clientes01.dat", 1, {C})
         Dim G As New Gestión_Clientes
         G.Show()
         Pulsar(G.Button_BuscarTodos)
         Dim X = G.GridColumn1.VisibleWidth + 5
-        G.GridControl_Lista_Clientes.GetType().GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(G.GridControl_Lista_Clientes, {New MouseEventArgs(MouseButtons.Left, 1, X, 10, 0)})
+        Evento(G.GridControl_Lista_Clientes, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, X, 10, 0))
         Assert.True(G.Button_ModificarColumna.Visible)
         Pulsar(G.Button_ModificarColumna)
         Assert.Equal("Le interesa", G.comboCamposGenerico.Text)
@@ -535,7 +477,7 @@ Public Class GarleMex_Propietarios_Clientes
         Pulsar(G.Button_Editar_Seleccionado)
         Assert.InRange(Reloj.ElapsedMilliseconds, 5500, 9000)
         Assert.Equal("GARCIA LOPEZ, ANA", Abierto(Of Ficha_Cliente).TextBox_Nombre_Cliente.Text)
-        Registro_al_Dia()
+        Registro_al_Dia(PEDIDO)
         Reloj.Restart()
         Pulsar(G.Button_Editar_Seleccionado)
         Assert.InRange(Reloj.ElapsedMilliseconds, 0, 3000)
@@ -546,15 +488,15 @@ Public Class GarleMex_Propietarios_Clientes
     <Fact>
     Public Sub Elegir_un_cliente_como_inquilino_comprador_o_para_una_visita()
         Preparar("002_clientes_elegir")
-        Escribir("Clientes01", {Cliente("GARCIA LOPEZ, ANA", "Venta", "Interesado en Comprar"), Cliente("PEREZ RUIZ, JUAN", "Alquiler", "Interesado en Alquilar")})
-        Escribir("Inmuebles01", {Inmueble("Alquiler", alquilan:="00000009")})
-        Registro_al_Dia()
+        Escribir_Registros("Clientes01.dat", 1, {Cliente("GARCIA LOPEZ, ANA", "Venta", "Interesado en Comprar"), Cliente("PEREZ RUIZ, JUAN", "Alquiler", "Interesado en Alquilar")})
+        Escribir_Registros("Inmuebles01.dat", 1, {Inmueble("Alquiler", alquilan:="00000009")})
+        Registro_al_Dia(PEDIDO)
         Dim Inquilino As New Gestión_Clientes With {.Numero_Inmueble_para_Inquilino = 1}
         Inquilino.Button_SeleccionarcomoInquilion.Visible = True
         Inquilino.Show()
         Pulsar(Inquilino.Button_BuscarTodos)
         Pulsar(Inquilino.Button_SeleccionarcomoInquilion)
-        Assert.Equal("0000000900000002", Leer(Of Estructura_Inmueble01)("Inmuebles01", 1).REFERENCIA_CLIENTES_ALQUILAN.Trim)
+        Assert.Equal("0000000900000002", Leer_Registro(Of Estructura_Inmueble01)("Inmuebles01.dat", 1).REFERENCIA_CLIENTES_ALQUILAN.Trim)
         Assert.Equal("00000002", G2.Numero_Inquilino_Nuevo)
         Assert.True(Inquilino.IsDisposed)
 
@@ -563,7 +505,7 @@ Public Class GarleMex_Propietarios_Clientes
         Pulsar(Comprador.Button_BuscarTodos)
         Elegir(Comprador.GridControl_Lista_Clientes, 1)
         Pulsar(Comprador.Button_SeleccionarcomoComprador)
-        Assert.Equal("00000001", Leer(Of Estructura_Inmueble01)("Inmuebles01", 1).REFERENCIA_CLIENTES_COMPRAR.Trim)
+        Assert.Equal("00000001", Leer_Registro(Of Estructura_Inmueble01)("Inmuebles01.dat", 1).REFERENCIA_CLIENTES_COMPRAR.Trim)
         Assert.Equal("00000001", G2.Numero_Comprador_Nuevo)
 
         Dim Visita As New Gestión_Clientes
@@ -587,7 +529,7 @@ Public Class GarleMex_Propietarios_Clientes
     <Fact>
     Public Sub Enviar_SMS_pasa_los_clientes_al_programa_de_SMS()
         Preparar("002_clientes_sms")
-        Escribir("Clientes01", {Cliente("GARCIA LOPEZ, ANA", "Venta", "Interesado en Comprar"), Cliente("PEREZ RUIZ, JUAN", "Alquiler", "Interesado en Alquilar")})
+        Escribir_Registros("Clientes01.dat", 1, {Cliente("GARCIA LOPEZ, ANA", "Venta", "Interesado en Comprar"), Cliente("PEREZ RUIZ, JUAN", "Alquiler", "Interesado en Alquilar")})
         Dim G As New Gestión_Clientes
         G.Show()
         Pulsar(G.Button_BuscarTodos)
@@ -614,14 +556,13 @@ Public Class GarleMex_Propietarios_Clientes
     <Fact>
     Public Sub Imprimir_la_lista_de_clientes_y_cerrarla()
         Preparar("002_clientes_imprimir")
-        Escribir("Clientes01", {Cliente("GARCIA LOPEZ, ANA", "Venta", "Interesado en Comprar")})
-        Dim Salida = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
-        Dim Antes = If(Directory.Exists(Salida), Directory.GetFiles(Salida).Length, 0)
+        Escribir_Registros("Clientes01.dat", 1, {Cliente("GARCIA LOPEZ, ANA", "Venta", "Interesado en Comprar")})
+        Dim Antes = Impresas()
         Dim G As New Gestión_Clientes
         G.Show()
         Pulsar(G.Button_BuscarTodos)
         Pulsar(G.Picture_Impresora)
-        Assert.True(Esperar(Function() Directory.Exists(Salida) AndAlso Directory.GetFiles(Salida).Length > Antes, 20000))
+        Assert.True(Esperar(Function() Impresas() > Antes, 20000))
         Pulsar(G.Button_CerrarBusqueda)
         Assert.True(G.IsDisposed)
     End Sub
@@ -634,10 +575,10 @@ Public Class GarleMex_Propietarios_Clientes
         Preparar("002_cliente_interes")
         Dim C = Cliente("ALONSO DIAZ, EVA", "Alquiler", "Interesado en Alquilar")
         C.presupuesto_Desde = "500" : C.presupuesto_Hasta = "700"
-        Escribir("Clientes01", {C})
+        Escribir_Registros("Clientes01.dat", 1, {C})
         Dim Caro = Inmueble("Alquiler")
         Caro.Alquiler_Importe_General = "900"
-        Escribir("Inmuebles01", {Inmueble("Alquiler"), Inmueble("Venta"), Caro})
+        Escribir_Registros("Inmuebles01.dat", 1, {Inmueble("Alquiler"), Inmueble("Venta"), Caro})
         Dim F As New Ficha_Cliente With {.Numero_de_Cliente_al_Abrir = 1}
         F.Show()
         Assert.True(F.Button_Buscar_Inmueble.Visible)
@@ -652,12 +593,12 @@ Public Class GarleMex_Propietarios_Clientes
     <Fact>
     Public Sub Los_inmuebles_comprados_y_alquilados_del_cliente()
         Preparar("002_cliente_relacionados")
-        Escribir("Clientes01", {Cliente("PEREZ RUIZ, JUAN", "Finalizo Compra", "Compra Inmueble")})
+        Escribir_Registros("Clientes01.dat", 1, {Cliente("PEREZ RUIZ, JUAN", "Finalizo Compra", "Compra Inmueble")})
         Dim Comprado = Inmueble("Vendido", compran:="00000001")
         Comprado.REFERENCIA = "00000001"
         Dim Alquilado = Inmueble("Alquilado", alquilan:="0000000500000001")
         Alquilado.REFERENCIA = "00000002"
-        Escribir("Inmuebles01", {Comprado, Alquilado, Inmueble("Vendido", compran:="00000003")})
+        Escribir_Registros("Inmuebles01.dat", 1, {Comprado, Alquilado, Inmueble("Vendido", compran:="00000003")})
         Dim F As New Ficha_Cliente With {.Numero_de_Cliente_al_Abrir = 1}
         F.Show()
         Assert.True(F.Label_Situacion.Visible)
@@ -678,8 +619,8 @@ Public Class GarleMex_Propietarios_Clientes
     <Fact>
     Public Sub Las_visitas_del_cliente_se_abren_y_se_crean()
         Preparar("002_cliente_visitas")
-        Escribir("Clientes01", {Cliente("GARCIA LOPEZ, ANA", "Venta", "Interesado en Comprar")})
-        Escribir("Visitas01", {New Estructura_Visitas01 With {.NumReg_Cliente = "00000001", .NumReg_Inmueble = "00000000", .Situación_Visita = "Prevista", .BORRADO = "NO "}})
+        Escribir_Registros("Clientes01.dat", 1, {Cliente("GARCIA LOPEZ, ANA", "Venta", "Interesado en Comprar")})
+        Escribir_Registros("Visitas01.dat", 1, {New Estructura_Visitas01 With {.NumReg_Cliente = "00000001", .NumReg_Inmueble = "00000000", .Situación_Visita = "Prevista", .BORRADO = "NO "}})
         Dim F As New Ficha_Cliente With {.Numero_de_Cliente_al_Abrir = 1}
         F.Show()
         Pulsar(F.SimpleButton10)

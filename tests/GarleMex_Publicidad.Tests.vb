@@ -6,29 +6,22 @@ Imports System.Reflection
 Imports GarleMex
 Imports GarleMex.Modulo_Inmuebles
 Imports G2 = GarleMex.Modulo_Variables_Globales
-Imports V = GarleMex.Variables_Globales
 
 Public Class GarleMex_Publicidad
     Implements IDisposable
 
     Private Const Foto As String = "C:\LorleTorCloud\Fotos\00000001IN\00000001INsalon.jpg"
 
-    Public Sub New()
-        Ajustes_002()
-    End Sub
-
     Public Sub Dispose() Implements IDisposable.Dispose
-        Cerrar_Formularios()
+        Cerrar_Formularios(GetType(Menu_Principal))
     End Sub
 
     ' Property 1 to rent, with a photo, as Ficha_Inmueble leaves it before opening the leaflet.
     Private Sub Datos(carpeta As String)
-        Carpeta_de_Prueba(carpeta)
-        V.PEDIDO_NUMERO = "00000209"
-        V.DOMINIO_FTP = "ftp.localhost"
+        Pedido_GarleMex(carpeta, "00000209")
         G2.Numero_Registro_Foto = "00000001"
         G2.Tipo_Registro_Foto = "IN"
-        Poner_Registro("C:\LorleTorCloud\Data\Inmuebles01.dat", New Estructura_Inmueble01 With {.Tipo_Inmueble = "Piso", .Ventas_Precio_Venta = "150000", .Alquiler_Importe_General = "650"}, 1)
+        Escribir_Registros("Inmuebles01.dat", 1, New Estructura_Inmueble01 With {.Tipo_Inmueble = "Piso", .Ventas_Precio_Venta = "150000", .Alquiler_Importe_General = "650"})
         Using Imagen As New Bitmap(8, 6)
             Imagen.Save(Foto, Imaging.ImageFormat.Jpeg)
         End Using
@@ -119,16 +112,9 @@ Public Class GarleMex_Publicidad
         End Using
         Assert.StartsWith("%PDF", File.ReadAllText(Pdf))
 
-        Dim Impresas = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
-        Directory.CreateDirectory(Impresas)
-        Dim Antes = Directory.GetFiles(Impresas).Length
+        Dim Antes = Impresas()
         Pulsar(P.SimpleButton4)
-        Assert.True(Esperar(Function() Directory.GetFiles(Impresas).Length > Antes, 20000))
-    End Sub
-
-    ' Raises a control's event as the user's mouse would.
-    Private Shared Sub Evento(control As Control, metodo As String, datos As EventArgs)
-        GetType(Control).GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {datos})
+        Assert.True(Esperar(Function() Impresas() > Antes, 20000))
     End Sub
 
     <Fact>

@@ -10,56 +10,25 @@ Imports GarleMex.Modulo_Propietarios
 Imports G2 = GarleMex.Modulo_Variables_Globales
 Imports V = GarleMex.Variables_Globales
 
-Public Module Ayudas_Visitas
-
-    ' The order 00000208 as the start leaves it: its key and the stand-ins' addresses.
-    Public Sub Pedido_Visitas(carpeta As String)
-        Ajustes_002()
-        Carpeta_de_Prueba(carpeta)
-        V.PEDIDO_NUMERO = "00000208"
-        G2.CLAVE_LARGA_PEDIDO = Funciones_Globales.Calcula_Nueva_Clave_OJO_Segurity_Online("00000208", Funciones_Globales.Clave_OJO("00000208"))
-        V.URL_Servicios = "http://localhost/Servicio_Web_LorleTor/service1.asmx"
-        G2.URL_Servicios_Documentos = "http://localhost/Servicio_Web_LorleTor/Service_Documentos.asmx"
-        V.DOMINIO_FTP = "ftp.localhost"
-        G2.Nombre_Usuario = "ana08"
-    End Sub
-
-    Public Sub Registro_Visitas(Of T As Structure)(fichero As String, registro As T, numero As Integer)
-        Dim Valor As ValueType = registro
-        FileOpen(8, If(fichero.Contains("\"), fichero, "C:\LorleTorCloud\Data\" & fichero), OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(registro))
-        FilePut(8, Valor, numero)
-        FileClose(8)
-    End Sub
-
-    Public Function Leer_Visitas(Of T As Structure)(fichero As String, numero As Integer) As T
-        Dim Valor As ValueType = New T
-        FileOpen(8, If(fichero.Contains("\"), fichero, "C:\LorleTorCloud\Data\" & fichero), OpenMode.Random, OpenAccess.Read, OpenShare.Shared, Len(New T))
-        FileGet(8, Valor, numero)
-        FileClose(8)
-        Return CType(Valor, T)
-    End Function
-
-    ' Client 3 (Ana Ruiz), property 2 (PISO-7, of owner 1, Luis Gil) and, when asked, their visit 1
-    ' planned for 05/03/2026 at 10:30.
-    Public Sub Cliente_e_Inmueble(Optional visita As Boolean = False)
-        Registro_Visitas("Clientes01.dat", New Estructura_Clientes01 With {.REFERENCIA = "00000003", .Nombre_Apellidos = "Ana Ruiz", .Movil = "600111222"}, 3)
-        Registro_Visitas("Propietarios01.dat", New Estructura_Propietario01 With {.REFERENCIA = "00000001", .Nombre_Apellidos = "Luis Gil", .Nif = "12345678Z"}, 1)
-        Registro_Visitas("Inmuebles01.dat", New Estructura_Inmueble01 With {.REFERENCIA = "00000002", .REFERENCIA_INMOBILIARIA = "PISO-7", .REFERENCIA_PROPIETARIO = "00000001", .Situación_del_Inmueble = "Venta"}, 2)
-        If visita Then
-            Registro_Visitas("Visitas01.dat", New Estructura_Visitas01 With {.REFERENCIA = "00000001", .Fecha_Prevista = "05/03/2026", .Hora_Prevista = "10:30",
-                             .NumReg_Cliente = "00000003", .NumReg_Inmueble = "00000002", .Situación_Visita = "Pendiente", .BORRADO = "   "}, 1)
-        End If
-    End Sub
-
-End Module
-
 Public Class GarleMex_Visitas
     Implements IDisposable
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Using D As New Dialogos(DialogResult.No)
-            Cerrar_Formularios()
+            Cerrar_Formularios(GetType(Menu_Principal))
         End Using
+    End Sub
+
+    ' Client 3 (Ana Ruiz), property 2 (PISO-7, of owner 1, Luis Gil) and, when asked, their visit 1
+    ' planned for 05/03/2026 at 10:30.
+    Private Sub Cliente_e_Inmueble(Optional visita As Boolean = False)
+        Escribir_Registros("Clientes01.dat", 3, New Estructura_Clientes01 With {.REFERENCIA = "00000003", .Nombre_Apellidos = "Ana Ruiz", .Movil = "600111222"})
+        Escribir_Registros("Propietarios01.dat", 1, New Estructura_Propietario01 With {.REFERENCIA = "00000001", .Nombre_Apellidos = "Luis Gil", .Nif = "12345678Z"})
+        Escribir_Registros("Inmuebles01.dat", 2, New Estructura_Inmueble01 With {.REFERENCIA = "00000002", .REFERENCIA_INMOBILIARIA = "PISO-7", .REFERENCIA_PROPIETARIO = "00000001", .Situación_del_Inmueble = "Venta"})
+        If visita Then
+            Escribir_Registros("Visitas01.dat", 1, New Estructura_Visitas01 With {.REFERENCIA = "00000001", .Fecha_Prevista = "05/03/2026", .Hora_Prevista = "10:30",
+                               .NumReg_Cliente = "00000003", .NumReg_Inmueble = "00000002", .Situación_Visita = "Pendiente", .BORRADO = "   "})
+        End If
     End Sub
 
     Private Function Servidor(numero As Integer) As String
@@ -68,7 +37,7 @@ Public Class GarleMex_Visitas
 
     <Fact>
     Public Sub Una_visita_planificada_se_guarda_se_lista_y_se_borra()
-        Pedido_Visitas("002_visita")
+        Pedido_GarleMex("002_visita", "00000208")
         Cliente_e_Inmueble()
         File.Delete(Servidor(1))
         Dim F As New Ficha_Visita With {.Numero_de_Cliente_al_Entrar = 3, .Numero_de_Inmueble_al_Entrar = 2}
@@ -87,7 +56,7 @@ Public Class GarleMex_Visitas
         F.Close()
         Assert.True(F.IsDisposed)
 
-        Dim Visita = Leer_Visitas(Of Estructura_Visitas01)("Visitas01.dat", 1)
+        Dim Visita = Leer_Registro(Of Estructura_Visitas01)("Visitas01.dat", 1)
         Assert.Equal("05/03/2026", Visita.Fecha_Prevista)
         Assert.Equal("10:30", Visita.Hora_Prevista)
         Assert.Equal("00000003", Visita.NumReg_Cliente)
@@ -119,7 +88,7 @@ Public Class GarleMex_Visitas
     ' Closing a changed card asks; Yes saves it and keeps it open.
     <Fact>
     Public Sub Al_cerrar_una_visita_modificada_se_pregunta_y_se_guarda()
-        Pedido_Visitas("002_visita_cerrar")
+        Pedido_GarleMex("002_visita_cerrar", "00000208")
         Cliente_e_Inmueble(True)
         Dim F As New Ficha_Visita With {.Numero_de_la_Visita_al_Entrar = 1, .Numero_de_Cliente_al_Entrar = 3, .Numero_de_Inmueble_al_Entrar = 2}
         F.Show()
@@ -129,7 +98,7 @@ Public Class GarleMex_Visitas
             Assert.Equal({"La ficha de Visita se ha modificado ¿Desea Guardar la Ficha de Visita?"}, D.Mensajes)
         End Using
         Assert.False(F.IsDisposed)
-        Assert.Equal("12:00", Leer_Visitas(Of Estructura_Visitas01)("Visitas01.dat", 1).Hora_Prevista)
+        Assert.Equal("12:00", Leer_Registro(Of Estructura_Visitas01)("Visitas01.dat", 1).Hora_Prevista)
         F.Close()
         Assert.True(F.IsDisposed)
     End Sub
@@ -137,7 +106,7 @@ Public Class GarleMex_Visitas
     ' A visit needs its client and its property to be saved.
     <Fact>
     Public Sub Una_visita_sin_cliente_no_se_guarda()
-        Pedido_Visitas("002_visita_sin_cliente")
+        Pedido_GarleMex("002_visita_sin_cliente", "00000208")
         Cliente_e_Inmueble()
         Dim F As New Ficha_Visita With {.Numero_de_Inmueble_al_Entrar = 2}
         F.Show()
@@ -151,9 +120,9 @@ Public Class GarleMex_Visitas
     ' The client list opens to pick; the one picked there comes into the card.
     <Fact>
     Public Sub El_cliente_elegido_en_su_lista_se_asocia_a_la_visita()
-        Pedido_Visitas("002_visita_asociar")
+        Pedido_GarleMex("002_visita_asociar", "00000208")
         Cliente_e_Inmueble()
-        Registro_Visitas("Tipos_de_Inmuebles.dat", New Estructura_Tipos_de_Inmuebles With {.Tipo_Inmueble = "Todos", .Visible = "SI", .BORRADO = "   "}, 1)
+        Escribir_Registros("Tipos_de_Inmuebles.dat", 1, New Estructura_Tipos_de_Inmuebles With {.Tipo_Inmueble = "Todos", .Visible = "SI", .BORRADO = "   "})
         Dim F As New Ficha_Visita With {.Numero_de_Inmueble_al_Entrar = 2}
         F.Show()
         Pulsar(F.Button_AsociarCliente01)
@@ -171,14 +140,11 @@ Public Class GarleMex_Visitas
     ' the editor prints it filled, straight to the printer.
     <Fact>
     Public Sub El_reporte_de_la_visita_se_imprime_directamente()
-        Pedido_Visitas("002_visita_reporte")
+        Pedido_GarleMex("002_visita_reporte", "00000208")
         Cliente_e_Inmueble(True)
-        Dim Plantillas = Path.Combine(Raiz, "run", "ftp", "00000208", "Contratos_Documentos")
-        Directory.CreateDirectory(Plantillas)
+        Dim Plantillas = Carpeta_FTP("00000208", "Contratos_Documentos")
         File.WriteAllText(Path.Combine(Plantillas, "1_REPORTE_DE_VISITA.doc"), "{\rtf1\ansi Visita de <||Cli_Nombre_Apellidos||>\par}")
-        Dim Pdf = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
-        Directory.CreateDirectory(Pdf)
-        Dim Antes = Directory.GetFiles(Pdf).Length
+        Dim Antes = Impresas()
 
         Dim F As New Ficha_Visita With {.Numero_de_la_Visita_al_Entrar = 1, .Numero_de_Cliente_al_Entrar = 3, .Numero_de_Inmueble_al_Entrar = 2}
         F.Show()
@@ -188,16 +154,15 @@ Public Class GarleMex_Visitas
         Assert.Equal(1, E.Numero_de_Visita_al_Abrir)
         Assert.Equal(1, E.Numero_de_Propietario_al_Abrir)
         Assert.True(Esperar(Function() E.IsDisposed, 20000), "editor abierto")
-        Assert.True(Esperar(Function() Directory.GetFiles(Pdf).Length > Antes, 20000), "sin pdf")
+        Assert.True(Esperar(Function() Impresas() > Antes, 20000), "sin pdf")
     End Sub
 
     ' A document of a saved visit goes zipped under the visit's number to the server and is listed.
     <Fact>
     Public Sub Un_documento_se_anade_a_la_visita()
-        Pedido_Visitas("002_visita_documento")
+        Pedido_GarleMex("002_visita_documento", "00000208")
         Cliente_e_Inmueble(True)
-        Dim Destino = Path.Combine(Raiz, "run", "ftp", "00000208", "Documentos")
-        Directory.CreateDirectory(Destino)
+        Dim Destino = Carpeta_FTP("00000208", "Documentos")
         For Each Viejo In Directory.GetFiles(Destino, "00000001VI*")
             File.Delete(Viejo)
         Next
@@ -216,11 +181,11 @@ Public Class GarleMex_Visitas
     ' cancelled visit is not.
     <Fact>
     Public Sub La_agenda_tiene_las_visitas_y_los_avisos()
-        Pedido_Visitas("002_agenda")
+        Pedido_GarleMex("002_agenda", "00000208")
         Cliente_e_Inmueble(True)
-        Registro_Visitas("Visitas01.dat", New Estructura_Visitas01 With {.Fecha_Prevista = "06/03/2026", .Situación_Visita = "Anulada"}, 2)
-        Registro_Visitas("Visitas01.dat", New Estructura_Visitas01 With {.Fecha_Prevista = "07/03/2026", .BORRADO = "SI "}, 3)
-        Registro_Visitas("Propietarios01.dat", New Estructura_Propietario01 With {.Nombre_Apellidos = "Luis Gil", .Aviso_SiNo = "SI", .Aviso_Fecha = "05/03/2026", .Aviso_Texto = "Llamar"}, 1)
+        Escribir_Registros("Visitas01.dat", 2, New Estructura_Visitas01 With {.Fecha_Prevista = "06/03/2026", .Situación_Visita = "Anulada"})
+        Escribir_Registros("Visitas01.dat", 3, New Estructura_Visitas01 With {.Fecha_Prevista = "07/03/2026", .BORRADO = "SI "})
+        Escribir_Registros("Propietarios01.dat", 1, New Estructura_Propietario01 With {.Nombre_Apellidos = "Luis Gil", .Aviso_SiNo = "SI", .Aviso_Fecha = "05/03/2026", .Aviso_Texto = "Llamar"})
         Dim A As New frmAgenda
         A.Show()
         Dim Citas = A.SchedulerStorage1.Appointments
@@ -235,12 +200,12 @@ Public Class GarleMex_Visitas
     ' The alerts due by today and still on: not those of tomorrow, nor those turned off.
     <Fact>
     Public Sub Los_avisos_del_dia_son_los_vencidos_y_activos()
-        Pedido_Visitas("002_avisos_lista")
+        Pedido_GarleMex("002_avisos_lista", "00000208")
         Dim Hoy = Today.ToString("dd/MM/yyyy")
-        Registro_Visitas("Clientes01.dat", New Estructura_Clientes01 With {.Nombre_Apellidos = "Ana Ruiz", .Aviso_SiNo = "SI", .Aviso_Fecha = Hoy, .Aviso_Hora = "09:15", .Aviso_Texto = "Enviar contrato"}, 1)
-        Registro_Visitas("Clientes01.dat", New Estructura_Clientes01 With {.Nombre_Apellidos = "Eva Sanz", .Aviso_SiNo = "NO", .Aviso_Fecha = Hoy, .Aviso_Texto = "Ya hecho"}, 2)
-        Registro_Visitas("Propietarios01.dat", New Estructura_Propietario01 With {.Nombre_Apellidos = "Luis Gil", .Aviso_SiNo = "SI", .Aviso_Fecha = Today.AddDays(-1).ToString("dd/MM/yyyy"), .Aviso_Texto = "Llamar"}, 1)
-        Registro_Visitas("Inmuebles01.dat", New Estructura_Inmueble01 With {.REFERENCIA_INMOBILIARIA = "PISO-7", .Aviso_SiNo = "SI", .Aviso_Fecha = Today.AddDays(1).ToString("dd/MM/yyyy"), .Aviso_Texto = "Revisar"}, 1)
+        Escribir_Registros("Clientes01.dat", 1, New Estructura_Clientes01 With {.Nombre_Apellidos = "Ana Ruiz", .Aviso_SiNo = "SI", .Aviso_Fecha = Hoy, .Aviso_Hora = "09:15", .Aviso_Texto = "Enviar contrato"})
+        Escribir_Registros("Clientes01.dat", 2, New Estructura_Clientes01 With {.Nombre_Apellidos = "Eva Sanz", .Aviso_SiNo = "NO", .Aviso_Fecha = Hoy, .Aviso_Texto = "Ya hecho"})
+        Escribir_Registros("Propietarios01.dat", 1, New Estructura_Propietario01 With {.Nombre_Apellidos = "Luis Gil", .Aviso_SiNo = "SI", .Aviso_Fecha = Today.AddDays(-1).ToString("dd/MM/yyyy"), .Aviso_Texto = "Llamar"})
+        Escribir_Registros("Inmuebles01.dat", 1, New Estructura_Inmueble01 With {.REFERENCIA_INMOBILIARIA = "PISO-7", .Aviso_SiNo = "SI", .Aviso_Fecha = Today.AddDays(1).ToString("dd/MM/yyyy"), .Aviso_Texto = "Revisar"})
         Dim L As New Avisos_Lista
         L.Show()
         Assert.Equal(2, L.GridView1.RowCount)
@@ -253,15 +218,15 @@ Public Class GarleMex_Visitas
     ' Each list has the properties of its own states, with their buyers or tenants.
     <Fact>
     Public Sub Las_ventas_y_los_alquileres_segun_la_situacion_de_los_inmuebles()
-        Pedido_Visitas("002_ventas_alquileres")
-        Registro_Visitas("Clientes01.dat", New Estructura_Clientes01 With {.Nombre_Apellidos = "Ana Ruiz"}, 1)
-        Registro_Visitas("Clientes01.dat", New Estructura_Clientes01 With {.Nombre_Apellidos = "Eva Sanz"}, 2)
+        Pedido_GarleMex("002_ventas_alquileres", "00000208")
+        Escribir_Registros("Clientes01.dat", 1, New Estructura_Clientes01 With {.Nombre_Apellidos = "Ana Ruiz"})
+        Escribir_Registros("Clientes01.dat", 2, New Estructura_Clientes01 With {.Nombre_Apellidos = "Eva Sanz"})
         Dim N = 0
         For Each Estado In {"Venta", "Alquilado", "Venta o Alquiler", "Retirado", "Vendido"}
             N += 1
-            Registro_Visitas("Inmuebles01.dat", New Estructura_Inmueble01 With {.REFERENCIA = N.ToString("00000000"), .REFERENCIA_INMOBILIARIA = "REF-" & N, .Situación_del_Inmueble = Estado,
+            Escribir_Registros("Inmuebles01.dat", N, New Estructura_Inmueble01 With {.REFERENCIA = N.ToString("00000000"), .REFERENCIA_INMOBILIARIA = "REF-" & N, .Situación_del_Inmueble = Estado,
                              .REFERENCIA_CLIENTES_COMPRAR = "00000001", .REFERENCIA_CLIENTES_ALQUILAN = "0000000100000002", .Ventas_Precio_Venta = "150000", .Alquiler_TotalRecibo = "700",
-                             .BORRADO = If(Estado = "Vendido", "SI ", "   ")}, N)
+                             .BORRADO = If(Estado = "Vendido", "SI ", "   ")})
         Next
         Dim V As New Gestion_Ventas
         V.Show()
@@ -285,10 +250,9 @@ Public Class GarleMex_Visitas
     ' and, as its marks say, the client's, the property's and the owners'.
     <Fact>
     Public Sub Escanear_un_documento_de_la_visita()
-        Pedido_Visitas("002_visita_escanear")
+        Pedido_GarleMex("002_visita_escanear", "00000208")
         Cliente_e_Inmueble(True)
-        Dim Destino = Path.Combine(Raiz, "run", "ftp", "00000208", "Documentos")
-        Directory.CreateDirectory(Destino)
+        Dim Destino = Carpeta_FTP("00000208", "Documentos")
         For Each Viejo In Directory.GetFiles(Destino, "*Documento_Escaneado_*").Concat(Directory.GetFiles(Destino, "00000001VI*"))
             File.Delete(Viejo)
         Next
@@ -306,9 +270,9 @@ Public Class GarleMex_Visitas
     ' The visit's client, property and chosen owner open in their cards.
     <Fact>
     Public Sub Desde_la_visita_se_editan_su_cliente_su_inmueble_y_su_propietario()
-        Pedido_Visitas("002_visita_editar")
+        Pedido_GarleMex("002_visita_editar", "00000208")
         Cliente_e_Inmueble(True)
-        Registro_Visitas("Tipos_de_Inmuebles.dat", New Estructura_Tipos_de_Inmuebles With {.Tipo_Inmueble = "Todos", .Visible = "SI", .BORRADO = "   "}, 1)
+        Escribir_Registros("Tipos_de_Inmuebles.dat", 1, New Estructura_Tipos_de_Inmuebles With {.Tipo_Inmueble = "Todos", .Visible = "SI", .BORRADO = "   "})
         Dim F As New Ficha_Visita With {.Numero_de_la_Visita_al_Entrar = 1, .Numero_de_Cliente_al_Entrar = 3, .Numero_de_Inmueble_al_Entrar = 2}
         F.Show()
         Pulsar(F.Button_EditarCliente)
@@ -323,14 +287,14 @@ Public Class GarleMex_Visitas
     ' The menu's update notice: a new version left by the upgrade program is told once.
     <Fact>
     Public Sub El_aviso_de_actualizacion_se_da_una_vez()
-        Pedido_Visitas("002_actualizacion")
-        Registro_Visitas("C:\LorleTorCloud\Ultimo_Upgrade_LorleTor.dat", New G2.Estructura_Ultima_Modificacion With {.Ultima_Modificacion = "NUEVO 1.029"}, 2)
+        Pedido_GarleMex("002_actualizacion", "00000208")
+        Escribir_Registros("C:\LorleTorCloud\Ultimo_Upgrade_LorleTor.dat", 2, New G2.Estructura_Ultima_Modificacion With {.Ultima_Modificacion = "NUEVO 1.029"})
         Dim A As New Actualizacion
         A.Show()
         Assert.Contains("1.029", A.Label_Version.Text)
         Pulsar(A.Button_Aceptar)
         Assert.True(A.IsDisposed)
-        Assert.Equal("VISTO 1.029", Leer_Visitas(Of G2.Estructura_Ultima_Modificacion)("C:\LorleTorCloud\Ultimo_Upgrade_LorleTor.dat", 2).Ultima_Modificacion.Trim)
+        Assert.Equal("VISTO 1.029", Leer_Registro(Of G2.Estructura_Ultima_Modificacion)("C:\LorleTorCloud\Ultimo_Upgrade_LorleTor.dat", 2).Ultima_Modificacion.Trim)
         Dim B As New Actualizacion
         B.Show()
         Assert.True(Esperar(Function() B.IsDisposed))

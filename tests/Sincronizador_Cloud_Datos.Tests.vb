@@ -5,20 +5,16 @@ Imports G3 = Sincronizador_Cloud.Variables_Globales
 Imports P3 = Sincronizador_Cloud.Modulo_Polizas
 
 Public Class Sincronizador_Cloud_Datos
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Cerrar_Formularios(GetType(Sincronizador_Cloud.Entrada2))
+    End Sub
 
     ' Two proposals (Propuestas01/03/05/06.dat as the program writes them), named from prefijo.
     Private Sub Dos_Propuestas(prefijo As String)
-        Dim P1 As P3.Polizas01_Estructura
-        Dim F = FreeFile()
-        FileOpen(F, prefijo & "Propuestas01.dat", OpenMode.Random, OpenAccess.Write, OpenShare.Shared, Len(P1))
-        For Each Propuesta In {"JUAN|GARCIA PEREZ|000042", "ANA|LOPEZ|000043"}
-            Dim Campos = Propuesta.Split("|"c)
-            P1.Nombre = Campos(0)
-            P1.Apellidos = Campos(1)
-            P1.REFERENCIA = Campos(2)
-            FilePut(F, P1, CInt(Campos(2)) - 41)
-        Next
-        FileClose(F)
+        Escribir_Registros(prefijo & "Propuestas01.dat", 1, New P3.Polizas01_Estructura With {.Nombre = "JUAN", .Apellidos = "GARCIA PEREZ", .REFERENCIA = "000042"},
+                           New P3.Polizas01_Estructura With {.Nombre = "ANA", .Apellidos = "LOPEZ", .REFERENCIA = "000043"})
         File.WriteAllText(prefijo & "Propuestas03.dat", Space(2 * 304))
         File.WriteAllText(prefijo & "Propuestas05.dat", Space(2 * 1940))
         File.WriteAllText(prefijo & "Propuestas06.dat", Space(2 * 256))
@@ -36,26 +32,11 @@ Public Class Sincronizador_Cloud_Datos
     End Sub
 
     Private Function Hora_Entrada() As G3.Estructura_DiaHoraEntrada
-        Dim H As G3.Estructura_DiaHoraEntrada
-        Dim F = FreeFile()
-        FileOpen(F, "C:\RenraNix_Cloud\Licencia\HoraEntrada.lic", OpenMode.Random, OpenAccess.Read, OpenShare.Shared, Len(H))
-        FileGet(F, H, 1)
-        FileClose(F)
-        Return H
+        Return Leer_Registro(Of G3.Estructura_DiaHoraEntrada)("C:\RenraNix_Cloud\Licencia\HoraEntrada.lic", 1)
     End Function
 
-    Private Function Registro_Usuario(Optional numero As String = Nothing) As String
-        Dim R As G3.Estructura_RegistroUsuario
-        Dim F = FreeFile()
-        FileOpen(F, "C:\RenraNix_Cloud\Registro\RegistroUsuario.reg", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(R))
-        If numero Is Nothing Then
-            FileGet(F, R, 1)
-        Else
-            R.NumeroRegistroActual = numero
-            FilePut(F, R, 1)
-        End If
-        FileClose(F)
-        Return Trim(R.NumeroRegistroActual)
+    Private Function Registro_Usuario() As String
+        Return Trim(Leer_Registro(Of G3.Estructura_RegistroUsuario)("C:\RenraNix_Cloud\Registro\RegistroUsuario.reg", 1).NumeroRegistroActual)
     End Function
 
     ' The form as the start shows it: its timer runs the check and it closes when done.
@@ -91,16 +72,10 @@ Public Class Sincronizador_Cloud_Datos
     <InlineData(1, 101, True)>
     Public Sub Con_aceleracion_la_recarga_es_rapida_si_la_entrada_es_reciente_y_hay_pocos_cambios(dias As Integer, cambios As Integer, completa As Boolean)
         Prepara_003("003_chequeo")
-        Lineas_003("Cloud_Clientes.txt", "00000301|ALTA|SI|SI|500 MB")
+        Lineas_Stub("Cloud_Clientes.txt", "0000030", "00000301|ALTA|SI|SI|500 MB")
         Nube(2 + cambios)
-        Dim H As G3.Estructura_DiaHoraEntrada
-        H.DiaHora = CStr(Now.AddDays(-dias))
-        H.NumeroPedido = "00000301"
-        Dim F = FreeFile()
-        FileOpen(F, "C:\RenraNix_Cloud\Licencia\HoraEntrada.lic", OpenMode.Random, OpenAccess.Write, OpenShare.Shared, Len(H))
-        FilePut(F, H, 1)
-        FileClose(F)
-        Registro_Usuario("2")
+        Escribir_Registros("C:\RenraNix_Cloud\Licencia\HoraEntrada.lic", 1, New G3.Estructura_DiaHoraEntrada With {.DiaHora = CStr(Now.AddDays(-dias)), .NumeroPedido = "00000301"})
+        Escribir_Registros("C:\RenraNix_Cloud\Registro\RegistroUsuario.reg", 1, New G3.Estructura_RegistroUsuario With {.NumeroRegistroActual = "2"})
         Chequeo()
         Assert.True(File.Exists("C:\RenraNix_Cloud\Data\Propuestas01.dat"))
         Assert.Equal(completa, File.Exists("C:\RenraNix_Cloud\Otros\nota.txt"))
@@ -112,21 +87,12 @@ Public Class Sincronizador_Cloud_Datos
     Public Sub El_indice_de_propuestas_lleva_cada_propuesta_en_su_registro()
         Prepara_003("003_indices")
         Dos_Propuestas("C:\RenraNix_Cloud\Data\")
-        Dim Nombre As Sincronizador_Cloud.Indexado_General.Estructura_BUSQUEDA_APELLIDOS_NOMBRE_Short
-        Dim Referencia As Sincronizador_Cloud.Referencias_de_Busquedas.Estructura_Busqueda_REFERENCIAS_Propuestas_Short
         Dim F As New Sincronizador_Cloud.ChequeoDatosServidorCloud
         F.Timer1.Enabled = False
         F.Indexado_Propuestas_New()
         F.Dispose()
-        Dim N = FreeFile()
-        FileOpen(N, "C:\RenraNix_Cloud\Indices\Indices_PRO_NomApe.Ind", OpenMode.Random, OpenAccess.Read, OpenShare.Shared, Len(Nombre))
-        FileGet(N, Nombre, 2)
-        FileClose(N)
-        Assert.Equal("LOPEZ ANA", Trim(Nombre.Value))
-        FileOpen(N, "C:\RenraNix_Cloud\Indices\Lista_REFERENCIAS_Propuestas.Ind", OpenMode.Random, OpenAccess.Read, OpenShare.Shared, Len(Referencia))
-        FileGet(N, Referencia, 1)
-        FileClose(N)
-        Assert.Equal(42, Referencia.Propuestas)
+        Assert.Equal("LOPEZ ANA", Trim(Leer_Registro(Of Sincronizador_Cloud.Indexado_General.Estructura_BUSQUEDA_APELLIDOS_NOMBRE_Short)("C:\RenraNix_Cloud\Indices\Indices_PRO_NomApe.Ind", 2).Value))
+        Assert.Equal(42, Leer_Registro(Of Sincronizador_Cloud.Referencias_de_Busquedas.Estructura_Busqueda_REFERENCIAS_Propuestas_Short)("C:\RenraNix_Cloud\Indices\Lista_REFERENCIAS_Propuestas.Ind", 1).Propuestas)
     End Sub
 
 End Class

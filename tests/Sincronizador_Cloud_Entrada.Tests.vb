@@ -1,8 +1,6 @@
 ' Part 003 (Sincronizador_Cloud): the sign-in (Entrada2) and the forgotten password, and the
 ' helpers that the 003 tests share.
 Imports System.IO
-Imports System.Reflection
-Imports System.Xml.Linq
 Imports G3 = Sincronizador_Cloud.Variables_Globales
 
 Public Module Ayudas_003
@@ -10,18 +8,8 @@ Public Module Ayudas_003
     ' The customer's cloud folders on the FTP stand-in.
     Public ReadOnly Nube_003 As String = Path.Combine(Raiz, "run", "ftp", "00000301")
 
-    ' Mono's settings provider reads nothing in the tests' AppDomain: the part's settings are taken
-    ' from the tests' App.config, as the program takes them from its own.
-    Private Ajustados As Boolean
-
     ' The globals that the start and the sign-in set.
     Public Sub Globales_003()
-        If Not Ajustados Then
-            For Each Ajuste In XDocument.Load(AppDomain.CurrentDomain.SetupInformation.ConfigurationFile).Descendants("Sincronizador_Cloud.My.MySettings").Elements("setting")
-                Sincronizador_Cloud.My.MySettings.Default(Ajuste.@name) = Ajuste.<value>.Value
-            Next
-            Ajustados = True
-        End If
         G3.PEDIDO_NUMERO = "00000301"
         G3.DIRECTORIO_LOCAL = "C:\RenraNix_Cloud"
         G3.URL_Servicios = "http://localhost/Servicio_Web_Cloud/service1.asmx"
@@ -38,68 +26,29 @@ Public Module Ayudas_003
     Public Function Prepara_003(nombre As String) As String
         Globales_003()
         Dim Carpeta = Carpeta_de_Prueba(nombre)
-        Lineas_003("Cloud_Clientes.txt", "00000301|ALTA|SI|NO|500 MB", "00000302|BAJA|NO|NO|100 MB")
-        Lineas_003("Cloud_Usuarios.txt", "00000301|jefe03|Jefe3clave1|jefe@correo.example|N|SU|N|SSSS|0001",
-                   "00000301|ana03|Ana3clave1|ana@correo.example|S|OK|N|SNNN|0001", "00000302|pepe03|Pepe3clave1||S|OK|N||")
+        Lineas_Stub("Cloud_Clientes.txt", "0000030", "00000301|ALTA|SI|NO|500 MB", "00000302|BAJA|NO|NO|100 MB")
+        Lineas_Stub("Cloud_Usuarios.txt", "0000030", "00000301|jefe03|Jefe3clave1|jefe@correo.example|N|SU|N|SSSS|0001",
+                    "00000301|ana03|Ana3clave1|ana@correo.example|S|OK|N|SNNN|0001", "00000302|pepe03|Pepe3clave1||S|OK|N||")
         File.Delete(Path.Combine(Datos_Stubs, "Cloud_Registro_00000301.txt"))
         If Directory.Exists(Nube_003) Then Directory.Delete(Nube_003, True)
         Directory.CreateDirectory(Nube_003)
         Return Carpeta
     End Function
 
-    ' The 0000030x lines of a stand-in file ("|" for its tabs); the other orders' lines stay.
-    Public Sub Lineas_003(fichero As String, ParamArray lineas() As String)
-        Dim F = Path.Combine(Datos_Stubs, fichero)
-        Dim Otras = If(File.Exists(F), File.ReadAllLines(F).Where(Function(l) Not l.StartsWith("0000030")).ToList(), New List(Of String))
-        File.WriteAllLines(F, Otras.Concat(lineas.Select(Function(l) l.Replace("|", vbTab))))
-    End Sub
-
-    Public Function Usuario_003(nombre As String) As String
-        Return File.ReadAllLines(Path.Combine(Datos_Stubs, "Cloud_Usuarios.txt")).Where(Function(l) l.StartsWith("00000301" & vbTab & nombre & vbTab)).Select(Function(l) l.Substring(9).Replace(vbTab, "|")).FirstOrDefault()
-    End Function
-
-    ' A record of Msg\Msg.Msg, read, or written as the client program does when mensaje is given.
-    Public Function Msg_003(registro As Integer, Optional mensaje As String = Nothing) As G3.Estructura_Msg
-        Dim Msg As G3.Estructura_Msg
-        Dim F = FreeFile()
-        FileOpen(F, "C:\RenraNix_Cloud\Msg\Msg.Msg", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(Msg))
-        If mensaje Is Nothing Then
-            FileGet(F, Msg, registro)
-        Else
-            Msg.DiaHora = Space(25)
-            Msg.Mensaje = mensaje.PadRight(100)
-            FilePut(F, Msg, registro)
-        End If
-        FileClose(F)
-        Return Msg
-    End Function
-
-    ' Runs a test again in a process of its own, for code that ends the program (End); that run
-    ' finds PRUEBA_003 set to this run folder. Its exit code: 0 once End has run.
-    Public Function Segundo_Proceso(metodo As String, carpeta As String) As Integer
-        Dim Inicio As New ProcessStartInfo("mono", """" & Environment.GetCommandLineArgs()(0) & """ """ & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Tests.dll") & """ -method Pruebas." & metodo) With {.UseShellExecute = False}
-        Inicio.EnvironmentVariables("PRUEBA_003") = carpeta
-        Dim Hijo = Process.Start(Inicio)
-        Assert.True(Hijo.WaitForExit(90000))
-        Return Hijo.ExitCode
-    End Function
-
-    Public Function En_Segundo_Proceso() As Boolean
-        If Environment.GetEnvironmentVariable("PRUEBA_003") Is Nothing Then Return False
-        Globales_003()
-        Environment.CurrentDirectory = Environment.GetEnvironmentVariable("PRUEBA_003")
-        Return True
-    End Function
-
 End Module
 
 Public Class Sincronizador_Cloud_Entrada
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Cerrar_Formularios(GetType(Sincronizador_Cloud.Entrada2))
+    End Sub
 
     <Fact>
     Public Sub Un_supervisor_entra_y_el_cliente_lo_sabe_por_Msg()
         Prepara_003("003_entrada")
         G3.Es_Supervisor = False
-        Msg_003(3, "PETICION")
+        Msg_Msg("C:\RenraNix_Cloud", 3, "PETICION")
         Dim F As New Sincronizador_Cloud.Entrada2
         F.Show()
         F.Text_Usr.Text = "jefe03"
@@ -109,9 +58,9 @@ Public Class Sincronizador_Cloud_Entrada
         Assert.False(F.Visible)
         Assert.True(G3.Es_Supervisor)
         Assert.True(G3.Es_Un_Servidor_Cloud)
-        Assert.Equal("N", Trim(Msg_003(2).Mensaje))
-        Assert.Equal("DENTRO", Trim(Msg_003(3).Mensaje))
-        Assert.Equal("jefe03|Jefe3clave1|jefe@correo.example|N|SU|S|SSSS|0001", Usuario_003("jefe03"))
+        Assert.Equal("N", Trim(Msg_Msg("C:\RenraNix_Cloud", 2).Mensaje))
+        Assert.Equal("DENTRO", Trim(Msg_Msg("C:\RenraNix_Cloud", 3).Mensaje))
+        Assert.Equal("jefe03|Jefe3clave1|jefe@correo.example|N|SU|S|SSSS|0001", Usuario_Stub("Cloud_Usuarios.txt", "00000301", "jefe03"))
     End Sub
 
     <Theory>
@@ -160,7 +109,7 @@ Public Class Sincronizador_Cloud_Entrada
         F.Show()
         Using D As New Dialogos()
             F.Text_Usr.Text = "ana03"
-            GetType(Sincronizador_Cloud.Entrada2).GetMethod("LinkLabel1_LinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(F, {F.LinkLabel1, Nothing})
+            Llamar(F, "LinkLabel1_LinkClicked", New LinkLabelLinkClickedEventArgs(Nothing))
             Assert.Equal({"Su Clave ha sido enviada a su cu correo electrónico"}, D.Mensajes)
         End Using
         Assert.False(F.Visible)

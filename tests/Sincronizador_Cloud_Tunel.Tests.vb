@@ -1,10 +1,14 @@
 ' Part 003 (Sincronizador_Cloud): the tray tunnel, its first-tick upgrade of the sub-agents' files,
 ' its heartbeat and requests, and the items of its tray menu (run here, as Xvfb has no tray).
 Imports System.IO
-Imports System.Reflection
 Imports G3 = Sincronizador_Cloud.Variables_Globales
 
 Public Class Sincronizador_Cloud_Tunel
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Cerrar_Formularios(GetType(Sincronizador_Cloud.Entrada2))
+    End Sub
 
     ' The tunnel as the start shows it, its first tick held back.
     Private Function Tunel() As Sincronizador_Cloud.Tunel_de_Sincronización
@@ -48,19 +52,19 @@ Public Class Sincronizador_Cloud_Tunel
     <Fact>
     Public Sub Late_cada_segundo_y_atiende_la_peticion_de_acceso_del_cliente()
         Prepara_003("003_latido")
-        Msg_003(3, "PETICION")
+        Msg_Msg("C:\RenraNix_Cloud", 3, "PETICION")
         Dim F = Tunel()
         Dim Acceso = Sincronizador_Cloud.My.MyProject.Forms.Entrada2
         F.Timer2.Enabled = True
         Try
             Assert.True(Esperar(Function() Acceso.Visible))
-            Assert.InRange(DateDiff(DateInterval.Second, CDate(Trim(Msg_003(1).DiaHora)), Now), 0, 2)
+            Assert.InRange(DateDiff(DateInterval.Second, CDate(Trim(Msg_Msg("C:\RenraNix_Cloud", 1).DiaHora)), Now), 0, 2)
             Assert.Same(F.Pict_LedAmarillo.Image, F.Picture_Led.Image)
             Assert.Equal(1, F.ListBox3.Items.Count)
             Acceso.Text_Usr.Text = "ana03"
             Acceso.Text_Psw.Text = "Ana3clave1"
             Acceso.Button1.PerformClick()
-            Assert.Equal("DENTRO", Trim(Msg_003(3).Mensaje))
+            Assert.Equal("DENTRO", Trim(Msg_Msg("C:\RenraNix_Cloud", 3).Mensaje))
             Assert.True(Esperar(Function() F.Picture_Led.Image Is F.Pict_LedVerde.Image))
             Assert.False(Acceso.Visible)
             Assert.Equal(1, F.ListBox3.Items.Count)
@@ -92,7 +96,8 @@ Public Class Sincronizador_Cloud_Tunel
     ' window open, the agent closes for good.
     <Fact>
     Public Sub Cerrar_el_agente_bloquea_las_carpetas_y_desconecta_al_usuario()
-        If En_Segundo_Proceso() Then
+        If En_el_Hijo() Then
+            Globales_003()
             Dim T = Tunel()
             T.Abrir.PerformClick()
             Using D As New Dialogos(DialogResult.Yes)
@@ -100,15 +105,15 @@ Public Class Sincronizador_Cloud_Tunel
             End Using
             Throw New Exception("The agent did not end.")
         End If
-        Dim Carpeta = Prepara_003("003_cerrar")
-        Lineas_003("Cloud_Usuarios.txt", "00000301|jefe03|Jefe3clave1|jefe@correo.example|N|SU|S|SSSS|0001")
+        Prepara_003("003_cerrar")
+        Lineas_Stub("Cloud_Usuarios.txt", "0000030", "00000301|jefe03|Jefe3clave1|jefe@correo.example|N|SU|S|SSSS|0001")
         Directory.CreateDirectory("C:\RenraNix_Cloud\Data")
         Directory.CreateDirectory("C:\RenraNix_Cloud\Registro")
         Try
-            Assert.Equal(0, Segundo_Proceso("Sincronizador_Cloud_Tunel.Cerrar_el_agente_bloquea_las_carpetas_y_desconecta_al_usuario", Carpeta))
+            En_Otro_Proceso("Pruebas.Sincronizador_Cloud_Tunel.Cerrar_el_agente_bloquea_las_carpetas_y_desconecta_al_usuario")
             Assert.True(New DirectoryInfo("C:\RenraNix_Cloud\Data").Attributes.HasFlag(FileAttributes.ReadOnly))
             Assert.True(New DirectoryInfo("C:\RenraNix_Cloud\Registro").Attributes.HasFlag(FileAttributes.ReadOnly))
-            Assert.Equal("jefe03|Jefe3clave1|jefe@correo.example|N|SU|N|SSSS|0001", Usuario_003("jefe03"))
+            Assert.Equal("jefe03|Jefe3clave1|jefe@correo.example|N|SU|N|SSSS|0001", Usuario_Stub("Cloud_Usuarios.txt", "00000301", "jefe03"))
         Finally
             For Each D In {"C:\RenraNix_Cloud\Data", "C:\RenraNix_Cloud\Registro"}
                 Dim Info As New DirectoryInfo(D)
@@ -120,7 +125,8 @@ Public Class Sincronizador_Cloud_Tunel
     ' A successful change ends the program (End): it runs in a second process.
     <Fact>
     Public Sub Claves_cambia_el_usuario_y_la_clave_en_el_cloud()
-        If En_Segundo_Proceso() Then
+        If En_el_Hijo() Then
+            Globales_003()
             Tunel().Claves.PerformClick()
             Dim C = Sincronizador_Cloud.My.MyProject.Forms.Cambio_Claves
             C.Text_UsrNew.Text = "jefe03nuevo"
@@ -131,7 +137,7 @@ Public Class Sincronizador_Cloud_Tunel
             End Using
             Throw New Exception("The change did not end the program.")
         End If
-        Dim Carpeta = Prepara_003("003_claves")
+        Prepara_003("003_claves")
         Dim T = Tunel()
         T.Claves.PerformClick()
         Dim Cambio = Sincronizador_Cloud.My.MyProject.Forms.Cambio_Claves
@@ -144,9 +150,9 @@ Public Class Sincronizador_Cloud_Tunel
             Cambio.Hide()
             T.Hide()
         End Try
-        Assert.Equal(0, Segundo_Proceso("Sincronizador_Cloud_Tunel.Claves_cambia_el_usuario_y_la_clave_en_el_cloud", Carpeta))
-        Assert.Equal("jefe03nuevo|Nuevo3clave|nuevo@correo.example|S|SU|N|SSSS|0001", Usuario_003("jefe03nuevo"))
-        Assert.Equal("TUNELCERRADO", Trim(Msg_003(3).Mensaje))
+        En_Otro_Proceso("Pruebas.Sincronizador_Cloud_Tunel.Claves_cambia_el_usuario_y_la_clave_en_el_cloud")
+        Assert.Equal("jefe03nuevo|Nuevo3clave|nuevo@correo.example|S|SU|N|SSSS|0001", Usuario_Stub("Cloud_Usuarios.txt", "00000301", "jefe03nuevo"))
+        Assert.Equal("TUNELCERRADO", Trim(Msg_Msg("C:\RenraNix_Cloud", 3).Mensaje))
     End Sub
 
     <Fact>
@@ -166,7 +172,7 @@ Public Class Sincronizador_Cloud_Tunel
             T.TextBox3.Text = "0002"
             T.Button3.PerformClick()
             Assert.Equal({"ana03 : OK", "ana03 : OK"}, T.ListBox2.Items.Cast(Of String)())
-            Assert.Equal("ana03|Ana3clave1|ana@correo.example|S|OK|N|SSNN|0002", Usuario_003("ana03"))
+            Assert.Equal("ana03|Ana3clave1|ana@correo.example|S|OK|N|SSNN|0002", Usuario_Stub("Cloud_Usuarios.txt", "00000301", "ana03"))
         Finally
             T.Hide()
         End Try
@@ -183,7 +189,7 @@ Public Class Sincronizador_Cloud_Tunel
             T.CargaLogotipo.PerformClick()
             Assert.True(S.Visible)
             S.Panel1.Visible = False
-            GetType(Control).GetMethod("OnDragDrop", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(S.PictureBox1, {New DragEventArgs(New DataObject(DataFormats.FileDrop, New String() {Logo}), 0, 0, 0, DragDropEffects.All, DragDropEffects.All)})
+            Evento(S.PictureBox1, "OnDragDrop", New DragEventArgs(New DataObject(DataFormats.FileDrop, New String() {Logo}), 0, 0, 0, DragDropEffects.All, DragDropEffects.All))
             Assert.Equal(File.ReadAllBytes(Logo), File.ReadAllBytes(Path.Combine(Nube_003, "LOGOTIPO.JPG")))
         Finally
             S.Hide()

@@ -4,24 +4,24 @@ Imports System.IO
 Imports G4 = Sincronizador_LorleTor.Variables_Globales
 
 Public Class Sincronizador_LorleTor_Claves
+    Implements IDisposable
 
-    Public Sub New()
-        Ajustes_004()
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Cerrar_Formularios(GetType(Sincronizador_LorleTor.Cambio_Claves))
     End Sub
 
     ' A successful change ends the program (End), so it runs in a second run of this test, in a
     ' process of its own; this one checks what the change left.
     <Fact>
     Public Sub Modificar_cambia_usuario_clave_correo_y_obligatorio()
-        If Environment.GetEnvironmentVariable("PRUEBA_004_CAMBIO") IsNot Nothing Then
-            Environment.CurrentDirectory = Environment.GetEnvironmentVariable("PRUEBA_004_CAMBIO")
+        If En_el_Hijo() Then
             Cambia_en_este_proceso()
             Return
         End If
-        Dim Carpeta = Carpeta_de_Prueba("004_claves")
+        Carpeta_de_Prueba("004_claves")
         G4.PEDIDO_NUMERO = "00000401"
-        Usuarios_004("ana04|Ana4clave1|ana@correo.example|S|OK", "luis04|Luis4clave1||S|OK")
-        Escribe_Msg_GarleMex(3, "", "DENTRO")
+        Lineas_Stub("Acceso_LorleTor_Usuarios.txt", "00000401|", "00000401|ana04|Ana4clave1|ana@correo.example|S|OK", "00000401|luis04|Luis4clave1||S|OK")
+        Msg_Msg("C:\LorleTorCloud", 3, "DENTRO")
         G4.Usr_Conectado = "ana04"
         G4.Psw_Conectado = "Ana4clave1"
         Dim F As New Sincronizador_LorleTor.Cambio_Claves
@@ -37,15 +37,11 @@ Public Class Sincronizador_LorleTor_Claves
                           "Modifique la Clave, la clave que ha introducido no se considera segura"}, D.Mensajes)
         End Using
         F.Hide()
-        Assert.Equal("ana04|Ana4clave1|ana@correo.example|S|OK", Usuario_004("ana04"))
+        Assert.Equal("ana04|Ana4clave1|ana@correo.example|S|OK", Usuario_Stub("Acceso_LorleTor_Usuarios.txt", "00000401", "ana04"))
 
-        Dim Inicio As New ProcessStartInfo("mono", """" & Environment.GetCommandLineArgs()(0) & """ """ & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Tests.dll") & """ -method Pruebas.Sincronizador_LorleTor_Claves.Modificar_cambia_usuario_clave_correo_y_obligatorio") With {.UseShellExecute = False}
-        Inicio.EnvironmentVariables("PRUEBA_004_CAMBIO") = Carpeta
-        Dim Hijo = Process.Start(Inicio)
-        Assert.True(Hijo.WaitForExit(60000))
-        Assert.Equal(0, Hijo.ExitCode)
-        Assert.Equal("ana04nueva|Nueva4clave|nueva@correo.example|N|OK", Usuario_004("ana04nueva"))
-        Assert.Equal("TUNELCERRADO", Trim(Lee_Msg(3).Mensaje))
+        En_Otro_Proceso("Pruebas.Sincronizador_LorleTor_Claves.Modificar_cambia_usuario_clave_correo_y_obligatorio")
+        Assert.Equal("ana04nueva|Nueva4clave|nueva@correo.example|N|OK", Usuario_Stub("Acceso_LorleTor_Usuarios.txt", "00000401", "ana04nueva"))
+        Assert.Equal("TUNELCERRADO", Trim(Msg_Msg("C:\LorleTorCloud", 3).Mensaje))
     End Sub
 
     Private Sub Cambia_en_este_proceso()
@@ -68,7 +64,7 @@ Public Class Sincronizador_LorleTor_Claves
     Public Sub Al_abrir_muestra_correo_demo_y_logotipo()
         Carpeta_de_Prueba("004_abrir")
         G4.PEDIDO_NUMERO = "00000401"
-        Usuarios_004("ana04|Ana4clave1|ana@correo.example|S|OK")
+        Lineas_Stub("Acceso_LorleTor_Usuarios.txt", "00000401|", "00000401|ana04|Ana4clave1|ana@correo.example|S|OK")
         G4.Usr_Conectado = "ana04"
         G4.ES_DEMO = True
         File.Copy(Path.Combine(Raiz, "art", "blank.png"), "C:\LorleTorCloud\LOGOTIPO.JPG")

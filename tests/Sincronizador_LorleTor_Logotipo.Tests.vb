@@ -1,24 +1,26 @@
 ' Part 004 (Sincronizador_LorleTor): Subir_Logotipo's supervisor gate, the company logo uploaded
 ' by FTP and deleted, and the progress window.
 Imports System.IO
-Imports System.Reflection
 Imports G4 = Sincronizador_LorleTor.Variables_Globales
 
 Public Class Sincronizador_LorleTor_Logotipo
+    Implements IDisposable
 
-    Private ReadOnly Remoto As String = Path.Combine(Raiz, "run", "ftp", "00000401", "LOGOTIPO.JPG")
+    Private ReadOnly Remoto As String = Path.Combine(Carpeta_FTP("00000401"), "LOGOTIPO.JPG")
 
     Public Sub New()
-        Ajustes_004()
         G4.PEDIDO_NUMERO = "00000401"
         G4.DOMINIO_FTP = "ftp.localhost"
-        Directory.CreateDirectory(Path.GetDirectoryName(Remoto))
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Cerrar_Formularios(GetType(Sincronizador_LorleTor.Cambio_Claves))
     End Sub
 
     <Fact>
     Public Sub Solo_el_supervisor_o_la_clave_maestra_pasan()
         Carpeta_de_Prueba("004_supervisor")
-        Usuarios_004("ana04|Ana4clave1||S|OK", "jefe04|Jefe4clave1||S|SU")
+        Lineas_Stub("Acceso_LorleTor_Usuarios.txt", "00000401|", "00000401|ana04|Ana4clave1||S|OK", "00000401|jefe04|Jefe4clave1||S|SU")
         Dim F As New Sincronizador_LorleTor.Subir_Logotipo
         F.Show()
         Using D As New Dialogos()
@@ -55,8 +57,7 @@ Public Class Sincronizador_LorleTor_Logotipo
         Dim F As New Sincronizador_LorleTor.Subir_Logotipo
         F.Show()
         F.Panel1.Visible = False
-        Dim Datos As New DataObject(DataFormats.FileDrop, New String() {Logo})
-        GetType(Control).GetMethod("OnDragDrop", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(F.PictureBox1, {New DragEventArgs(Datos, 0, 0, 0, DragDropEffects.All, DragDropEffects.All)})
+        Evento(F.PictureBox1, "OnDragDrop", New DragEventArgs(New DataObject(DataFormats.FileDrop, New String() {Logo}), 0, 0, 0, DragDropEffects.All, DragDropEffects.All))
         Assert.Equal(File.ReadAllBytes(Logo), File.ReadAllBytes(Remoto))
         Assert.Equal(File.ReadAllBytes(Logo), File.ReadAllBytes("C:\LorleTorCloud\LOGOTIPO.JPG"))
         Assert.False(F.Visible)
