@@ -11,6 +11,8 @@ Imports G2 = GarleMex.Modulo_Variables_Globales
 Public Class GarleMex_Herramientas
     Implements IDisposable
 
+    Private Const PEDIDO As String = "00000208"
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Using D As New Dialogos(DialogResult.No)
             Cerrar_Formularios(GetType(Menu_Principal))
@@ -18,7 +20,7 @@ Public Class GarleMex_Herramientas
     End Sub
 
     Private Function Abrir(carpeta As String) As Gestion_Herramientas
-        Pedido_GarleMex(carpeta, "00000208")
+        Pedido_GarleMex(carpeta, PEDIDO)
         Dim H As New Gestion_Herramientas
         H.Show()
         Return H
@@ -41,7 +43,7 @@ Public Class GarleMex_Herramientas
         Assert.Equal("021", Tipo.Tipo_Inmueble_Abreviatura)
         Assert.Equal("NO", Tipo.DE_SISTEMA)
         Assert.Equal("SI", Tipo.Visible)
-        Assert.Contains(">Loft</Tipo_Inmueble>", En_el_Servicio("00000208", "Tipos_de_Inmuebles", 21))
+        Assert.Contains(">Loft</Tipo_Inmueble>", En_el_Servicio(PEDIDO, "Tipos_de_Inmuebles", 21))
         Dim C As New Gestión_Clientes
         C.Show()
         Assert.Contains("Loft", C.CheckedListBox_Tipos_de_Inmuebles.Items.Cast(Of Object).Select(Function(i) i.ToString()))
@@ -72,7 +74,7 @@ Public Class GarleMex_Herramientas
         Assert.Equal("Centro", Leer_Registro(Of Estructura_Zonas_GruposClientes)("Zonas_GruposClientes.dat", 1).Zonas.Trim)
         Assert.Equal("SI", Leer_Registro(Of Estructura_Zonas_GruposClientes)("Zonas_GruposClientes.dat", 1).Zonas_Visible)
         Assert.Equal("Inversores", Leer_Registro(Of Estructura_Zonas_GruposClientes)("Zonas_GruposClientes.dat", 2).Grupos_Clientes.Trim)
-        Assert.Contains(">Inversores", En_el_Servicio("00000208", "Zonas_GruposClientes", 2))
+        Assert.Contains(">Inversores", En_el_Servicio(PEDIDO, "Zonas_GruposClientes", 2))
         Assert.Equal(1, H.GridView4.RowCount)
 
         Dim C As New Gestión_Clientes
@@ -86,7 +88,7 @@ Public Class GarleMex_Herramientas
     <Fact>
     Public Sub Los_documentos_de_la_inmobiliaria_desde_los_tipos_de_contratos()
         Dim Modelos = Carpeta_FTP("Contratos_Documentos")
-        Dim Agencia = Carpeta_FTP("00000208", "Contratos_Documentos")
+        Dim Agencia = Carpeta_FTP(PEDIDO, "Contratos_Documentos")
         File.WriteAllText(Path.Combine(Modelos, "CONTRATO_ARRAS.doc"), "{\rtf1\ansi Arras\par}")
         For Each Nombre In {"CONTRATO_ARRAS.doc", "CONTRATO_SENAL.doc", "Anexo.txt"}
             File.Delete(Path.Combine(Agencia, Nombre))

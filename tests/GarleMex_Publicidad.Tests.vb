@@ -101,6 +101,9 @@ Public Class GarleMex_Publicidad
         Datos("002_folleto_pdf")
         Dim Pdf = Path.GetFullPath("Folleto.pdf")
         Dim P = Abrir_Folleto()
+        ' The dialog opens in a folder without pictures: Mono's dialog, closed while it draws their
+        ' thumbnails, waits forever for its drawing thread.
+        P.SaveFileDialog1.InitialDirectory = Directory.CreateDirectory("Guardar").FullName
         Using D As New Dialogos()
             D.Otro = Function(F)
                          Dim Campo = Function(Nombre As String) GetType(FileDialog).GetField(Nombre, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(P.SaveFileDialog1)

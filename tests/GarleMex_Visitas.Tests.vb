@@ -13,6 +13,8 @@ Imports V = GarleMex.Variables_Globales
 Public Class GarleMex_Visitas
     Implements IDisposable
 
+    Private Const PEDIDO As String = "00000208"
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Using D As New Dialogos(DialogResult.No)
             Cerrar_Formularios(GetType(Menu_Principal))
@@ -32,12 +34,12 @@ Public Class GarleMex_Visitas
     End Sub
 
     Private Function Servidor(numero As Integer) As String
-        Return Path.Combine(Datos_Stubs, "LorleTor_00000208_Visitas01_" & numero & ".xml")
+        Return Path.Combine(Datos_Stubs, "LorleTor_" & PEDIDO & "_Visitas01_" & numero & ".xml")
     End Function
 
     <Fact>
     Public Sub Una_visita_planificada_se_guarda_se_lista_y_se_borra()
-        Pedido_GarleMex("002_visita", "00000208")
+        Pedido_GarleMex("002_visita", PEDIDO)
         Cliente_e_Inmueble()
         File.Delete(Servidor(1))
         Dim F As New Ficha_Visita With {.Numero_de_Cliente_al_Entrar = 3, .Numero_de_Inmueble_al_Entrar = 2}
@@ -88,7 +90,7 @@ Public Class GarleMex_Visitas
     ' Closing a changed card asks; Yes saves it and keeps it open.
     <Fact>
     Public Sub Al_cerrar_una_visita_modificada_se_pregunta_y_se_guarda()
-        Pedido_GarleMex("002_visita_cerrar", "00000208")
+        Pedido_GarleMex("002_visita_cerrar", PEDIDO)
         Cliente_e_Inmueble(True)
         Dim F As New Ficha_Visita With {.Numero_de_la_Visita_al_Entrar = 1, .Numero_de_Cliente_al_Entrar = 3, .Numero_de_Inmueble_al_Entrar = 2}
         F.Show()
@@ -106,7 +108,7 @@ Public Class GarleMex_Visitas
     ' A visit needs its client and its property to be saved.
     <Fact>
     Public Sub Una_visita_sin_cliente_no_se_guarda()
-        Pedido_GarleMex("002_visita_sin_cliente", "00000208")
+        Pedido_GarleMex("002_visita_sin_cliente", PEDIDO)
         Cliente_e_Inmueble()
         Dim F As New Ficha_Visita With {.Numero_de_Inmueble_al_Entrar = 2}
         F.Show()
@@ -120,7 +122,7 @@ Public Class GarleMex_Visitas
     ' The client list opens to pick; the one picked there comes into the card.
     <Fact>
     Public Sub El_cliente_elegido_en_su_lista_se_asocia_a_la_visita()
-        Pedido_GarleMex("002_visita_asociar", "00000208")
+        Pedido_GarleMex("002_visita_asociar", PEDIDO)
         Cliente_e_Inmueble()
         Escribir_Registros("Tipos_de_Inmuebles.dat", 1, New Estructura_Tipos_de_Inmuebles With {.Tipo_Inmueble = "Todos", .Visible = "SI", .BORRADO = "   "})
         Dim F As New Ficha_Visita With {.Numero_de_Inmueble_al_Entrar = 2}
@@ -140,9 +142,9 @@ Public Class GarleMex_Visitas
     ' the editor prints it filled, straight to the printer.
     <Fact>
     Public Sub El_reporte_de_la_visita_se_imprime_directamente()
-        Pedido_GarleMex("002_visita_reporte", "00000208")
+        Pedido_GarleMex("002_visita_reporte", PEDIDO)
         Cliente_e_Inmueble(True)
-        Dim Plantillas = Carpeta_FTP("00000208", "Contratos_Documentos")
+        Dim Plantillas = Carpeta_FTP(PEDIDO, "Contratos_Documentos")
         File.WriteAllText(Path.Combine(Plantillas, "1_REPORTE_DE_VISITA.doc"), "{\rtf1\ansi Visita de <||Cli_Nombre_Apellidos||>\par}")
         Dim Antes = Impresas()
 
@@ -160,9 +162,9 @@ Public Class GarleMex_Visitas
     ' A document of a saved visit goes zipped under the visit's number to the server and is listed.
     <Fact>
     Public Sub Un_documento_se_anade_a_la_visita()
-        Pedido_GarleMex("002_visita_documento", "00000208")
+        Pedido_GarleMex("002_visita_documento", PEDIDO)
         Cliente_e_Inmueble(True)
-        Dim Destino = Carpeta_FTP("00000208", "Documentos")
+        Dim Destino = Carpeta_FTP(PEDIDO, "Documentos")
         For Each Viejo In Directory.GetFiles(Destino, "00000001VI*")
             File.Delete(Viejo)
         Next
@@ -181,7 +183,7 @@ Public Class GarleMex_Visitas
     ' cancelled visit is not.
     <Fact>
     Public Sub La_agenda_tiene_las_visitas_y_los_avisos()
-        Pedido_GarleMex("002_agenda", "00000208")
+        Pedido_GarleMex("002_agenda", PEDIDO)
         Cliente_e_Inmueble(True)
         Escribir_Registros("Visitas01.dat", 2, New Estructura_Visitas01 With {.Fecha_Prevista = "06/03/2026", .Situación_Visita = "Anulada"})
         Escribir_Registros("Visitas01.dat", 3, New Estructura_Visitas01 With {.Fecha_Prevista = "07/03/2026", .BORRADO = "SI "})
@@ -200,7 +202,7 @@ Public Class GarleMex_Visitas
     ' The alerts due by today and still on: not those of tomorrow, nor those turned off.
     <Fact>
     Public Sub Los_avisos_del_dia_son_los_vencidos_y_activos()
-        Pedido_GarleMex("002_avisos_lista", "00000208")
+        Pedido_GarleMex("002_avisos_lista", PEDIDO)
         Dim Hoy = Today.ToString("dd/MM/yyyy")
         Escribir_Registros("Clientes01.dat", 1, New Estructura_Clientes01 With {.Nombre_Apellidos = "Ana Ruiz", .Aviso_SiNo = "SI", .Aviso_Fecha = Hoy, .Aviso_Hora = "09:15", .Aviso_Texto = "Enviar contrato"})
         Escribir_Registros("Clientes01.dat", 2, New Estructura_Clientes01 With {.Nombre_Apellidos = "Eva Sanz", .Aviso_SiNo = "NO", .Aviso_Fecha = Hoy, .Aviso_Texto = "Ya hecho"})
@@ -218,7 +220,7 @@ Public Class GarleMex_Visitas
     ' Each list has the properties of its own states, with their buyers or tenants.
     <Fact>
     Public Sub Las_ventas_y_los_alquileres_segun_la_situacion_de_los_inmuebles()
-        Pedido_GarleMex("002_ventas_alquileres", "00000208")
+        Pedido_GarleMex("002_ventas_alquileres", PEDIDO)
         Escribir_Registros("Clientes01.dat", 1, New Estructura_Clientes01 With {.Nombre_Apellidos = "Ana Ruiz"})
         Escribir_Registros("Clientes01.dat", 2, New Estructura_Clientes01 With {.Nombre_Apellidos = "Eva Sanz"})
         Dim N = 0
@@ -250,9 +252,9 @@ Public Class GarleMex_Visitas
     ' and, as its marks say, the client's, the property's and the owners'.
     <Fact>
     Public Sub Escanear_un_documento_de_la_visita()
-        Pedido_GarleMex("002_visita_escanear", "00000208")
+        Pedido_GarleMex("002_visita_escanear", PEDIDO)
         Cliente_e_Inmueble(True)
-        Dim Destino = Carpeta_FTP("00000208", "Documentos")
+        Dim Destino = Carpeta_FTP(PEDIDO, "Documentos")
         For Each Viejo In Directory.GetFiles(Destino, "*Documento_Escaneado_*").Concat(Directory.GetFiles(Destino, "00000001VI*"))
             File.Delete(Viejo)
         Next
@@ -270,7 +272,7 @@ Public Class GarleMex_Visitas
     ' The visit's client, property and chosen owner open in their cards.
     <Fact>
     Public Sub Desde_la_visita_se_editan_su_cliente_su_inmueble_y_su_propietario()
-        Pedido_GarleMex("002_visita_editar", "00000208")
+        Pedido_GarleMex("002_visita_editar", PEDIDO)
         Cliente_e_Inmueble(True)
         Escribir_Registros("Tipos_de_Inmuebles.dat", 1, New Estructura_Tipos_de_Inmuebles With {.Tipo_Inmueble = "Todos", .Visible = "SI", .BORRADO = "   "})
         Dim F As New Ficha_Visita With {.Numero_de_la_Visita_al_Entrar = 1, .Numero_de_Cliente_al_Entrar = 3, .Numero_de_Inmueble_al_Entrar = 2}
@@ -287,7 +289,7 @@ Public Class GarleMex_Visitas
     ' The menu's update notice: a new version left by the upgrade program is told once.
     <Fact>
     Public Sub El_aviso_de_actualizacion_se_da_una_vez()
-        Pedido_GarleMex("002_actualizacion", "00000208")
+        Pedido_GarleMex("002_actualizacion", PEDIDO)
         Escribir_Registros("C:\LorleTorCloud\Ultimo_Upgrade_LorleTor.dat", 2, New G2.Estructura_Ultima_Modificacion With {.Ultima_Modificacion = "NUEVO 1.029"})
         Dim A As New Actualizacion
         A.Show()
