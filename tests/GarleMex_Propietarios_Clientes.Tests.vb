@@ -537,14 +537,10 @@ Public Class GarleMex_Propietarios_Clientes
         Dim Antes = Programas_SMS()
         Pulsar(G.SimpleButton_EnviarSMS)
         Try
-            Dim SMS(2) As Variables_SMS.Lista_SMS_Estructura
-            FileOpen(1, "C:\LorleTorCloud\Envio_SMS\Lista_SMS.Dat", OpenMode.Random, OpenAccess.Read, OpenShare.Shared, Len(SMS(0)))
-            Dim Registros = LOF(1) \ Len(SMS(0))
-            FileGet(1, SMS(1), 1)
-            FileGet(1, SMS(2), 2)
-            FileClose(1)
-            Assert.Equal(2, Registros)
-            Assert.Equal({"2", "CLIENTE", "1", "CLIENTE"}, {SMS(1).Numero.Trim, SMS(1).Typo.Trim, SMS(2).Numero.Trim, SMS(2).Typo.Trim})
+            Dim Lista = "C:\LorleTorCloud\Envio_SMS\Lista_SMS.Dat"
+            Dim SMS = {1, 2}.Select(Function(n) Leer_Registro(Of Variables_SMS.Lista_SMS_Estructura)(Lista, n)).ToArray()
+            Assert.Equal(2, FileLen(Lista) \ Len(SMS(0)))
+            Assert.Equal({"2", "CLIENTE", "1", "CLIENTE"}, {SMS(0).Numero.Trim, SMS(0).Typo.Trim, SMS(1).Numero.Trim, SMS(1).Typo.Trim})
             Assert.True(Esperar(Function() Programas_SMS().Except(Antes).Any(), 10000))
         Finally
             For Each Nuevo In Programas_SMS().Except(Antes)
