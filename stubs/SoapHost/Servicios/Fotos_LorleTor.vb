@@ -1,6 +1,6 @@
 ' Stand-in for the vendor's photos service Service_Fotos (not the vendor's code), and the base it
-' shares with the videos service. The photos are the files the programs upload by FTP to their
-' order's folder /<order>/Fotos/ (run/ftp, beside this host's data folder):
+' shares with the videos and documents services. The photos are the files the programs upload by
+' FTP to their order's folder /<order>/Fotos/ (run/ftp, beside this host's data folder):
 ' "<8-digit record><type><name>.zip", a zip holding the photo under its name without ".zip". The
 ' service lists and deletes them there.
 Imports System.IO
