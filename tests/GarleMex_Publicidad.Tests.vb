@@ -114,6 +114,11 @@ Public Class GarleMex_Publicidad
             Pulsar(P.SimpleButton6)
         End Using
         Assert.StartsWith("%PDF", File.ReadAllText(Pdf))
+        ' The page holds the leaflet's controls, not a white picture.
+        Diagnostics.Process.Start("pdftoppm", "-png -r 20 -singlefile """ & Pdf & """ Folleto").WaitForExit()
+        Using Pagina As New Bitmap("Folleto.png")
+            Assert.True(Enumerable.Range(0, Pagina.Width * Pagina.Height).Any(Function(i) Pagina.GetPixel(i Mod Pagina.Width, i \ Pagina.Width).GetBrightness() < 0.5))
+        End Using
 
         Dim Antes = Impresas()
         Pulsar(P.SimpleButton4)

@@ -14,7 +14,7 @@ Partial Public Class EditorPublicidad
     Private Sub Picture_Impresora_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Picture_Impresora.Click
 
         Dim bit As New Bitmap(Panel1.Width, Panel1.Height)
-        Panel1.DrawToBitmap(bit, New Rectangle(0, 0, Panel1.Width, Panel1.Height))
+        Dibuja_Panel(Panel1, bit, New Rectangle(0, 0, Panel1.Width, Panel1.Height))
         ' Ruta must end with a path separator; each print overwrites the same file.
         bit.Save(Ruta & "ImpresionPB.jpg", Imaging.ImageFormat.Jpeg)
 

@@ -85,4 +85,13 @@ Partial Module Funciones_Globales
 
     End Function
 
+    ' DrawToBitmap of a panel with the controls on it: Mono's DrawToBitmap draws the control's own
+    ' face alone, so each visible control on it is drawn at its place, back to front, with its own.
+    Public Sub Dibuja_Panel(ByVal Panel As Control, ByVal Dibujo As Bitmap, ByVal Rect As Rectangle)
+        Panel.DrawToBitmap(Dibujo, Rect)
+        For Each Hijo In Panel.Controls.Cast(Of Control)().Reverse()
+            If Hijo.Visible Then Dibuja_Panel(Hijo, Dibujo, New Rectangle(Rect.X + Hijo.Left, Rect.Y + Hijo.Top, Hijo.Width, Hijo.Height))
+        Next
+    End Sub
+
 End Module

@@ -99,7 +99,7 @@ Partial Public Class Pagina_Publicitaria
         Dim Alto As Integer = Panel2.Height
         Dim Dib_PictureBox As New Bitmap(Ancho, Alto)
         Dim Rect_PictureBox As Rectangle = New Rectangle(0, 0, Ancho, Alto)
-        Panel2.DrawToBitmap(Dib_PictureBox, Rect_PictureBox)
+        Dibuja_Panel(Panel2, Dib_PictureBox, Rect_PictureBox)
         Dib_PictureBox.Save(Ruta + "GraficoPanel.jpg")
         ' PrintImage reads GraficoPanel.jpg from disk, so the file has to be saved before
         ' printing. Print returns only after the pages are drawn, which is why the file can be
@@ -242,7 +242,7 @@ Partial Public Class Pagina_Publicitaria
         Dim Dib_Panel As New Bitmap(Ancho, Alto)
         Dim Rect_Panel As Rectangle = New Rectangle(0, 0, Ancho, Alto)
 
-        Panel2.DrawToBitmap(Dib_Panel, Rect_Panel)
+        Dibuja_Panel(Panel2, Dib_Panel, Rect_Panel)
         Dib_Panel.Save(Ruta + "\Borrar" + NOMBRE_IMAGEN)
         Rect_Panel = Nothing
 
@@ -306,7 +306,7 @@ Partial Public Class Pagina_Publicitaria
         Dim Dib_Panel As New Bitmap(Ancho, Alto)
         Dim Rect_Panel As Rectangle = New Rectangle(0, 0, Ancho, Alto)
 
-        Panel2.DrawToBitmap(Dib_Panel, Rect_Panel)
+        Dibuja_Panel(Panel2, Dib_Panel, Rect_Panel)
         Dib_Panel.Save(Ruta + "\Borrar" + NOMBRE_IMAGEN)
 
         If System.IO.File.Exists(Ruta + "\Borrar" + NOMBRE_IMAGEN) = True Then
