@@ -14,8 +14,11 @@ Public Class Envio_SMS_Pruebas
     Private Const CLIENTE As String = "00000101"
     Private ReadOnly Enviados As String = Path.Combine(Datos_Stubs, "MundoSMS_Enviados.txt")
 
+    ' The account is left unpaid, as a start that shares it finds it.
     Public Sub Dispose() Implements IDisposable.Dispose
         Cerrar_Formularios(GetType(Envio_SMS))
+        Dim Cuenta = Path.Combine(Datos_Stubs, "SMS_Cuenta_" & CLIENTE & ".txt")
+        If File.Exists(Cuenta) Then File.WriteAllText(Cuenta, File.ReadAllText(Cuenta).Replace("Pagado=SI", "Pagado=NO"))
     End Sub
 
     ' A fresh run folder, the customer's SMS account in the stand-in (Nothing: none) and no
@@ -259,6 +262,25 @@ Public Class Envio_SMS_Pruebas
         End Using
         Assert.Equal({""}, F.ListView2.Items.Cast(Of ListViewItem).Select(Function(R) R.Text))
         Assert.Equal("", F.TextBox_Mensaje_SMS.Text)
+    End Sub
+
+    ' Without a licence (blank order number), or with a key not the order's, no template is kept.
+    <Fact>
+    Public Sub Modelos_de_SMS_sin_licencia_o_con_otra_clave_se_rechazan()
+        Preparar("Envio_SMS_Modelos_Rechazo", Nothing)
+        Dim F = Arrancar()
+        For Each C In New Dictionary(Of String, String) From {{"", Funciones_Globales.Clave_OJO("")}, {CLIENTE, Funciones_Globales.Clave_OJO("00000102")}}
+            Dim Modelos = Path.Combine(Datos_Stubs, "SMS_Modelos_" & C.Key & "_D.xml")
+            File.Delete(Modelos)
+            Variables_Globales.PEDIDO_NUMERO = C.Key
+            Variables_Globales.CLAVE_PEDIDO = C.Value
+            F.Button1.PerformClick()
+            Dim E = Application.OpenForms.OfType(Of Editor_SMS).Single()
+            E.TextBox1.Text = "Cita"
+            E.Button2.PerformClick()
+            Assert.False(File.Exists(Modelos))
+            Assert.DoesNotContain("Cita", F.ListView2.Items.Cast(Of ListViewItem).Select(Function(R) R.Text))
+        Next
     End Sub
 
     <Fact>
