@@ -99,11 +99,17 @@ Public Class GarleMex_Menu_Entrada
         Dim Sleep As New ProcessStartInfo(Path.Combine(Carpeta, "GarleMex"), "60") With {.UseShellExecute = False}
         Dim Anterior = Process.Start(Sleep)
         Dim Ultima = Process.Start(Sleep)
+        ' A busy machine: processes start and end while the start looks for GarleMex.
+        Dim Ocupada = Process.Start("bash", "-c ""while :; do /bin/true & /bin/true; done""")
         Try
-            Call New Entrada_LorleTor().Cierra_Posible_Ejecución_Anterior()
+            Dim Entrada As New Entrada_LorleTor
+            For i = 1 To 5
+                Entrada.Cierra_Posible_Ejecución_Anterior()
+            Next
             Assert.True(Anterior.WaitForExit(5000))
             Assert.False(Ultima.HasExited)
         Finally
+            Ocupada.Kill()
             If Not Anterior.HasExited Then Anterior.Kill()
             Ultima.Kill()
             Ultima.WaitForExit()

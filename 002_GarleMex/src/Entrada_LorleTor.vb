@@ -104,26 +104,14 @@ Public Class Entrada_LorleTor
         Dim Aplicaciones() As Process
         Dim cuenta_programas As Integer
         Dim i2 As Long
-        Dim Numero_Cerrado As Integer
         Aplicación = "GarleMex"
 
-        Aplicaciones = Process.GetProcesses
-        cuenta_programas = 0
-        For i2 = 0 To Aplicaciones.Count - 1
-            If Aplicaciones(i2).ProcessName = Aplicación Then
-                cuenta_programas = cuenta_programas + 1
-            End If
-        Next
+        Aplicaciones = Process.GetProcessesByName(Aplicación)
+        cuenta_programas = Aplicaciones.Count
 
         If cuenta_programas > 1 Then
-            Numero_Cerrado = 0
-            For i2 = 0 To Aplicaciones.Count - 1
-                If Aplicaciones(i2).ProcessName = Aplicación Then
-                    Numero_Cerrado = Numero_Cerrado + 1
-                    If Numero_Cerrado <> cuenta_programas Then
-                        Aplicaciones(i2).Kill()
-                    End If
-                End If
+            For i2 = 0 To cuenta_programas - 2
+                Aplicaciones(i2).Kill()
             Next
         End If
 
