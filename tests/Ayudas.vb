@@ -170,6 +170,11 @@ Public Module Ayudas
         Return File.ReadAllLines(Path.Combine(Datos_Stubs, fichero)).Where(Function(l) l.StartsWith(pedido & vbTab & nombre & vbTab)).Select(Function(l) l.Substring(pedido.Length + 1).Replace(vbTab, "|")).FirstOrDefault()
     End Function
 
+    ' The heartbeat of the synchroniser 004, which its start (Abre_Tunel) leaves running.
+    Public Function Latido_004() As Timer
+        Return CType(GetType(Sincronizador_LorleTor.Tunel_LorleTor).GetProperty("Latido", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), Timer)
+    End Function
+
     ' The number of files printed so far (the PDF printer leaves them in ~/PDF).
     Public Function Impresas() As Integer
         Dim Carpeta = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")

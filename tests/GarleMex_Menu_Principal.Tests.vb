@@ -20,17 +20,21 @@ Public Class GarleMex_Menu_Principal
         Cerrar_Formularios(GetType(Menu_Principal))
     End Sub
 
-    ' A new run folder (or the current one; the parent's in a child process), the user and the
-    ' permissions granted (numbers of Registro\Ghhj.kjn), and the menu opened for an order.
+    ' A new run folder (or the current one; the parent's in a child process), the user signed in
+    ' on the synchroniser 004 with the permissions granted on its line, and the menu opened for
+    ' an order.
     Private Sub Abrir_Menu(carpeta As String, pedido As String, ParamArray permisos() As Integer)
         If carpeta IsNot Nothing Then Carpeta_de_Prueba(carpeta) Else En_el_Hijo()
-        Escribir_Registros("C:\LorleTorCloud\Registro\UserActual.usr", 1, New G2.Estructura_A20 With {.A20 = "ana02"})
-        Dim Permiso As New Estructura_A With {.A = "S"}
-        FileOpen(1, "C:\LorleTorCloud\Registro\Ghhj.kjn", OpenMode.Random, OpenAccess.Write, OpenShare.Shared, Len(Permiso))
-        For Each N In permisos
-            FilePut(1, Permiso, N * 10 - 5)
-        Next
-        FileClose(1)
+        Lineas_Stub("Acceso_LorleTor_Usuarios.txt", pedido & "|", pedido & "|ana02|Ana2clave1||S|OK|" & String.Concat(Enumerable.Range(1, 31).Select(Function(k) If(permisos.Contains(k), "S", "N"))))
+        Sincronizador_LorleTor.Variables_Globales.PEDIDO_NUMERO = pedido
+        Sincronizador_LorleTor.Tunel_LorleTor.Abre_Tunel()
+        Latido_004().Stop()
+        Dim Entrada = Sincronizador_LorleTor.My.MyProject.Forms.Cambio_Claves
+        Entrada.Show()
+        Entrada.Text_Usr.Text = "ana02"
+        Entrada.Text_Psw.Text = "Ana2clave1"
+        Entrada.Button2.PerformClick()
+        Cerrar_Formularios(GetType(Sincronizador_LorleTor.Cambio_Claves))
         V.PEDIDO_NUMERO = pedido
         M = New Menu_Principal
         M.Show()

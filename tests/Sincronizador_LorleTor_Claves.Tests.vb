@@ -40,7 +40,8 @@ Public Class Sincronizador_LorleTor_Claves
         Assert.Equal("ana04|Ana4clave1|ana@correo.example|S|OK", Usuario_Stub("Acceso_LorleTor_Usuarios.txt", "00000401", "ana04"))
 
         En_Otro_Proceso("Pruebas.Sincronizador_LorleTor_Claves.Modificar_cambia_usuario_clave_correo_y_obligatorio")
-        Assert.Equal("ana04nueva|Nueva4clave|nueva@correo.example|N|OK", Usuario_Stub("Acceso_LorleTor_Usuarios.txt", "00000401", "ana04nueva"))
+        Assert.Equal("ana04nueva|Nueva4clave|nueva@correo.example|N|OK|", Usuario_Stub("Acceso_LorleTor_Usuarios.txt", "00000401", "ana04nueva"))
+        Assert.Equal("N", Trim(Msg_Msg("C:\LorleTorCloud", 2).Mensaje))
         Assert.Equal("TUNELCERRADO", Trim(Msg_Msg("C:\LorleTorCloud", 3).Mensaje))
     End Sub
 

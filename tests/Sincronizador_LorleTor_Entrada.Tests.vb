@@ -1,7 +1,6 @@
 ' Part 004 (Sincronizador_LorleTor): its start and the tunnel through which GarleMex waits for the
 ' sign-in (Msg\Msg.Msg).
 Imports System.IO
-Imports System.Reflection
 Imports G4 = Sincronizador_LorleTor.Variables_Globales
 
 Public Class Sincronizador_LorleTor_Entrada
@@ -15,10 +14,13 @@ Public Class Sincronizador_LorleTor_Entrada
     Public Sub GarleMex_entra_cuando_el_usuario_accede_en_Cambio_Claves()
         Carpeta_de_Prueba("004_tunel")
         G4.PEDIDO_NUMERO = "00000401"
-        Lineas_Stub("Acceso_LorleTor_Usuarios.txt", "00000401|", "00000401|ana04|Ana4clave1|ana@correo.example|S|OK", "00000401|luis04|Luis4clave1||N|OK")
+        Lineas_Stub("Acceso_LorleTor_Usuarios.txt", "00000401|", "00000401|ana04|Ana4clave1|ana@correo.example|S|OK", "00000401|luis04|Luis4clave1|luis@correo.example|N|SU")
         Msg_Msg("C:\LorleTorCloud", 1, "", "01/01/2001 00:00:00")
+        Msg_Msg("C:\LorleTorCloud", 2, "N")
         Msg_Msg("C:\LorleTorCloud", 3, "PETICION")
         Sincronizador_LorleTor.Tunel_LorleTor.Abre_Tunel()
+        ' Nobody is signed in yet: the password is asked, whatever an earlier session left.
+        Assert.Equal("S", Trim(Msg_Msg("C:\LorleTorCloud", 2).Mensaje))
         Dim F = Sincronizador_LorleTor.My.MyProject.Forms.Cambio_Claves
         F.Show()
         Try
@@ -43,18 +45,23 @@ Public Class Sincronizador_LorleTor_Entrada
             Assert.Equal("DENTRO", Trim(Msg_Msg("C:\LorleTorCloud", 3).Mensaje))
             Assert.Equal("ana04", G4.Usr_Conectado)
             Assert.Equal("Ana4clave1", G4.Psw_Conectado)
+            Assert.Equal("ana@correo.example", F.TextBox_Email.Text)
 
-            ' A user who is not asked: record 2 lets GarleMex in while the heartbeat is fresh.
+            ' GarleMex started again: its request shows the sign-in again. A supervisor who is
+            ' not asked: record 2 lets GarleMex in while the heartbeat is fresh.
             Msg_Msg("C:\LorleTorCloud", 3, "PETICION")
-            F.Panel1.Visible = True
+            Assert.True(Esperar(Function() F.Panel1.Visible))
             F.Text_Usr.Text = "luis04"
             F.Text_Psw.Text = "Luis4clave1"
             F.Button2.PerformClick()
             Assert.Equal("N", Trim(Msg_Msg("C:\LorleTorCloud", 2).Mensaje))
             Assert.Equal("NO", F.ComboBox_PedirClave.Text)
             Assert.Equal("DENTRO", Trim(Msg_Msg("C:\LorleTorCloud", 3).Mensaje))
+            Assert.Equal("luis@correo.example", F.TextBox_Email.Text)
+            Assert.Equal("luis04".PadRight(20), Leer_Registro(Of GarleMex.Modulo_Variables_Globales.Estructura_A20)("C:\LorleTorCloud\Registro\UserActual.usr", 1).A20)
+            Assert.Equal({"S", "s"}, {1995, 2006}.Select(Function(n) Leer_Registro(Of GarleMex.Modulo_Permisos.Estructura_A)("C:\LorleTorCloud\Registro\Ghhj.kjn", n).A))
         Finally
-            CType(GetType(Sincronizador_LorleTor.Tunel_LorleTor).GetProperty("Latido", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), Timer).Stop()
+            Latido_004().Stop()
             F.Hide()
         End Try
     End Sub

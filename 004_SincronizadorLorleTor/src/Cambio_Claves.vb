@@ -191,8 +191,11 @@ Public Class Cambio_Claves
                         ' record length comes from Len(Obj_Msg). The structure layout must
                         ' therefore match every other reader of this file.
                         FileOpen(File1, DIRECTORIO_LOCAL + "\" + "Msg" + "\" + "Msg.Msg", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(Obj_Msg))
-                        ' Record 3 is read first so its other fields are written back unchanged.
-                        ' Only Mensaje is replaced, padded to 100 characters.
+                        ' Record 2 says whether the password is asked, as now set. Record 3 is
+                        ' read first so its other fields are written back unchanged. Only
+                        ' Mensaje is replaced, padded to 100 characters.
+                        Obj_Msg.Mensaje = Mid(ComboBox_PedirClave.Text, 1, 1).PadRight(100, " "c)
+                        FilePut(File1, Obj_Msg, 2)
                         FileGet(File1, Obj_Msg, 3)
                         Obj_Msg.Mensaje = "TUNELCERRADO".PadRight(100, " "c)
                         FilePut(File1, Obj_Msg, 3)
@@ -537,9 +540,11 @@ LABEL_FIN:
                         Else
                             ComboBox_PedirClave.SelectedIndex = 0
                         End If
-                        ' The signed-in user is kept as the one whose key a change replaces.
+                        ' The signed-in user is kept as the one whose key a change replaces,
+                        ' with the e-mail kept for that user.
                         Usr_Conectado = User
                         Psw_Conectado = Psw
+                        TextBox_Email.Text = wsPedidos.Recupera_Correo_Usuario(Pedido, Clave_OJO_Pedido, Usr_Conectado)
                         Panel1.Visible = False
                     Else
                         MsgBox("Se esta intentando acceder a un BD de un Cliente distinto al de la Licencia: " & PEDIDO_NUMERO, MsgBoxStyle.Information, Res)

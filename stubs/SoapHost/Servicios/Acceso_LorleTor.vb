@@ -10,20 +10,21 @@ Partial Public Class Acceso_LorleTor
     End Function
 
     ' Sign-in: each order number's users, one a line of Acceso_LorleTor_Usuarios.txt (order, user,
-    ' password, e-mail, "S"/"N" ask the password every time, "SU" supervisor or "OK"). The
-    ' customer's master login, the order number with Clave_OJO of it, is a supervisor.
+    ' password, e-mail, "S"/"N" ask the password every time, "SU" supervisor or "OK", and "S" or
+    ' "N" for each permission in turn). The customer's master login, the order number with
+    ' Clave_OJO of it, is a supervisor.
     Private Class Usuario
-        Public Pedido, Usr, Psw, Correo, Obligatorio, Perfil As String
+        Public Pedido, Usr, Psw, Correo, Obligatorio, Perfil, Permisos As String
     End Class
 
     Private Function Usuarios() As List(Of Usuario)
         Dim Ruta = Fichero("Acceso_LorleTor_Usuarios.txt")
         If Not IO.File.Exists(Ruta) Then Return New List(Of Usuario)
-        Return IO.File.ReadAllLines(Ruta).Select(Function(l) l.Split(ControlChars.Tab)).Select(Function(c) New Usuario With {.Pedido = c(0), .Usr = c(1), .Psw = c(2), .Correo = c(3), .Obligatorio = c(4), .Perfil = c(5)}).ToList()
+        Return IO.File.ReadAllLines(Ruta).Select(Function(l) l.Split(ControlChars.Tab)).Select(Function(c) New Usuario With {.Pedido = c(0), .Usr = c(1), .Psw = c(2), .Correo = c(3), .Obligatorio = c(4), .Perfil = c(5), .Permisos = If(c.ElementAtOrDefault(6), "")}).ToList()
     End Function
 
     Private Sub Guarda(lista As List(Of Usuario))
-        IO.File.WriteAllLines(Fichero("Acceso_LorleTor_Usuarios.txt"), lista.Select(Function(u) String.Join(ControlChars.Tab, u.Pedido, u.Usr, u.Psw, u.Correo, u.Obligatorio, u.Perfil)))
+        IO.File.WriteAllLines(Fichero("Acceso_LorleTor_Usuarios.txt"), lista.Select(Function(u) String.Join(ControlChars.Tab, u.Pedido, u.Usr, u.Psw, u.Correo, u.Obligatorio, u.Perfil, u.Permisos)))
     End Sub
 
     ' The reply when the call can't go on: a bad service key, or no order number.
@@ -55,6 +56,14 @@ Partial Public Class Acceso_LorleTor
         Dim U = Busca(Usuarios(), Pedido_Lamb, Usr, Nothing)
         If Rechazo(Pedido_Lamb, Psw_Lamb) IsNot Nothing Then Return Rechazo(Pedido_Lamb, Psw_Lamb)
         Return If(U Is Nothing, "", U.Correo)
+    End Function
+
+    ' The user's permissions, "S" or "N" for each in turn: a supervisor has all 200.
+    Public Function Get_Permisos_Usuario(ByVal Pedido_Lamb As String, ByVal Psw_Lamb As String, ByVal Usr01 As String, ByVal Psw01 As String) As String
+        Dim U = Busca(Usuarios(), Pedido_Lamb, Usr01, Psw01)
+        If Rechazo(Pedido_Lamb, Psw_Lamb) IsNot Nothing Then Return Rechazo(Pedido_Lamb, Psw_Lamb)
+        If U Is Nothing Then Return "EL USUARIO NO EXISTE"
+        Return If(U.Perfil = "SU", New String("S"c, 200), U.Permisos)
     End Function
 
     ' The master login makes the order's first user, a supervisor. A user and password that an
