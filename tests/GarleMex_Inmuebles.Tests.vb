@@ -294,6 +294,11 @@ Public Class GarleMex_Inmuebles
         Escribir_Registros("Inmuebles01.dat", 1, {Inmueble(1, "Venta")})
         Dim F As New Ficha_Inmueble With {.Inmueble_de_un_Propietario = "00000001"}
         F.Show()
+        ' Its low save button shows its white caption on its black face.
+        Dim Cara As New Bitmap(F.Button_GuardarInmueble.Width, F.Button_GuardarInmueble.Height)
+        F.Button_GuardarInmueble.DrawToBitmap(Cara, New Rectangle(Point.Empty, Cara.Size))
+        Dim Tonos = (From x In Enumerable.Range(3, Cara.Width - 6) From y In Enumerable.Range(3, Cara.Height - 6) Select Cara.GetPixel(x, y).GetBrightness()).ToList()
+        Assert.True(Tonos.Any(Function(t) t < 0.2) AndAlso Tonos.Any(Function(t) t > 0.8))
         Assert.Equal("Provisional : 00000002", F.TextBox_ReferenciaAutomatica.Text)
         F.TextBox_ReferenciaInmobiliaria.Text = "AG-7"
         F.TextBox_ReferenciaCatastral.Text = "9872023VH5797S"
