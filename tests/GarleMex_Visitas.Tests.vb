@@ -139,13 +139,14 @@ Public Class GarleMex_Visitas
     End Sub
 
     ' The report of the visit: its template comes from the agency's templates on the server and
-    ' the editor prints it filled, straight to the printer.
+    ' the editor prints it filled, straight to the printer, its long line whole on the page.
     <Fact>
     Public Sub El_reporte_de_la_visita_se_imprime_directamente()
         Pedido_GarleMex("002_visita_reporte", PEDIDO)
         Cliente_e_Inmueble(True)
         Dim Plantillas = Carpeta_FTP(PEDIDO, "Contratos_Documentos")
-        File.WriteAllText(Path.Combine(Plantillas, "1_REPORTE_DE_VISITA.doc"), "{\rtf1\ansi Visita de <||Cli_Nombre_Apellidos||>\par}")
+        Dim Linea = " visita el inmueble con el agente, revisa cada una de las estancias, pregunta por los gastos de comunidad y por el estado de la caldera, y queda en llamar la semana que viene para dar su respuesta"
+        File.WriteAllText(Path.Combine(Plantillas, "1_REPORTE_DE_VISITA.doc"), "{\rtf1\ansi Visita de <||Cli_Nombre_Apellidos||>:" & Linea & "\par}")
         Dim Antes = Impresas()
 
         Dim F As New Ficha_Visita With {.Numero_de_la_Visita_al_Entrar = 1, .Numero_de_Cliente_al_Entrar = 3, .Numero_de_Inmueble_al_Entrar = 2}
@@ -157,6 +158,13 @@ Public Class GarleMex_Visitas
         Assert.Equal(1, E.Numero_de_Propietario_al_Abrir)
         Assert.True(Esperar(Function() E.IsDisposed, 20000), "editor abierto")
         Assert.True(Esperar(Function() Impresas() > Antes, 20000), "sin pdf")
+        Dim Pdf = New DirectoryInfo(Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")).GetFiles().OrderBy(Function(i) i.LastWriteTime).Last().FullName
+        Dim Texto = Function()
+                        Using P = Process.Start(New ProcessStartInfo("pdftotext", """" & Pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                            Return Text.RegularExpressions.Regex.Replace(P.StandardOutput.ReadToEnd(), "\s+", " ")
+                        End Using
+                    End Function
+        Assert.True(Esperar(Function() Texto().Contains("Ana Ruiz:" & Linea), 10000), Texto())
     End Sub
 
     ' A document of a saved visit goes zipped under the visit's number to the server and is listed.

@@ -98,12 +98,19 @@ Namespace Global.DevExpress.XtraRichEdit
             For i = 0 To Imagenes.Count - 1
                 resto = resto.Replace(Marca(i), "")
             Next
-            Using documento As New PrintDocument, letra As New Font(Font.FontFamily, 10)
+            ' Its own layout, whole lines a page: Mono's GenericTypographic is one shared object, which
+            ' its controls leave without wrapping.
+            Using documento As New PrintDocument, letra As New Font(Font.FontFamily, 10),
+                  forma As New StringFormat(StringFormatFlags.LineLimit Or StringFormatFlags.NoClip) With {.Trimming = StringTrimming.None}
                 AddHandler documento.PrintPage,
                     Sub(sender, e)
+                        ' The page laid out in points, the margins (hundredths of an inch) turned to them:
+                        ' Mono's printer page takes its own units as points and sent the lines past the paper.
+                        e.Graphics.PageUnit = GraphicsUnit.Point
+                        Dim margen = New RectangleF(e.MarginBounds.X * 0.72F, e.MarginBounds.Y * 0.72F, e.MarginBounds.Width * 0.72F, e.MarginBounds.Height * 0.72F)
                         Dim caben, lineas As Integer
-                        e.Graphics.MeasureString(resto, letra, e.MarginBounds.Size, StringFormat.GenericTypographic, caben, lineas)
-                        e.Graphics.DrawString(resto, letra, Brushes.Black, e.MarginBounds, StringFormat.GenericTypographic)
+                        e.Graphics.MeasureString(resto, letra, margen.Size, forma, caben, lineas)
+                        e.Graphics.DrawString(resto, letra, Brushes.Black, margen, forma)
                         resto = resto.Substring(Math.Min(Math.Max(caben, 1), resto.Length))
                         e.HasMorePages = resto.Length > 0
                     End Sub
