@@ -286,6 +286,27 @@ Public Class GarleMex_Visitas
         Assert.Equal(1, Application.OpenForms.OfType(Of Ficha_Propietario).Single().Numero_de_Propietario_al_Abrir)
     End Sub
 
+    ' Each card opened from the visit files its documents under its own record again when it comes
+    ' back in front, after the visit's card was.
+    <Fact>
+    Public Sub Cada_ficha_de_nuevo_al_frente_guarda_los_documentos_en_su_registro()
+        Pedido_GarleMex("002_visita_fichas_al_frente", PEDIDO)
+        Cliente_e_Inmueble(True)
+        Escribir_Registros("Tipos_de_Inmuebles.dat", 1, New Estructura_Tipos_de_Inmuebles With {.Tipo_Inmueble = "Todos", .Visible = "SI", .BORRADO = "   "})
+        Dim F As New Ficha_Visita With {.Numero_de_la_Visita_al_Entrar = 1, .Numero_de_Cliente_al_Entrar = 3, .Numero_de_Inmueble_al_Entrar = 2}
+        F.Show()
+        Pulsar(F.Button_EditarCliente)
+        Pulsar(F.Button_EditarInmueble)
+        F.ListView_ListaPropietarios.Items(0).Selected = True
+        Pulsar(F.SimpleButton9)
+        Dim Fichas As Form() = {Abierto(Of Ficha_Cliente)(), Abierto(Of Ficha_Inmueble)(), Abierto(Of Ficha_Propietario)()}
+        For i = 0 To 2
+            Evento(F, "OnActivated", EventArgs.Empty)
+            Evento(Fichas(i), "OnActivated", EventArgs.Empty)
+            Assert.Equal({"00000003CL", "00000002IN", "00000001PR"}(i), G2.Numero_Registro_Documento & G2.Tipo_Registro_Documento)
+        Next
+    End Sub
+
     ' The menu's update notice: a new version left by the upgrade program is told once.
     <Fact>
     Public Sub El_aviso_de_actualizacion_se_da_una_vez()

@@ -9,6 +9,12 @@ Imports Rebex.IO.Compression
 
 Partial Public Class Ficha_Cliente
 
+    ' The documents' record is the client's again when his card is back in front.
+    Private Sub Ficha_Cliente_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+        Numero_Registro_Documento = Numero_de_Cliente_al_Abrir.ToString.PadLeft(8, "0"c)
+        Tipo_Registro_Documento = "CL"
+    End Sub
+
     Private Sub Carga_Tipos_de_Inmuebles()
         Dim Dat_Tipos_de_Inmuebles As New Modulo_OtrosDatos.Estructura_Tipos_de_Inmuebles
         Dim FicheroEntrada As Integer = FreeFile()

@@ -6,6 +6,12 @@ Imports System.IO
 
 Partial Public Class Ficha_Inmueble
 
+    ' The documents' record is the property's again when its card is back in front.
+    Private Sub Ficha_Inmueble_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+        Numero_Registro_Documento = Numero_de_Inmueble_al_Abrir.ToString.PadLeft(8, "0"c)
+        Tipo_Registro_Documento = "IN"
+    End Sub
+
     Private Sub cargarCombos()
 
         Dim Tipo As New Estructura_Tipos_de_Inmuebles

@@ -8,6 +8,12 @@ Imports Rebex.IO.Compression
 
 Partial Public Class Ficha_Propietario
 
+    ' The documents' record is the owner's again when his card is back in front.
+    Private Sub Ficha_Propietario_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+        Numero_Registro_Documento = Numero_de_Propietario_al_Abrir.ToString.PadLeft(8, "0"c)
+        Tipo_Registro_Documento = "PR"
+    End Sub
+
     Private Sub Ficha_Propietario_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If File.Exists("C:\LorleTorCloud\LOGOTIPO.JPG") Then
             Dim IMAGEN As New FileStream("C:\LorleTorCloud\LOGOTIPO.JPG", FileMode.Open, FileAccess.Read)
