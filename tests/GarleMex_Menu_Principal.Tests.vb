@@ -150,12 +150,18 @@ Public Class GarleMex_Menu_Principal
         Assert.Equal("Z", M.Text)
     End Sub
 
+    ' A property's alert of tomorrow (and a mark left behind) opens nothing; once it falls due, the
+    ' list opens once.
     <Fact>
     Public Sub Los_avisos_del_dia_se_abren_una_vez()
         Abrir_Menu("002_avisos", "00000201")
         G2.Abre_los_Avisos_del_Dia = False
         Dim Tic = Sub() M.Timer_Revisa_Avisos_Tick(Nothing, EventArgs.Empty)
         File.WriteAllText("C:\LorleTorCloud\DatosLocales\Avisos_Alarma.dat", "")
+        Escribir_Registros("Inmuebles01.dat", 1, New Estructura_Inmueble01 With {.Aviso_SiNo = "SI", .Aviso_Fecha = Today.AddDays(1).ToString("dd/MM/yyyy")})
+        Tic()
+        Assert.Equal(0, Abiertos(Of Avisos_Lista)())
+        Escribir_Registros("Inmuebles01.dat", 1, New Estructura_Inmueble01 With {.Aviso_SiNo = "SI", .Aviso_Fecha = Today.ToString("dd/MM/yyyy")})
         Tic()
         Tic()
         Assert.Equal(1, Abiertos(Of Avisos_Lista)())

@@ -657,6 +657,14 @@ Public Class Menu_Principal
             System.IO.Directory.CreateDirectory("C:\LorleTorCloud\DatosLocales")
         End If
 
+        ' An alert of the cards that has fallen due marks Avisos_Alarma.dat; with none due the mark
+        ' goes.
+        If Citas_de_Visitas_y_Avisos().Exists(Function(Aviso) Aviso.Subject.Trim = "Aviso" And Aviso.StartTime <= Now) Then
+            System.IO.File.WriteAllText("C:\LorleTorCloud\DatosLocales\Avisos_Alarma.dat", "")
+        Else
+            System.IO.File.Delete("C:\LorleTorCloud\DatosLocales\Avisos_Alarma.dat")
+        End If
+
         ' While Avisos_Alarma.dat exists, the first tick opens the Avisos_Lista window and sets
         ' Abre_los_Avisos_del_Dia, so later ticks don't open another.
         If System.IO.File.Exists("C:\LorleTorCloud\DatosLocales\Avisos_Alarma.dat") = True Then
