@@ -292,21 +292,8 @@ Public Class GarleMex_Visitas
         F.ListView_ListaPropietarios.Items(0).Selected = True
         Pulsar(F.SimpleButton9)
         Assert.Equal(1, Application.OpenForms.OfType(Of Ficha_Propietario).Single().Numero_de_Propietario_al_Abrir)
-    End Sub
-
-    ' Each card opened from the visit files its documents under its own record again when it comes
-    ' back in front, after the visit's card was.
-    <Fact>
-    Public Sub Cada_ficha_de_nuevo_al_frente_guarda_los_documentos_en_su_registro()
-        Pedido_GarleMex("002_visita_fichas_al_frente", PEDIDO)
-        Cliente_e_Inmueble(True)
-        Escribir_Registros("Tipos_de_Inmuebles.dat", 1, New Estructura_Tipos_de_Inmuebles With {.Tipo_Inmueble = "Todos", .Visible = "SI", .BORRADO = "   "})
-        Dim F As New Ficha_Visita With {.Numero_de_la_Visita_al_Entrar = 1, .Numero_de_Cliente_al_Entrar = 3, .Numero_de_Inmueble_al_Entrar = 2}
-        F.Show()
-        Pulsar(F.Button_EditarCliente)
-        Pulsar(F.Button_EditarInmueble)
-        F.ListView_ListaPropietarios.Items(0).Selected = True
-        Pulsar(F.SimpleButton9)
+        ' Each card files its documents under its own record again when it comes back in front,
+        ' after the visit's card was.
         Dim Fichas As Form() = {Abierto(Of Ficha_Cliente)(), Abierto(Of Ficha_Inmueble)(), Abierto(Of Ficha_Propietario)()}
         For i = 0 To 2
             Evento(F, "OnActivated", EventArgs.Empty)
