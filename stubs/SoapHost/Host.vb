@@ -53,6 +53,14 @@ Public Module Host
         Loop
     End Sub
 
+    ' The reply of the LorleTor services (access, data, SMS templates) when a call can't go on: a
+    ' service key not its order's, or no order number (the cloud services check their own way).
+    Public Function Rechazo(Pedido As String, Psw_Lamb As String) As String
+        If Psw_Lamb <> Calcula_Nueva_Clave_OJO_Segurity_Online(Pedido, Clave_OJO(Pedido)) Then Return "ERROR CLAVE"
+        If Trim(Pedido) = "" Then Return "CLIENTE NO EXISTE EN CLOUD"
+        Return Nothing
+    End Function
+
     ' The file of a service's data: <data folder>\<name>.
     Public Function Fichero(nombre As String) As String
         Return Path.Combine(Carpeta_Datos, nombre)

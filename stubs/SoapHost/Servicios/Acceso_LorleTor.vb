@@ -27,13 +27,6 @@ Partial Public Class Acceso_LorleTor
         IO.File.WriteAllLines(Fichero("Acceso_LorleTor_Usuarios.txt"), lista.Select(Function(u) String.Join(ControlChars.Tab, u.Pedido, u.Usr, u.Psw, u.Correo, u.Obligatorio, u.Perfil, u.Permisos)))
     End Sub
 
-    ' The reply when the call can't go on: a bad service key, or no order number.
-    Private Function Rechazo(Pedido As String, Psw_Lamb As String) As String
-        If Psw_Lamb <> Calcula_Nueva_Clave_OJO_Segurity_Online(Pedido, Clave_OJO(Pedido)) Then Return "ERROR CLAVE"
-        If Trim(Pedido) = "" Then Return "CLIENTE NO EXISTE EN CLOUD"
-        Return Nothing
-    End Function
-
     Private Function Busca(lista As List(Of Usuario), Pedido As String, Usr As String, Psw As String) As Usuario
         If Usr = Pedido AndAlso Psw = Clave_OJO(Pedido) Then Return New Usuario With {.Pedido = Pedido, .Usr = Usr, .Psw = Psw, .Correo = "", .Obligatorio = "S", .Perfil = "SU"}
         Return lista.FirstOrDefault(Function(u) u.Pedido = Pedido AndAlso u.Usr = Usr AndAlso (Psw Is Nothing OrElse u.Psw = Psw))

@@ -8,14 +8,6 @@ Imports System.Xml.Serialization
 <Servicio("/Servicio_Web_LorleTor/service1.asmx")>
 Partial Public Class Datos_LorleTor
 
-    ' A call whose service key is not its order's is refused, as the access service does (the SMS
-    ' template store checks its calls here too).
-    Friend Shared Function Rechazo(User As String, Psw As String) As String
-        If Psw <> Calcula_Nueva_Clave_OJO_Segurity_Online(User, Clave_OJO(User)) Then Return "ERROR CLAVE"
-        If Trim(User) = "" Then Return "CLIENTE NO EXISTE EN CLOUD"
-        Return Nothing
-    End Function
-
     Private Function Nombre(User As String, Tabla As String, Numero As Integer) As String
         Return Fichero("LorleTor_" & Trim(User) & "_" & Tabla & "_" & Numero & ".xml")
     End Function

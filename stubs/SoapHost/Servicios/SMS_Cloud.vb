@@ -23,12 +23,12 @@ Public Class SMS_Cloud
 
     ' The names of the templates, joined by ";".
     Public Function Lista_Modelos_SMS(User As String, Psw As String, Tipo As String) As String
-        If Datos_LorleTor.Rechazo(User, Psw) IsNot Nothing Then Return Datos_LorleTor.Rechazo(User, Psw)
+        If Rechazo(User, Psw) IsNot Nothing Then Return Rechazo(User, Psw)
         Return String.Join(";", Modelos(User, Tipo).Elements("Modelo").Select(Function(X) X.@Nombre))
     End Function
 
     Public Function Recupera_Modelo_SMS(User As String, Psw As String, Tipo As String, NomModSMS As String) As Estructura_SMS_Text
-        If Datos_LorleTor.Rechazo(User, Psw) IsNot Nothing Then Return New Estructura_SMS_Text
+        If Rechazo(User, Psw) IsNot Nothing Then Return New Estructura_SMS_Text
         Dim X = Modelo(Modelos(User, Tipo), NomModSMS)
         If X Is Nothing Then Return New Estructura_SMS_Text
         Return New Estructura_SMS_Text With {.Remitente = X.<Remitente>.Value, .Texto = X.<Texto>.Value, .OTROS = X.<OTROS>.Value}
@@ -36,7 +36,7 @@ Public Class SMS_Cloud
 
     ' Creates the template or replaces the one of that name.
     Public Function Guarda_Modelo_SMS(User As String, Psw As String, Tipo As String, NomModSMS As String, ModSMS As Estructura_SMS_Text) As String
-        If Datos_LorleTor.Rechazo(User, Psw) IsNot Nothing Then Return Datos_LorleTor.Rechazo(User, Psw)
+        If Rechazo(User, Psw) IsNot Nothing Then Return Rechazo(User, Psw)
         Dim M = Modelos(User, Tipo)
         Dim Nuevo = New XElement("Modelo", New XAttribute("Nombre", NomModSMS), New XElement("Remitente", ModSMS.Remitente), New XElement("Texto", ModSMS.Texto), New XElement("OTROS", ModSMS.OTROS))
         Dim X = Modelo(M, NomModSMS)
@@ -46,7 +46,7 @@ Public Class SMS_Cloud
     End Function
 
     Public Function Borrar_Modelo_SMS(User As String, Psw As String, Tipo As String, NomModSMS As String) As String
-        If Datos_LorleTor.Rechazo(User, Psw) IsNot Nothing Then Return Datos_LorleTor.Rechazo(User, Psw)
+        If Rechazo(User, Psw) IsNot Nothing Then Return Rechazo(User, Psw)
         Dim M = Modelos(User, Tipo)
         Dim X = Modelo(M, NomModSMS)
         If X Is Nothing Then Return "NO EXISTE"
