@@ -533,6 +533,7 @@ LABEL_FIN:
                     ' prefix. For example, "OK12345678" yields "12345678". A reply for another
                     ' order is refused.
                     If PEDIDO_NUMERO = Mid(Res, 3, 8) Then
+                        Es_Supervisor = (Mid(Res, 1, 2) = "SU")
                         Res = wsPedidos.Revisa_Obligatorio_Clave(Pedido, Clave_OJO_Pedido, User, Psw)
                         ' "S" = "ES OBLIGATORIO" "N"="NO ES OBLIGATORIO"
                         If Res = "N" Then

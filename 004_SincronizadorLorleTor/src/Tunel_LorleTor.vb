@@ -103,7 +103,7 @@ Module Tunel_LorleTor
         For k = 1 To 200
             FilePut(Fichero, LSet(Mid(Permisos, k, 1), 1), 10 * k - 5, True)
         Next
-        FilePut(Fichero, If(Mid(Acceso.Confirma_Acceso(PEDIDO_NUMERO, Clave, Usr_Conectado, Psw_Conectado), 1, 2) = "SU", "s", " "), 2006, True)
+        FilePut(Fichero, If(Es_Supervisor, "s", " "), 2006, True)
         FileClose(Fichero)
     End Sub
 
