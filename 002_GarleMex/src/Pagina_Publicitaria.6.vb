@@ -257,7 +257,7 @@ Partial Public Class Pagina_Publicitaria
             ' The panel snapshot is drawn at the top-left corner of a single page.
             Dim xgr As PdfSharp.Drawing.XGraphics = PdfSharp.Drawing.XGraphics.FromPdfPage(doc.Pages(0))
             Dim img As PdfSharp.Drawing.XImage = PdfSharp.Drawing.XImage.FromFile(FOTO)
-            xgr.DrawImage(img, 0, 0)
+            xgr.DrawImage(img, 0, 0, xgr.PageSize.Width, xgr.PageSize.Width * img.PixelHeight / img.PixelWidth)
 
             doc.Save(DOCUMENTO_COMPUESTO_ALBARAN)
             doc.Close()

@@ -31,8 +31,9 @@ Namespace Global.DevExpress.XtraEditors
         End Property
 
         ' Painted in the colours its Appearance asks for. Its face inside the border, its image at the
-        ' left and its caption on one line are drawn here: Mono's Button leaves no room for the
-        ' caption in a low button, and wraps it in a narrow one.
+        ' left and its caption on one line, or broken into lines where its Appearance asks for
+        ' wrapping, are drawn here: Mono's Button leaves no room for the caption in a low button, and
+        ' wraps it in a narrow one.
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             If Not Appearance.BackColor.IsEmpty Then BackColor = Appearance.BackColor
             If Not Appearance.ForeColor.IsEmpty Then MyBase.ForeColor = Appearance.ForeColor
@@ -42,7 +43,8 @@ Namespace Global.DevExpress.XtraEditors
             End Using
             If Image IsNot Nothing Then e.Graphics.DrawImage(Image, 3, (Height - Image.Height) \ 2)
             TextRenderer.DrawText(e.Graphics, Text, Font, ClientRectangle, If(Enabled, ForeColor, SystemColors.GrayText),
-                                  TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter Or TextFormatFlags.SingleLine)
+                                  TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter Or
+                                  If(Appearance.TextOptions.WordWrap = WordWrap.Wrap, TextFormatFlags.WordBreak, TextFormatFlags.SingleLine))
         End Sub
     End Class
 
