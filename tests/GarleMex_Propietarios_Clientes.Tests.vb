@@ -424,7 +424,7 @@ Public Class GarleMex_Propietarios_Clientes
         Pulsar(G.Button_Aplicar_Filtro)
         Assert.Equal({"PEREZ RUIZ, JUAN", "GARCIA LOPEZ, ANA"}, Textos(G.GridControl_Lista_Clientes, "GridColumn1"))
         G.TextBox_Filtro.Text = ""
-        G.TextBox_Entre1.Text = "1000"
+        G.TextBox_Entre1.Text = "1.000"
         Pulsar(G.Button_Aplicar_Filtro)
         Assert.Equal({"PEREZ RUIZ, JUAN", "GARCIA LOPEZ, ANA"}, Textos(G.GridControl_Lista_Clientes, "GridColumn1"))
         G.TextBox_Entre1.Text = ""

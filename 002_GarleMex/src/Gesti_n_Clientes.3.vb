@@ -101,8 +101,8 @@ Partial Public Class Gestión_Clientes
                 End Select
                 ' The client's budget range must meet the range searched.
                 _Incluir = (_Dada_a_Buscar = "" OrElse InStr(Campo.Trim.ToUpper, _Dada_a_Buscar) > 0) _
-                    AndAlso (TextBox_Entre1.Text.Trim = "" OrElse Val(_E.presupuesto_Hasta) = 0 OrElse Val(_E.presupuesto_Hasta) >= Val(TextBox_Entre1.Text)) _
-                    AndAlso (TextBox_Entre2.Text.Trim = "" OrElse Val(_E.presupuesto_Desde) <= Val(TextBox_Entre2.Text)) _
+                    AndAlso (TextBox_Entre1.Text.Trim = "" OrElse Importe(_E.presupuesto_Hasta) = 0 OrElse Importe(_E.presupuesto_Hasta) >= Importe(TextBox_Entre1.Text)) _
+                    AndAlso (TextBox_Entre2.Text.Trim = "" OrElse Importe(_E.presupuesto_Desde) <= Importe(TextBox_Entre2.Text)) _
                     AndAlso InStr(_E.Interesado_En, Combo_Tipo_Operacion.Text.Trim) > 0 _
                     AndAlso (ComboBox_Zona.Text.Trim = "" OrElse _E.Preferencia_Zona.Trim = ComboBox_Zona.Text.Trim) _
                     AndAlso (ComboBox_GrupoCliente.Text.Trim = "" OrElse _E.Grupo_Cliente.Trim = ComboBox_GrupoCliente.Text.Trim)
@@ -119,6 +119,13 @@ Partial Public Class Gestión_Clientes
         FileClose(_Handle_File_Clientes)
         ProgressBarControl1.Position = 0
         Return table
+    End Function
+
+    ' An amount as the user writes it; blank or not a number counts 0.
+    Private Function Importe(ByVal Texto As String) As Decimal
+        Dim Valor As Decimal
+        Decimal.TryParse(Trim(Texto), Globalization.NumberStyles.Number, Globalization.CultureInfo.CurrentCulture, Valor)
+        Return Valor
     End Function
 
     ''' <summary>

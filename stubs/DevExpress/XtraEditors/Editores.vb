@@ -60,7 +60,8 @@ Namespace Global.DevExpress.XtraEditors
         Public ReadOnly Property Appearance As New AppearanceObject
         Public ReadOnly Property LookAndFeel As New Global.DevExpress.LookAndFeel.UserLookAndFeel
 
-        ''' <summary>None keeps the size that is set; the other modes size the label to its text.</summary>
+        ''' <summary>None keeps the size that is set; Vertical keeps the width and makes the height follow
+        ''' the text, broken into lines at that width; the other modes size the label to its text.</summary>
         Public Property AutoSizeMode As LabelAutoSizeMode
             Get
                 Return Tamaño
@@ -68,8 +69,30 @@ Namespace Global.DevExpress.XtraEditors
             Set(value As LabelAutoSizeMode)
                 Tamaño = value
                 AutoSize = value <> LabelAutoSizeMode.None AndAlso value <> LabelAutoSizeMode.Vertical
+                Ajusta_Alto()
             End Set
         End Property
+
+        Protected Overrides Sub OnTextChanged(e As EventArgs)
+            MyBase.OnTextChanged(e)
+            Ajusta_Alto()
+        End Sub
+
+        Protected Overrides Sub OnFontChanged(e As EventArgs)
+            MyBase.OnFontChanged(e)
+            Ajusta_Alto()
+        End Sub
+
+        Protected Overrides Sub OnSizeChanged(e As EventArgs)
+            MyBase.OnSizeChanged(e)
+            Ajusta_Alto()
+        End Sub
+
+        Private Sub Ajusta_Alto()
+            If Tamaño <> LabelAutoSizeMode.Vertical Then Return
+            Dim Alto = TextRenderer.MeasureText(Text, Font, New Size(Width - Padding.Horizontal, 0), TextFormatFlags.WordBreak).Height + Padding.Vertical
+            If Height <> Alto Then Height = Alto
+        End Sub
 
         ''' <summary>A border is drawn unless NoBorder.</summary>
         Public Shadows Property BorderStyle As BorderStyles

@@ -1,6 +1,7 @@
 ' Stand-in for DevExpress.XtraScheduler's appointments (not DevExpress code): the storage keeps
 ' the appointments the program adds, and the scheduler writes those of the day it shows at their
-' hour, those of the whole day at its top.
+' hour (one before the first row in the first, one after the last in the last), those of the whole
+' day at its top.
 Namespace Global.DevExpress.XtraScheduler
 
     Public Enum AppointmentType
@@ -35,7 +36,7 @@ Namespace Global.DevExpress.XtraScheduler
             Dim alto = Math.Max(1, (ClientSize.Height - 24) \ 13)
             Dim arriba = 4
             For Each cita In Storage.Appointments.Where(Function(c) c.Start.Date = Start)
-                Dim y = If(cita.AllDay, arriba, 24 + CInt((cita.Start.TimeOfDay.TotalHours - 8) * alto))
+                Dim y = If(cita.AllDay, arriba, 24 + CInt(Math.Min(Math.Max(cita.Start.TimeOfDay.TotalHours - 8, 0), 12) * alto))
                 If cita.AllDay Then arriba += 16
                 Dim caja As New Rectangle(60, y, ClientSize.Width - 64, Math.Max(14, alto - 2))
                 e.Graphics.FillRectangle(Brushes.LightSteelBlue, caja)
