@@ -181,6 +181,11 @@ Public Module Ayudas
         Return If(Directory.Exists(Carpeta), Directory.GetFiles(Carpeta).Length, 0)
     End Function
 
+    ' The file printed last.
+    Public Function Ultima_Impresa() As String
+        Return New DirectoryInfo(Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")).GetFiles().OrderBy(Function(i) i.LastWriteTime).Last().FullName
+    End Function
+
 End Module
 
 ' Answers the modal dialogs that the code under test opens on this thread. Messages holds the

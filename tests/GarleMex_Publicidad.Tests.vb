@@ -119,16 +119,22 @@ Public Class GarleMex_Publicidad
         Using Pagina As New Bitmap("Folleto.png")
             Assert.True(Enumerable.Range(0, Pagina.Width * Pagina.Height).Any(Function(i) Pagina.GetPixel(i Mod Pagina.Width, i \ Pagina.Width).GetBrightness() < 0.5))
         End Using
-        ' The picture is fitted to the page: placed at its resolution on the page (as pdfimages lists
-        ' it), it is no wider and no taller than A4's 595 x 842 points.
-        Dim Lista = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("pdfimages", "-list """ & Pdf & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        Dim Imagen = Lista.StandardOutput.ReadToEnd().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)(2).Split({" "c}, StringSplitOptions.RemoveEmptyEntries)
-        Assert.InRange(CDbl(Imagen(3)) * 72 / CDbl(Imagen(12)), 500, 596)
-        Assert.InRange(CDbl(Imagen(4)) * 72 / CDbl(Imagen(13)), 1, 843)
+        ' The picture is fitted to the page, in the PDF and in the print: placed at its resolution on
+        ' the page (as pdfimages lists it), it is no wider and no taller than A4's 595 x 842 points.
+        Dim Encaja = Sub(Fichero As String)
+                         Dim Lista = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("pdfimages", "-list """ & Fichero & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                         Dim Imagen = Lista.StandardOutput.ReadToEnd().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)(2).Split({" "c}, StringSplitOptions.RemoveEmptyEntries)
+                         Assert.InRange(CDbl(Imagen(3)) * 72 / CDbl(Imagen(12)), 500, 596)
+                         Assert.InRange(CDbl(Imagen(4)) * 72 / CDbl(Imagen(13)), 1, 843)
+                     End Sub
+        Encaja(Pdf)
 
         Dim Antes = Impresas()
         Pulsar(P.SimpleButton4)
         Assert.True(Esperar(Function() Impresas() > Antes, 20000))
+        Dim Impreso = Ultima_Impresa()
+        Assert.True(Esperar(Function() File.ReadAllText(Impreso).TrimEnd().EndsWith("%%EOF"), 20000))
+        Encaja(Impreso)
     End Sub
 
     <Fact>

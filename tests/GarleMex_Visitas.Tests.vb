@@ -158,7 +158,7 @@ Public Class GarleMex_Visitas
         Assert.Equal(1, E.Numero_de_Propietario_al_Abrir)
         Assert.True(Esperar(Function() E.IsDisposed, 20000), "editor abierto")
         Assert.True(Esperar(Function() Impresas() > Antes, 20000), "sin pdf")
-        Dim Pdf = New DirectoryInfo(Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")).GetFiles().OrderBy(Function(i) i.LastWriteTime).Last().FullName
+        Dim Pdf = Ultima_Impresa()
         Dim Texto = Function()
                         Using P = Process.Start(New ProcessStartInfo("pdftotext", """" & Pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
                             Return Text.RegularExpressions.Regex.Replace(P.StandardOutput.ReadToEnd(), "\s+", " ")

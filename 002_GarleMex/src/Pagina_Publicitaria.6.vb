@@ -122,7 +122,7 @@ Partial Public Class Pagina_Publicitaria
         ' The Using block releases the image file, so the delete after printing is not blocked by
         ' this handle.
         Using imageToPrint As Image = Image.FromFile(Ruta + "GraficoPanel.jpg")
-            e.Graphics.DrawImage(imageToPrint, 0, 0)
+            e.Graphics.DrawImage(imageToPrint, 0, 0, e.PageBounds.Width, e.PageBounds.Width * imageToPrint.Height \ imageToPrint.Width)
         End Using
     End Sub
 

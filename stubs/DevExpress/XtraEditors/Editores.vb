@@ -61,7 +61,7 @@ Namespace Global.DevExpress.XtraEditors
         Public ReadOnly Property LookAndFeel As New Global.DevExpress.LookAndFeel.UserLookAndFeel
 
         ''' <summary>None keeps the size that is set; Vertical keeps the width and makes the height follow
-        ''' the text, broken into lines at that width; the other modes size the label to its text.</summary>
+        ''' the text, broken into lines at the width inside its border; the other modes size the label to its text.</summary>
         Public Property AutoSizeMode As LabelAutoSizeMode
             Get
                 Return Tamaño
@@ -90,7 +90,8 @@ Namespace Global.DevExpress.XtraEditors
 
         Private Sub Ajusta_Alto()
             If Tamaño <> LabelAutoSizeMode.Vertical Then Return
-            Dim Alto = TextRenderer.MeasureText(Text, Font, New Size(Width - Padding.Horizontal, 0), TextFormatFlags.WordBreak).Height + Padding.Vertical
+            ' The border counts too: a client area short of the text's lines leaves the last one out.
+            Dim Alto = TextRenderer.MeasureText(Text, Font, New Size(ClientSize.Width - Padding.Horizontal, 0), TextFormatFlags.WordBreak).Height + Padding.Vertical + Height - ClientSize.Height
             If Height <> Alto Then Height = Alto
         End Sub
 
@@ -102,6 +103,7 @@ Namespace Global.DevExpress.XtraEditors
             Set(value As BorderStyles)
                 MyBase.BorderStyle = If(value = BorderStyles.NoBorder OrElse value = BorderStyles.Default,
                                         Windows.Forms.BorderStyle.None, Windows.Forms.BorderStyle.FixedSingle)
+                Ajusta_Alto()
             End Set
         End Property
     End Class

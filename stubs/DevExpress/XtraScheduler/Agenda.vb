@@ -63,15 +63,16 @@ Namespace Global.DevExpress.XtraScheduler
             Start = value
         End Sub
 
+        ' The heading and the rows first, then (Paint) the entries over them.
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
-            MyBase.OnPaint(e)
-            Dim alto = Math.Max(1, (ClientSize.Height - 24) \ 13)
             e.Graphics.DrawString(Dia.ToLongDateString(), Font, Brushes.Black, 4, 4)
-            For hora = 8 To 20
-                Dim y = 24 + (hora - 8) * alto
+            Dim arriba = Primera_Fila()
+            For hora = 7 To 21
+                Dim y = arriba + (hora - 7) * Alto_Fila()
                 e.Graphics.DrawLine(Pens.LightGray, 0, y, ClientSize.Width, y)
                 e.Graphics.DrawString(hora.ToString("00") & ":00", Font, Brushes.DimGray, 4, y + 2)
             Next
+            MyBase.OnPaint(e)
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
