@@ -67,8 +67,9 @@ Namespace Global.DevExpress.XtraScheduler
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             e.Graphics.DrawString(Dia.ToLongDateString(), Font, Brushes.Black, 4, 4)
             Dim arriba = Primera_Fila()
+            Dim alto = Alto_Fila()
             For hora = 7 To 21
-                Dim y = arriba + (hora - 7) * Alto_Fila()
+                Dim y = arriba + (hora - 7) * alto
                 e.Graphics.DrawLine(Pens.LightGray, 0, y, ClientSize.Width, y)
                 e.Graphics.DrawString(hora.ToString("00") & ":00", Font, Brushes.DimGray, 4, y + 2)
             Next
