@@ -1,7 +1,6 @@
 ' The property card's sale and rent workflows (reserve, sell or rent and undo, buyers and tenants
 ' picked in the clients' forms), the totals the sale and rent fields compute, the owners and
 ' visits panels, the sale's document templates and the fields that mark the card as changed.
-Imports System.Globalization
 
 Partial Public Class Ficha_Inmueble
 
@@ -17,11 +16,9 @@ Partial Public Class Ficha_Inmueble
         GUARDAR = True
     End Sub
 
-    ' An amount as the user writes it; blank or not a number counts 0.
+    ' The amount in a field, as Funciones_Globales.Importe reads it.
     Private Function Importe(ByVal Caja As TextBox) As Decimal
-        Dim Valor As Decimal
-        Decimal.TryParse(Caja.Text.Trim, NumberStyles.Number, CultureInfo.CurrentCulture, Valor)
-        Return Valor
+        Return Funciones_Globales.Importe(Caja.Text)
     End Function
 
     ' The top "Importe Venta" and the sale panel's one are one amount.

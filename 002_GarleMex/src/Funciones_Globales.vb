@@ -85,6 +85,14 @@ Partial Module Funciones_Globales
 
     End Function
 
+    ' An amount as the user writes it, in the user's regional settings; blank or not a number
+    ' counts 0.
+    Public Function Importe(ByVal Texto As String) As Decimal
+        Dim Valor As Decimal
+        Decimal.TryParse(Trim(Texto), Globalization.NumberStyles.Number, Globalization.CultureInfo.CurrentCulture, Valor)
+        Return Valor
+    End Function
+
     ' DrawToBitmap of a panel with the controls on it: Mono's DrawToBitmap draws the control's own
     ' face alone, so each visible control on it is drawn at its place, back to front, with its own.
     Public Sub Dibuja_Panel(ByVal Panel As Control, ByVal Dibujo As Bitmap, ByVal Rect As Rectangle)

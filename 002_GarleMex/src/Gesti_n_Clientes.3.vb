@@ -121,13 +121,6 @@ Partial Public Class Gestión_Clientes
         Return table
     End Function
 
-    ' An amount as the user writes it; blank or not a number counts 0.
-    Private Function Importe(ByVal Texto As String) As Decimal
-        Dim Valor As Decimal
-        Decimal.TryParse(Trim(Texto), Globalization.NumberStyles.Number, Globalization.CultureInfo.CurrentCulture, Valor)
-        Return Valor
-    End Function
-
     ''' <summary>
     ''' Whether the client's state is one of those checked: Pendientes (still interested), Compraron,
     ''' Alquilados, Descartados (any other state).
