@@ -80,11 +80,11 @@ Public Class Editor_SMS
         SMS = New Service_Cloud_SMS.Estructura_SMS_Text
 
         With SMS
-            ' Fields are padded to fixed widths (11, 160, 50). PadRight never shortens, so longer
-            ' input is sent at its full length.
+            ' Fields are padded to fixed widths (11, 160, 50). Longer input is cut to the field
+            ' width before padding.
             .OTROS = " ".PadRight(50, " ")
-            .Remitente = Trim(Me.TextBox_DE.Text).PadRight(11, " ")
-            .Texto = Trim(Me.TextBox_Mensaje_SMS.Text).PadRight(160, " ")
+            .Remitente = Mid(Trim(Me.TextBox_DE.Text), 1, 11).PadRight(11, " ")
+            .Texto = Mid(Trim(Me.TextBox_Mensaje_SMS.Text), 1, 160).PadRight(160, " ")
         End With
 
         Proceso_SMS = OBJETO_WEB.Guarda_Modelo_SMS(PEDIDO_NUMERO, Calcula_Nueva_Clave_OJO_Segurity_Online(PEDIDO_NUMERO, CLAVE_PEDIDO), "D", Trim(Me.TextBox1.Text), SMS)
