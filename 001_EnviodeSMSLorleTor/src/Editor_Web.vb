@@ -2,6 +2,8 @@ Public Class Editor_Web
 
     Private Const URL_Acceso_Cliente As String = "https://www.sms-portal.example/SMS_Control/Acceso_Cliente.aspx"
 
+    Private Acceso_Enviado As Boolean = False
+
     ''' <summary>
     ''' Only HTTPS pages on the login URL's host qualify, so credentials are never typed into
     ''' another site.
@@ -13,7 +15,8 @@ Public Class Editor_Web
     End Function
 
     Private Sub Editor_Web_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' The browser stays hidden through the automatic login. It is shown only on the list page.
+        ' The browser stays hidden through the automatic login. It is shown on the list page, or
+        ' on the login page if the stored credentials are refused.
         Me.WebBrowser1.Navigate(URL_Acceso_Cliente)
         Me.WebBrowser1.Visible = False
 
@@ -31,6 +34,11 @@ Public Class Editor_Web
         Select Case PAGINA_ACTIVA
             Case Is = "Acceso_Cliente"
                 If Not Es_Pagina_Del_Portal(Me.WebBrowser1.Url) Then Exit Sub
+                If Acceso_Enviado Then
+                    Me.WebBrowser1.Visible = True
+                    Exit Sub
+                End If
+                Acceso_Enviado = True
                 Me.WebBrowser1.Document.GetElementById("TextBox1").InnerText = PEDIDO_NUMERO
                 Me.WebBrowser1.Document.GetElementById("TextBox2").InnerText = Calcula_Nueva_Clave_OJO_Segurity_Online(PEDIDO_NUMERO, CLAVE_PEDIDO)
                 Me.WebBrowser1.Document.GetElementById("Button1").InvokeMember("click")
