@@ -110,6 +110,7 @@ Partial Public Class EditaDocumento
             Dim replaceRange2 As DevExpress.XtraRichEdit.API.Native.SubDocument
             replaceRange2 = RichEditControl1.Document.Selection.BeginUpdateDocument()
             replaceRange2.InsertText(position, BarEditItem_Datos_BD.EditValue.ToString)
+            RichEditControl1.Document.Selection.EndUpdateDocument(replaceRange2)
         End Try
         position.EndUpdateDocument(replaceRange)
 
@@ -154,6 +155,7 @@ Partial Public Class EditaDocumento
         FileClose(FICHERO_propietarios01)
         FileOpen(FICHERO_propietarios01, s_Ruta_propietarios, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(Propietarios01_RECORD))
 
+        Try
         Dim NumReg As Integer
         Dim NumReg_cliente As Integer
         Dim NumReg_inmueble As Integer
@@ -168,7 +170,7 @@ Partial Public Class EditaDocumento
         ' The record numbers are stored as text. Val turns them into integers, and text that does
         ' not start with a digit gives 0.
         NumReg_cliente = Val(Visitas01_RECORD.NumReg_Cliente)
-        FileGet(FICHERO_clientes01, Clientes01_RECORD, NumReg_cliente)
+        If NumReg_cliente > 0 Then FileGet(FICHERO_clientes01, Clientes01_RECORD, NumReg_cliente)
 
         NumReg_inmueble = Val(Visitas01_RECORD.NumReg_Inmueble)
         FileGet(FICHERO_inmuebles01, Inmuebles01_RECORD, NumReg_inmueble)
@@ -191,7 +193,7 @@ Partial Public Class EditaDocumento
         Referencia01 = ""
         For i As Integer = 0 To Nombres_Propietarios01.Count - 1
 
-            FileGet(FICHERO_propietarios01, Propietarios01_RECORD, Val(Nombres_Propietarios01(i)))
+            If Val(Nombres_Propietarios01(i)) > 0 Then FileGet(FICHERO_propietarios01, Propietarios01_RECORD, Val(Nombres_Propietarios01(i)))
 
             ' Client, property and visit stay the same; only the owner record changes on each
             ' pass.
@@ -199,10 +201,12 @@ Partial Public Class EditaDocumento
 
         Next i
 
+        Finally
         FileClose(FICHERO_clientes01)
         FileClose(FICHERO_inmuebles01)
         FileClose(FICHERO_propietarios01)
         FileClose(FICHERO_visitas01)
+        End Try
 
     End Sub
 
