@@ -275,11 +275,10 @@ Partial Public Class EditaDocumento
 
         'para la fecha de hoy
 
-        RichEditControl1.Document.ReplaceAll("<||Fecha_De_Hoy||>", Mid(Now.ToString.Trim, 1, 10), SearchOptions.WholeWord)
-        ' The line above keeps the first 10 characters of Now.ToString. That is the whole date
-        ' only when the current culture writes the date part in exactly 10 characters, as
-        ' dd/MM/yyyy does. A shorter date format lets the start of the time into the result. The
-        ' written form here is day, " de ", the month name passed through Primera_Letra_Mayuscula,
+        RichEditControl1.Document.ReplaceAll("<||Fecha_De_Hoy||>", Now.ToShortDateString.Trim, SearchOptions.WholeWord)
+        ' The line above writes only the date part of Now, in the current culture's short date
+        ' format, so no part of the time enters the result.
+        ' The written form here is day, " de ", the month name passed through Primera_Letra_Mayuscula,
         ' then the year. The day has no leading zero, so day 5 gives "5 de ". MonthName follows
         ' the current culture, so the month's language depends on the machine's culture settings.
         cadena = Now.Day.ToString & " de " & Primera_Letra_Mayuscula(MonthName(Month(Now), False)) & " " & Now.Year.ToString
