@@ -178,6 +178,9 @@ Partial Public Class EditorPublicidad
 
                 If mPicBoxOldWidth - xDelta < 10 Then
                     PictureBox1.Width = 10
+                    PictureBox1.Left = _
+                      mPicBoxLeftWhenMouseDown + _
+                      mPicBoxOldWidth - 10
                     mDrawRect = True
                 ElseIf mPicBoxLeftWhenMouseDown + xDelta < 0 Then
                     ' Stop the left edge at the parent's left while keeping the right edge fixed.
@@ -385,6 +388,9 @@ Partial Public Class EditorPublicidad
 
                 If mPicBoxOldWidth - xDelta < 10 Then
                     PictureBox1.Width = 10
+                    PictureBox1.Left = _
+                      mPicBoxLeftWhenMouseDown + _
+                      mPicBoxOldWidth - 10
                     mDrawRect = True
                 ElseIf mPicBoxLeftWhenMouseDown + xDelta < 0 Then
                     PictureBox1.Left = 0
@@ -414,6 +420,9 @@ Partial Public Class EditorPublicidad
 
                 If mPicBoxOldWidth - xDelta < 10 Then
                     PictureBox1.Width = 10
+                    PictureBox1.Left = _
+                      mPicBoxLeftWhenMouseDown + _
+                      mPicBoxOldWidth - 10
                     mDrawRect = True
                 ElseIf mPicBoxLeftWhenMouseDown + xDelta < 0 Then
                     PictureBox1.Left = 0
