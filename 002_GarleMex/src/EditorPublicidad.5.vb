@@ -48,6 +48,7 @@ Partial Public Class EditorPublicidad
                 ' This loop walks every control in the tool panel, not only the label just
                 ' returned, and attaches ControlOnMouseDown to its MouseMove event.
                 For Each c As Control In PanelHerramientas.Controls
+                    RemoveHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
                     AddHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
                 Next
             Case "Label_Caracteristicas_Metros_Totales_lb"
@@ -74,6 +75,7 @@ Partial Public Class EditorPublicidad
                 PanelHerramientas.Controls.Item(controlSeleccionado).Text = "Metros_Utiles"
                 PanelHerramientas.Controls.Item(controlSeleccionado).Font = fuenteOriginal
                 For Each c As Control In PanelHerramientas.Controls
+                    RemoveHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
                     AddHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
                 Next
             Case "Label_Caracteristicas_Metros_Utiles_lb"
@@ -93,6 +95,7 @@ Partial Public Class EditorPublicidad
                 PanelHerramientas.Controls.Item(controlSeleccionado).Text = "Metros_Costruidos"
                 PanelHerramientas.Controls.Item(controlSeleccionado).Font = fuenteOriginal
                 For Each c As Control In PanelHerramientas.Controls
+                    RemoveHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
                     AddHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
                 Next
             Case "Label_Caracteristicas_Metros_Costruidos_lb"
@@ -110,6 +113,7 @@ Partial Public Class EditorPublicidad
                 PanelHerramientas.Controls.Item(controlSeleccionado).Text = "Numero_Dormitorios"
                 PanelHerramientas.Controls.Item(controlSeleccionado).Font = fuenteOriginal
                 For Each c As Control In PanelHerramientas.Controls
+                    RemoveHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
                     AddHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
                 Next
             Case "Label_Caracteristicas_Numero_Dormitorios_lb"
@@ -127,6 +131,7 @@ Partial Public Class EditorPublicidad
                 PanelHerramientas.Controls.Item(controlSeleccionado).Text = "Numero_Garajes"
                 PanelHerramientas.Controls.Item(controlSeleccionado).Font = fuenteOriginal
                 For Each c As Control In PanelHerramientas.Controls
+                    RemoveHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
                     AddHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
                 Next
             Case "Label_Caracteristicas_Numero_Garajes_lb"
@@ -144,6 +149,7 @@ Partial Public Class EditorPublicidad
                 PanelHerramientas.Controls.Item(controlSeleccionado).Text = "Numero_Baños"
                 PanelHerramientas.Controls.Item(controlSeleccionado).Font = fuenteOriginal
                 For Each c As Control In PanelHerramientas.Controls
+                    RemoveHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
                     AddHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
                 Next
             Case "Label_Caracteristicas_Numero_Baños_lb"
@@ -161,6 +167,7 @@ Partial Public Class EditorPublicidad
                 PanelHerramientas.Controls.Item(controlSeleccionado).Text = "Numero_Aseos"
                 PanelHerramientas.Controls.Item(controlSeleccionado).Font = fuenteOriginal
                 For Each c As Control In PanelHerramientas.Controls
+                    RemoveHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
                     AddHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
                 Next
             Case "Label_Caracteristicas_Numero_Aseos_lb"
@@ -178,6 +185,7 @@ Partial Public Class EditorPublicidad
                 PanelHerramientas.Controls.Item(controlSeleccionado).Text = "Numero_Trasteros"
                 PanelHerramientas.Controls.Item(controlSeleccionado).Font = fuenteOriginal
                 For Each c As Control In PanelHerramientas.Controls
+                    RemoveHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
                     AddHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
                 Next
             Case "Label_Caracteristicas_Numero_Trasteros_lb"
@@ -195,6 +203,7 @@ Partial Public Class EditorPublicidad
                 PanelHerramientas.Controls.Item(controlSeleccionado).Text = "Numero_Ascensores"
                 PanelHerramientas.Controls.Item(controlSeleccionado).Font = fuenteOriginal
                 For Each c As Control In PanelHerramientas.Controls
+                    RemoveHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
                     AddHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
                 Next
             Case "Label_Caracteristicas_Numero_Ascensores_lb"
@@ -214,6 +223,7 @@ Partial Public Class EditorPublicidad
                 PanelHerramientas.Controls.Item(controlSeleccionado).Text = "Calificacion_Energetica"
                 PanelHerramientas.Controls.Item(controlSeleccionado).Font = fuenteOriginal
                 For Each c As Control In PanelHerramientas.Controls
+                    RemoveHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
                     AddHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
                 Next
             ' The "_lb" key keeps the same "Label1_" prefix as its field label above.
@@ -236,6 +246,7 @@ Partial Public Class EditorPublicidad
                 PanelHerramientas.Controls.Item(controlSeleccionado).Text = "Titulo_Explicacion_General"
                 PanelHerramientas.Controls.Item(controlSeleccionado).Font = fuenteOriginal
                 For Each c As Control In PanelHerramientas.Controls
+                    RemoveHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
                     AddHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
                 Next
             Case "Label_FOLLETO_Titulo_Explicacion_General_lb"
@@ -254,6 +265,7 @@ Partial Public Class EditorPublicidad
                 PanelHerramientas.Controls.Item(controlSeleccionado).Text = "Explicacion_General"
                 PanelHerramientas.Controls.Item(controlSeleccionado).Font = fuenteOriginal
                 For Each c As Control In PanelHerramientas.Controls
+                    RemoveHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
                     AddHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
                 Next
             Case "Label_FOLLETO_Explicacion_General_lb"
@@ -276,6 +288,7 @@ Partial Public Class EditorPublicidad
                 PanelHerramientas.Controls.Item(controlSeleccionado).Text = "Calle"
                 PanelHerramientas.Controls.Item(controlSeleccionado).Font = fuenteOriginal
                 For Each c As Control In PanelHerramientas.Controls
+                    RemoveHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
                     AddHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
                 Next
             Case "Label_SituacionInmueble_Calle_lb"
@@ -296,6 +309,7 @@ Partial Public Class EditorPublicidad
                 PanelHerramientas.Controls.Item(controlSeleccionado).Text = "Numero"
                 PanelHerramientas.Controls.Item(controlSeleccionado).Font = fuenteOriginal
                 For Each c As Control In PanelHerramientas.Controls
+                    RemoveHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
                     AddHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
                 Next
             Case "Label_SituacionInmueble_Numero_lb"
@@ -313,6 +327,7 @@ Partial Public Class EditorPublicidad
                 PanelHerramientas.Controls.Item(controlSeleccionado).Text = "Portal"
                 PanelHerramientas.Controls.Item(controlSeleccionado).Font = fuenteOriginal
                 For Each c As Control In PanelHerramientas.Controls
+                    RemoveHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
                     AddHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
                 Next
             Case "Label_SituacionInmueble_Portal_lb"
@@ -330,6 +345,7 @@ Partial Public Class EditorPublicidad
                 PanelHerramientas.Controls.Item(controlSeleccionado).Text = "Planta"
                 PanelHerramientas.Controls.Item(controlSeleccionado).Font = fuenteOriginal
                 For Each c As Control In PanelHerramientas.Controls
+                    RemoveHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
                     AddHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
                 Next
             Case "Label_SituacionInmueble_Planta_lb"
@@ -347,6 +363,7 @@ Partial Public Class EditorPublicidad
                 PanelHerramientas.Controls.Item(controlSeleccionado).Text = "Letra"
                 PanelHerramientas.Controls.Item(controlSeleccionado).Font = fuenteOriginal
                 For Each c As Control In PanelHerramientas.Controls
+                    RemoveHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
                     AddHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
                 Next
             Case "Label_SituacionInmueble_Letra_lb"
@@ -364,6 +381,7 @@ Partial Public Class EditorPublicidad
                 PanelHerramientas.Controls.Item(controlSeleccionado).Text = "Localidad"
                 PanelHerramientas.Controls.Item(controlSeleccionado).Font = fuenteOriginal
                 For Each c As Control In PanelHerramientas.Controls
+                    RemoveHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
                     AddHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
                 Next
             Case "Label_SituacionInmueble_Localidad_lb"
@@ -381,6 +399,7 @@ Partial Public Class EditorPublicidad
                 PanelHerramientas.Controls.Item(controlSeleccionado).Text = "Provincia"
                 PanelHerramientas.Controls.Item(controlSeleccionado).Font = fuenteOriginal
                 For Each c As Control In PanelHerramientas.Controls
+                    RemoveHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
                     AddHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
                 Next
             Case "Label_SituacionInmueble_Provincia_lb"
@@ -398,6 +417,7 @@ Partial Public Class EditorPublicidad
                 PanelHerramientas.Controls.Item(controlSeleccionado).Text = "Zona"
                 PanelHerramientas.Controls.Item(controlSeleccionado).Font = fuenteOriginal
                 For Each c As Control In PanelHerramientas.Controls
+                    RemoveHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
                     AddHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
                 Next
             Case "Label_SituacionInmueble_Zona_lb"
@@ -419,6 +439,7 @@ Partial Public Class EditorPublicidad
                 PanelHerramientas.Controls.Item(controlSeleccionado).Text = "Precio_Venta"
                 PanelHerramientas.Controls.Item(controlSeleccionado).Font = fuenteOriginal
                 For Each c As Control In PanelHerramientas.Controls
+                    RemoveHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
                     AddHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
                 Next
             Case "Label_Ventas_Precio_Venta_lb"
@@ -438,6 +459,7 @@ Partial Public Class EditorPublicidad
                 PanelHerramientas.Controls.Item(controlSeleccionado).Text = "Alquiler_Importe_General"
                 PanelHerramientas.Controls.Item(controlSeleccionado).Font = fuenteOriginal
                 For Each c As Control In PanelHerramientas.Controls
+                    RemoveHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
                     AddHandler c.MouseMove, AddressOf Me.ControlOnMouseDown
                 Next
             Case "Label_Alquiler_Importe_General_lb"
