@@ -79,7 +79,9 @@ Partial Public Class Ficha_Cliente
         '' CARGAR EL LOGOTIPO DE LA EMPRESA PARA IMPRIMIR EN LAS FICHAS DE LOS CLIENTES
         If File.Exists("C:\LorleTorCloud\LOGOTIPO.JPG") Then
             Dim bip As New FileStream("C:\LorleTorCloud\LOGOTIPO.JPG", FileMode.Open, FileAccess.Read)
-            Picture_LogoCliente.Image = System.Drawing.Image.FromStream(bip)
+            Using Imagen_Leida As System.Drawing.Image = System.Drawing.Image.FromStream(bip)
+                Picture_LogoCliente.Image = New System.Drawing.Bitmap(Imagen_Leida)
+            End Using
             bip.Close()
         End If
         ' Eight zeros, meaning no client record is bound to documents until a client is loaded.
