@@ -294,6 +294,7 @@ Partial Public Class Ficha_Inmueble
         Dim Resultado As String
 
         Dim reload As New Servicio_LorleTor.Service1
+        reload.Url = URL_Servicios
 
         TextBox_ReferenciaCatastral.BackColor = Color.White
 
