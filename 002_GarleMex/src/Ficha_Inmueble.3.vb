@@ -133,7 +133,9 @@ Partial Public Class Ficha_Inmueble
 
             Dim fs As System.IO.FileStream = New FileStream(Archivo_Logotipo, IO.FileMode.Open, IO.FileAccess.Read)
 
-            Picture_LogoCliente.Image = Image.FromStream(fs)
+            Using Imagen_Leida As Image = Image.FromStream(fs)
+                Picture_LogoCliente.Image = New Bitmap(Imagen_Leida)
+            End Using
 
             fs.Close()
 
