@@ -58,8 +58,8 @@ Partial Public Class Ficha_Inmueble
             Me.TextBox_Alquiler_TotalRecibo.BackColor = Color.LightCoral
             Me.TabAlquiler.SelectTab(0)
         Else
-            ' Non-empty text must convert with CDec, and a total of zero counts as missing.
-            If CDec(Me.TextBox_Alquiler_TotalRecibo.Text) = 0 Then
+            ' Non-empty text that is not a number, or a total of zero, counts as missing.
+            If Not IsNumeric(Me.TextBox_Alquiler_TotalRecibo.Text) OrElse CDec(Me.TextBox_Alquiler_TotalRecibo.Text) = 0 Then
                 Validar_Alquiler = False
                 Me.TextBox_Alquiler_TotalRecibo.BackColor = Color.LightCoral
                 Me.TabAlquiler.SelectTab(0)
@@ -101,7 +101,7 @@ Partial Public Class Ficha_Inmueble
             Me.TextBox_Alquiler_TotalRecibo.BackColor = Color.LightCoral
             Me.TabAlquiler.SelectTab(0)
         Else
-            If CDec(Me.TextBox_Alquiler_TotalRecibo.Text) = 0 Then
+            If Not IsNumeric(Me.TextBox_Alquiler_TotalRecibo.Text) OrElse CDec(Me.TextBox_Alquiler_TotalRecibo.Text) = 0 Then
                 Validar_Alquiler_Reserva = False
                 Me.TextBox_Alquiler_TotalRecibo.BackColor = Color.LightCoral
                 Me.TabAlquiler.SelectTab(0)
@@ -141,6 +141,7 @@ Partial Public Class Ficha_Inmueble
         ' is the n-th fixed-size block, counting from 1. The file is opened shared so other
         ' windows can read it meanwhile.
         FileOpen(FicheroEntrada, RutaBasedatos, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(xCliente01))
+        Try
 
         'carga la lista
         For i = 0 To Me.ListView_Lista_Compradores.Items.Count - 1
@@ -223,8 +224,10 @@ Partial Public Class Ficha_Inmueble
 
         Next i
 
-        'cierra el fichero
-        FileClose(FicheroEntrada)
+        Finally
+            'cierra el fichero
+            FileClose(FicheroEntrada)
+        End Try
 
         ' This returns True once the loop ends, however many list entries were skipped as out of
         ' range.
@@ -257,6 +260,7 @@ Partial Public Class Ficha_Inmueble
         'realiza la apertura
         FileClose(FicheroEntrada)
         FileOpen(FicheroEntrada, RutaBasedatos, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(xCliente01))
+        Try
 
         'carga la lista
         For i = 0 To Me.ListView_Lista_Arrendatarios.Items.Count - 1
@@ -330,8 +334,10 @@ Partial Public Class Ficha_Inmueble
 
         Next i
 
-        'cierra el fichero
-        FileClose(FicheroEntrada)
+        Finally
+            'cierra el fichero
+            FileClose(FicheroEntrada)
+        End Try
 
         CambiaEstadoClientesAlquiler = True
 
