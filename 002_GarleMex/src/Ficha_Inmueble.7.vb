@@ -173,21 +173,24 @@ Partial Public Class Ficha_Inmueble
 
         Catch Ex0 As FtpException
 
-            ' FTP errors end the download silently. No message is shown, the photo is not opened,
-            ' and the label keeps its "Bajando" text. Exceptions of other types are not caught
-            ' here and reach the caller.
+            ' FTP errors end the download with a message, the photo is not opened, and the label
+            ' is cleared. Exceptions of other types are not caught here and reach the caller.
             ftp.Abort()
             ftp.Disconnect()
+            MsgBox("No se ha podido bajar la foto: " & Fichero01, MsgBoxStyle.Information, "Sin Acceso al Fichero")
+            Label_SubirFoto.Text = " "
+            Label_SubirFoto.Refresh()
 
         Catch ex As FtpBatchTransferException
 
             ftp.Abort()
             ftp.Disconnect()
 
+        Finally
+            ' This runs on every path, including after a catch block has already disconnected.
+            ftp.Disconnect()
+            ftp.Dispose()
         End Try
-
-        ' This runs on every path, including after a catch block has already disconnected.
-        ftp.Disconnect()
 
     End Sub
     ''' <summary>
@@ -316,6 +319,7 @@ Partial Public Class Ficha_Inmueble
         ' It must be set back to False afterwards, or later single opens stop showing photos.
         NoAbrirDocumento = True
 
+        Try
         ' Only PictureBox1 to PictureBox9 are visited, so the bulk download covers just the nine
         ' thumbnail boxes on the form.
         PictureBox1_Click(PictureBox1, System.EventArgs.Empty)
@@ -327,9 +331,10 @@ Partial Public Class Ficha_Inmueble
         PictureBox7_Click(PictureBox7, System.EventArgs.Empty)
         PictureBox8_Click(PictureBox8, System.EventArgs.Empty)
         PictureBox9_Click(PictureBox9, System.EventArgs.Empty)
-
+        Finally
         ' Restores normal behaviour, so later opens use the cache and show the photo.
         NoAbrirDocumento = False
+        End Try
     End Sub
 
     Private Sub Label_Pagina1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label_Pagina1.Click
