@@ -120,6 +120,8 @@ Partial Public Class Ficha_Inmueble
                     a = 14
                 ElseIf UCase(Microsoft.VisualBasic.Right(B, 4)) = ".MOV" Then
                     a = 12
+                Else
+                    a = -1
                 End If
 
                 Dim LvItm = ListView1_Video.Items.Add("  ", a)
@@ -344,6 +346,12 @@ Partial Public Class Ficha_Inmueble
             client.Abort()
             client.Disconnect()
 
+            For Each Item As ListViewItem In ListView1.Items
+                If Item.ForeColor = Color.Red Then Item.ForeColor = Color.Black
+            Next
+            Label_Informacion.Text = " "
+            MsgBox("No se ha podido bajar el Documento " & Nombre_Fichero_Corto & " del Servidor Cloud", MsgBoxStyle.Information, "Sin Acceso al Servidor")
+
         Catch ex As FtpBatchTransferException
 
             client.Abort()
@@ -492,6 +500,12 @@ Partial Public Class Ficha_Inmueble
         Catch ex As FtpException
             client.Abort()
             client.Disconnect()
+
+            For Each Item As ListViewItem In ListView1_Video.Items
+                If Item.ForeColor = Color.Red Then Item.ForeColor = Color.Black
+            Next
+            Label_Video.Text = " "
+            MsgBox("No se ha podido bajar el Video " & Nombre_Fichero_Corto & " del Servidor Cloud", MsgBoxStyle.Information, "Sin Acceso al Servidor")
 
         Catch ex As FtpBatchTransferException
 
