@@ -133,6 +133,7 @@ Partial Public Class Ficha_Propietario
         Ruta_Scan = "C:\LorleTorCloud\Documentos\Scan\Documento_Escaneado"
         Dim R As String
         R = Comprime_Documento_Scaneado(A, Ruta_Scan & "\" & A, Ruta_Scan)
+        If R <> "OK" Then Exit Sub
         ' From here on, A is the prefixed name used for the zip and the cleanup paths.
         A = Numero_Registro_Documento & Tipo_Registro_Documento & A
         If System.IO.File.Exists(Ruta_Scan & "\" & A) = True Then
@@ -143,6 +144,7 @@ Partial Public Class Ficha_Propietario
         End If
         Dim nn As String
         nn = Sube_Documento_Scaneado(A & ".zip", Ruta_Scan & "\" & A & ".zip")
+        If nn <> "OK" Then Exit Sub
         If System.IO.File.Exists(Ruta_Scan & "\" & A & ".zip") = True Then
             System.IO.File.Delete(Ruta_Scan & "\" & A & ".zip")
         End If
@@ -216,14 +218,16 @@ Partial Public Class Ficha_Propietario
             nombreficheroremoto = "/" & PEDIDO_NUMERO & "/Documentos/" & NombreFichero
             Tamaño_Fichero = FileLen(nombreficherolocal)
             ftp.PutFile(nombreficherolocal, nombreficheroremoto)
+            ftp.Disconnect()
         Catch ex As Rebex.Net.FtpException
             MsgBox("No se ha podido subir el Documento. Error al conectar con el Servidor para subir, posible causa, el servidor esta apagado o sin conexión", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "NO CONECTADO")
             Return "ERROR"
         Catch ex As Rebex.Net.FtpBatchTransferException
             MsgBox("No se ha podido subir el Documento. Error de tranferencia por FTP, posible causa, fallo en la conexión con el servidor, caida de la linea", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "NO SUBIDO")
             Return "ERROR"
+        Finally
+            ftp.Dispose()
         End Try
-        ftp.Disconnect()
         Return "OK"
     End Function
 
