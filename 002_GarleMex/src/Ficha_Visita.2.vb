@@ -36,6 +36,7 @@ Partial Public Class Ficha_Visita
     Servicio_Documentos.Url = URL_Servicios_Documentos
     Dim NombreFichero As String
     Dim NombreFichero_de_Documento As String
+    Dim Renombrado_Local As Boolean = False
 
     ' An unchanged name (after trimming the new one) is not a rename, so no prompt or service call
     ' is made.
@@ -56,6 +57,7 @@ Partial Public Class Ficha_Visita
     If File.Exists(RUTA_LOCAL_Documentos & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & NombreFichero) Then
       If File.Exists(RUTA_LOCAL_Documentos & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & Nombre_Fichero_Renombrado) = False Then
         Rename(RUTA_LOCAL_Documentos & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & NombreFichero, RUTA_LOCAL_Documentos & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & Nombre_Fichero_Renombrado)
+        Renombrado_Local = True
       End If
     End If
 
@@ -84,6 +86,9 @@ Partial Public Class Ficha_Visita
     If NombreFichero = "OK" Then
       Lista_Documentos()
     Else
+      If Renombrado_Local Then
+        Rename(RUTA_LOCAL_Documentos & "\" & NombreFichero_de_Documento, RUTA_LOCAL_Documentos & "\" & Fichero_Antiguo_Sin_ZIP)
+      End If
       MsgBox("No se ha podido modificar el Documento", MsgBoxStyle.Exclamation, "Sin Modificación")
     End If
 
