@@ -197,7 +197,12 @@ Partial Public Class Gestión_Clientes
             ' The new number is appended straight after the trimmed list, and the result is padded
             ' to 400 characters. For example, "0000001200000034" plus "00000056" gives 24
             ' characters followed by spaces.
-            Dat_Inmueble01.REFERENCIA_CLIENTES_ALQUILAN = Texto_ReferenciaClientes & Num_Cliente.Trim.PadLeft(8, "0").PadRight(400, " ")
+            If (Texto_ReferenciaClientes & Num_Cliente.Trim.PadLeft(8, "0")).Length > 400 Then
+                FileClose(FicheroEntrada)
+                MsgBox("La lista de inquilinos de este inmueble está completa", MsgBoxStyle.Information, "No se puede añadir el Cliente")
+                Exit Sub
+            End If
+            Dat_Inmueble01.REFERENCIA_CLIENTES_ALQUILAN = (Texto_ReferenciaClientes & Num_Cliente.Trim.PadLeft(8, "0")).PadRight(400, " ")
 
             ' Writes back the whole record just read, so only this field changes.
             FilePut(FicheroEntrada, Dat_Inmueble01, Numero_Inmueble_para_Inquilino)
@@ -236,7 +241,12 @@ Partial Public Class Gestión_Clientes
             Num_Cliente = View.GetRowCellDisplayText(Numero_Fila_Actual, "Num").PadLeft(8, "0")
             ' Same layout as the tenant list: 8-digit numbers appended back to back, then padded
             ' to 400 characters.
-            Dat_Inmueble01.REFERENCIA_CLIENTES_COMPRAR = Texto_ReferenciaClientes & Num_Cliente.Trim.PadLeft(8, "0").PadRight(400, " ")
+            If (Texto_ReferenciaClientes & Num_Cliente.Trim.PadLeft(8, "0")).Length > 400 Then
+                FileClose(FicheroEntrada)
+                MsgBox("La lista de compradores de este inmueble está completa", MsgBoxStyle.Information, "No se puede añadir el Cliente")
+                Exit Sub
+            End If
+            Dat_Inmueble01.REFERENCIA_CLIENTES_COMPRAR = (Texto_ReferenciaClientes & Num_Cliente.Trim.PadLeft(8, "0")).PadRight(400, " ")
 
             FilePut(FicheroEntrada, Dat_Inmueble01, Numeri_Inmueble_para_Comprador)
         End If
