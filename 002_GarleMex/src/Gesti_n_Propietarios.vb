@@ -8,7 +8,9 @@ Public Class Gestión_Propietarios
         ' The logo is optional. Without the file, the designer image stays.
         If IO.File.Exists("C:\LorleTorCloud\LOGOTIPO.JPG") Then
             Dim IMAGEN As New System.IO.FileStream("C:\LorleTorCloud\LOGOTIPO.JPG", IO.FileMode.Open, IO.FileAccess.Read)
-            Me.Picture_LogoCliente.Image = System.Drawing.Image.FromStream(IMAGEN)
+            Using Imagen_Leida As System.Drawing.Image = System.Drawing.Image.FromStream(IMAGEN)
+                Me.Picture_LogoCliente.Image = New System.Drawing.Bitmap(Imagen_Leida)
+            End Using
             IMAGEN.Close()
         End If
 
@@ -53,9 +55,9 @@ Public Class Gestión_Propietarios
             Me.Button_NuevoInmueblePropietario.Visible = False
         Else
             Me.GridControl_Lista_InmueblesPropietarios.Visible = True
-            Me.Button_Editar_Seleccionado.Visible = True
+            Me.Button_Editar_Seleccionado.Visible = Not Agregar_Propietario_a_Inmueble
             Me.PictureBox_Flecha.Visible = True
-            Me.Button_NuevoInmueblePropietario.Visible = True
+            Me.Button_NuevoInmueblePropietario.Visible = Not Agregar_Propietario_a_Inmueble
         End If
 
         Me.GridView1.ViewCaption = Me.GridView1.RowCount.ToString + " Propietarios"
@@ -377,6 +379,7 @@ Public Class Gestión_Propietarios
         COLUMNA_cc = Me.GridControl_Lista_InmueblesPropietarios.MainView
         Dim RefColumn1 As Integer
         If COLUMNA_cc.GetSelectedRows.Length = 0 Then
+            Me.Cursor = Cursors.Default
             Exit Sub
         End If
         RefColumn1 = COLUMNA_cc.GetSelectedRows.First
@@ -522,6 +525,7 @@ Public Class Gestión_Propietarios
         COLUMNA_cc = Me.GridControl_Lista_Propietarios.MainView
         Dim RefColumn1 As Integer
         If COLUMNA_cc.GetSelectedRows.Length = 0 Then
+            Me.Cursor = Cursors.Default
             Exit Sub
         End If
         RefColumn1 = COLUMNA_cc.GetSelectedRows.First
@@ -577,9 +581,9 @@ Public Class Gestión_Propietarios
             Me.Button_NuevoInmueblePropietario.Visible = False
         Else
             Me.GridControl_Lista_InmueblesPropietarios.Visible = True
-            Me.Button_Editar_Seleccionado.Visible = True
+            Me.Button_Editar_Seleccionado.Visible = Not Agregar_Propietario_a_Inmueble
             Me.PictureBox_Flecha.Visible = True
-            Me.Button_NuevoInmueblePropietario.Visible = True
+            Me.Button_NuevoInmueblePropietario.Visible = Not Agregar_Propietario_a_Inmueble
         End If
         Me.GridView1.ViewCaption = "Propietarios encontrados : " + Me.GridView1.RowCount.ToString
 
@@ -715,6 +719,8 @@ Public Class Gestión_Propietarios
                 Else
                     Call Button_BuscarTodos_Click(Button_BuscarTodos, System.EventArgs.Empty)
                 End If
+            Else
+                FileClose(_File01)
             End If
         Catch ex As Exception
             MsgBox("No se ha podido borrar el propietario : " + ex.Message)
