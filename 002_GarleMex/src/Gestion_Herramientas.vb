@@ -82,8 +82,8 @@ Partial Public Class Gestion_Herramientas
         NO_Modifica = False
         Mensaje_Error = Guardar_Grupos_Clientes(DatosZonas, registro)
 
-        Zona05 = ""
-        Zona_Visible05 = ""
+        Grupo_Cliente05 = ""
+        Grupo_Cliente_Visible05 = ""
 
         Nuevo_Registro = False
     End Sub
