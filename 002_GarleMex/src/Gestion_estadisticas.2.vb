@@ -20,7 +20,9 @@ Partial Public Class Gestion_estadisticas
         ' designer gave it.
         If System.IO.File.Exists("C:\LorleTorCloud\LOGOTIPO.JPG") Then
             Dim fs As New System.IO.FileStream("C:\LorleTorCloud\LOGOTIPO.JPG", System.IO.FileMode.Open, System.IO.FileAccess.Read)
-            Picture_LogoCliente.Image = Image.FromStream(fs)
+            Using Imagen_Leida As Image = Image.FromStream(fs)
+                Picture_LogoCliente.Image = New Bitmap(Imagen_Leida)
+            End Using
             fs.Close()
         End If
 
