@@ -177,6 +177,7 @@ Partial Public Class Gestion_estadisticas
             lista_inmuebles_en_Memoria = inmueblesLeidos
             FileClose(fnum)
         Catch ex As Exception
+            FileClose(fnum)
             MsgBox("Se ha producido un error en la carga de Inmuebles. " & ex.Message, MsgBoxStyle.Critical, "Error en la carga de Inmuebles.")
         End Try
 
