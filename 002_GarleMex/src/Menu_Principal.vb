@@ -64,7 +64,9 @@ Public Class Menu_Principal
         If System.IO.File.Exists("C:\LorleTorCloud\LOGOTIPO.JPG") = True Then
             ' Opened read-only. A missing logo leaves Picture_LogoCliente empty.
             Fichero = New System.IO.FileStream("C:\LorleTorCloud\LOGOTIPO.JPG", IO.FileMode.Open, IO.FileAccess.Read)
-            Picture_LogoCliente.Image = Image.FromStream(Fichero)
+            Using Imagen_Leida As Image = Image.FromStream(Fichero)
+                Picture_LogoCliente.Image = New Bitmap(Imagen_Leida)
+            End Using
             Fichero.Close()
         End If
 
@@ -79,9 +81,9 @@ Public Class Menu_Principal
         URL_Servicios_Videos = "http://" & Trim(Array_Datos(0)) & "/Servicio_Web_LorleTor/Service_Videos.asmx"
 
         '***********************************************************************
+        Carga_Nombre_de_Usuario()
         Comprueba_Email()
         '***********************************************************************
-        Carga_Nombre_de_Usuario()
         Carga_los_Permisos_Ext9()
         '***********************************************************************
         Carga_Datos_Inmobiliaria()
@@ -561,6 +563,10 @@ Public Class Menu_Principal
         F1 = FreeFile()
         FileClose(F1)
         FileOpen(F1, Ruta_Fichero_1, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(Inmuebles01))
+
+        If System.IO.File.Exists(Ruta_Fichero_2_OLD) Then
+            System.IO.File.Delete(Ruta_Fichero_2_OLD)
+        End If
 
         F2 = FreeFile()
         FileClose(F2)
