@@ -589,7 +589,7 @@ Partial Public Class Pagina_Publicitaria
                 Pulsado = True
             Case Cursors.PanSE
                 Label_CodigoPoblacion.BringToFront()
-                Cadena_Orden_Z = "CLP|" + Cadena_Orden_Z
+                Cadena_Orden_Z = "LCP|" + Cadena_Orden_Z
                 Label_CodigoPoblacion.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.Simple
                 ' Offset to the bottom-right corner, used by MouseMove to resize.
                 x1 = Label_CodigoPoblacion.Width - e.X
