@@ -131,14 +131,14 @@ Partial Class Pagina_Publicitaria
     End Sub
 
     ''' <summary>
-    ''' Same press pattern as Label_Caracteristicas, writing the tag "LC|".
+    ''' Same press pattern as Label_Caracteristicas, writing the tag "LZ|".
     ''' </summary>
     Private Sub Label_Zona_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label_Zona.MouseDown
 
         Select Case Label_Zona.Cursor
             Case Cursors.Hand
                 Label_Zona.BringToFront()
-                Cadena_Orden_Z = "LC|" & Cadena_Orden_Z
+                Cadena_Orden_Z = "LZ|" & Cadena_Orden_Z
                 Label_Zona.BorderStyle = BorderStyles.Simple
                 x1 = e.X
                 y1 = e.Y
@@ -146,7 +146,7 @@ Partial Class Pagina_Publicitaria
 
             Case Cursors.PanSE
                 Label_Zona.BringToFront()
-                Cadena_Orden_Z = "LC|" & Cadena_Orden_Z
+                Cadena_Orden_Z = "LZ|" & Cadena_Orden_Z
                 Label_Zona.BorderStyle = BorderStyles.Simple
                 x1 = Label_Zona.Width - e.X
                 y1 = Label_Zona.Height - e.Y
@@ -239,14 +239,14 @@ Partial Class Pagina_Publicitaria
     End Sub
 
     ''' <summary>
-    ''' Same press pattern, writing the tag "LC|".
+    ''' Same press pattern, writing the tag "LZV|".
     ''' </summary>
     Private Sub Label_Zona_Value_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label_Zona_Value.MouseDown
 
         Select Case Label_Zona_Value.Cursor
             Case Cursors.Hand
                 Label_Zona_Value.BringToFront()
-                Cadena_Orden_Z = "LC|" & Cadena_Orden_Z
+                Cadena_Orden_Z = "LZV|" & Cadena_Orden_Z
                 Label_Zona_Value.BorderStyle = BorderStyles.Simple
                 x1 = e.X
                 y1 = e.Y
@@ -254,7 +254,7 @@ Partial Class Pagina_Publicitaria
 
             Case Cursors.PanSE
                 Label_Zona_Value.BringToFront()
-                Cadena_Orden_Z = "LC|" & Cadena_Orden_Z
+                Cadena_Orden_Z = "LZV|" & Cadena_Orden_Z
                 Label_Zona_Value.BorderStyle = BorderStyles.Simple
                 x1 = Label_Zona_Value.Width - e.X
                 y1 = Label_Zona_Value.Height - e.Y
