@@ -30,7 +30,7 @@ Partial Public Class Pagina_Publicitaria
                 Pulsado = True
             Case Cursors.PanSE
                 Label_CuartosdeBaño_Value.BringToFront()
-                Cadena_Orden_Z = "LVBV|" & Cadena_Orden_Z
+                Cadena_Orden_Z = "LCBV|" & Cadena_Orden_Z
                 Label_CuartosdeBaño_Value.BorderStyle = BorderStyles.Simple
                 ' Keeps the distance from the pointer to the right and bottom edges, so the edge
                 ' stays that far from the pointer while resizing. For example, with Width 100 and
