@@ -334,7 +334,9 @@ Partial Public Class Pagina_Publicitaria
             ' The logo is loaded only when the file exists. Otherwise the picture keeps whatever
             ' image it already shows.
             fichero03 = New System.IO.FileStream("C:\LorleTorCloud\LOGOTIPO.JPG", System.IO.FileMode.Open, System.IO.FileAccess.Read)
-            Me.Picture_LogoCliente.Image = Image.FromStream(fichero03)
+            Using Imagen_Leida As Image = Image.FromStream(fichero03)
+                Me.Picture_LogoCliente.Image = New Bitmap(Imagen_Leida)
+            End Using
             fichero03.Close()
         End If
 
