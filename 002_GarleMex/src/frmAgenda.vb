@@ -7,7 +7,9 @@ Public Class frmAgenda
         ' If the file is missing, the logo from the form resources stays.
         If System.IO.File.Exists("C:\LorleTorCloud\LOGOTIPO.JPG") Then
             Dim fs As New System.IO.FileStream("C:\LorleTorCloud\LOGOTIPO.JPG", IO.FileMode.Open, IO.FileAccess.Read)
-            Picture_LogoCliente.Image = System.Drawing.Image.FromStream(fs)
+            Using Imagen_Leida As System.Drawing.Image = System.Drawing.Image.FromStream(fs)
+                Picture_LogoCliente.Image = New System.Drawing.Bitmap(Imagen_Leida)
+            End Using
             fs.Close()
         End If
 
