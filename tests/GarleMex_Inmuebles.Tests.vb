@@ -393,6 +393,7 @@ Public Class GarleMex_Inmuebles
 
         Pulsar(F.Button_establecerIntervinientesVenta)
         Dim Establecer = Abierto(Of frm_Establecer_Clientes_Venta)()
+        Establecer.TextBox_Busqueda.Text = "DIAZ"
         Pulsar(Establecer.button_VerTodo)
         Elegir(Establecer.GridControl_Lista_Clientes, Fila(Establecer.GridControl_Lista_Clientes, 1))
         Pulsar(Establecer.Button_Aceptar)

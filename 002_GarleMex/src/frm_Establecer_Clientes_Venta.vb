@@ -30,7 +30,9 @@ Public Class frm_Establecer_Clientes_Venta
         ' CARGAMOS EL LOGOTIPO.
         If File.Exists("C:\LorleTorCloud\LOGOTIPO.JPG") Then
             Dim imageFileStream As New FileStream("C:\LorleTorCloud\LOGOTIPO.JPG", FileMode.Open, FileAccess.Read)
-            Picture_LogoCliente.Image = Drawing.Image.FromStream(imageFileStream)
+            Using Imagen_Leida As Drawing.Image = Drawing.Image.FromStream(imageFileStream)
+                Picture_LogoCliente.Image = New Drawing.Bitmap(Imagen_Leida)
+            End Using
             imageFileStream.Close()
         End If
 
@@ -88,6 +90,7 @@ Public Class frm_Establecer_Clientes_Venta
             Referencia_Inmueble = LimpiaCaracteres(Inmueble1.REFERENCIA_CLIENTES_COMPRAR.Trim).Trim
 
             ' Obtenemos el array de los Clientes compradores.
+            If view1.GetSelectedRows.Length > 0 Then
             For contador1 = view1.GetSelectedRows.First To view1.GetSelectedRows.Last
                 ' The loop visits every handle from the first selected row to the last, including
                 ' unselected rows in between; this test keeps only the selected ones.
@@ -101,6 +104,7 @@ Public Class frm_Establecer_Clientes_Venta
                     Referencia_Inmueble = Referencia_Inmueble & N_Cliente
                 End If
             Next
+            End If
 
             ' ACABAMOS DE CARGAR TODOS LOS COMPRADOREO SELECCIONADOS:
             Referencia_Inmueble = Referencia_Inmueble.PadRight(400, " ")
@@ -213,7 +217,7 @@ Public Class frm_Establecer_Clientes_Venta
 
             ' Sólo me interesa que sirva para la 1ª Máscara.
             If Estructura_Cliente.Borrado <> BORRADO_SI Then
-                If Estructura_Cliente.Alquilo_o_Compro.Trim = "" Then
+                If LimpiaCaracteres(Estructura_Cliente.Alquilo_o_Compro).Trim = "" Then
                     x = 0
                     Do
                         z = x + 1
@@ -526,9 +530,9 @@ Public Class frm_Establecer_Clientes_Venta
         ' Cargamos el Cursor de Mano de Espera.
         Cursor = Cursors.WaitCursor
 
-        ' Uses the same filtered builder as the search button, so the search type and text
-        ' currently entered still apply to this list.
-        GridControl_Lista_Clientes.DataSource = CreateData_Lista_Clientes_Específicos()
+        ' Uses the builder that lists every client, so the search type and text currently
+        ' entered do not apply to this list.
+        GridControl_Lista_Clientes.DataSource = CreateData_Lista_Todos_los_Clientes()
 
         Me.Label1_Numero_Clientes.Text = Me.GridView1.RowCount.ToString
 
