@@ -565,7 +565,7 @@ Public Class GarleMex_Propietarios_Clientes
 #End Region
 
 #Region "Inmuebles del cliente"
-    ' The viewer of interest lists the rentals within the client's budget.
+    ' The viewer of interest lists the properties within the client's budget.
     <Fact>
     Public Sub Los_inmuebles_de_interes_del_cliente()
         Preparar("002_cliente_interes")
@@ -583,6 +583,12 @@ Public Class GarleMex_Propietarios_Clientes
         Assert.Equal({"Alquiler"}, Visor.ListView_Lista_Inmuebles.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(3).Text))
         Pulsar(Visor.Button_Cerrar)
         Assert.True(Visor.IsDisposed)
+
+        ' Interested in both: the rentals by their rent, the rest by their price.
+        C.SITUACION_CLIENTE = "Interesado en Comprar o Alquilar" : C.presupuesto_Desde = "700" : C.presupuesto_Hasta = "100000"
+        Escribir_Registros("Clientes01.dat", 1, {C})
+        Pulsar(F.Button_Buscar_Inmueble)
+        Assert.Equal({"Venta", "Alquiler"}, Abierto(Of frm_Visor_Inmuebles_Interes).ListView_Lista_Inmuebles.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(3).Text))
     End Sub
 
     ' The viewer lists the sold properties the client bought and the rented ones he rents.

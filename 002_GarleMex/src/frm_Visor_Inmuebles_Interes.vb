@@ -5,8 +5,9 @@ Public Class frm_Visor_Inmuebles_Interes
         'Cargamos el LOGOTIPO del cliente si dispone de
         If System.IO.File.Exists("C:\LorleTorCloud\LOGOTIPO.JPG") = True Then
             Dim fs As New IO.FileStream("C:\LorleTorCloud\LOGOTIPO.JPG", IO.FileMode.Open, IO.FileAccess.Read)
-            Dim i As Image = Image.FromStream(fs)
-            Picture_logoCliente.Image = i
+            Using Imagen_Leida As Image = Image.FromStream(fs)
+                Picture_logoCliente.Image = New Bitmap(Imagen_Leida)
+            End Using
             fs.Close()
         End If
         Me.Label_Nombre_Cliente.Text = CLIENTE_PARA_INTERES.Nombre_Apellidos.Trim
@@ -102,6 +103,14 @@ Public Class frm_Visor_Inmuebles_Interes
                         If CInt(intermediario_indexador.Ventas_Precio_Venta.Trim) >= CInt(CLIENTE_PARA_INTERES.presupuesto_Desde.Trim) And CInt(intermediario_indexador.Ventas_Precio_Venta.Trim) <= CInt(CLIENTE_PARA_INTERES.presupuesto_Hasta.Trim) Then
                             colaAuxiliar.Enqueue(intermediario_indexador)
                         End If
+                    Case "Interesado en Comprar o Alquilar"
+                        If intermediario_indexador.Situación_del_Inmueble.Trim = "Alquiler" Then
+                            If CInt(intermediario_indexador.Alquiler_Importe_General.Trim) >= CInt(CLIENTE_PARA_INTERES.presupuesto_Desde.Trim) And CInt(intermediario_indexador.Alquiler_Importe_General.Trim) <= CInt(CLIENTE_PARA_INTERES.presupuesto_Hasta.Trim) Then
+                                colaAuxiliar.Enqueue(intermediario_indexador)
+                            End If
+                        ElseIf CInt(intermediario_indexador.Ventas_Precio_Venta.Trim) >= CInt(CLIENTE_PARA_INTERES.presupuesto_Desde.Trim) And CInt(intermediario_indexador.Ventas_Precio_Venta.Trim) <= CInt(CLIENTE_PARA_INTERES.presupuesto_Hasta.Trim) Then
+                            colaAuxiliar.Enqueue(intermediario_indexador)
+                        End If
                 End Select
             Next
             colaDeBusqueda = colaAuxiliar
@@ -117,6 +126,14 @@ Public Class frm_Visor_Inmuebles_Interes
                         End If
                     Case "Interesado en Comprar"
                         If CInt(intermediario_indexador.Ventas_Precio_Venta.Trim) >= CInt(CLIENTE_PARA_INTERES.presupuesto_Desde.Trim) Then
+                            colaAuxiliar.Enqueue(intermediario_indexador)
+                        End If
+                    Case "Interesado en Comprar o Alquilar"
+                        If intermediario_indexador.Situación_del_Inmueble.Trim = "Alquiler" Then
+                            If CInt(intermediario_indexador.Alquiler_Importe_General.Trim) >= CInt(CLIENTE_PARA_INTERES.presupuesto_Desde.Trim) Then
+                                colaAuxiliar.Enqueue(intermediario_indexador)
+                            End If
+                        ElseIf CInt(intermediario_indexador.Ventas_Precio_Venta.Trim) >= CInt(CLIENTE_PARA_INTERES.presupuesto_Desde.Trim) Then
                             colaAuxiliar.Enqueue(intermediario_indexador)
                         End If
                 End Select
