@@ -91,6 +91,7 @@ Partial Public Class ChequeoDatosServidorCloud
         Dim fich_Polizas05 As Integer
         Dim fich_Polizas06 As Integer
 
+        Try
         Dim Fich_Prop_refern As Integer = FreeFile()
         FileClose(Fich_Prop_refern)
         ' Each index is opened in Random mode with its record length taken from its structure, so
@@ -1034,14 +1035,13 @@ Partial Public Class ChequeoDatosServidorCloud
         ' padded here; it is filled out by its own 1000-slot blocks below.
         If (Fi / Division) - Int(Fi / Division) > 0 Then
 
-            ' Faltan is the gap to the next multiple of 500. For Fi = 1250, Fi / 500 = 2.5, the
-            ' fraction is 0.5, and (1 - 0.5) * 500 = 250. Because the fraction is computed in
-            ' floating point, other values of Fi can land one lower after Int.
-            Faltan = CInt(Int((1 - ((Fi / Division) - (Int(Fi / Division)))) * Division))
+            ' Faltan is the gap to the next multiple of 500. For Fi = 1250, 1250 Mod 500 = 250,
+            ' and 500 - 250 = 250.
+            Faltan = Division - (Fi Mod Division)
 
-            ' This writes Faltan + 1 records, from Fi + 1 through Fi + Faltan + 1. For Fi = 1250
-            ' that is records 1251 to 1501.
-            For i27 = Fi + 1 To (Fi + Faltan + 1)
+            ' This writes Faltan records, from Fi + 1 through Fi + Faltan. For Fi = 1250
+            ' that is records 1251 to 1500.
+            For i27 = Fi + 1 To (Fi + Faltan)
 
                 ' Padding records hold 0 or spaces of each key's width, so no real search value
                 ' matches them.
@@ -1112,7 +1112,9 @@ Partial Public Class ChequeoDatosServidorCloud
 
         ' With no arguments, FileClose closes every file this code opened with FileOpen, including
         ' any of the handles above still open.
-        FileClose()
+        Finally
+            FileClose()
+        End Try
 
     End Sub
 
