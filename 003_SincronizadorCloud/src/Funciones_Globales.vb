@@ -457,7 +457,7 @@ Partial Module Funciones_Globales
         Pol_Num = Replace(Pol_Num, "%", "")
         Pol_Num = Replace(Pol_Num, "$", "")
         Pol_Num = Replace(Pol_Num, "/", "")
-        Pol_Num = Replace(Pol_Num, "(.", "")
+        Pol_Num = Replace(Pol_Num, "(", "")
         Pol_Num = Replace(Pol_Num, ")", "")
         Pol_Num = Replace(Pol_Num, "¿", "")
         Pol_Num = Replace(Pol_Num, "¡", "")
@@ -468,7 +468,7 @@ Partial Module Funciones_Globales
         Pol_Num = Replace(Pol_Num, "ª", "")
         Pol_Num = Replace(Pol_Num, "º", "")
         ''''''''''''''''''''''''''''''''''''''''''''''''''''''''
-        Pol_Num = UCase(Pol_Num.PadLeft(25, "0"c))
+        Pol_Num = UCase(Trim(Pol_Num).PadLeft(25, "0"c))
         Limpia_Poliza = Pol_Num
         Exit Function
     End Function
