@@ -158,7 +158,9 @@ Partial Public Class Tunel_de_Sincronización
         ' the designer layout stays.
         If File.Exists("C:\AgentRed_Cloud\LOGOTIPO.DAT") = True Then
             Dim fichImage As New FileStream("C:\AgentRed_Cloud\LOGOTIPO.DAT", FileMode.Open, FileAccess.Read)
-            Me.PictureBox1.Image = Bitmap.FromStream(fichImage)
+            Using Imagen_Leida As Image = Bitmap.FromStream(fichImage)
+                Me.PictureBox1.Image = New Bitmap(Imagen_Leida)
+            End Using
             fichImage.Close()
             PictureBox1.BorderStyle = BorderStyle.FixedSingle
             PictureBox1.Top = 30
