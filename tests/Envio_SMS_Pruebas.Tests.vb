@@ -159,7 +159,7 @@ Public Class Envio_SMS_Pruebas
         F.TextBox_Mensaje_SMS.Text = "Sr. /*/Nombre y Apellido_______________________/, /*/Direccion______________________/ < FECHA >"
         F.ListView1.Items(0).Selected = True
         F.Button_ENVIA_SMS.PerformClick()
-        Assert.Equal({"633444555" & vbTab & "LorleTor" & vbTab & "Sr. BENITEZ MORA, ROSA, C/ Mayor 1 " & Mid(Now.ToString, 1, 10)}, Nuevos(Antes))
+        Assert.Equal({"633444555" & vbTab & "LorleTor" & vbTab & "Sr. BENITEZ MORA, ROSA, C/ Mayor 1 " & Now.ToShortDateString}, Nuevos(Antes))
         Assert.Equal("OK", F.ListView1.Items(0).SubItems(2).Text)
         Assert.Equal("Sr. /*/Nombre y Apellido_______________________/, /*/Direccion______________________/ < FECHA >", F.TextBox_Mensaje_SMS.Text)
 

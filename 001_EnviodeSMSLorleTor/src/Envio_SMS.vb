@@ -1184,7 +1184,7 @@ Public Class Envio_SMS
     If InStr(TextBox_Mensaje_SMS.Text, Descripcion, CompareMethod.Text) <> 0 Then
       TextBox_Mensaje_SMS.Text = Replace(TextBox_Mensaje_SMS.Text, _
                                                 Descripcion, _
-                                                Mid(Now.ToString, 1, 10), 1, -1, vbBinaryCompare)
+                                                Now.ToShortDateString, 1, -1, vbBinaryCompare)
     End If
     '-------------------------------------------------
     Descripcion = "/*/Nombre y Apellido_______________________/"
