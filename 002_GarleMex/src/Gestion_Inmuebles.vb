@@ -363,6 +363,7 @@ Partial Public Class Gestion_Inmuebles
 
         If columnView1.GetSelectedRows.Length = 0 Then
             MsgBox("Para editar un Inmueble tiene que seleccionarlo en la lista superior", MsgBoxStyle.Information, "No tenemos ningún Inmueble Seleccionado")
+            Me.Cursor = Cursors.Default
             Exit Sub
         End If
 
