@@ -69,6 +69,7 @@ Partial Public Class Ficha_Inmueble
             Dim my_Lista_de_Modelos As String
             Dim Seccion_Documento() As String
             Dim Servicio_LorleTor As New Servicio_LorleTor.Service1
+            Servicio_LorleTor.Url = URL_Servicios
             ' The reply is expected to be template names separated by "|".
             my_Lista_de_Modelos = Servicio_LorleTor.Devuelve_Lista_Modelos_Documentos_Inmobiliaria(PEDIDO_NUMERO, Modulo_Variables_Globales.CLAVE_LARGA_PEDIDO, "D")
             Seccion_Documento = Split(my_Lista_de_Modelos, "|")

@@ -408,6 +408,7 @@ Partial Public Class Ficha_Inmueble
         End If
 
         Dim Servicio As New Servicio_LorleTor.Service1
+        Servicio.Url = URL_Servicios
         ListView_ModelosDocumentosInmobiliaria.Items.Clear()
         For Each Modelo In Split(Servicio.Devuelve_Lista_Modelos_Documentos_Inmobiliaria(PEDIDO_NUMERO, CLAVE_LARGA_PEDIDO, "D"), "|")
             ListView_ModelosDocumentosInmobiliaria.Items.Add("", 0).SubItems.Add(Modelo)

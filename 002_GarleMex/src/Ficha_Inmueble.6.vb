@@ -127,6 +127,7 @@ Partial Public Class Ficha_Inmueble
         Dim RutaBasedatos As String
 
         Dim Servicio As New Servicio_LorleTor.Service1
+        Servicio.Url = URL_Servicios
 
         CambiaEstadoClientesVenta = False
 
@@ -249,6 +250,7 @@ Partial Public Class Ficha_Inmueble
         Dim RutaBasedatos As String
 
         Dim Servicio As New Servicio_LorleTor.Service1
+        Servicio.Url = URL_Servicios
 
         CambiaEstadoClientesAlquiler = False
 

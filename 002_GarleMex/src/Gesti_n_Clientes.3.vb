@@ -171,6 +171,7 @@ Partial Public Class Gestión_Clientes
 
         Dim _CadenaRecibida As String = ""
         Dim _Servicio_Web_LorleTor As New Servicio_LorleTor.Service1
+        _Servicio_Web_LorleTor.Url = URL_Servicios
         Try
             _CadenaRecibida = _Servicio_Web_LorleTor.Revisa_Registro(PEDIDO_NUMERO, CLAVE_LARGA_PEDIDO, _Estructura_RegistroUsuario01.NumeroRegistroActual.ToString.Trim)
         Catch ex As Exception

@@ -428,6 +428,7 @@ Public Class Gestión_Propietarios
         Dim _Estado As String
         Dim _Contador As Integer
         Dim _Servicio_Web_LorleTor As New Servicio_LorleTor.Service1
+        _Servicio_Web_LorleTor.Url = URL_Servicios
         Try
             ' A failed call leaves the reply empty, so the loop below never runs and the record
             ' counts as not in use.
@@ -481,6 +482,7 @@ Public Class Gestión_Propietarios
         Dim _Estado As String
         Dim _Contador As Integer
         Dim _Servicio_Web_LorleTor As New Servicio_LorleTor.Service1
+        _Servicio_Web_LorleTor.Url = URL_Servicios
         Try
             _CadenaRecibida = _Servicio_Web_LorleTor.Revisa_Registro(PEDIDO_NUMERO, CLAVE_LARGA_PEDIDO, _NumRegistroQuehicieronLosDeLorletor.Trim)
 
@@ -698,6 +700,7 @@ Public Class Gestión_Propietarios
                 Dim _NumReg = _NumRegistro.Trim.PadLeft(8, "0")
 
                 Dim Servicio_Web_LorleTor01 As New Servicio_LorleTor.Service1
+                Servicio_Web_LorleTor01.Url = URL_Servicios
                 ' The deletion is sent to the web service with operation code "D", the padded
                 ' record number and the copied fields.
                 _ResultadoMandarDatos01 = Servicio_Web_LorleTor01.Propietarios01_Put(PEDIDO_NUMERO, CLAVE_LARGA_PEDIDO, _NumReg, _

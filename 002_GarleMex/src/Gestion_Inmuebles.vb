@@ -421,6 +421,7 @@ Partial Public Class Gestion_Inmuebles
         TipoON = ""
 
         Dim ficheroServicio01 As New Servicio_LorleTor.Service1
+        ficheroServicio01.Url = URL_Servicios
 
         Try
             TipoON = ficheroServicio01.Revisa_Registro(PEDIDO_NUMERO, CLAVE_LARGA_PEDIDO, RegistroControl01.Trim)
