@@ -495,8 +495,8 @@ Public Class frm_Establecer_Clientes_Interesados
     Private Sub button_VerTodo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button_VerTodo.Click
 
         Me.Cursor = Cursors.WaitCursor
-        ' Uses the filtered loader, so this list also honours the current search text and type.
-        Dim DT_Lista_Expedientes As DataTable = CreateData_Lista_Clientes_Específicos()
+        ' Uses the loader of every client, so the search text and type do not apply to this list.
+        Dim DT_Lista_Expedientes As DataTable = CreateData_Lista_Todos_los_Clientes()
         Me.GridControl_Lista_Clientes.DataSource = DT_Lista_Expedientes
 
         Dim b = Me.GridControl_Lista_Clientes.DataBindings
