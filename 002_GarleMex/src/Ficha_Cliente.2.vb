@@ -234,14 +234,14 @@ Partial Public Class Ficha_Cliente
 
         ' The scanned file is compressed under its plain name first. Only after that does A take
         ' the registry prefix used for the upload name.
-        Comprime_Documento_Scaneado(A, Ruta_Escaneado & "\" & A, Ruta_Escaneado)
+        If Comprime_Documento_Scaneado(A, Ruta_Escaneado & "\" & A, Ruta_Escaneado) <> "OK" Then Exit Sub
         A = Numero_Registro_Documento & Tipo_Registro_Documento & A
 
         If File.Exists(Ruta_Escaneado & "\" & A) Then File.Delete(Ruta_Escaneado & "\" & A)
         If File.Exists(RUTA_LOCAL_Documentos & "\" & A) Then File.Delete(RUTA_LOCAL_Documentos & "\" & A)
 
         ' The upload uses the prefixed zip name and the zip file in the scan folder.
-        Sube_Documento_Scaneado(A & ".zip", Ruta_Escaneado & "\" & A & ".zip")
+        If Sube_Documento_Scaneado(A & ".zip", Ruta_Escaneado & "\" & A & ".zip") <> "OK" Then Exit Sub
 
         If File.Exists(Ruta_Escaneado & "\" & A & ".zip") Then File.Delete(Ruta_Escaneado & "\" & A & ".zip")
         If File.Exists(Ruta_Escaneado & "\" & A & ".zip") Then File.Delete(Ruta_Escaneado & "\" & A & ".zip")

@@ -505,11 +505,13 @@ Partial Public Class Ficha_Cliente
             AddHandler ftp.TransferProgress, AddressOf client_TransferProgress_Documento
             Tamaño_Fichero = FileLen(RutayNombreFichero)
             ftp.PutFile(RutayNombreFichero, "/" & PEDIDO_NUMERO & "/Documentos/" & NombreFichero)
+            ftp.Disconnect()
         Catch ex As Rebex.Net.FtpException
             MsgBox("No se ha podido subir el Documento. Error al conectar con el Servidor para subir, posible causa, el servidor esta apagado o sin conexión", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "NO CONECTADO")
             Return "ERROR"
+        Finally
+            ftp.Dispose()
         End Try
-        ftp.Disconnect()
         Me.Label_Informacion.Text = ""
         Return "OK"
     End Function
