@@ -270,6 +270,7 @@ Partial Public Class Ficha_Cliente
         Dim Salida As Integer
         Dim Nombre_Fichero_sin_ZIP As String
         Dim Nombre_DOCU_Renombrado As String
+        Dim Renombrado_Local As Boolean = False
         Dim Servicio_Documentos As New Servicio_LorleTor_Documentos.Service_Documentos
 
         Servicio_Documentos.Url = URL_Servicios_Documentos
@@ -293,6 +294,7 @@ Partial Public Class Ficha_Cliente
             ' below is still attempted either way.
             If File.Exists(RUTA_LOCAL_Documentos & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & Nombre_Fichero_Renombrado) = False Then
                 Rename(RUTA_LOCAL_Documentos & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & Nombre_a_Poner, RUTA_LOCAL_Documentos & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & Nombre_Fichero_Renombrado)
+                Renombrado_Local = True
             End If
         End If
 
@@ -313,6 +315,7 @@ Partial Public Class Ficha_Cliente
         If Bueno = "OK" Then
             Lista_Documentos()
         Else
+            If Renombrado_Local Then Rename(RUTA_LOCAL_Documentos & "\" & Nombre_DOCU_Renombrado, RUTA_LOCAL_Documentos & "\" & Nombre_Fichero_sin_ZIP)
             MsgBox("No se ha podido modificar el Documento", MsgBoxStyle.Exclamation, "Sin Modificación")
         End If
         TextBox_Rename_Docu.Visible = False

@@ -19,6 +19,7 @@ Partial Public Class Ficha_Inmueble
         Dim NF_Reload As String
         Dim NF_Reload_Oracle As String
         Dim Resultado As Integer
+        Dim Renombrado_Local As Boolean = False
 
         Dim Reload As New Servicio_LorleTor_Documentos.Service_Documentos
         Reload.Url = URL_Servicios_Documentos
@@ -51,6 +52,7 @@ Partial Public Class Ficha_Inmueble
         If File.Exists(RUTA_LOCAL_Documentos & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & NFU) = True Then
             If File.Exists(RUTA_LOCAL_Documentos & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & Nombre_Fichero_Renombrado) = False Then
                 Rename(RUTA_LOCAL_Documentos & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & NFU, RUTA_LOCAL_Documentos & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & Nombre_Fichero_Renombrado)
+                Renombrado_Local = True
             End If
         End If
 
@@ -79,6 +81,7 @@ Partial Public Class Ficha_Inmueble
         If NFU = "OK" Then
             Lista_Documentos()
         Else
+            If Renombrado_Local Then Rename(RUTA_LOCAL_Documentos & "\" & NF_Reload, RUTA_LOCAL_Documentos & "\" & NF_Reload_Oracle)
             MsgBox("No se ha podido modificar el Documento", 48, "Sin Modificación")
         End If
 

@@ -32,6 +32,7 @@ Partial Public Class Ficha_Propietario
 
     Private Sub Renombra_un_Documento()
         Dim Nombre_Largo_Documento As String
+        Dim Renombrado_Local As Boolean = False
         Dim Servicio_Documentos As New Servicio_LorleTor_Documentos.Service_Documentos
         Servicio_Documentos.Url = URL_Servicios_Documentos
         Dim Nombre_Fichero_Orig As String
@@ -51,6 +52,7 @@ Partial Public Class Ficha_Propietario
         If System.IO.File.Exists(RUTA_LOCAL_Documentos & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & Nombre_Fichero_Orig) = True Then
             If System.IO.File.Exists(RUTA_LOCAL_Documentos & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & Nombre_Fichero_Renombrado) = False Then
                 Rename(RUTA_LOCAL_Documentos & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & Nombre_Fichero_Orig, RUTA_LOCAL_Documentos & "\" & Numero_Registro_Documento & Tipo_Registro_Documento & Nombre_Fichero_Renombrado)
+                Renombrado_Local = True
             End If
         End If
         ' These shared fields are set before the service call, whatever its result.
@@ -72,6 +74,7 @@ Partial Public Class Ficha_Propietario
         If Nombre_Fichero_Orig = "OK" Then
             Call Lista_Documentos()
         Else
+            If Renombrado_Local Then Rename(RUTA_LOCAL_Documentos & "\" & NFicheroNuevo, RUTA_LOCAL_Documentos & "\" & Nombre_Largo_Documento)
             MsgBox("No se ha podido modificar el Documento", MsgBoxStyle.Exclamation, "Sin Modificación")
         End If
         Me.TextBox_Rename_Docu.Visible = False
