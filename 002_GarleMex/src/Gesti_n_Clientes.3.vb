@@ -13,7 +13,9 @@ Partial Public Class Gestión_Clientes
     Private Sub Gestión_Clientes_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         If File.Exists("C:\LorleTorCloud\LOGOTIPO.JPG") Then
             Dim IMAGEN As New FileStream("C:\LorleTorCloud\LOGOTIPO.JPG", FileMode.Open, FileAccess.Read)
-            Me.Picture_LogoCliente.Image = System.Drawing.Image.FromStream(IMAGEN)
+            Using Imagen_Leida As System.Drawing.Image = System.Drawing.Image.FromStream(IMAGEN)
+                Me.Picture_LogoCliente.Image = New System.Drawing.Bitmap(Imagen_Leida)
+            End Using
             IMAGEN.Close()
         End If
         ComboBox_Tipo_Filtro.Items.Clear()

@@ -14,7 +14,9 @@ Partial Public Class Gestion_Herramientas
     Private Sub Gestion_Herramientas_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         If File.Exists("C:\LorleTorCloud\LOGOTIPO.JPG") Then
             Dim IMAGEN As New FileStream("C:\LorleTorCloud\LOGOTIPO.JPG", FileMode.Open, FileAccess.Read)
-            PictureBox4.Image = System.Drawing.Image.FromStream(IMAGEN)
+            Using Imagen_Leida As System.Drawing.Image = System.Drawing.Image.FromStream(IMAGEN)
+                PictureBox4.Image = New System.Drawing.Bitmap(Imagen_Leida)
+            End Using
             IMAGEN.Close()
         End If
 

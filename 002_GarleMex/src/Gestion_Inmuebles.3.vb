@@ -12,7 +12,9 @@ Partial Public Class Gestion_Inmuebles
 
         If File.Exists("C:\LorleTorCloud\LOGOTIPO.JPG") Then
             Dim Logotipo As New FileStream("C:\LorleTorCloud\LOGOTIPO.JPG", FileMode.Open, FileAccess.Read)
-            Picture_LogoCliente.Image = Image.FromStream(Logotipo)
+            Using Imagen_Leida As Image = Image.FromStream(Logotipo)
+                Picture_LogoCliente.Image = New Bitmap(Imagen_Leida)
+            End Using
             Logotipo.Close()
         End If
 

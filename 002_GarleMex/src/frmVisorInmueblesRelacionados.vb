@@ -15,7 +15,9 @@ Public Class frmVisorInmueblesRelacionados
         'Si existe el fichero con el logotipo se carga en Pictubre_box.
         If File.Exists("C:\LorleTorCloud\LOGOTIPO.JPG") Then
             Dim fs As New FileStream("C:\LorleTorCloud\LOGOTIPO.JPG", FileMode.Open, FileAccess.Read)
-            Me.Picture_logoCliente.Image = Image.FromStream(fs)
+            Using Imagen_Leida As Image = Image.FromStream(fs)
+                Me.Picture_logoCliente.Image = New Bitmap(Imagen_Leida)
+            End Using
             fs.Close()
         End If
 

@@ -22,7 +22,9 @@ Public Class frm_Establecer_Clientes_Interesados
         ' If the file is missing, the logo loaded from the form resources stays in place.
         If System.IO.File.Exists("C:\LorleTorCloud\LOGOTIPO.JPG") Then
             Dim fichero2 As New System.IO.FileStream("C:\LorleTorCloud\LOGOTIPO.JPG", System.IO.FileMode.Open, System.IO.FileAccess.Read)
-            Picture_LogoCliente.Image = Image.FromStream(fichero2)
+            Using Imagen_Leida As Image = Image.FromStream(fichero2)
+                Picture_LogoCliente.Image = New Bitmap(Imagen_Leida)
+            End Using
             fichero2.Close()
         End If
         cargaCombos()

@@ -10,7 +10,9 @@ Public Class Entrada2
             Me.PictureBox1.Width = 180
             Me.PictureBox1.Height = 90
             Dim StrmFile As New System.IO.FileStream("C:\RenraNix_Cloud\LOGOTIPO.DAT", IO.FileMode.Open, IO.FileAccess.Read)
-            Me.PictureBox1.Image = Image.FromStream(StrmFile)
+            Using Imagen_Leida As Image = Image.FromStream(StrmFile)
+                Me.PictureBox1.Image = New Bitmap(Imagen_Leida)
+            End Using
             StrmFile.Close()
             Me.PictureBox1.BorderStyle = BorderStyle.FixedSingle
             Me.PictureBox1.Top = 42

@@ -46,7 +46,9 @@ Public Class Cambio_Claves
             PictureBox1.Height = 90
             Dim fsLogo As New FileStream("C:\LorleTorCloud\LOGOTIPO.JPG", FileMode.Open, FileAccess.Read)
 
-            PictureBox1.Image = Image.FromStream(fsLogo)
+            Using Imagen_Leida As Image = Image.FromStream(fsLogo)
+                PictureBox1.Image = New Bitmap(Imagen_Leida)
+            End Using
             fsLogo.Close()
 
             PictureBox1.BorderStyle = BorderStyle.FixedSingle
