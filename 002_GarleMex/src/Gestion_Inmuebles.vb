@@ -68,6 +68,7 @@ Partial Public Class Gestion_Inmuebles
 
         Catch ex As Exception
 
+            FileClose(FICH_CLI01)
             MsgBox("Se ha producido un error en la carga de clientes. " & ex.Message, MsgBoxStyle.Critical, "Error en la carga de clientes.")
 
         End Try
@@ -129,6 +130,7 @@ Partial Public Class Gestion_Inmuebles
 
         Catch ex As Exception
 
+            FileClose(FICH_PROP01)
             MsgBox("Se ha producido un error en la carga de propietarios. " & ex.Message, MsgBoxStyle.Critical, "Error en la carga de propietarios.")
 
         End Try
@@ -190,6 +192,7 @@ Partial Public Class Gestion_Inmuebles
 
         Catch ex As Exception
 
+            FileClose(FICH_PROP01)
             MsgBox("Se ha producido un error en la carga de propietarios. " & ex.Message, MsgBoxStyle.Critical, "Error en la carga de propietarios.")
 
         End Try
@@ -252,6 +255,7 @@ Partial Public Class Gestion_Inmuebles
 
         Catch ex As Exception
 
+            FileClose(FICH_PROP01)
             MsgBox("Se ha producido un error en la carga de propietarios. " & ex.Message, MsgBoxStyle.Critical, "Error en la carga de propietarios.")
 
         End Try
@@ -313,6 +317,7 @@ Partial Public Class Gestion_Inmuebles
 
         Catch ex As Exception
 
+            FileClose(FICH_PROP01)
             MsgBox("Se ha producido un error en la carga de propietarios. " & ex.Message, MsgBoxStyle.Critical, "Error en la carga de propietarios.")
 
         End Try
@@ -492,6 +497,7 @@ Partial Public Class Gestion_Inmuebles
             Next
             FileClose(FICH_INMU01)
         Catch ex As Exception
+            FileClose(FICH_INMU01)
             MsgBox("Se ha producido un error en la carga de los datos del inmueble solicitado. ", MsgBoxStyle.Critical, "Error de carga.")
         End Try
         Return respuesta

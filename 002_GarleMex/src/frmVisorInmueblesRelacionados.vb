@@ -102,6 +102,7 @@ Public Class frmVisorInmueblesRelacionados
             FileClose(fichero_inmueble)
             ok = True
         Catch ex As Exception
+            FileClose(fichero_inmueble)
             MsgBox("Se ha producido un error en la carga de Inmuebles. " & ex.Message, vbCritical, "Error en la carga de Inmuebles.")
             ok = False
         End Try

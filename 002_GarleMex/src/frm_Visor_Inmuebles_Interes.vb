@@ -26,8 +26,8 @@ Public Class frm_Visor_Inmuebles_Interes
         'Cargamos todos los datos
         RUTA_GLOBAL_ = Ruta + "Data\" + "Inmuebles01.dat"
 
+        Dim DDf_inmuebles01 As Integer = FreeFile()
         Try
-            Dim DDf_inmuebles01 As Integer = FreeFile()
             FileClose(DDf_inmuebles01)
             ' Random mode with the record length taken from the structure, so each FileGet below
             ' reads one whole fixed-size record by its number.
@@ -43,6 +43,7 @@ Public Class frm_Visor_Inmuebles_Interes
         Catch ex As Exception
             ' Any records read before the failure stay queued and still go through the filters
             ' below.
+            FileClose(DDf_inmuebles01)
             MsgBox("Se ha producido un error en la carga de Inmuebles. " + ex.Message, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Error en la carga de Inmuebles.")
         End Try
 
