@@ -87,9 +87,8 @@ Partial Public Class Ficha_Cliente
         Nombre_a_Poner = Trim(Nombre_a_Poner)
 
         Salida = MsgBox("¿Está seguro de querer eliminar este Documento?" & vbCr & "Documento : " & Nombre_a_Poner, MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Eliminar Documento")
-        ' A result of 7 is the No button. Because of DefaultButton2, pressing Enter also answers
-        ' No.
-        If Salida = 7 Then Exit Sub
+        ' Because of DefaultButton2, pressing Enter also answers No.
+        If Salida = MsgBoxResult.No Then Exit Sub
 
         ' The local copy is deleted before the server is asked, so it is gone even when the server
         ' refuses the delete.
@@ -283,7 +282,7 @@ Partial Public Class Ficha_Cliente
         End If
 
         Salida = MsgBox("¿Está seguro de querer modificar el nombre de este Documento?" & vbCr & "Documento : " & Nombre_a_Poner & vbCr & "Por este otro : " & Nombre_Fichero_Renombrado, MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Modificar nombre Documento")
-        If Salida = 7 Then
+        If Salida = MsgBoxResult.No Then
             TextBox_Rename_Docu.Visible = False
             Exit Sub
         End If

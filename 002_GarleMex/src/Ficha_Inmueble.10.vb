@@ -39,9 +39,8 @@ Partial Public Class Ficha_Inmueble
         ' Confirmo el Cambio
         '---------------------
         Resultado = MsgBox("¿Está seguro de querer modificar el nombre de este Documento?" & vbCr & "Documento : " & NFU & vbCr & "Por este otro : " & Nombre_Fichero_Renombrado, MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2, "Modificar nombre Documento")
-        ' 7 is MsgBoxResult.No. DefaultButton2 makes No the default, so pressing Enter cancels the
-        ' rename.
-        If Resultado = 7 Then
+        ' DefaultButton2 makes No the default, so pressing Enter cancels the rename.
+        If Resultado = MsgBoxResult.No Then
             TextBox_Rename_Docu.Visible = False
             Exit Sub
         End If
@@ -82,7 +81,7 @@ Partial Public Class Ficha_Inmueble
             Lista_Documentos()
         Else
             If Renombrado_Local Then Rename(RUTA_LOCAL_Documentos & "\" & NF_Reload, RUTA_LOCAL_Documentos & "\" & NF_Reload_Oracle)
-            MsgBox("No se ha podido modificar el Documento", 48, "Sin Modificación")
+            MsgBox("No se ha podido modificar el Documento", MsgBoxStyle.Exclamation, "Sin Modificación")
         End If
 
         TextBox_Rename_Docu.Visible = False
@@ -158,7 +157,7 @@ Partial Public Class Ficha_Inmueble
 
         ' The scanner program is looked for beside this one.
         If File.Exists(Path.Combine(My.Application.Info.DirectoryPath, "EscanearDocumentos.exe")) = False Then
-            MsgBox("La aplicación para utilizar el Scaner no está instalada, por favor contacte con el departamento técnico en el 900 00 00 00", 64, "Falta Aplicación de Scan")
+            MsgBox("La aplicación para utilizar el Scaner no está instalada, por favor contacte con el departamento técnico en el 900 00 00 00", MsgBoxStyle.Information, "Falta Aplicación de Scan")
             Exit Sub
         End If
 
@@ -214,7 +213,7 @@ Partial Public Class Ficha_Inmueble
 
         ' An unsaved property has number 0 and has nothing on the server to delete.
         If Numero_de_Inmueble_al_Abrir = 0 Then
-            MsgBox("Este Inmueble no se ha guardado todavia, por lo tanto no se puede borrar, salga sin guardar", 64, "Inmueble no guardado")
+            MsgBox("Este Inmueble no se ha guardado todavia, por lo tanto no se puede borrar, salga sin guardar", MsgBoxStyle.Information, "Inmueble no guardado")
             Exit Sub
         End If
 
@@ -242,11 +241,11 @@ Partial Public Class Ficha_Inmueble
             Inmueble.BORRADO = BORRADO_SI
             FilePut(Fichero, Inmueble, Numero_de_Inmueble_al_Abrir)
             FileClose(Fichero)
-            MsgBox("El Inmueble ha sido BORRADO con EXITO", 64, "INMUEBLE BORRADO")
+            MsgBox("El Inmueble ha sido BORRADO con EXITO", MsgBoxStyle.Information, "INMUEBLE BORRADO")
             ' The form closes only when the service answers "OK".
             Me.Close()
         Else
-            MsgBox("Este Inmueble no se ha podido Borrar", 64, "Inmueble NO borrado")
+            MsgBox("Este Inmueble no se ha podido Borrar", MsgBoxStyle.Information, "Inmueble NO borrado")
         End If
 
     End Sub
@@ -310,7 +309,7 @@ Partial Public Class Ficha_Inmueble
         If Resultado <> "" Then
             ' A match on the property being edited is not a duplicate.
             If Val(Resultado) <> Numero_de_Inmueble_al_Abrir Then
-                MsgBox("La Referencia Catastral ya existe, por favor sustituya la referencia por otra", 64, "Referencia Catastral Repetida")
+                MsgBox("La Referencia Catastral ya existe, por favor sustituya la referencia por otra", MsgBoxStyle.Information, "Referencia Catastral Repetida")
                 TextBox_ReferenciaCatastral.BackColor = Color.Salmon
             End If
         End If

@@ -96,8 +96,8 @@ Public Class Cambio_Claves
         If Demo_Internet = False Then
             If Trim(Me.TextBox_Email.Text) = "" Or InStr(Me.TextBox_Email.Text, "@") = 0 Then
                 ResMsgBOX = MsgBox("Ponga un eMail válido, ya que será imprescidible para recuperar su contraseña si la olvida." + Chr(13) + "¿desea continuar sin poner un correo para que se le pueda enviar la clave?", MsgBoxStyle.Information + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Falta el eMail del usuario")
-                ' 7 is the No reply, and No is the default button, so Enter cancels the change.
-                If ResMsgBOX = 7 Then
+                ' No is the default button, so Enter cancels the change.
+                If ResMsgBOX = MsgBoxResult.No Then
                     Exit Sub
                 End If
             End If
