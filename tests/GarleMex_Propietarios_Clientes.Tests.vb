@@ -315,6 +315,14 @@ Public Class GarleMex_Propietarios_Clientes
         End Using
         Assert.StartsWith("Documento_Escaneado_", F.ListView1.Items(0).SubItems(1).Text)
         Assert.Single(Directory.GetFiles(Ftp_Documentos, "00000001PRDocumento_Escaneado_*.jpg.zip"))
+
+        ' With the server out of reach the upload fails, and the scan stays in its zip.
+        V.DOMINIO_FTP = "ftp.invalid"
+        Using D As New Dialogos()
+            Pulsar(F.Button__EscanearDocumento)
+            Assert.True(Esperar(Function() D.Mensajes.Count = 1, 20000))
+        End Using
+        Assert.Single(Directory.GetFiles(Environment.CurrentDirectory).Where(Function(Nombre) Nombre Like "*C:\LorleTorCloud\Documentos\Scan\Documento_Escaneado\00000001PRDocumento_Escaneado_*.jpg.zip"))
     End Sub
 #End Region
 
