@@ -115,6 +115,17 @@ Public Module Ayudas
         Evento(reloj, "OnTick", EventArgs.Empty)
     End Sub
 
+    ' Answers Mono's file dialog as a user would, for Dialogos.Otro: the file's path typed, then
+    ' its Open or Save button.
+    Public Function Elegir_Fichero(dialogo As FileDialog, fichero As String) As Func(Of Form, Boolean)
+        Return Function(F)
+                   Dim Campo = Function(Nombre As String) GetType(FileDialog).GetField(Nombre, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialogo)
+                   CType(Campo("fileNameComboBox"), ComboBox).Text = fichero
+                   CType(Campo("openSaveButton"), Button).PerformClick()
+                   Return True
+               End Function
+    End Function
+
     ' Calls a form's own handler by its name, the form as the sender.
     Public Sub Llamar(formulario As Object, manejador As String, Optional e As EventArgs = Nothing)
         formulario.GetType().GetMethod(manejador, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(formulario, {formulario, If(e, EventArgs.Empty)})

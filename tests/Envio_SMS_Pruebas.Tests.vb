@@ -85,7 +85,8 @@ Public Class Envio_SMS_Pruebas
 
     <Fact>
     Public Sub Carga_la_lista_de_clientes_seleccion_cuenta_y_orden()
-        Preparar("Envio_SMS_Lista", Nothing, "CLIENTE", {"3", "1", "2"})
+        ' The client's number is the entry's first six characters, whatever the owner's part holds.
+        Preparar("Envio_SMS_Lista", Nothing, "CLIENTE", {"3", "1", "00000201"})
         Dim F = Arrancar(3)
         Assert.Equal({"ALONSO DIAZ, EVA", "GARCIA LOPEZ, ANA", "PEREZ RUIZ, JUAN"}, F.ListView1.Items.Cast(Of ListViewItem).Select(Function(R) R.Text))
         Assert.Equal({"611222333", "600111222", ""}, F.ListView1.Items.Cast(Of ListViewItem).Select(Function(R) R.SubItems(1).Text))
@@ -277,7 +278,12 @@ Public Class Envio_SMS_Pruebas
             F.Button1.PerformClick()
             Dim E = Application.OpenForms.OfType(Of Editor_SMS).Single()
             E.TextBox1.Text = "Cita"
-            E.Button2.PerformClick()
+            Using D As New Dialogos
+                E.Button2.PerformClick()
+                Assert.StartsWith("No se ha podido guardar el modelo de SMS: ", D.Mensajes.Single())
+            End Using
+            Assert.False(E.IsDisposed)
+            E.Close()
             Assert.False(File.Exists(Modelos))
             Assert.DoesNotContain("Cita", F.ListView2.Items.Cast(Of ListViewItem).Select(Function(R) R.Text))
         Next

@@ -121,6 +121,22 @@ Public Class GarleMex_Documentos
         E.BarButtonItem28.PerformClick()
         Esperar(Function() E.RichEditControl1.Text.Contains("[Imagen 1]"))
         Assert.StartsWith("<||Fecha_De_Hoy||>[Imagen 1]Cliente: <||Cli_Nombre_Apellidos||>", E.RichEditControl1.Text)
+        Pulsar(E.SimpleButton2)
+        For Each Letra In {0, 17, 18}
+            E.RichEditControl1.Select(Letra, 1)
+            Assert.Equal(Letra < 18, E.RichEditControl1.SelectionColor = Color.Blue)
+        Next
+
+        Dim Png = Path.GetFullPath("Plano.png")
+        File.Copy(Path.Combine(Raiz, "art", "blank.png"), Png)
+        E.OpenFileDialog1.InitialDirectory = Directory.CreateDirectory("Elegir").FullName
+        E.RichEditControl1.Select(0, 0)
+        Using D As New Dialogos()
+            D.Otro = Elegir_Fichero(E.OpenFileDialog1, Png)
+            E.BarButtonItem27.PerformClick()
+        End Using
+        Assert.StartsWith("[Imagen 2]", E.RichEditControl1.Text)
+        Assert.True(File.Exists(Png))
 
         E.FileSaveItem1.PerformClick()
         Dim Subida = File.ReadAllText(Path.Combine(Destino, "1_REPORTE_DE_VISITA.doc"))

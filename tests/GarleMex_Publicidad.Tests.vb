@@ -2,7 +2,6 @@
 ' laid out, saved, read back from the server, its models, its PDF and its print; and the free
 ' leaflet designer (EditorPublicidad) behind the menu's hidden button.
 Imports System.IO
-Imports System.Reflection
 Imports GarleMex
 Imports GarleMex.Modulo_Inmuebles
 Imports G2 = GarleMex.Modulo_Variables_Globales
@@ -105,12 +104,7 @@ Public Class GarleMex_Publicidad
         ' thumbnails, waits forever for its drawing thread.
         P.SaveFileDialog1.InitialDirectory = Directory.CreateDirectory("Guardar").FullName
         Using D As New Dialogos()
-            D.Otro = Function(F)
-                         Dim Campo = Function(Nombre As String) GetType(FileDialog).GetField(Nombre, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(P.SaveFileDialog1)
-                         CType(Campo("fileNameComboBox"), ComboBox).Text = Pdf
-                         CType(Campo("openSaveButton"), Button).PerformClick()
-                         Return True
-                     End Function
+            D.Otro = Elegir_Fichero(P.SaveFileDialog1, Pdf)
             Pulsar(P.SimpleButton6)
         End Using
         Assert.StartsWith("%PDF", File.ReadAllText(Pdf))
@@ -144,6 +138,9 @@ Public Class GarleMex_Publicidad
         Dim E As New EditorPublicidad
         E.Show()
         Dim Campo = E.Label_Ventas_Precio_Venta
+        Dim Fichero As New DragEventArgs(New DataObject(DataFormats.FileDrop, New String() {"foto.jpg"}), 0, 300, 300, DragDropEffects.All, DragDropEffects.None)
+        Evento(E.Panel1, "OnDragEnter", Fichero)
+        Assert.Equal(DragDropEffects.None, Fichero.Effect)
         Evento(E.Panel1, "OnDragDrop", New DragEventArgs(New DataObject(GetType(Control).FullName, Campo), 0, 300, 300, DragDropEffects.Copy, DragDropEffects.Copy))
         Assert.Same(E.Panel1, Campo.Parent)
         Assert.Equal("150000", Campo.Text)
@@ -161,6 +158,11 @@ Public Class GarleMex_Publicidad
         Next
         Assert.True(Titulo.IsDisposed)
         Assert.Same(E.PanelHerramientas, Campo.Parent)
+        Assert.Equal("Precio_Venta", Campo.Text)
+        ' The element last chosen is gone from the page: colour, style and text change nothing.
+        Pulsar(E.Button_CerrarBusqueda)
+        Pulsar(E.SimpleButton_Estilo)
+        Evento(E.TextBox_Texto, "OnKeyPress", New KeyPressEventArgs(ChrW(Keys.Enter)))
         Assert.Equal("Precio_Venta", Campo.Text)
 
         ' The saved model puts both back.

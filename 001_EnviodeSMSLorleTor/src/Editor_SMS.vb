@@ -88,6 +88,10 @@ Public Class Editor_SMS
         End With
 
         Proceso_SMS = OBJETO_WEB.Guarda_Modelo_SMS(PEDIDO_NUMERO, Calcula_Nueva_Clave_OJO_Segurity_Online(PEDIDO_NUMERO, CLAVE_PEDIDO), "D", Trim(Me.TextBox1.Text), SMS)
+        If Trim(Proceso_SMS) <> "OK" Then
+            MsgBox("No se ha podido guardar el modelo de SMS: " & Trim(Proceso_SMS), MsgBoxStyle.Information, "Modelo de SMS no guardado")
+            Exit Sub
+        End If
 
         ' Refreshes the template list before closing so the new template appears.
         Call Envio_SMS.Actualiza_Lista_de_SMS_CLOUD()

@@ -692,6 +692,7 @@ Public Class Envio_SMS
 
           '  RECUPERAMOS EL NUMERO DE MOVIL
           '------------------------------------------------------------------------------------
+          Movil = ""
           Select Case UCase(Tipo_Dato)
             Case "CLIENTE"
 
@@ -879,7 +880,7 @@ Public Class Envio_SMS
           For Z = 1 To (LOF(F) / Len(SMS))
 
             FileGet(F, SMS, Z)
-            N1 = Val(SMS.Numero)
+            N1 = Val(Mid(SMS.Numero, 1, 6))
             If N1 > 0 And N1 <= LOF(SEP) / Len(CLIE) Then
 
               I20 = I20 + 1

@@ -68,11 +68,14 @@ Partial Public Class EditaDocumento
             ' This assumes a three-letter extension: "C:\fotos\casa.jpg" becomes
             ' "C:\fotos\casa.png".
             new_foto_png = Mid(OpenFileDialog1.FileName, 1, Len(OpenFileDialog1.FileName) - 3) & "png"
-            If File.Exists(new_foto_png) Then
-                File.Delete(new_foto_png)
+            ' A picture that is already a .png is inserted as it is.
+            If String.Compare(new_foto_png, OpenFileDialog1.FileName, True) <> 0 Then
+                If File.Exists(new_foto_png) Then
+                    File.Delete(new_foto_png)
+                End If
+                bmp = New Bitmap(OpenFileDialog1.FileName)
+                bmp.Save(new_foto_png, ImageFormat.Png)
             End If
-            bmp = New Bitmap(OpenFileDialog1.FileName)
-            bmp.Save(new_foto_png, ImageFormat.Png)
             fs = New FileStream(new_foto_png, FileMode.Open, FileAccess.Read)
             img = Image.FromStream(fs)
             Try
@@ -113,10 +116,11 @@ Partial Public Class EditaDocumento
             ' An opening "<||" with no closing "||>" after it ends the scan, and that text stays
             ' uncoloured.
             If toIndex <= 0 Then Exit While
-            ' A field is the text from an opening "<||" to the next closing "||>". The range is
-            ' built from InStr positions over Document.Text, and its length adds 6 to the gap
-            ' between the two markers.
-            Dim r As DocumentRange = RichEditControl1.Document.CreateRange(fromIndex, toIndex - fromIndex + 6)
+            ' A field is the text from an opening "<||" to the end of the next closing "||>". The
+            ' range is built from the 1-based InStr positions over Document.Text, so it starts at
+            ' fromIndex - 1 (document positions are 0-based) and its length adds the closing
+            ' marker's 3 to the gap between the two markers.
+            Dim r As DocumentRange = RichEditControl1.Document.CreateRange(fromIndex - 1, toIndex - fromIndex + 3)
             Dim properties As CharacterProperties = RichEditControl1.Document.BeginUpdateCharacters(r)
             properties.ForeColor = Color.Blue
             properties.BackColor = Color.Yellow

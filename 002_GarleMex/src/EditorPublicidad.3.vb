@@ -203,10 +203,10 @@ Partial Public Class EditorPublicidad
     End Sub
 
     Private Sub Panel1_DragEnter(ByVal sender As Object, ByVal e As DragEventArgs) Handles Panel1.DragEnter
-        ' Any data is accepted here, so DragDrop depends on the drag source having put a Control
-        ' into the data under the Control type. Without an effect other than None, DragDrop would
-        ' never be raised. Copy only permits the drop; the control itself is moved into Panel1.
-        e.Effect = DragDropEffects.Copy
+        ' Only a Control put into the data under the Control type is accepted: other data (a file,
+        ' a text) keeps the effect None, so DragDrop is never raised for it. Copy only permits the
+        ' drop; the control itself is moved into Panel1.
+        If e.Data.GetDataPresent(GetType(System.Windows.Forms.Control)) Then e.Effect = DragDropEffects.Copy
     End Sub
 
     ''' <summary>
@@ -521,8 +521,9 @@ Partial Public Class EditorPublicidad
         Dim color As New ColorDialog()
         ' controlSeleccionado must name a control directly inside Panel1.
         ' ControlCollection.Item(String) matches names case-insensitively and returns the first
-        ' match, or Nothing when none is found. The dialog opens preset to the control's current
-        ' colour.
+        ' match, or Nothing when none is found (none chosen yet, or the chosen one removed): then
+        ' the button does nothing. The dialog opens preset to the control's current colour.
+        If Panel1.Controls.Item(controlSeleccionado) Is Nothing Then Exit Sub
         color.Color = Panel1.Controls.Item(controlSeleccionado).ForeColor
         ' On Cancel, the colour is left unchanged.
         If (color.ShowDialog() = Windows.Forms.DialogResult.OK) Then

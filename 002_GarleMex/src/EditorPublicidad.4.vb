@@ -4,6 +4,7 @@ Partial Public Class EditorPublicidad
     ' Cambia el "estilo" del Texto
     Private Sub SimpleButton_Estilo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton_Estilo.Click
         Dim fd As New FontDialog
+        If Me.Panel1.Controls.Item(controlSeleccionado) Is Nothing Then Exit Sub
         ' Starts the dialog on the current font so cancelling leaves the control unchanged.
         fd.Font = Me.Panel1.Controls.Item(controlSeleccionado).Font
         If fd.ShowDialog() = DialogResult.OK Then
@@ -33,7 +34,7 @@ Partial Public Class EditorPublicidad
 
     Private Sub TextBox_Texto_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_Texto.KeyPress
         ' Keys.Enter is 13, the carriage return KeyPress reports, so only Enter applies the text.
-        If e.KeyChar = Convert.ToChar(Keys.Enter) Then
+        If e.KeyChar = Convert.ToChar(Keys.Enter) And Me.Panel1.Controls.Item(controlSeleccionado) IsNot Nothing Then
             Me.Panel1.Controls.Item(controlSeleccionado).Text = Me.TextBox_Texto.Text
         End If
     End Sub

@@ -158,7 +158,8 @@ Partial Public Class Gestion_Inmuebles
         Propietarios_01 = Nothing
 
         ' Each name found is followed by "-", and the final dash is removed here, so
-        ' "GARCIA-LOPEZ-" becomes "GARCIA-LOPEZ". At least one owner must match for this to work.
+        ' "GARCIA-LOPEZ-" becomes "GARCIA-LOPEZ". With no owner found the result is blank.
+        If nombrePropietarios = "" Then Return ""
         Return nombrePropietarios.Remove(nombrePropietarios.Length - 1, 1)
 
     End Function

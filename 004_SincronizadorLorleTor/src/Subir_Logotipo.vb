@@ -38,7 +38,9 @@ Public Class Subir_Logotipo
         If System.IO.File.Exists("C:\LorleTorCloud\DatosLocales\" & Nombre_Fichero_Logotipo) Then System.IO.File.Delete("C:\LorleTorCloud\DatosLocales\" & Nombre_Fichero_Logotipo)
 
         FileSystem.FileCopy(ficheros(Index), "C:\LorleTorCloud\DatosLocales\" & Nombre_Fichero_Logotipo)
-        fichero = Image.FromFile("C:\LorleTorCloud\DatosLocales\" & Nombre_Fichero_Logotipo)
+        Using Imagen_Leida As Image = Image.FromFile("C:\LorleTorCloud\DatosLocales\" & Nombre_Fichero_Logotipo)
+            fichero = New Bitmap(Imagen_Leida)
+        End Using
 
         Me.PictureBox1.Image = fichero
         Me.Refresh()
