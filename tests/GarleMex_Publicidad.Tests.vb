@@ -141,7 +141,11 @@ Public Class GarleMex_Publicidad
         Dim Fichero As New DragEventArgs(New DataObject(DataFormats.FileDrop, New String() {"foto.jpg"}), 0, 300, 300, DragDropEffects.All, DragDropEffects.None)
         Evento(E.Panel1, "OnDragEnter", Fichero)
         Assert.Equal(DragDropEffects.None, Fichero.Effect)
-        Evento(E.Panel1, "OnDragDrop", New DragEventArgs(New DataObject(GetType(Control).FullName, Campo), 0, 300, 300, DragDropEffects.Copy, DragDropEffects.Copy))
+        ' The field, dragged as the editor drags it, is taken.
+        Dim Soltar As New DragEventArgs(New DataObject(GetType(Control).FullName, Campo), 0, 300, 300, DragDropEffects.Copy, DragDropEffects.None)
+        Evento(E.Panel1, "OnDragEnter", Soltar)
+        Assert.Equal(DragDropEffects.Copy, Soltar.Effect)
+        Evento(E.Panel1, "OnDragDrop", Soltar)
         Assert.Same(E.Panel1, Campo.Parent)
         Assert.Equal("150000", Campo.Text)
         Dim Titulo = E.Panel1.Controls("Label_Ventas_Precio_Venta_lb")
